@@ -1,0 +1,51 @@
+Partial Class frm_Principal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lb_color8 As Label
+    Friend WithEvents Lb_color5 As Label
+    Friend WithEvents lb_color_actual As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents cmdProteccion As Button
+    Friend WithEvents txtHastaMinutos As ComboBox
+    Friend WithEvents txtDesdeMinutos As ComboBox
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents cmdCodigoQR As Button
+    Friend WithEvents Lb_color15 As Label
+    Friend WithEvents txt_color15 As TextBox
+    Friend WithEvents Lb_color14 As Label
+    Friend WithEvents Lb_color13 As Label
+    Friend WithEvents txt_color11 As TextBox
+    Friend WithEvents txt_color13 As TextBox
+    Friend WithEvents Lb_color10 As Label
+    Friend WithEvents txt_color10 As TextBox
+    Friend WithEvents Lb_color12 As Label
+    Friend WithEvents txt_color12 As TextBox
+    Friend WithEvents txt_color14 As TextBox
+    Friend WithEvents Lb_color11 As Label
+    Friend WithEvents Lb_color9 As Label
+    Friend WithEvents txt_color9 As TextBox
+    Friend WithEvents Lb_color16 As Label
+    Friend WithEvents txt_color16 As TextBox
+    Friend WithEvents chkTicketBai As CheckBox
+    Friend WithEvents BotonAyuda1 As BotonAyuda.BotonAyuda
+    Friend WithEvents BotonAyuda2 As BotonAyuda.BotonAyuda
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Label34 As Label
+    Friend WithEvents chkFacturasRect As CheckBox
+    Friend WithEvents cmdCajonInteligente As Button
+    Friend WithEvents chkCierreCiego As CheckBox
+    Friend WithEvents LocucionVoz1 As LocucionVoz.LocucionVoz
+    Friend WithEvents LocucionVozMini2 As LocucionVoz.LocucionVozMini
+    Friend WithEvents LocucionVozMini1 As LocucionVoz.LocucionVozMini
+    Friend WithEvents LocucionVozMini3 As LocucionVoz.LocucionVozMini
+    Friend WithEvents LocucionVozMini6 As LocucionVoz.LocucionVozMini
+    Friend WithEvents LocucionVozMini5 As LocucionVoz.LocucionVozMini
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmCalculo
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents BaseAmountBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents BaseAmountLabel As System.Windows.Forms.Label
+    Friend WithEvents FourthSourceBox As System.Windows.Forms.TextBox
+    Friend WithEvents RateLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstTierBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalLabel As System.Windows.Forms.Label
+    Friend WithEvents SalesBox As System.Windows.Forms.TextBox
+    Friend WithEvents SalesLabel As System.Windows.Forms.Label
+    Friend WithEvents InputPanel As System.Windows.Forms.Panel
+    Friend WithEvents CommissionLabel As System.Windows.Forms.Label
+    Friend WithEvents NotesLabel As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents QuantityBox As System.Windows.Forms.TextBox
+    Friend WithEvents NameBox As System.Windows.Forms.TextBox
+    Friend WithEvents BaseAmountBox As System.Windows.Forms.TextBox
+    Friend WithEvents CodeLabel As System.Windows.Forms.Label
+    Friend WithEvents NameLabel As System.Windows.Forms.Label
+    Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressLabel As System.Windows.Forms.Label
+    Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
+    Friend WithEvents AmountTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ResultLabel As System.Windows.Forms.Label
+    Friend WithEvents DateBox As System.Windows.Forms.TextBox
+    Friend WithEvents DateLabel As System.Windows.Forms.Label
+    Friend WithEvents CustomerBox As System.Windows.Forms.TextBox
+    Friend WithEvents CustomerLabel As System.Windows.Forms.Label
+    Friend WithEvents ValueBoxD As System.Windows.Forms.TextBox
+    Friend WithEvents ValueLabelD As System.Windows.Forms.Label
+    Friend WithEvents PercentBox As System.Windows.Forms.TextBox
+    Friend WithEvents PercentLabel As System.Windows.Forms.Label
+    Friend WithEvents AmountBox As System.Windows.Forms.TextBox
+    Friend WithEvents AmountLabel As System.Windows.Forms.Label
+    Friend WithEvents DiscountBox As System.Windows.Forms.TextBox
+    Friend WithEvents DiscountLabel As System.Windows.Forms.Label
+    Friend WithEvents BoxF As System.Windows.Forms.TextBox
+    Friend WithEvents LabelF As System.Windows.Forms.Label
+    Friend WithEvents BoxE As System.Windows.Forms.TextBox
+    Friend WithEvents LabelE As System.Windows.Forms.Label
+    Friend WithEvents FooterPanel As System.Windows.Forms.Panel
+    Friend WithEvents CalculateButton As System.Windows.Forms.Button
+    Friend WithEvents CommissionBox As System.Windows.Forms.TextBox
+    Friend WithEvents HintLabel As System.Windows.Forms.Label
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents PrintButton As System.Windows.Forms.Button
+    Friend WithEvents ItemColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantityColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AmountColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RateColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NoteColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,245 @@
+Imports Utilidades.Captura
+Imports Utilidades
+Imports System.Data.SqlClient
+Imports App
+
+Partial Public Class frmConfXIntervalos
+    Inherits System.Windows.Forms.Form
+
+#Region "Carga de datos"
+
+#Region "Funciones y procedimientos"
+
+    Private Sub UpdateControlVisibility()
+        ' The first check matches substrings of the active filter, while the second block below
+        ' needs exact equality. Any filter not matched keeps the visibility set in the designer.
+        If AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27082)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27099)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27106)) Then
+            ' CBool turns any nonzero constant into True and zero into False.
+            ThirdValueLabel.Visible = CBool(NumericConstants.GetInt32(20356))
+            LabelTimeout.Visible = CBool(NumericConstants.GetInt32(20360))
+            LabelEnd.Visible = CBool(NumericConstants.GetInt32(20364))
+            PrefixLabel.Visible = CBool(NumericConstants.GetInt32(20368))
+            FirstBandField3.Visible = CBool(NumericConstants.GetInt32(20372))
+            Interval2Value5Box.Visible = CBool(NumericConstants.GetInt32(20376))
+            Interval3Value5Box.Visible = CBool(NumericConstants.GetInt32(20380))
+            FifthValueBox2.Visible = CBool(NumericConstants.GetInt32(20384))
+            CaptionLabel3.Visible = CBool(NumericConstants.GetInt32(20388))
+            LabelVersion.Visible = CBool(NumericConstants.GetInt32(20392))
+            LabelMinimum.Visible = CBool(NumericConstants.GetInt32(20396))
+            RangeLabel.Visible = CBool(NumericConstants.GetInt32(20400))
+        End If
+
+        ' Or evaluates every comparison even after a match. This is harmless because each one is a
+        ' plain string compare.
+        If AppState.ActiveFilter = StringTable.ReadInternedString(27161) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27186) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27207) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27228) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27247) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27341) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(21851) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(21003) Or
+            AppState.ActiveFilter = StringTable.ReadInternedString(27322) Then
+            FifthValueLabel.Visible = CBool(NumericConstants.GetInt32(20476))
+            LabelBatch.Visible = CBool(NumericConstants.GetInt32(20480))
+            LabelUnit.Visible = CBool(NumericConstants.GetInt32(20484))
+            StatusLabel.Visible = CBool(NumericConstants.GetInt32(20488))
+            CaptionLabel5.Visible = CBool(NumericConstants.GetInt32(20492))
+            LabelModified.Visible = CBool(NumericConstants.GetInt32(20496))
+            LabelRange.Visible = CBool(NumericConstants.GetInt32(20500))
+            UnitLabel.Visible = CBool(NumericConstants.GetInt32(20504))
+            FifthValueTextBox.Visible = CBool(NumericConstants.GetInt32(20508))
+            EighteenthValueBox.Visible = CBool(NumericConstants.GetInt32(20512))
+            Interval3Value2Box.Visible = CBool(NumericConstants.GetInt32(20516))
+            FifthValueBox.Visible = CBool(NumericConstants.GetInt32(20520))
+            SecondValueLabel.Visible = CBool(NumericConstants.GetInt32(20524))
+            LabelDelay.Visible = CBool(NumericConstants.GetInt32(20528))
+            LabelStart.Visible = CBool(NumericConstants.GetInt32(20532))
+            SuffixLabel.Visible = CBool(NumericConstants.GetInt32(20536))
+            FirstBandField4.Visible = CBool(NumericConstants.GetInt32(20540))
+            FifteenthValueBox.Visible = CBool(NumericConstants.GetInt32(20544))
+            Interval3Value6Box.Visible = CBool(NumericConstants.GetInt32(20548))
+            FourthValueBox.Visible = CBool(NumericConstants.GetInt32(20552))
+            CaptionLabel2.Visible = CBool(NumericConstants.GetInt32(20556))
+            LabelStatus.Visible = CBool(NumericConstants.GetInt32(20560))
+            LabelAverage.Visible = CBool(NumericConstants.GetInt32(20564))
+            CommissionLabel.Visible = CBool(NumericConstants.GetInt32(20568))
+        End If
+    End Sub
+
+    Public Sub CargarDatosMigracion()
+
+        Dim rs As DataTableReader
+
+        ' Reset both fields first so that a missing row leaves a defined state rather than the
+        ' previous one.
+        _statusText = ""
+        _isReady = CBool(NumericConstants.GetInt32(20572))
+
+        rs = _dbConnection.ConsultaBD_DataTableReader(StringTable.ReadInternedString(26719))
+
+        ' Only the first row is read.
+        If rs.Read Then
+
+            ' The DBNull test must come before the string comparisons below. Comparing DBNull to a
+            ' string with late-bound "=" raises an exception.
+            If IsDBNull(rs(StringTable.ReadInternedString(26812))) Then
+                _isReady = CBool(NumericConstants.GetInt32(20576))
+                _statusText = ""
+            Else
+                ' These are separate Ifs, not ElseIf. If more than one matched, the last one would
+                ' win.
+                If rs(StringTable.ReadInternedString(26812)) = "" Then
+                    _isReady = CBool(NumericConstants.GetInt32(20584))
+                    _statusText = ""
+                End If
+
+                If rs(StringTable.ReadInternedString(26812)) = StringTable.ReadInternedString(26835) Then
+                    _isReady = CBool(NumericConstants.GetInt32(20592))
+                    ' The status text is taken from a second column, and only for the two
+                    ' recognised values.
+                    _statusText = CStr(rs(StringTable.ReadInternedString(26838)))
+                End If
+
+                If rs(StringTable.ReadInternedString(26812)) = StringTable.ReadInternedString(26863) Then
+                    _isReady = CBool(NumericConstants.GetInt32(20600))
+                    _statusText = CStr(rs(StringTable.ReadInternedString(26838)))
+                End If
+
+            End If
+
+        End If
+
+    End Sub
+    Public Sub CargarDatosIniciales()
+        Dim rs As DataTableReader
+        rs = _dbConnection.ConsultaBD_DataTableReader(StringTable.ReadInternedString(26866))
+        ' If there is no row, _decimalPlaces keeps whatever value it already had.
+        If rs.Read Then
+            ' IIf evaluates both branches before choosing. The column is therefore read even when
+            ' it is DBNull, and only the result differs.
+            _decimalPlaces = IIf(IsDBNull(rs(StringTable.ReadInternedString(26933))), NumericConstants.GetInt32(20604), rs(StringTable.ReadInternedString(26933)))
+        End If
+
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "Validación"
+
+    ''' <summary>
+    ''' Runs on every keystroke. Once the box has enough characters, its text must parse as a
+    ''' number, because CDbl raises on anything else.
+    ''' </summary>
+    Private Sub IncrementFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueBox.TextChanged
+        If FirstValueBox.Text.Length > NumericConstants.GetInt32(20608) Then
+            ' A value equal to the reset constant clears the row instead of updating the captions.
+            If CDbl(FirstValueBox.Text) = NumericConstants.GetDouble(20612) Then
+                ResetRowFields(NumericConstants.GetInt32(20620))
+                Exit Sub
+            Else
+                ' The caption mirrors the typed start value. The following label shows that value
+                ' plus a fixed step.
+                CaptionLabel.Text = FirstValueBox.Text
+                CaptionLabel8.Text = CStr(CDbl(CaptionLabel.Text) + NumericConstants.GetDouble(20624))
+            End If
+        Else
+            ResetRowFields(NumericConstants.GetInt32(20632))
+            Exit Sub
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This runs on leaving the second interval's start box and checks it against the first
+    ''' interval's start. Together with ValidateSecondInterval, it keeps the starts strictly
+    ''' increasing.
+    ''' </summary>
+    Private Sub ValidateFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2Value1Box.LostFocus
+        If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20636) Then
+            ' When both boxes hold this same text, the check is skipped.
+            If Interval2Value1Box.Text = StringTable.ReadInternedString(22545) And FirstValueBox.Text = StringTable.ReadInternedString(22545) Then
+            Else
+                Dim vDblValorSiguiente As Double = NumericConstants.GetDouble(20656)
+                Dim vDblValorAnterior As Double = NumericConstants.GetDouble(20664)
+
+                ' An empty box keeps its default, so a blank previous start is compared as that
+                ' default.
+                If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20672) Then vDblValorSiguiente = CDbl(Interval2Value1Box.Text)
+                If FirstValueBox.Text.Length > NumericConstants.GetInt32(20676) Then vDblValorAnterior = CDbl(FirstValueBox.Text)
+
+                ' Equal values are rejected too, so each start must be strictly greater than the
+                ' previous one.
+                If vDblValorSiguiente <= vDblValorAnterior Then
+                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85483) & FirstValueBox.Text, CType(NumericConstants.GetInt32(20680), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    ' Focus goes back to the offending box, which keeps the user on it until the
+                    ' value is corrected.
+                    Interval2Value1Box.Focus()
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This has the same pattern as IncrementFirstInterval, applied to the second interval's
+    ''' captions.
+    ''' </summary>
+    Private Sub IncrementSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2Value1Box.TextChanged
+        If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20684) Then
+            If CDbl(Interval2Value1Box.Text) = NumericConstants.GetDouble(20688) Then
+                ResetRowFields(NumericConstants.GetInt32(20696))
+                Exit Sub
+            Else
+                LabelSource.Text = Interval2Value1Box.Text
+                CaptionLabel6.Text = CStr(CDbl(LabelSource.Text) + NumericConstants.GetDouble(20700))
+            End If
+        Else
+            ResetRowFields(NumericConstants.GetInt32(20708))
+            Exit Sub
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This applies the same strict ordering rule, this time between the third and second interval
+    ''' starts.
+    ''' </summary>
+    Private Sub ValidateSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3Value1Box.LostFocus
+        If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20712) Then
+            If Interval3Value1Box.Text = StringTable.ReadInternedString(22545) And Interval2Value1Box.Text = StringTable.ReadInternedString(22545) Then
+            Else
+                Dim vDblValorAnterior As Double = NumericConstants.GetDouble(20732)
+                Dim vDblValorSiguiente As Double = NumericConstants.GetDouble(20740)
+
+                If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20748) Then vDblValorAnterior = CDbl(Interval2Value1Box.Text)
+                If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20752) Then vDblValorSiguiente = CDbl(Interval3Value1Box.Text)
+
+                If vDblValorSiguiente <= vDblValorAnterior Then
+                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85674) & Interval2Value1Box.Text, CType(NumericConstants.GetInt32(20756), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    Interval3Value1Box.Focus()
+                End If
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This has the same pattern as IncrementFirstInterval, applied to the third interval's
+    ''' captions.
+    ''' </summary>
+    Private Sub IncrementThirdInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3Value1Box.TextChanged
+        If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20760) Then
+            If CDbl(Interval3Value1Box.Text) = NumericConstants.GetDouble(20764) Then
+                ResetRowFields(NumericConstants.GetInt32(20772))
+                Exit Sub
+            Else
+                LabelNotes.Text = Interval3Value1Box.Text
+                AmountLabel.Text = CStr(CDbl(LabelNotes.Text) + NumericConstants.GetDouble(20776))
+            End If
+        Else
+            ResetRowFields(NumericConstants.GetInt32(20784))
+            Exit Sub
+        End If
+    End Sub
+#End Region
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmStockBase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents fr_cabecera As System.Windows.Forms.Panel
+    Friend WithEvents Frame4 As System.Windows.Forms.Panel
+    Friend WithEvents lbIdiomas As System.Windows.Forms.ListBox
+    Friend WithEvents fr_Zoom4 As System.Windows.Forms.Button
+    Friend WithEvents fr_Zoom3 As System.Windows.Forms.Button
+    Friend WithEvents fr_Zoom2 As System.Windows.Forms.Button
+    Friend WithEvents fr_Zoom1 As System.Windows.Forms.Button
+    Friend WithEvents ImagenTitulo As System.Windows.Forms.Button
+    Friend WithEvents fr_botones As System.Windows.Forms.Panel
+    Friend WithEvents cmd_Ayuda As System.Windows.Forms.Button
+    Friend WithEvents cmd_Salir As System.Windows.Forms.Button
+    Friend WithEvents Bandera As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTitulo As System.Windows.Forms.Label
+    Friend WithEvents frHijo As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents grid_Stock As System.Windows.Forms.DataGridView
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtnombre As TextBox
+    Friend WithEvents fr_SeparacionH1 As Panel
+    Friend WithEvents LblInfo_Zoom2 As Label
+    Friend WithEvents lblInfo_bandera As Label
+    Friend WithEvents LblInfo_Zoom1 As Label
+    Friend WithEvents LblInfo_Zoom4 As Label
+    Friend WithEvents LblInfo_Zoom3 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents cmdBuscarNombre As Button
+    Friend WithEvents cmdLimpiarNombre As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents frDatos As Panel
+    Friend WithEvents Label10 As Label
+    Friend WithEvents txt_udCI As TextBox
+    Friend WithEvents txtStockCInt As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents txtObs As TextBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents lblUd As Label
+    Friend WithEvents text_Unidades As TextBox
+    Friend WithEvents txtCoste As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents txtStocActual As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents txtProveedor As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents txtNomProd As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents frpaneles As System.Windows.Forms.Panel
+End Class
