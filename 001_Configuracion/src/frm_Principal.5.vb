@@ -83,32 +83,32 @@ Partial Public Class frm_Principal
 
         Dim Valor2 As String = ""
 
-        Valor2 = "idVarGlobal=" & 0 & Chr(39) & ", "
+        Valor2 = "idVarGlobal=" & 0 & ", "
         Valor2 = Valor2 & "Nom_VarGlobal=" & Chr(39) & TextoSql(txtnombre.Text) & Chr(39) & ", "
         ' The delete must come before the insert, so that ids 0 to 4 each keep one row holding the
         ' current company text.
         Call _connectionDb.Delete_BD_Local("VarGlobal", "Configuracion", False, "idVarGlobal=0")
         Call _connectionDb.Insert_BD_Local("VarGlobal", Valor2, "Configuracion", False, "")
 
-        Valor2 = "idVarGlobal=" & 1 & Chr(39) & ", "
+        Valor2 = "idVarGlobal=" & 1 & ", "
         Valor2 = Valor2 & "Nom_VarGlobal=" & Chr(39) & TextoSql(txtDireccion.Text) & Chr(39) & ", "
         Call _connectionDb.Delete_BD_Local("VarGlobal", "Configuracion", False, "idVarGlobal=1")
         Call _connectionDb.Insert_BD_Local("VarGlobal", Valor2, "Configuracion", False, "")
 
-        Valor2 = "idVarGlobal=" & 2 & Chr(39) & ", "
+        Valor2 = "idVarGlobal=" & 2 & ", "
         ' Id 2 stores town and province as a single value. For example, town Getafe and province
         ' Madrid are saved as 'Getafe, Madrid'.
         Valor2 = Valor2 & "Nom_VarGlobal=" & Chr(39) & TextoSql(txtPoblacion.Text) & ", " & TextoSql(txtProvincia.Text) & Chr(39) & ", "
         Call _connectionDb.Delete_BD_Local("VarGlobal", "Configuracion", False, "idVarGlobal=2")
         Call _connectionDb.Insert_BD_Local("VarGlobal", Valor2, "Configuracion", False, "")
 
-        Valor2 = "idVarGlobal=" & 3 & Chr(39) & ", "
+        Valor2 = "idVarGlobal=" & 3 & ", "
         ''y ahora actualizamos la tabla VarGlobal
         Valor2 = Valor2 & "Nom_VarGlobal=" & Chr(39) & TextoSql(txtCIF.Text) & Chr(39) & ", "
         Call _connectionDb.Delete_BD_Local("VarGlobal", "Configuracion", False, "idVarGlobal=3")
         Call _connectionDb.Insert_BD_Local("VarGlobal", Valor2, "Configuracion", False, "")
 
-        Valor2 = "idVarGlobal=" & 4 & Chr(39) & ", "
+        Valor2 = "idVarGlobal=" & 4 & ", "
         ''y ahora actualizamos la tabla VarGlobal
         Valor2 = Valor2 & "Nom_VarGlobal=" & Chr(39) & TextoSql(txtTelefono.Text) & Chr(39) & ", "
         Call _connectionDb.Delete_BD_Local("VarGlobal", "Configuracion", False, "idVarGlobal=4")

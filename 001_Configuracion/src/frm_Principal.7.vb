@@ -119,7 +119,7 @@ Partial Public Class frm_Principal
     Private Sub SaveSchedule(sender As Object, e As EventArgs) Handles cmdAceptarHorario.Click
         ' Each value is the hour text joined to the minutes with ":" and wrapped in double quotes.
         ' For example, "09" and "30" give Desde = "09:30".
-        Dim SQL As String = "UPDATE Usuarios SET Desde = " & Chr(34) & QuoteLiteralText(txtDesde.Text & ":" & txtDesdeMinutos.Text) & Chr(34)
+        Dim SQL As String = "Desde = " & Chr(34) & QuoteLiteralText(txtDesde.Text & ":" & txtDesdeMinutos.Text) & Chr(34)
         SQL = SQL & ",Hasta = " & Chr(34) & QuoteLiteralText(txtHasta.Text & ":" & txtHastaMinutos.Text) & Chr(34)
 
         Dim Donde As String = "IdUsuario = " & _companyName & _appPath & ";"

@@ -7,7 +7,7 @@ Partial Public Class frm_Principal
         venderConBalanza = chkBalanza.Checked
         ' The "balanza" row is deleted and re-inserted on every toggle rather than updated,
         ' storing "1" or "0".
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "balanza")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='balanza'")
         _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(venderConBalanza, "1", "0") & "',visible='0',nombre='balanza'", _configKey, _isLoaded, "")
 
         ' If EAN-13 is the chosen format, toggling the scale also clears the Code 128 box. When
@@ -90,8 +90,8 @@ Partial Public Class frm_Principal
         ' Both format rows are removed before only the code128 row is written back, so at most one
         ' of "code128" and "ean13" is stored at a time. Unticking stores code128 as "0" rather
         ' than leaving no row.
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "code128")
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "ean13")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='code128'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='ean13'")
 
         _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigocode128, "1", "0") & "',visible='0',nombre='code128'", _configKey, _isLoaded, "")
     End Sub
@@ -108,8 +108,8 @@ Partial Public Class frm_Principal
 
         ' Same rule as the Code 128 handler: both rows are cleared and only the ean13 row is
         ' written, holding "1" or "0".
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "code128")
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "ean13")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='code128'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='ean13'")
 
         _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigoean13, "1", "0") & "',visible='0',nombre='ean13'", _configKey, _isLoaded, "")
     End Sub

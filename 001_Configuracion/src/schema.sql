@@ -1,0 +1,15 @@
+CREATE TABLE Identificacion (NombreFiscal TEXT, Impresora TEXT);
+CREATE TABLE migracion (Configurado TEXT, Ruta TEXT);
+CREATE TABLE Tarifas (Cod_Tarifa TEXT);
+CREATE TABLE Configuracion (Impresora TEXT);
+CREATE TABLE Opciones (ConteoCierreCaja TEXT);
+CREATE TABLE Rectificativas (ConteoCierreCaja TEXT);
+CREATE TABLE Datos_Empresa (Nombre_Empresa TEXT, Direccion TEXT, Poblacion TEXT, Provincia TEXT, CodPostal TEXT, CIF TEXT, Telefono TEXT, Privacidad BOOLEAN, Iva_Incluido BOOLEAN, EsFactura BOOLEAN, EsAlbaran BOOLEAN, Email TEXT, Logo TEXT, EspancionDinamicaDepartamentos BOOLEAN, VerContrasenyas BOOLEAN, NumCopias TEXT);
+CREATE TABLE Clientes_Configuracion (Id_Cliente TEXT, Animaciones BOOLEAN);
+CREATE TABLE VarGlobal (idVarGlobal INTEGER, Nom_VarGlobal TEXT, Valor_VarGlobal TEXT);
+CREATE TABLE Permisos_Usuarios (codigo_Permiso TEXT, PermitidoVer BOOLEAN);
+CREATE TABLE tbl_configuracion (nombre TEXT, valor_configuracion TEXT, visible TEXT);
+CREATE TABLE Usuarios (IdUsuario INTEGER, Desde TEXT, Hasta TEXT);
+CREATE TABLE config (CL_IDIOMA_DEF TEXT);
+CREATE TABLE Incidencias (Tabla TEXT, Codigo INTEGER, Equipo INTEGER, Texto TEXT, Fecha TEXT);
+INSERT INTO Datos_Empresa DEFAULT VALUES;
