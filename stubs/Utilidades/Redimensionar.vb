@@ -22,13 +22,14 @@ Namespace Global.Utilidades
             alto = _alto
         End Sub
 
-        ' Escala los controles del formulario de (anchoAnterior, altoAnterior) a (anchoNuevo, altoNuevo).
-        Public Sub CambiarTamaño(ByVal formulario As Form, ByVal anchoNuevo As Double, ByVal altoNuevo As Double,
-                                  ByVal anchoAnterior As Double, ByVal altoAnterior As Double, ByVal escalarLetra As Boolean)
+        ' Lleva el formulario de (anchoAnterior, altoAnterior) a (anchoNuevo, altoNuevo) y escala sus controles.
+        Public Sub CambiarTamaño(ByVal formulario As Form, ByVal anchoAnterior As Double, ByVal altoAnterior As Double,
+                                  ByVal anchoNuevo As Double, ByVal altoNuevo As Double, ByVal escalarLetra As Boolean)
             If anchoAnterior <= 0 OrElse altoAnterior <= 0 OrElse anchoNuevo <= 0 OrElse altoNuevo <= 0 Then Exit Sub
             If anchoNuevo = anchoAnterior AndAlso altoNuevo = altoAnterior Then Exit Sub
             Dim fx As Double = anchoNuevo / anchoAnterior, fy As Double = altoNuevo / altoAnterior
             formulario.SuspendLayout()
+            formulario.Size = New Size(CInt(anchoNuevo), CInt(altoNuevo))
             EscalarControles(formulario.Controls, fx, fy, escalarLetra)
             formulario.ResumeLayout()
             _ancho = anchoNuevo
@@ -47,10 +48,8 @@ Namespace Global.Utilidades
 
         ' Reduce el formulario y sus controles y lo centra en la pantalla.
         Public Sub ReducirResolucion(ByVal formulario As Form)
-            Dim anchoAnterior As Double = formulario.Width, altoAnterior As Double = formulario.Height
             formulario.WindowState = FormWindowState.Normal
-            formulario.Size = New Size(CInt(anchoAnterior * FactorReduccion), CInt(altoAnterior * FactorReduccion))
-            CambiarTamaño(formulario, formulario.Width, formulario.Height, anchoAnterior, altoAnterior, True)
+            CambiarTamaño(formulario, formulario.Width, formulario.Height, formulario.Width * FactorReduccion, formulario.Height * FactorReduccion, True)
             Dim pantalla As Rectangle = Screen.FromControl(formulario).WorkingArea
             formulario.Location = New Point(pantalla.Left + (pantalla.Width - formulario.Width) \ 2, pantalla.Top + (pantalla.Height - formulario.Height) \ 2)
         End Sub

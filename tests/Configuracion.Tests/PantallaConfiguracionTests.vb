@@ -43,6 +43,9 @@ Public Class PantallaConfiguracionTests
     Public Sub ElHorarioGuardaDesdeYHastaDelUsuario()
         Ejecutar("INSERT INTO Usuarios (IdUsuario) VALUES (1)")
         Dim frm = AbrirPantalla()
+        frm.cmd_Otros.PerformClick()
+        frm.cmdHorario.Visible = True
+        frm.cmdHorario.PerformClick()
         frm.txtDesde.Text = "09"
         frm.txtDesdeMinutos.Text = "30"
         frm.txtHasta.Text = "18"
