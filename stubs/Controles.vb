@@ -10,6 +10,14 @@ Namespace Global.LocucionVoz
         Public Property AudiosTipoProgramaAyuda As String
         Public Property CambiarTextoBoton As String
         Public Property IdAudio As String
+
+        ' Como el control de usuario original: avisa una vez, al crearse el control.
+        Public Event Load As EventHandler
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            RaiseEvent Load(Me, EventArgs.Empty)
+        End Sub
     End Class
 
     Public Class LocucionVozMini

@@ -2,6 +2,8 @@
 ' regional, copias de seguridad, ticket, idiomas, avisos, incidencias, retiradas, facturas, precios,
 ' permisos de usuario, visor y facturación electrónica). Cada pantalla es un formulario vacío titulado
 ' con el nombre de su módulo, con los constructores e Instance que usan sus llamadores.
+' También: asistente IA, cajón inteligente, cierre de año, código QR, etiquetas, observaciones de
+' factura y protección de datos (botones de la pantalla de configuración).
 Imports System.Data.OleDb
 Imports Utilidades
 
@@ -204,5 +206,96 @@ Namespace Global.FacturacionElectronicaPV
                 Return String.Equals(Convert.ToString(comando.ExecuteScalar()), "1")
             End Using
         End Function
+    End Class
+End Namespace
+
+Namespace Global.AsistenteIA
+    Public Class frm_AsistenteIA
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_AsistenteIA
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_AsistenteIA
+            Return Abierta(_instancia, Function() New frm_AsistenteIA())
+        End Function
+        Public Sub New()
+            MyBase.New("AsistenteIA")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.CajonInteligente
+    Public Class frm_CajonInteligente
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_CajonInteligente
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_CajonInteligente
+            Return Abierta(_instancia, Function() New frm_CajonInteligente())
+        End Function
+        Public Sub New()
+            MyBase.New("CajonInteligente")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.CierreAño
+    Public Class frm_CierreAño
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_CierreAño
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_CierreAño
+            Return Abierta(_instancia, Function() New frm_CierreAño())
+        End Function
+        Public Sub New()
+            MyBase.New("CierreAño")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.CodigoQR
+    Public Class frm_CodigoQR
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_CodigoQR
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_CodigoQR
+            Return Abierta(_instancia, Function() New frm_CodigoQR())
+        End Function
+        Public Sub New()
+            MyBase.New("CodigoQR")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.Etiquetas
+    Public Class frm_Etiquetas
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_Etiquetas
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_Etiquetas
+            Return Abierta(_instancia, Function() New frm_Etiquetas())
+        End Function
+        Public Sub New()
+            MyBase.New("Etiquetas")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.Facturas
+    Public Class frm_ObsFactura
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_ObsFactura
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_ObsFactura
+            Return Abierta(_instancia, Function() New frm_ObsFactura())
+        End Function
+        Public Sub New()
+            MyBase.New("Facturas")
+        End Sub
+    End Class
+End Namespace
+
+Namespace Global.ProteccionDatos
+    Public Class frm_ProteccionDatos
+        Inherits PantallaModulo
+        Private Shared _instancia As frm_ProteccionDatos
+        Public Shared Function Instance(ByVal conexion As OleDbConnection, ByVal disco As String, ByVal proc As String, ByVal tamaño As Redimensionar, ByVal idioma As String) As frm_ProteccionDatos
+            Return Abierta(_instancia, Function() New frm_ProteccionDatos())
+        End Function
+        Public Sub New()
+            MyBase.New("ProteccionDatos")
+        End Sub
     End Class
 End Namespace

@@ -88,14 +88,29 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal sql As String, ByVal conexion As OleDbConnection)
             _adaptador = New SqliteDataAdapter(sql, conexion.Sqlite)
+            SelectCommand = New OleDbCommand(_adaptador.SelectCommand)
         End Sub
 
+        ' La consulta del adaptador, para darle sus parámetros (?) antes de llenar.
+        Public ReadOnly Property SelectCommand As OleDbCommand
+
+        ' Como ConexionBD: una consulta que falla se escribe en la salida de error y no llena nada.
         Public Function Fill(ByVal ds As DataSet, ByVal tabla As String) As Integer
-            Return _adaptador.Fill(ds, tabla)
+            Try
+                Return _adaptador.Fill(ds, tabla)
+            Catch ex As Exception
+                Console.Error.WriteLine("OleDbDataAdapter: " & ex.Message & " -> " & _adaptador.SelectCommand.CommandText)
+                Return 0
+            End Try
         End Function
 
         Public Function Fill(ByVal tabla As DataTable) As Integer
-            Return _adaptador.Fill(tabla)
+            Try
+                Return _adaptador.Fill(tabla)
+            Catch ex As Exception
+                Console.Error.WriteLine("OleDbDataAdapter: " & ex.Message & " -> " & _adaptador.SelectCommand.CommandText)
+                Return 0
+            End Try
         End Function
     End Class
 

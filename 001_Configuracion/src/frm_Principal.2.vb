@@ -9,7 +9,7 @@ Partial Public Class frm_Principal
     Private _configKey As String = ""
     Private _lastValue As String = ""
     Private _changesAllowed As Boolean = True
-    Private _changeModeActive As Boolean = True
+    Private _changeModeActive As Boolean = False
     Private _currentLanguage As String = ""
     Public venderConBalanza As Boolean = False
     Public codigoean13 As Boolean = True

@@ -56,9 +56,8 @@ Partial Public Class frm_Principal
         _connectionDb.Update_BD_Local("Datos_Empresa", sSql, _configKey, False, "", False, "", "", "", -1)
 
         sSql = "Animaciones=" & Chr(39) & chkAnimaciones.Checked & Chr(39) & ", "
-        ' The row is selected by Id_Cliente, built from _companyName and _appPath joined together
-        ' with a trailing =.
-        _connectionDb.Update_BD_Local("Clientes_Configuracion", sSql, _configKey, False, "Id_Cliente=" & _companyName & _appPath & "=", False, "", "", "", -1)
+        ' The row is selected by Id_Cliente, the text of _companyName and _appPath joined together.
+        _connectionDb.Update_BD_Local("Clientes_Configuracion", sSql, _configKey, False, "Id_Cliente='" & _companyName & _appPath & "'", False, "", "", "", -1)
 
         'Si nos habían puesto como demo equipos, y se ha desmarcado la opción
         If _useScale = True And Not optIncluido.Checked Then
@@ -186,6 +185,11 @@ Partial Public Class frm_Principal
                 Chr(39) & ")")
         End If
 
+        'guardamos si activamos el filtro por terminal, y si el cierre de caja es ciego (se lee de Opciones)
+        GrabarOpcion("UPDATE VarGlobal SET Valor_VarGlobal=? WHERE Nom_VarGlobal='Opcion_Filtro_Terminal'",
+                     "INSERT INTO VarGlobal (Nom_VarGlobal,Valor_VarGlobal) VALUES ('Opcion_Filtro_Terminal',?)", IIf(chkActivarFiltroTerminal.Checked, "1", "0"))
+        GrabarOpcion("UPDATE Opciones SET ConteoCierreCaja=?", "INSERT INTO Opciones (ConteoCierreCaja) VALUES (?)", IIf(chkCierreCiego.Checked, "Si", "No"))
+
         'guardamos si usamos doble numeración
         If chkDobleNumeracion.Checked = True Then
             _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "ESDIa" & Chr(39))
@@ -293,6 +297,8 @@ Partial Public Class frm_Principal
             _connectionDb.GrabacionBD("INSERT INTO VarGlobal (Nom_VarGlobal,Valor_VarGlobal) VALUES (" & Chr(39) & "ConFacturasRectificativas" & Chr(39) & "," & Chr(39) &
                                             IIf(chkFacturasRect.Checked = True, "1", "0") &
                                 Chr(39) & ")")
+            ' CargarCheckFacturasRect lo lee de Rectificativas.
+            GrabarOpcion("UPDATE Rectificativas SET ConteoCierreCaja=?", "INSERT INTO Rectificativas (ConteoCierreCaja) VALUES (?)", IIf(chkFacturasRect.Checked, "Si", "No"))
 
             If chkFacturasRect.Checked = True Then
                 MsgBox("Opción activada, por motivos de seguridad los ticket originales quedaran bloqueados sin firma. " &

@@ -184,7 +184,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnSeventhValueChanged(sender As Object, e As EventArgs) Handles chkVariosPrecios.CheckedChanged, chkPrivacidad.CheckedChanged, chkEspDinDep.CheckedChanged, chkContraseñas.CheckedChanged, chkBloqueoSinStock.CheckedChanged
+    Private Sub OnSeventhValueChanged(sender As Object, e As EventArgs) Handles chkVariosPrecios.CheckedChanged, chkPrivacidad.CheckedChanged, chkEspDinDep.CheckedChanged, chkContraseñas.CheckedChanged, chkBloqueoSinStock.CheckedChanged, chkCajaDiaria.CheckedChanged, chkNoCambiarFechaVenta.CheckedChanged, chkActivarFiltroTerminal.CheckedChanged, chkCierreCiego.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()

@@ -54,6 +54,7 @@ Partial Public Class frm_Principal
 #Region "Evento_Click_del_frame_que_no_ve_usuario"
 
     Private Sub ShowScheduleOptions(sender As Object, e As EventArgs) Handles cmdHorario.Click
+        LoadSchedule()
         cmd_Generales.Visible = False
         cmd_Otros.Visible = False
         Button1.Visible = False
@@ -94,15 +95,15 @@ Partial Public Class frm_Principal
             txtDesdeMinutos.Text = "00"
             ' An empty or null Desde gives an empty string here and keeps the defaults above.
             If Rs("Desde").ToString.Length > 0 Then
-                txtDesde.Text = Format(Rs("Desde"), "Short Time")
-                txtDesdeMinutos.Text = Format(Rs("Desde"), "Medium Time")
+                txtDesde.Text = Format(CDate(Rs("Desde")), "HH")
+                txtDesdeMinutos.Text = Format(CDate(Rs("Desde")), "mm")
             End If
 
             txtHasta.Text = "00:00"
             txtHastaMinutos.Text = "00"
             If Rs("Hasta").ToString.Length > 0 Then
-                txtHasta.Text = Format(Rs("Hasta"), "Short Time")
-                txtHastaMinutos.Text = Format(Rs("Hasta"), "Medium Time")
+                txtHasta.Text = Format(CDate(Rs("Hasta")), "HH")
+                txtHastaMinutos.Text = Format(CDate(Rs("Hasta")), "mm")
             End If
 
         Else

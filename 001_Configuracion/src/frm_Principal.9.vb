@@ -101,7 +101,7 @@ Partial Public Class frm_Principal
         lblInfo_bandera.Visible = False
     End Sub
 
-    Private Sub ColorizeFormOnLoad(sender As Object, e As EventArgs) Handles fr_Zoom2.Click
+    Private Sub ColorizeFormOnLoad(sender As Object, e As EventArgs) Handles fr_Zoom2.Click, LblInfo_Zoom2.Click
         ' The index moves on before colouring, so each click shows the next colour scheme.
         _colorPalette.AumentarIndicecol()
         _colorPalette.ColorearFormulario(Me)

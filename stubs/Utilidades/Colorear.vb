@@ -39,6 +39,16 @@ Namespace Global.Utilidades
             _indice = (_indice + 1) Mod Esquemas.Length
         End Sub
 
+        ' Esquema en uso (0 a 15): elegirlo hace que los formularios que se coloreen después lo tomen.
+        Public Property Indicecol As Integer
+            Get
+                Return _indice
+            End Get
+            Set(ByVal value As Integer)
+                _indice = value Mod Esquemas.Length
+            End Set
+        End Property
+
         Public Sub ColorearFormulario(ByVal formulario As Form)
             formulario.BackColor = ColorDe(0)
             ColorearControles(formulario.Controls)
@@ -69,6 +79,28 @@ Namespace Global.Utilidades
 
         Public Function ObtenerColor_MarcoBoton() As Color
             Return ColorDe(2)
+        End Function
+
+        ' Color de los botones hijos (los de los paneles táctiles).
+        Public Function ObtenercolorHijo() As Color
+            Return ColorDe(2)
+        End Function
+
+        ' Colores de zoom del esquema: 1 fondo, 2 foco, 3 marco de botón, 4 letra.
+        Public Function ObtenercolorZoom1() As Color
+            Return ColorDe(0)
+        End Function
+
+        Public Function ObtenercolorZoom2() As Color
+            Return ColorDe(3)
+        End Function
+
+        Public Function ObtenercolorZoom3() As Color
+            Return ColorDe(2)
+        End Function
+
+        Public Function ObtenercolorZoom4() As Color
+            Return ColorDe(5)
         End Function
 
         Public Function ObtenerColor_Foco() As Color
