@@ -63,7 +63,7 @@ Partial Public Class frmCalculo
             dtg1.Rows.Item(dtg1.Rows.Count - 1).Cells("ANTICIPADO").Value = total_comision
             dtg1.Rows.Item(dtg1.Rows.Count - 1).Cells("MARCAR").Value = marcada
 
-            If marcada Then dtg1.Rows.Item(dtg1.Rows.Count - 1).DefaultCellStyle.BackColor = App.AppState.ColorPalette.ObtenerColor_Foco
+            If marcada Then dtg1.Rows.Item(dtg1.Rows.Count - 1).DefaultCellStyle.BackColor = App.AppState.ColoringHelper.ObtenerColor_Foco
 
             base_factura += r(impcomision)
         End While

@@ -23,6 +23,13 @@ Partial Public Class frmCalculo
         frmGrf.Show()
     End Sub
 
+    ''' <summary>
+    ''' El listado que aparece tras el cálculo abre el informe sobre el panel de resultados.
+    ''' </summary>
+    Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
+        ShowChartReport("Stock.Report1.rdlc")
+    End Sub
+
 
     Private Sub OpenHelpFile(sender As Object, e As EventArgs) Handles lbl_manual.Click
         ' The manual opens only if the file exists; if it is absent, the click does nothing.

@@ -25,6 +25,7 @@ Partial Public Class frmCalculo
         Me.PanelButtons.Visible = CBool(gl_DatosEmpresa("AcumuladoEmpleottype"))
     End Sub
     Public Sub lanzarPrincipal()
+        InitializeComponent()
         Me.VisibilidadModuloOtrasEmpresa()
 
         ' The key is this assembly's name plus the full type name, e.g.

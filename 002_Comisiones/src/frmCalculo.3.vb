@@ -52,7 +52,7 @@ Partial Class frmCalculo
         ' as its "from" pair.
         Me.Width = CInt(_previousWidth)
         Me.Height = CInt(_previousHeight)
-        App.AppState.FormResizer.CambiarTamaño(Me, _previousWidth, _previousHeight, currentWidth, currentHeight, App.NumericConstants.GetValue(11392) <> 0)
+        App.AppState.Resizer.CambiarTamaño(Me, _previousWidth, _previousHeight, currentWidth, currentHeight, App.NumericConstants.GetValue(11392) <> 0)
         ' Whatever size the form has after scaling becomes the baseline for the next resize.
         _previousWidth = Me.Width
         _previousHeight = Me.Height
@@ -71,7 +71,7 @@ Partial Class frmCalculo
             currentHeight = Me.Height
             Me.Width = CInt(_previousWidth)
             Me.Height = CInt(_previousHeight)
-            App.AppState.FormResizer.CambiarTamaño(Me, _previousWidth, _previousHeight, currentWidth, currentHeight, App.NumericConstants.GetValue(11400) <> 0)
+            App.AppState.Resizer.CambiarTamaño(Me, _previousWidth, _previousHeight, currentWidth, currentHeight, App.NumericConstants.GetValue(11400) <> 0)
             _previousWidth = Me.Width
             _previousHeight = Me.Height
         End If

@@ -28,7 +28,6 @@ Partial Public Class frmCalculo
     Friend WithEvents _exitButton As System.Windows.Forms.Button
     Friend WithEvents _helpButton As System.Windows.Forms.Button
     Friend WithEvents _flagPictureBox As System.Windows.Forms.PictureBox
-    Friend WithEvents _titleLabel As System.Windows.Forms.Label
     Friend WithEvents _childPanel As System.Windows.Forms.Panel
     Friend WithEvents _separatorPanel As System.Windows.Forms.Panel
     Friend WithEvents _employeeNameLabel As System.Windows.Forms.Label
@@ -36,8 +35,6 @@ Partial Public Class frmCalculo
     Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _endCalendar As System.Windows.Forms.MonthCalendar
-    Friend WithEvents _startCalendar As System.Windows.Forms.MonthCalendar
     Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _smoothCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _pricePercentRadio As System.Windows.Forms.RadioButton

@@ -10,7 +10,7 @@ Partial Public Class frmConfXIntervalos
         FirstBandField4.GotFocus, FirstBandField3.GotFocus, FirstBandField2.GotFocus, FifthValueTextBox.GotFocus
         ' BackColor is set through late binding on sender, so this relies on Option Strict being
         ' off.
-        sender.backcolor = ObtenerColor_Foco
+        sender.backcolor = App.AppState.ColoringHelper.ObtenerColor_Foco
     End Sub
 
     Private Sub NumericOnlyKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
@@ -34,7 +34,7 @@ Partial Public Class frmConfXIntervalos
         FourteenthValueBox.LostFocus, FifteenthValueBox.LostFocus, Interval2Value5Box.LostFocus, Interval2Value3Box.LostFocus, _
         EighteenthValueBox.LostFocus, FirstBandField5.LostFocus, FirstBandField4.LostFocus, FirstBandField3.LostFocus, _
         FirstBandField2.LostFocus, FifthValueTextBox.LostFocus
-        sender.backcolor = ObtenercolorTextBox
+        sender.backcolor = App.AppState.ColoringHelper.ObtenercolorTextBox
     End Sub
 
     Private Sub OnCancelClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSalir.Click

@@ -19,10 +19,9 @@ Partial Public Class frmConfXIntervalos
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _headerPanel As System.Windows.Forms.Panel
     Friend WithEvents _titleImageButton As System.Windows.Forms.Button
     Friend WithEvents _buttonsPanel As System.Windows.Forms.Panel
-    Friend WithEvents _helpButton As System.Windows.Forms.Button
+    Friend WithEvents btnAyuda As System.Windows.Forms.Button
     Friend WithEvents _flagPictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
     Friend WithEvents _childPanel As System.Windows.Forms.Panel
@@ -107,8 +106,8 @@ Partial Public Class frmConfXIntervalos
     Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _acceptButton As System.Windows.Forms.Button
-    Friend WithEvents _exitButton As System.Windows.Forms.Button
+    Friend WithEvents btnGuardar As System.Windows.Forms.Button
+    Friend WithEvents btnSalir As System.Windows.Forms.Button
     Friend WithEvents _volume2CopyLabel As System.Windows.Forms.Label
     Friend WithEvents _label37 As System.Windows.Forms.Label
     Friend WithEvents _volume1CopyLabel As System.Windows.Forms.Label
@@ -161,7 +160,7 @@ Partial Public Class frmConfXIntervalos
 
     Public Sub lanzarPrincipal()
 
-        Inicializar_Iconos()
+        InitializeComponent()
 
         ' A new Colorear is built on every opening and replaces the shared
         ' AppState.ColoringHelper. The key it receives is the assembly name, a dot, then the full

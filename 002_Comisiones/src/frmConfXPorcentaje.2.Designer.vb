@@ -45,5 +45,17 @@ Partial Class frmConfXPorcentaje
     Friend WithEvents PanelLegend As System.Windows.Forms.Panel
     Friend WithEvents TextCommission As System.Windows.Forms.TextBox
     Friend WithEvents ButtonExport As System.Windows.Forms.Button
+    Friend WithEvents lblTotalFilas As System.Windows.Forms.Label
+    Friend WithEvents btnGuardarFiltro As System.Windows.Forms.Button
+    Friend WithEvents btnFiltros As System.Windows.Forms.Button
+    Friend WithEvents ListBoxFiltro As System.Windows.Forms.ListBox
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents txtPI As System.Windows.Forms.TextBox
 
 End Class

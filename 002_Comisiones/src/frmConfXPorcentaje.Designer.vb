@@ -69,6 +69,7 @@ Partial Class frmConfXPorcentaje
         Me.LabelDescription = New System.Windows.Forms.Label()
         Me.LabelCaption = New System.Windows.Forms.Label()
         Me.LabelHint = New System.Windows.Forms.Label()
+        Me.txtPI = New System.Windows.Forms.TextBox()
         Me.PanelFilters.SuspendLayout()
         Me.PanelSummary.SuspendLayout()
         Me.PanelRates.SuspendLayout()
@@ -93,6 +94,7 @@ Partial Class frmConfXPorcentaje
         Me.PanelFilters.Controls.Add(Me.LabelTitle)
         Me.PanelFilters.Controls.Add(Me.PanelHeader)
         Me.PanelFilters.Controls.Add(Me.LabelPercentage)
+        Me.PanelFilters.Controls.Add(Me.txtPI)
         Me.PanelFilters.Controls.Add(Me.LabelCategory)
         Me.PanelFilters.Controls.Add(Me.LabelDescription)
         Me.PanelFilters.Controls.Add(Me.LabelCaption)
@@ -775,6 +777,16 @@ Partial Class frmConfXPorcentaje
         Me.LabelPercentage.Text = "Ingrese el % sobre este tipo de sumatoria:"
         Me.LabelPercentage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.LabelPercentage.Visible = False
+        '
+        'txtPI
+        '
+        Me.txtPI.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtPI.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.txtPI.Location = New System.Drawing.Point(7, 411)
+        Me.txtPI.Name = "txtPI"
+        Me.txtPI.Size = New System.Drawing.Size(60, 20)
+        Me.txtPI.TabIndex = 52
+        Me.txtPI.Visible = False
         '
         'LabelCategory
         '

@@ -360,7 +360,7 @@ Public Class frm_PrincipalTPV
             Dim formConfInt As frmConfXIntervalos
             Select Case botonPulsado.Name
                 Case CalculateButton.Name
-                    formCalculo = frmCalculo.Instance(_formSeleEmp.emp, True)
+                    formCalculo = frmCalculo.Instance(_formSeleEmp.emp, False)
                     formCalculo.Show()
                 Case ConfigButton.Name
                     formConfInt = frmConfXIntervalos.Instance(_formSeleEmp.emp)

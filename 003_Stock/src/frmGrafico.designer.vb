@@ -25,10 +25,10 @@ Partial Class frmGrafico
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmGrafico))
         Me.InformesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.InformesDataSet = New Stock.InformesDataSet()
+        Me.InformesDataSet = New DataSetInformes()
         Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
-        Me.InformesTableAdapter = New Stock.InformesDataSetTableAdapters.InformesTableAdapter()
-        Me.TableAdapterManager = New Stock.InformesDataSetTableAdapters.TableAdapterManager()
+        Me.InformesTableAdapter = New DataSetInformesTableAdapters.InformesTableAdapter()
+        Me.TableAdapterManager = New DataSetInformesTableAdapters.TableAdapterManager()
         CType(Me.InformesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InformesDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -60,7 +60,7 @@ Partial Class frmGrafico
         '
         Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
         Me.TableAdapterManager.InformesTableAdapter = Me.InformesTableAdapter
-        Me.TableAdapterManager.UpdateOrder = Stock.InformesDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        Me.TableAdapterManager.UpdateOrder = DataSetInformesTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
         '
         'frmGrafico
         '
@@ -81,7 +81,7 @@ Partial Class frmGrafico
     End Sub
     Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
     Friend WithEvents InformesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents InformesDataSet As Stock.InformesDataSet
-    Friend WithEvents InformesTableAdapter As Stock.InformesDataSetTableAdapters.InformesTableAdapter
-    Friend WithEvents TableAdapterManager As Stock.InformesDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents InformesDataSet As DataSetInformes
+    Friend WithEvents InformesTableAdapter As DataSetInformesTableAdapters.InformesTableAdapter
+    Friend WithEvents TableAdapterManager As DataSetInformesTableAdapters.TableAdapterManager
 End Class

@@ -75,14 +75,14 @@ Partial Public Class frmMovimientos
             cmdBuscar.Visible = True
 
 
-            Call CrearTablaDisplayStriping()
+            Call CrearBotones()
             gridStock.Visible = True
 
 
             ' The ID is stored before the clicks below, so it is already in place while their
             ' handlers run.
             lblNomProducto.Tag = IDProd
-            lblNomProducto.Text = MostrarNombre(BD, IDProd)
+            lblNomProducto.Text = ObtenerNombreProducto(BD, IDProd)
             lblNomProducto.Visible = True
             cmdBuscar.Visible = False
 
@@ -106,7 +106,7 @@ Partial Public Class frmMovimientos
 
 #Region "Los eventos de los txt del codigo y buscar del producto"
 
-    Private Sub txtcodigo_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtcodigo_TextChanged(sender As Object, e As EventArgs) Handles txtcodigo.TextChanged
         With txtcodigo
             ' The search runs on every keystroke; an empty box skips it.
             If txtcodigo.Text.Length > 0 Then
@@ -119,7 +119,7 @@ Partial Public Class frmMovimientos
         End With
     End Sub
 
-    Private Sub txtcodigo_Enter(sender As Object, e As EventArgs)
+    Private Sub txtcodigo_Enter(sender As Object, e As EventArgs) Handles txtcodigo.Enter
         With txtcodigo
             .BackColor = TVariables.TColor.ObtenerColor_Foco
             ' Selecting all lets typing replace the previous code.
@@ -127,7 +127,7 @@ Partial Public Class frmMovimientos
         End With
     End Sub
 
-    Private Sub txtcodigo_Leave(sender As Object, e As EventArgs)
+    Private Sub txtcodigo_Leave(sender As Object, e As EventArgs) Handles txtcodigo.Leave
         With txtcodigo
             .BackColor = TVariables.TColor.ObtenercolorTextBox
         End With

@@ -61,7 +61,7 @@ Partial Class frmStockBase
     ''' Stores the size at the start of a drag, which ResizeEnd uses as the old size. Until this or
     ''' a previous resize has run, anchoform and altoform hold 0.
     ''' </summary>
-    Private Sub frmStockBase_ResizeBegin(sender As Object, e As EventArgs)
+    Private Sub frmStockBase_ResizeBegin(sender As Object, e As EventArgs) Handles MyBase.ResizeBegin
         anchoform = Me.Width
         altoform = Me.Height
     End Sub
@@ -70,7 +70,7 @@ Partial Class frmStockBase
     ''' CambiarTamaño receives the form at anchoform by altoform along with the target size in f and
     ''' c.
     ''' </summary>
-    Private Sub frmStockBase_ResizeEnd(sender As Object, e As EventArgs)
+    Private Sub frmStockBase_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.ResizeEnd
         Dim f, c As Double
         f = Me.Width
         c = Me.Height
@@ -82,7 +82,7 @@ Partial Class frmStockBase
         anchoform = Me.Width
         altoform = Me.Height
     End Sub
-    Private Sub frmStockBase_Resize(sender As Object, e As EventArgs)
+    Private Sub frmStockBase_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         ' Maximizing does not raise ResizeBegin or ResizeEnd, so this branch repeats the ResizeEnd
         ' steps for that case. It uses the last stored baseline as the old size.
         If WindowState = FormWindowState.Maximized Then

@@ -5,7 +5,7 @@ Imports Utilidades.Utilidades
 Partial Public Class frmStockBase
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmStockBase_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmStockBase_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' KeyPreview lets the form see keys before the focused control does, so F2 works from any
         ' field.

@@ -8,8 +8,8 @@ Partial Public Class frmStockBase
     ''' Set by the parent frmStock. It decides which field gets focus and whether Enter moves on to
     ''' consumption units.
     ''' </summary>
-    Dim tecla_pulsada As Integer                'Para saber cual ha sido la tecla pulsada en el padre 'frmStock'
-    Dim oConexion As ConexionBD
+    Friend tecla_pulsada As Integer              'Para saber cual ha sido la tecla pulsada en el padre 'frmStock'
+    Dim oConexion As ConexionBD = BD_Local
     Dim id_stockLin As Long
     Dim linea_seleccionada As String
     Dim colorMarcoPanelTactil As Color
@@ -32,11 +32,24 @@ Partial Public Class frmStockBase
         panelProveedor.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Los botones de los paneles llevan el color de marco de botón del TPV.
+    ''' </summary>
+    Private Sub ConfigurarPanelSeccion()
+        colorMarcoPanelTactil = ColorFoco
+        mostrarSecciones()
+    End Sub
+
+    Private Sub ConfigurarPanelProveedor()
+        colorMarcoPanelTactil = ColorFoco
+        mostrarProveedores()
+    End Sub
+
     Private Sub mostrarProveedores()
         Dim f As Integer = 0
         Dim lisObj As New List(Of Object)
         Dim dtrProveedores As DataTableReader
-        dtrProveedores = oConexion.ConsultaBD_DataTableReader("SELECT cod_proveedor, nombre, color FROM proveedor ORDER BY cod_proveedor")
+        dtrProveedores = oConexion.ConsultaBD_DataTableReader("SELECT cod_proveedor, nombre, color, nombrefiscal, direccion, telefono FROM proveedor ORDER BY cod_proveedor")
 
         objpanel_Prov = New ObjetoPanel
         Dim n As Integer
@@ -60,7 +73,7 @@ Partial Public Class frmStockBase
             If dtrProveedores("color").ToString.Length > 0 Then
                 ' The stored colour is an integer ARGB value, and alpha is forced to 255 so the
                 ' button is always opaque. A non-numeric value in the column makes CInt throw.
-                objpanel_Prov.ColorBoton = Color.FromArgb(255, Color.FromArgb(CInt(dtrProveedores("color"))))
+                objpanel_Prov.ColorBoton = Global.System.Drawing.Color.FromArgb(255, Global.System.Drawing.Color.FromArgb(CInt(dtrProveedores("color"))))
             Else
                 n = f Mod 4
                 objpanel_Prov.ColorBoton = Me.ObtenerColorPanelTactil(n)
@@ -112,7 +125,7 @@ Partial Public Class frmStockBase
             objpanel_Secc = New ObjetoPanel
             objpanel_Secc.VisibleLabel = False
             If dtrSecciones("color").ToString.Length > 0 Then
-                objpanel_Secc.ColorBoton = Color.FromArgb(255, Color.FromArgb(CInt(dtrSecciones("color"))))
+                objpanel_Secc.ColorBoton = Global.System.Drawing.Color.FromArgb(255, Global.System.Drawing.Color.FromArgb(CInt(dtrSecciones("color"))))
             Else
                 n = f Mod 4
                 objpanel_Secc.ColorBoton = Me.ObtenerColorPanelTactil(n)
@@ -185,6 +198,29 @@ Partial Public Class frmStockBase
             sCodSecc = c.codigo_seccion
         End If
         MostrarDatosArecodificar("codSeccion", sCodSecc)
+    End Sub
+
+    'Campo y código de la última lista de artículos, para volver a cargarla tras un movimiento
+    Dim campoListado, codigoListado As String
+
+    ''' <summary>
+    ''' Lista en la rejilla los artículos del proveedor o de la sección elegidos ("t": todos).
+    ''' </summary>
+    Private Sub MostrarDatosArecodificar(ByVal campo As String, ByVal codigo As String)
+        campoListado = campo
+        codigoListado = codigo
+        ListarArticulos("? = 't' OR " & IIf(campo = "codProveedor", "articulos.cod_proveedor", "articulos.cod_seccion") & " = ?", codigo, codigo)
+    End Sub
+
+    ''' <summary>
+    ''' Rellena la rejilla con las columnas que lee la selección de una fila.
+    ''' </summary>
+    Private Sub ListarArticulos(ByVal condicion As String, ByVal ParamArray valores() As Object)
+        Dim tabla As New DataTable
+        tabla.Load(ConsultaBD_DataTableReader("SELECT articulos.id_articulo, articulos.codigo AS msgArticulo, articulos.nombre, IFNULL(proveedor.nombre, '') AS proveedor, articulos.st_tienda AS st_fisico, articulos.coste AS cost, articulos.precio AS pre_v, articulos.st_central_int AS ""$st_Ci"", NULL AS id_linea_albaran, articulos.coste AS coste_dev, articulos.precio AS pre_v_dev " &
+            "FROM articulos LEFT JOIN proveedor ON proveedor.cod_proveedor = articulos.cod_proveedor WHERE " & condicion & " ORDER BY articulos.nombre", valores))
+        grid_Stock.DataSource = tabla
+        grid_Stock.ClearSelection()
     End Sub
 
     '****************************************************************
@@ -264,9 +300,8 @@ Partial Public Class frmStockBase
 #Region "---------------------------------Control FOCUS y KEYPRESS-----------------------------------"
 
     Private Sub Campos_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_Unidades.GotFocus, txt_udCI.GotFocus, txtCoste.GotFocus, txtObs.GotFocus, txtPrecio.GotFocus, txtCodigo.GotFocus, txtnombre.GotFocus
-        ' sender is late bound, so every control in the Handles list must expose a colorfoco
-        ' member or this fails at run time.
-        sender.colorfoco = elegirOpcion.oColores.ObtenerColor_Foco  'Color de foco para el textbox recibido.
+        ' sender is late bound; every control in the Handles list is a TextBox.
+        sender.BackColor = elegirOpcion.oColores.ObtenerColor_Foco  'Color de foco para el textbox recibido.
     End Sub
     Private Sub Campos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles text_Unidades.KeyPress, txt_udCI.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
@@ -276,7 +311,7 @@ Partial Public Class frmStockBase
             If ((tecla_pulsada = 4 Or tecla_pulsada = 1) And sender.Name = "text_Unidades") And (elegirOpcion.accionStock = "alb. cliente" Or elegirOpcion.accionStock = "factura transp." Or elegirOpcion.accionStock = "factura rectif." Or elegirOpcion.accionStock = "factura simple" Or elegirOpcion.accionStock = "albaran Transport") Then 'Cuando introduces cantidad (que sales a la calle) pasar a uds. en ci       
                 txt_udCI.Focus()
             Else
-                cmdAceptar_Click(sender, Nothing)
+                btnAceptar_Click(sender, Nothing)
             End If
         Else
             Dim obj As New Comprobaciones
@@ -288,7 +323,7 @@ Partial Public Class frmStockBase
 
     Private Sub Campos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles text_Unidades.LostFocus, txt_udCI.LostFocus, txtCoste.LostFocus, txtObs.LostFocus, txtPrecio.LostFocus, txtCodigo.LostFocus, txtnombre.LostFocus
         ' Restores the normal textbox colour set on focus in Campos_GotFocus.
-        sender.colorfoco = elegirOpcion.oColores.ObtenercolorTextBox
+        sender.BackColor = elegirOpcion.oColores.ObtenercolorTextBox
     End Sub
 #End Region
     Private Sub cmdCancelar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancelar.Click

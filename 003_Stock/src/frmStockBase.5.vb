@@ -3,12 +3,12 @@ Partial Public Class frmStockBase
 
 #Region " DECLARACIONES"
 
-    Private codigoTipoMovimiento As Integer
+    Friend codigoTipoMovimiento As Integer
     Private IdProductoSeleccionado As Long
     Private IdLoteSeleccionado As String
     Private IdEmpleadoRespMovimiento As Long
 
-    Private codigaProducto As String
+    Private codigaProducto As String = ""
 #End Region
 
 
@@ -166,6 +166,20 @@ Partial Public Class frmStockBase
         End If
         Return datosValidos
     End Function
+
+    ''' <summary>
+    ''' Tras el aviso, cierra los datos del artículo y vuelve a cargar la lista de artículos para
+    ''' ver sus existencias.
+    ''' </summary>
+    Private Sub CargarDatos(ByVal sender As Object, ByVal e As EventArgs)
+        cmdCancelar_Click(sender, e)
+        If campoListado <> "" Then MostrarDatosArecodificar(campoListado, codigoListado)
+    End Sub
+
+    'Registro de lo que se hace en la pantalla táctil
+    Private Sub RegistroTactil(ByVal texto As String, ByVal valor As Object)
+        Trace.WriteLine(texto & valor)
+    End Sub
 
     Private Sub LimpiarDatosPantallaPedido()
         txtnombre.Text = ""

@@ -4,6 +4,15 @@ Imports Procesos
 Partial Public Class frmStockBase
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Graba el movimiento del tipo de la pantalla sobre el artículo elegido.
+    ''' </summary>
+    Private Sub RealizarMovimientoStock()
+        intTipoMov = codigoTipoMovimiento
+        Referencia = id_stockLin
+        Entradas()
+    End Sub
+
     Private Sub Entradas()
         Dim Actualiza As Boolean = Hay_ConexionInternet
         If Hay_ConexionInternet And strTipoMov = CrearMensaje(35348) Then Actualiza = False

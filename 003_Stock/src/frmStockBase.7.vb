@@ -1,7 +1,7 @@
 Partial Public Class frmStockBase
     Inherits System.Windows.Forms.Form
 
-    Dim conec As Utilidades.ConexionBD
+    Dim conec As Utilidades.ConexionBD = BD_Local
 
     Dim IdArticulo As Long
     Dim decimales As Integer
@@ -130,10 +130,10 @@ Partial Public Class frmStockBase
         Dim frm As New frmAvisoInventario
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim numLinea As Long = 0
-            Dim sql1 As String = "INSERT INTO " & Stock.Cte_Tablas.TablaArticulos_Temp & "(cod_familia,fecha_venta,fecha_alta) Values(" & 10 & ",'" & Date.Now.ToShortDateString & "')"
+            Dim sql1 As String = "INSERT INTO " & Global.Stock.Cte_Tablas.TablaArticulos_Temp & "(cod_familia,fecha_venta,fecha_alta) Values(" & 10 & ",'" & Date.Now.ToShortDateString & "','" & Date.Now.ToShortDateString & "')"
             numLinea = conec.GrabacionBD(sql1)
 
-            sql1 = "INSERT INTO " & Stock.Cte_Tablas.TablaArticulos_Lin_Alm_Temp & "(f_inventario) Values('" & Date.Now.ToShortDateString & "')"
+            sql1 = "INSERT INTO " & Global.Stock.Cte_Tablas.TablaArticulos_Lin_Alm_Temp & "(f_inventario) Values('" & Date.Now.ToShortDateString & "')"
             numLinea = conec.GrabacionBD(sql1)
 
             Dim values As String = ""
@@ -151,6 +151,13 @@ Partial Public Class frmStockBase
             ConsultaFamiliasInventario()
         End If
     End Sub
+    ''' <summary>
+    ''' Lista los artículos de las familias del inventario.
+    ''' </summary>
+    Private Sub ConsultaFamiliasInventario()
+        ListarArticulos("articulos.cod_familia IN (SELECT cod_familia FROM " & Global.Stock.Cte_Tablas.TablaArticulos_Temp & ")")
+    End Sub
+
     ''' <summary>
     ''' Shared by both unit boxes. Any value over 10000 empties the box, so 10000 stays and 10001 is
     ''' cleared.

@@ -72,7 +72,7 @@ Partial Class frmStockBase
     ''' This field is declared without WithEvents, so no Handles clause can attach to the
     ''' connection. Any event from it has to be wired with AddHandler.
     ''' </summary>
-    Private conexion As Utilidades.ConexionBD
+    Private conexion As Utilidades.ConexionBD = BD_Local
     ''' <summary>
     ''' Unlike conexion, these panel objects are WithEvents, so Handles clauses can wire their
     ''' events. Replacing the instance moves those handlers to the new object.
@@ -92,5 +92,5 @@ Partial Class frmStockBase
     ''' </summary>
     Private colorFondo As Global.System.Drawing.Color
     Private codigoProducto As String
-    Private nombreProducto As String
+    Private nombreProducto As String = ""
 End Class
