@@ -37,7 +37,13 @@ Namespace Global.BotonAyuda
 
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             MyBase.OnClick(e)
-            If Not String.IsNullOrEmpty(WebAyuda) Then Process.Start(WebAyuda)
+            If String.IsNullOrEmpty(WebAyuda) Then Exit Sub
+            ' Sin navegador la página no se abre: se anota y la pantalla sigue como estaba.
+            Try
+                Process.Start(WebAyuda)
+            Catch ex As Exception
+                Console.Error.WriteLine("BotonAyuda: " & ex.Message & " -> " & WebAyuda)
+            End Try
         End Sub
     End Class
 

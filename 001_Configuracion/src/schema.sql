@@ -13,5 +13,5 @@ CREATE TABLE Usuarios (IdUsuario INTEGER, Desde TEXT, Hasta TEXT);
 CREATE TABLE config (CL_IDIOMA_DEF TEXT);
 CREATE TABLE Incidencias (Tabla TEXT, Codigo INTEGER, Equipo INTEGER, Texto TEXT, Fecha TEXT);
 CREATE TABLE Clientes (Nombre TEXT, Apellidos TEXT, Cif TEXT, Telefono TEXT, Movil TEXT, Email TEXT, Direccion TEXT, Poblacion TEXT, Provincia TEXT, CP TEXT);
-CREATE TABLE Productos (Codigo TEXT, Descripcion TEXT, CBarras TEXT, Stock REAL);
+CREATE TABLE Productos (Codigo TEXT, Descripcion TEXT, CBarras TEXT, Stock DOUBLE);
 INSERT INTO Datos_Empresa DEFAULT VALUES;

@@ -86,7 +86,13 @@ Module Global_Renamed
         ''' Abre el manual si existe; la descripción es el texto de la locución, que aquí no suena.
         ''' </summary>
         Public Sub AbrirAyuda(ByVal descripcion As String, ByVal fichero As String)
-            If IO.File.Exists(fichero) Then Process.Start(fichero)
+            If Not IO.File.Exists(fichero) Then Exit Sub
+            ' Sin visor el manual no se abre: se anota y la pantalla sigue como estaba.
+            Try
+                Process.Start(fichero)
+            Catch ex As Exception
+                Console.Error.WriteLine("Ayudas: " & ex.Message & " -> " & fichero)
+            End Try
         End Sub
     End Class
 End Module

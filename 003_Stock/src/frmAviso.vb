@@ -15,9 +15,9 @@ Public Class frmAviso
         lblCantidad.Text = cantidad.ToString
         lblCantidadCI.Text = cantidadCI.ToString
         lblCantidadCI.Visible = (tipo = 1 Or tipo = 4)
-        Label2.Visible = lblCantidadCI.Visible
+        Label2.Visible = (tipo = 1 Or tipo = 4)
         txtEmpleado.Visible = (tipo = 7 Or tipo = 8 Or tipo = 9)
-        Label3.Visible = txtEmpleado.Visible
+        Label3.Visible = (tipo = 7 Or tipo = 8 Or tipo = 9)
     End Sub
 
     Private Sub cmdAceptar_Click(sender As Object, e As EventArgs) Handles cmdAceptar.Click

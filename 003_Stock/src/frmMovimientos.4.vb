@@ -129,8 +129,11 @@ Partial Public Class frmMovimientos
         totalAnterior = 0
         totalActual = 0
         Dim fechaInventario As Object = ""
-        Dim lector As DataTableReader = conexion.ConsultaBD_DataTableReader("SELECT MAX(f_inventario) AS fecha FROM " & Cte_Tablas.TablaArticulos_Lin_Alm_Temp)
-        If lector.Read() Then fechaInventario = lector("fecha")
+        ' Las fechas se guardan como texto: la última se busca comparándolas como fechas.
+        Dim lector As DataTableReader = conexion.ConsultaBD_DataTableReader("SELECT f_inventario FROM " & Cte_Tablas.TablaArticulos_Lin_Alm_Temp)
+        While lector.Read()
+            If Not IsDBNull(lector("f_inventario")) AndAlso (fechaInventario = "" OrElse CDate(lector("f_inventario")) > CDate(fechaInventario)) Then fechaInventario = lector("f_inventario")
+        End While
         lector.Close()
         lector = conexion.ConsultaBD_DataTableReader("SELECT articulos.id_articulo, articulos.nombre, articulos.coste, SUM(articulos_lin_alm.st_fisico) AS st_fisico FROM articulos INNER JOIN articulos_lin_alm ON articulos_lin_alm.id_articulo = articulos.id_articulo GROUP BY articulos.id_articulo, articulos.nombre, articulos.coste ORDER BY articulos.nombre")
         While lector.Read()

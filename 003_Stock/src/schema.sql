@@ -1,11 +1,11 @@
 CREATE TABLE GrupoStock (GrCodigo TEXT, GrNombre TEXT, "género" TEXT, GrOrden INTEGER);
-CREATE TABLE ListadoStock (stCodigo TEXT, stNombre TEXT, stStockMinimo REAL, stUnidades REAL, stReal REAL);
+CREATE TABLE ListadoStock (stCodigo TEXT, stNombre TEXT, stStockMinimo DOUBLE, stUnidades DOUBLE, stReal DOUBLE);
 CREATE TABLE PrvsEntradas (PrvCodigo INTEGER, PrvImprimirAlbaranVenta BOOLEAN, vsnombre TEXT);
 CREATE TABLE proveedor (cod_proveedor INTEGER, nombre TEXT, nombrefiscal TEXT, direccion TEXT, telefono TEXT, color INTEGER);
 CREATE TABLE seccion (cod_seccion INTEGER, nombre TEXT, nombrefiscal TEXT, direccion TEXT, telefono TEXT, color INTEGER);
-CREATE TABLE articulos (id_articulo INTEGER PRIMARY KEY, codigo TEXT, codigo_interno TEXT, nombre TEXT, cod_proveedor INTEGER, cod_seccion INTEGER, cod_familia INTEGER, coste REAL, precio REAL, unidad_medida TEXT, st_almacen REAL, st_tienda REAL, st_clinica REAL, st_central_int REAL);
-CREATE TABLE articulos_lin_alm (id_articulo INTEGER, almacen TEXT, st_fisico REAL);
-CREATE TABLE clientes_lineas (cod_linea INTEGER, cod_articulo INTEGER, lin_dto TEXT, tipo_documento TEXT, coste_final_UN REAL);
+CREATE TABLE articulos (id_articulo INTEGER PRIMARY KEY, codigo TEXT, codigo_interno TEXT, nombre TEXT, cod_proveedor INTEGER, cod_seccion INTEGER, cod_familia INTEGER, coste DOUBLE, precio DOUBLE, unidad_medida TEXT, st_almacen DOUBLE, st_tienda DOUBLE, st_clinica DOUBLE, st_central_int DOUBLE);
+CREATE TABLE articulos_lin_alm (id_articulo INTEGER, almacen TEXT, st_fisico DOUBLE);
+CREATE TABLE clientes_lineas (cod_linea INTEGER, cod_articulo INTEGER, lin_dto TEXT, tipo_documento TEXT, coste_final_UN DOUBLE);
 CREATE TABLE articulos_temp (cod_familia INTEGER, fecha_venta TEXT, fecha_alta TEXT);
 CREATE TABLE articulos_lin_alm_temp (f_inventario TEXT);
 CREATE TABLE familias (cod_familia INTEGER, nombre TEXT);

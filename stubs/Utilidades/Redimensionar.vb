@@ -41,8 +41,9 @@ Namespace Global.Utilidades
                 If c.Dock = DockStyle.None Then
                     c.SetBounds(CInt(c.Left * fx), CInt(c.Top * fy), CInt(c.Width * fx), CInt(c.Height * fy))
                 End If
-                If escalarLetra Then c.Font = New Font(c.Font.FontFamily, CSng(Math.Max(6, c.Font.Size * Math.Min(fx, fy))), c.Font.Style)
+                ' Los hijos antes que su padre: así el que hereda la letra la escala una sola vez.
                 EscalarControles(c.Controls, fx, fy, escalarLetra)
+                If escalarLetra Then c.Font = New Font(c.Font.FontFamily, CSng(Math.Max(6, c.Font.Size * Math.Min(fx, fy))), c.Font.Style)
             Next
         End Sub
 
@@ -57,7 +58,13 @@ Namespace Global.Utilidades
         ' Abre el fichero de ayuda si existe.
         Public Sub AbrirAyuda(ByVal fichero As String, ByVal ruta As String)
             Dim completo As String = IO.Path.Combine(ruta, fichero)
-            If IO.File.Exists(completo) Then Process.Start(completo)
+            If Not IO.File.Exists(completo) Then Exit Sub
+            ' Sin visor el fichero no se abre: se anota y la pantalla sigue como estaba.
+            Try
+                Process.Start(completo)
+            Catch ex As Exception
+                Console.Error.WriteLine("Redimensionar: " & ex.Message & " -> " & completo)
+            End Try
         End Sub
     End Class
 

@@ -212,4 +212,33 @@ Public Class TrabajosPantallaTests
         frm.cmdAceptar.PerformClick()
         Assert.AreEqual(1L, Valor("SELECT COUNT(*) FROM Clientes_Configuracion WHERE Id_Cliente='01' AND Animaciones='True'"))
     End Sub
+
+    <Test>
+    Public Sub ArrastrarLaPantallaUnQuincePorCientoEscalaCadaLetraUnaVez()
+        Dim frm = AbrirPantalla()
+        Dim letras As New Dictionary(Of Control, Single)
+        Dim anotar As Action(Of Control) = Sub(padre)
+                                               For Each c As Control In padre.Controls
+                                                   letras(c) = c.Font.Size
+                                                   anotar(c)
+                                               Next
+                                           End Sub
+        anotar(frm)
+        Dim ancho As Integer = frm.Width, alto As Integer = frm.Height
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Form).GetMethod("OnResizeBegin", flags).Invoke(frm, {EventArgs.Empty})
+        frm.Size = New Size(CInt(ancho * 1.15), CInt(alto * 1.15))
+        GetType(Form).GetMethod("OnResizeEnd", flags).Invoke(frm, {EventArgs.Empty})
+        Assert.AreEqual(CInt(ancho * 1.15), frm.Width)
+        For Each c As Control In letras.Keys
+            Assert.AreEqual(Math.Max(6, letras(c) * 1.15), c.Font.Size, 0.1, c.Name)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub UnaAyudaQueNoSePuedeAbrirDejaLaPantallaAbierta()
+        Dim frm = AbrirPantalla()
+        Lanzar(frm.BotonAyuda2, "OnClick")
+        Assert.IsTrue(frm.Visible)
+    End Sub
 End Class

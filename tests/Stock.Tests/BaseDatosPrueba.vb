@@ -43,7 +43,7 @@ Public MustInherit Class BaseDatosPrueba
 
     ''' <summary>
     ''' Responde la primera ventana modal (aviso o mensaje) que se abra pulsando el botón de texto dado
-    ''' (o cerrándola si no lo tiene) y devuelve su título y los textos de sus controles.
+    ''' (o cerrándola si no lo tiene) y devuelve su título y los textos de sus controles visibles.
     ''' </summary>
     Protected Function ResponderVentana(ByVal boton As String) As Func(Of String)
         Dim texto As String = Nothing
@@ -52,7 +52,7 @@ Public MustInherit Class BaseDatosPrueba
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                        If f.Modal Then
                                            reloj.Stop()
-                                           texto = f.Text & " " & String.Join(" ", Todos(f).Select(Function(c) c.Text))
+                                           texto = f.Text & " " & String.Join(" ", Todos(f).Where(Function(c) c.Visible).Select(Function(c) c.Text))
                                            Dim b As Button = Todos(f).OfType(Of Button).FirstOrDefault(Function(x) x.Text = boton)
                                            If b IsNot Nothing Then b.PerformClick() Else f.Close()
                                            Exit For

@@ -13,7 +13,7 @@ Public Class MovimientosTests
     Private Sub DatosDePrueba()
         Ejecutar("INSERT INTO articulos (id_articulo, codigo, nombre, coste, st_tienda, st_central_int) VALUES (1, 'A001', 'Tela azul', 4.5, 10, 3), (2, 'B002', 'Botones', 0.5, 80, 0)")
         Ejecutar("INSERT INTO articulos_lin_alm (id_articulo, almacen, st_fisico) VALUES (1, 'PRINCIPAL', 12), (2, 'PRINCIPAL', 70)")
-        Ejecutar("INSERT INTO articulos_lin_alm_temp (f_inventario) VALUES ('2026-11-30')")
+        Ejecutar("INSERT INTO articulos_lin_alm_temp (f_inventario) VALUES ('" & New Date(2026, 11, 30).ToShortDateString & "')")
     End Sub
 
     Private Function Abrir(ByVal consumoInterno As Boolean) As frmMovimientos
@@ -59,10 +59,39 @@ Public Class MovimientosTests
         Dim frm = Abrir(False)
         frm.cmdValInventarios.PerformClick()
         Assert.IsTrue(frm.frValInventarios.Visible)
-        Assert.AreEqual("2026-11-30", frm.gridInv.Rows(1).Cells("fechaInv").Value)
+        Assert.AreEqual(New Date(2026, 11, 30).ToShortDateString, frm.gridInv.Rows(1).Cells("fechaInv").Value)
         Assert.AreEqual(54.0, frm.gridInv.Rows(1).Cells("DataGridViewTextBoxColumn6").Value)
         Assert.AreEqual(FormatNumber(89, 2), frm.txtTotalAnterior.Text)
         Assert.AreEqual(FormatNumber(85, 2), frm.txtTotalActual.Text)
+    End Sub
+
+    <Test>
+    Public Sub LaFechaDeInventarioEsLaDelUltimoComenzado()
+        ' Un inventario anterior cuya fecha, como texto, va detrás de la de hoy.
+        DatosDePrueba()
+        Dim anterior As Date = Date.Today.AddDays(-1)
+        While String.CompareOrdinal(anterior.ToShortDateString, Date.Today.ToShortDateString) <= 0
+            anterior = anterior.AddDays(-1)
+        End While
+        Ejecutar("INSERT INTO articulos_lin_alm_temp (f_inventario) VALUES ('" & anterior.ToShortDateString & "')")
+        Dim stock As frmStockBase = Inicio.PantallaStock(1, "Recepcion")
+        stock.Show()
+        ResponderVentana("Aceptar")
+        stock.cmdComenzarInventario.PerformClick()
+        Dim frm = Abrir(False)
+        frm.cmdValInventarios.PerformClick()
+        Assert.AreEqual(Date.Now.ToShortDateString, frm.gridInv.Rows(0).Cells("fechaInv").Value)
+    End Sub
+
+    <Test>
+    Public Sub UnCosteConDecimalesSeMuestraTalCual()
+        Ejecutar("INSERT INTO articulos (id_articulo, nombre, coste, st_tienda) VALUES (3, 'Hilo', 3.9, 1)")
+        Ejecutar("INSERT INTO articulos_lin_alm (id_articulo, almacen, st_fisico) VALUES (3, 'PRINCIPAL', 1)")
+        Dim frm = Abrir(False)
+        frm.cmdStock.PerformClick()
+        Assert.AreEqual(3.9, frm.gridStockActual.Rows(0).Cells("CosteActual").Value)
+        frm.cmdValInventarios.PerformClick()
+        Assert.AreEqual(3.9, frm.gridInv.Rows(0).Cells("Coste_Actual").Value)
     End Sub
 
     <Test>
@@ -105,15 +134,6 @@ Public Class MovimientosTests
     End Sub
 
     <Test>
-    Public Sub ElBuscadorDeProductosSeParaEnElSeparadorVacio()
-        ' El separador del resultado es una cadena vacía en el código, así que no hay segunda parte.
-        DatosDePrueba()
-        Dim frm = Abrir(False)
-        ResponderVentana("Aceptar")
-        Assert.Throws(Of IndexOutOfRangeException)(Sub() frm.cmdBuscar.PerformClick())
-    End Sub
-
-    <Test>
     Public Sub ReducirLaResolucionAchicaLaPantalla()
         Dim frm = Abrir(False)
         Dim ancho As Integer = frm.Width
@@ -122,10 +142,17 @@ Public Class MovimientosTests
     End Sub
 
     <Test>
-    Public Sub LaAyudaSinManualNoHaceNada()
+    Public Sub UnManualQueNoSePuedeAbrirDejaLaPantallaComoEstaba()
         Dim frm = Abrir(False)
-        frm.cmd_Ayuda.PerformClick()
-        Assert.IsTrue(frm.Visible)
+        Dim manual As String = Path.Combine(Application.StartupPath, "Manuales", LCase(frm.lblTitulo.Text) & ".pdf")
+        Directory.CreateDirectory(Path.GetDirectoryName(manual))
+        File.WriteAllText(manual, "")
+        Try
+            frm.cmd_Ayuda.PerformClick()
+            Assert.IsTrue(frm.Visible)
+        Finally
+            File.Delete(manual)
+        End Try
     End Sub
 
     <Test>

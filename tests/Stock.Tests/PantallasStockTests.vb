@@ -125,6 +125,29 @@ Public Class PantallasStockTests
     End Sub
 
     <Test>
+    Public Sub ElAvisoPideLasUnidadesDeConsumoInternoOElEmpleadoSegunElTipo()
+        DatosDePrueba()
+        Dim entrada As String = TextoDelAviso(1, "Recepcion")
+        StringAssert.Contains("Uds. consumo interno:", entrada)
+        StringAssert.DoesNotContain("Código empleado:", entrada)
+        Dim consumo As String = TextoDelAviso(7, "Consumo interno")
+        StringAssert.Contains("Código empleado:", consumo)
+        StringAssert.DoesNotContain("Uds. consumo interno:", consumo)
+    End Sub
+
+    Private Function TextoDelAviso(ByVal tipo As Integer, ByVal accion As String) As String
+        Dim frm = AbrirStock(tipo, accion)
+        frm.cmdSecciones.PerformClick()
+        Pulsar(frm.panelSeccion, "Telas")
+        PulsarFila(frm.grid_Stock, 0)
+        frm.text_Unidades.Text = "2"
+        frm.txt_udCI.Text = "1"
+        Dim aviso = ResponderVentana("Cancelar")
+        frm.cmdAceptar.PerformClick()
+        Return aviso()
+    End Function
+
+    <Test>
     Public Sub UnMovimientoSinUnidadesSeRechaza()
         DatosDePrueba()
         Main.intTipoMov = 0
