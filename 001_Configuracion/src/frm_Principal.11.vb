@@ -52,14 +52,11 @@ Partial Public Class frm_Principal
     End Sub
 
     Private Sub OnElectronicInvoiceChanged(sender As Object, e As EventArgs) Handles chkTicketBai.CheckedChanged, chkVeriFactu.CheckedChanged
-        ' Con TicketBai o VeriFactu no hay doble numeración (la misma regla que al cargar).
+        ' Con TicketBai o VeriFactu no hay doble numeración (la misma regla que al cargar); al
+        ' desmarcarla, OnDoubleNumberingChanged oculta los datos de boleta.
         If chkTicketBai.Checked = True Or
            chkVeriFactu.Checked = True Then
             chkDobleNumeracion.Checked = False
-            Label23.Visible = False
-            Label26.Visible = False
-            txtUltBoleta.Visible = False
-            txtBoletaInicial.Visible = False
             chkDobleNumeracion.Visible = False
         End If
         If _changesAllowed Then

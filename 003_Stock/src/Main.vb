@@ -83,16 +83,11 @@ Module Global_Renamed
 
     Public Class Ayudas
         ''' <summary>
-        ''' Abre el manual si existe; la descripción es el texto de la locución, que aquí no suena.
+        ''' Abre el manual como las demás ayudas de la suite (Redimensionar.AbrirAyuda); la descripción
+        ''' es el texto de la locución, que aquí no suena.
         ''' </summary>
         Public Sub AbrirAyuda(ByVal descripcion As String, ByVal fichero As String)
-            If Not IO.File.Exists(fichero) Then Exit Sub
-            ' Sin visor el manual no se abre: se anota y la pantalla sigue como estaba.
-            Try
-                Process.Start(fichero)
-            Catch ex As Exception
-                Console.Error.WriteLine("Ayudas: " & ex.Message & " -> " & fichero)
-            End Try
+            objRedimensionar.AbrirAyuda(fichero, "")
         End Sub
     End Class
 End Module

@@ -26,6 +26,12 @@ Public Class PantallasStockTests
         panel.Controls.OfType(Of Button).First(Function(b) b.Text = texto).PerformClick()
     End Sub
 
+    Private Shared Sub ElegirTelaAzul(ByVal frm As frmStockBase)
+        frm.cmdSecciones.PerformClick()
+        Pulsar(frm.panelSeccion, "Telas")
+        PulsarFila(frm.grid_Stock, 0)
+    End Sub
+
     Private Shared Sub PulsarFila(ByVal grid As DataGridView, ByVal fila As Integer)
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, fila)})
     End Sub
@@ -96,9 +102,7 @@ Public Class PantallasStockTests
     Public Sub ElegirUnArticuloMuestraSusDatos()
         DatosDePrueba()
         Dim frm = AbrirStock(3, "Baja")
-        frm.cmdSecciones.PerformClick()
-        Pulsar(frm.panelSeccion, "Telas")
-        PulsarFila(frm.grid_Stock, 0)
+        ElegirTelaAzul(frm)
         Assert.IsTrue(frm.frDatos.Visible)
         Assert.AreEqual("Tela azul", frm.txtNomProd.Text)
         Assert.AreEqual("A001", frm.txtCodBarras.Text)
@@ -111,9 +115,7 @@ Public Class PantallasStockTests
     Public Sub UnMovimientoConfirmadoLlegaALaGrabacionConSuTipoYArticulo()
         DatosDePrueba()
         Dim frm = AbrirStock(3, "Baja")
-        frm.cmdSecciones.PerformClick()
-        Pulsar(frm.panelSeccion, "Telas")
-        PulsarFila(frm.grid_Stock, 0)
+        ElegirTelaAzul(frm)
         frm.text_Unidades.Text = "2"
         Dim aviso = ResponderVentana("Aceptar")
         frm.cmdAceptar.PerformClick()
@@ -137,9 +139,7 @@ Public Class PantallasStockTests
 
     Private Function TextoDelAviso(ByVal tipo As Integer, ByVal accion As String) As String
         Dim frm = AbrirStock(tipo, accion)
-        frm.cmdSecciones.PerformClick()
-        Pulsar(frm.panelSeccion, "Telas")
-        PulsarFila(frm.grid_Stock, 0)
+        ElegirTelaAzul(frm)
         frm.text_Unidades.Text = "2"
         frm.txt_udCI.Text = "1"
         Dim aviso = ResponderVentana("Cancelar")
@@ -152,9 +152,7 @@ Public Class PantallasStockTests
         DatosDePrueba()
         Main.intTipoMov = 0
         Dim frm = AbrirStock(3, "Baja")
-        frm.cmdSecciones.PerformClick()
-        Pulsar(frm.panelSeccion, "Telas")
-        PulsarFila(frm.grid_Stock, 0)
+        ElegirTelaAzul(frm)
         frm.text_Unidades.Text = ""
         Dim mensaje = ResponderVentana("OK")
         frm.cmdAceptar.PerformClick()
@@ -168,9 +166,7 @@ Public Class PantallasStockTests
         DatosDePrueba()
         Main.intTipoMov = 0
         Dim frm = AbrirStock(3, "Baja")
-        frm.cmdSecciones.PerformClick()
-        Pulsar(frm.panelSeccion, "Telas")
-        PulsarFila(frm.grid_Stock, 0)
+        ElegirTelaAzul(frm)
         frm.text_Unidades.Text = "16"
         Dim mensaje = ResponderVentana("OK")
         frm.cmdAceptar.PerformClick()
