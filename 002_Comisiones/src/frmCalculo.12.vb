@@ -58,7 +58,7 @@ Partial Public Class frmCalculo
             strSQL = App.StringTable.ReadInternedString(43089) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                 App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
                 App.StringTable.ReadInternedString(29604) & strTabla &
-                App.StringTable.ReadInternedString(29625) & _employee.codigo &
+                App.StringTable.ReadInternedString(29625) & Replace(_employee.codigo, "'", "''") &
                 App.StringTable.ReadInternedString(43839)
         Else
             strSQL = App.StringTable.ReadInternedString(39542) & strCampo &
@@ -67,7 +67,7 @@ Partial Public Class frmCalculo
                 App.StringTable.ReadInternedString(41788) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                 App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
                 App.StringTable.ReadInternedString(29604) & strTabla &
-                App.StringTable.ReadInternedString(29625) & _employee.codigo &
+                App.StringTable.ReadInternedString(29625) & Replace(_employee.codigo, "'", "''") &
                 App.StringTable.ReadInternedString(44567)
         End If
 
@@ -105,11 +105,11 @@ Partial Public Class frmCalculo
             If Reagregar Then
                 strSQL = App.StringTable.ReadInternedString(44642) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
-                    App.StringTable.ReadInternedString(32132) & _employee.codigo
+                    App.StringTable.ReadInternedString(32132) & Replace(_employee.codigo, "'", "''")
             Else
                 strSQL = App.StringTable.ReadInternedString(44642) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
-                    App.StringTable.ReadInternedString(32132) & _employee.codigo
+                    App.StringTable.ReadInternedString(32132) & Replace(_employee.codigo, "'", "''")
             End If
 
             dr = _connection.ConsultaBD_DataTableReader(strSQL)
@@ -136,12 +136,12 @@ Partial Public Class frmCalculo
             If Reagregar Then
                 strSQL = App.StringTable.ReadInternedString(45656) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
-                    App.StringTable.ReadInternedString(33780) & _employee.codigo &
+                    App.StringTable.ReadInternedString(33780) & Replace(_employee.codigo, "'", "''") &
                     App.StringTable.ReadInternedString(46914)
             Else
                 strSQL = App.StringTable.ReadInternedString(47366) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
-                    App.StringTable.ReadInternedString(33780) & _employee.codigo &
+                    App.StringTable.ReadInternedString(33780) & Replace(_employee.codigo, "'", "''") &
                     App.StringTable.ReadInternedString(48626)
             End If
 
@@ -183,12 +183,12 @@ Partial Public Class frmCalculo
                 strSQL = App.StringTable.ReadInternedString(49097) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29604) & strTablaExtra &
-                    App.StringTable.ReadInternedString(35595) & _employee.codigo
+                    App.StringTable.ReadInternedString(35595) & Replace(_employee.codigo, "'", "''")
             Else
                 strSQL = App.StringTable.ReadInternedString(49987) & Format(EndCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) &
                     App.StringTable.ReadInternedString(29604) & strTablaExtra &
-                    App.StringTable.ReadInternedString(35595) & _employee.codigo
+                    App.StringTable.ReadInternedString(35595) & Replace(_employee.codigo, "'", "''")
             End If
 
             ' Resetting here means the extra movements are tiered from zero on their own. Their

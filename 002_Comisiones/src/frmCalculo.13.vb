@@ -37,7 +37,7 @@ Partial Public Class frmCalculo
 
         ' es_pr is not reset, so parts amounts are tiered on top of the sales total from the first
         ' query.
-        _sql = "SELECT va.descuento AS Importe FROM ventas vv INNER JOIN ventas_refacciones va ON va.folio = vv.folio WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' ORDER BY vv.folio"
+        _sql = "SELECT va.descuento AS Importe FROM ventas vv INNER JOIN ventas_refacciones va ON va.folio = vv.folio WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' ORDER BY vv.fecha_liquidacion"
 
         dr = _connection.ConsultaBD_DataTableReader(_sql)
 
@@ -98,9 +98,9 @@ Partial Public Class frmCalculo
         If esVenta Then
             ' Single quotes in the employee code are doubled so it stays inside the SQL string
             ' literal.
-            _sql = "SELECT vv.folio AS Folio, vv.fecha_liquidacion AS Fecha, vv.cantidad AS Cantidad, vv.descuento AS Importe FROM ventas vv WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' AND " & campoEmpleado & " = '" & Replace(_employee.codigo, "'", "''") & "'"
+            _sql = "SELECT vv.folio AS Folio, vv.fecha_liquidacion AS Fecha, vv.cantidad AS Cantidad, vv.descuento AS Importe FROM ventas vv WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' AND " & campoEmpleado & " = '" & Replace(_employee.codigo, "'", "''") & "' ORDER BY vv.fecha_liquidacion"
         Else
-            _sql = "SELECT vv.folio AS Folio, vv.fecha_liquidacion AS Fecha, " & tabla & ".cantidad AS Cantidad, " & tabla & ".descuento AS Importe FROM ventas vv INNER JOIN " & tabla & " USING (folio) WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' AND " & campoEmpleado & " = '" & Replace(_employee.codigo, "'", "''") & "'"
+            _sql = "SELECT vv.folio AS Folio, vv.fecha_liquidacion AS Fecha, " & tabla & ".cantidad AS Cantidad, " & tabla & ".descuento AS Importe FROM ventas vv INNER JOIN " & tabla & " USING (folio) WHERE vv.parcial = 0 AND vv.fecha_liquidacion <= '" & Format(EndCalendar.SelectionEnd, _dateFormat) & "' AND vv.fecha_liquidacion >= '" & Format(StartCalendar.SelectionEnd, _dateFormat) & "' AND " & campoEmpleado & " = '" & Replace(_employee.codigo, "'", "''") & "' ORDER BY vv.fecha_liquidacion"
         End If
 
         y = 0

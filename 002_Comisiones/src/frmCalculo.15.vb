@@ -53,7 +53,7 @@ Partial Public Class frmCalculo
         End If
         sql_where = StringTable.ReadInternedString(60947) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
             StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-            StringTable.ReadInternedString(61040) & _employee.codigo & StringTable.ReadInternedString(61115) & _employee.codigo & _
+            StringTable.ReadInternedString(61040) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(61115) & Replace(_employee.codigo, "'", "''") & _
             StringTable.ReadInternedString(61194) & codigo & StringTable.ReadInternedString(61209) & sql_temp & _
             StringTable.ReadInternedString(17785)
         If RateRadioButton.Checked Then sql_where &= StringTable.ReadInternedString(61296)
@@ -69,8 +69,8 @@ Partial Public Class frmCalculo
             sql = StringTable.ReadInternedString(61359)
             sql_where = StringTable.ReadInternedString(62817) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                 StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                StringTable.ReadInternedString(62904) & _employee.codigo & StringTable.ReadInternedString(62969) & _employee.codigo & _
-                StringTable.ReadInternedString(61115) & _employee.codigo & StringTable.ReadInternedString(63042) & sql_temp & _
+                StringTable.ReadInternedString(62904) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(62969) & Replace(_employee.codigo, "'", "''") & _
+                StringTable.ReadInternedString(61115) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(63042) & sql_temp & _
                 StringTable.ReadInternedString(17785)
             sql &= sql_where
             da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
@@ -88,7 +88,7 @@ Partial Public Class frmCalculo
         End If
         sql_where = StringTable.ReadInternedString(67234) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
             StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-            StringTable.ReadInternedString(67351) & _employee.codigo & StringTable.ReadInternedString(61115) & _employee.codigo & _
+            StringTable.ReadInternedString(67351) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(61115) & Replace(_employee.codigo, "'", "''") & _
             StringTable.ReadInternedString(61194) & codigo.Replace(StringTable.ReadInternedString(67450), StringTable.ReadInternedString(67467)) & _
             StringTable.ReadInternedString(61209) & sql_temp & StringTable.ReadInternedString(67508)
         sql &= sql_where
@@ -99,7 +99,7 @@ Partial Public Class frmCalculo
             If RateRadioButton.Checked Then sql = StringTable.ReadInternedString(67696) Else sql = StringTable.ReadInternedString(68924)
             sql_where = StringTable.ReadInternedString(60947) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                 StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                StringTable.ReadInternedString(70168) & _employee.codigo & StringTable.ReadInternedString(61115) & _employee.codigo & _
+                StringTable.ReadInternedString(70168) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(61115) & Replace(_employee.codigo, "'", "''") & _
                 StringTable.ReadInternedString(61194) & codigo.Replace(StringTable.ReadInternedString(57111), StringTable.ReadInternedString(57247)) & _
                 StringTable.ReadInternedString(61209) & sql_temp & StringTable.ReadInternedString(17785)
             sql &= sql_where
@@ -110,7 +110,7 @@ Partial Public Class frmCalculo
             If RateRadioButton.Checked Then sql = StringTable.ReadInternedString(70251) Else sql = StringTable.ReadInternedString(71573)
             sql_where = StringTable.ReadInternedString(67234) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                 StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                StringTable.ReadInternedString(70168) & _employee.codigo & StringTable.ReadInternedString(61115) & _employee.codigo & _
+                StringTable.ReadInternedString(70168) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(61115) & Replace(_employee.codigo, "'", "''") & _
                 StringTable.ReadInternedString(61194) & codigo.Replace(StringTable.ReadInternedString(57111), StringTable.ReadInternedString(57247)) & _
                 StringTable.ReadInternedString(61209) & sql_temp & StringTable.ReadInternedString(17785)
             sql &= sql_where
@@ -124,7 +124,7 @@ Partial Public Class frmCalculo
                 sql_porc = StringTable.ReadInternedString(72913)
                 sql_filtroPorc = StringTable.ReadInternedString(60947) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                     StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                    StringTable.ReadInternedString(61040) & _employee.codigo & StringTable.ReadInternedString(74123)
+                    StringTable.ReadInternedString(61040) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(74123)
                 sql_porc &= sql_filtroPorc
                 lector = _connection.ConsultaBD_DataTableReader(sql_porc)
                 While lector.Read()
@@ -134,7 +134,7 @@ Partial Public Class frmCalculo
                         CStr(porcentaje) & StringTable.ReadInternedString(74789)
                     sql_where = StringTable.ReadInternedString(60947) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                         StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                        StringTable.ReadInternedString(39520) & StringTable.ReadInternedString(62969) & _employee.codigo & _
+                        StringTable.ReadInternedString(39520) & StringTable.ReadInternedString(62969) & Replace(_employee.codigo, "'", "''") & _
                         StringTable.ReadInternedString(74123) & StringTable.ReadInternedString(75389) & lector(StringTable.ReadInternedString(25197))
                     sql &= sql_where
                     sql = RemoveAccents(sql)
@@ -147,7 +147,7 @@ Partial Public Class frmCalculo
                 sql_porc2 = StringTable.ReadInternedString(75460)
                 sql_filtroPorc2 = StringTable.ReadInternedString(76750) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                     StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                    StringTable.ReadInternedString(76853) & _employee.codigo & StringTable.ReadInternedString(76938)
+                    StringTable.ReadInternedString(76853) & Replace(_employee.codigo, "'", "''") & StringTable.ReadInternedString(76938)
                 sql_porc2 &= sql_filtroPorc2
                 lector2 = _connection.ConsultaBD_DataTableReader(sql_porc2)
                 While lector2.Read()
@@ -157,7 +157,7 @@ Partial Public Class frmCalculo
                         CStr(porcentaje2) & StringTable.ReadInternedString(77587)
                     sql_where = StringTable.ReadInternedString(76750) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                         StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                        StringTable.ReadInternedString(39520) & StringTable.ReadInternedString(78237) & _employee.codigo & _
+                        StringTable.ReadInternedString(39520) & StringTable.ReadInternedString(78237) & Replace(_employee.codigo, "'", "''") & _
                         StringTable.ReadInternedString(76938) & StringTable.ReadInternedString(78320) & lector2(StringTable.ReadInternedString(25197))
                     sql &= sql_where
                     da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
@@ -180,11 +180,11 @@ Partial Public Class frmCalculo
         End If
         pGrilla.ClearSelection()
 
-        If ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL) > CInt(0) Then
+        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL) > CInt(0) Then
             pImpAcre = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporte & ")", strNULL)
             pImpDeb = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporteDebito & ")", strNULL)
         End If
-        If ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo) > CInt(0) Then
+        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo) > CInt(0) Then
             TotalCommission = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporte & ")", cFilterNoMatcheo)
             GrandTotal = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporteDebito & ")", cFilterNoMatcheo)
         End If

@@ -25,15 +25,15 @@ Partial Public Class frmCalculo
             CommissionBox.Text = FormatNumber(CDbl(CommissionBox.Text), _decimalPlaces, CType(App.NumericConstants.ReadInt32(15752), TriState), CType(App.NumericConstants.ReadInt32(15756), TriState), CType(App.NumericConstants.ReadInt32(15760), TriState))
         End If
 
-        Dim consultaSQL As String = App.StringTable.ReadInternedString(26958) & _employee.codigo
+        Dim consultaSQL As String = App.StringTable.ReadInternedString(26958) & Replace(_employee.codigo, "'", "''")
 
         Dim Lector As DataTableReader = _connection.ConsultaBD_DataTableReader(consultaSQL)
 
         If Lector.Read Then
-            _connection.Update_BD_Local(App.StringTable.ReadInternedString(78478), App.StringTable.ReadInternedString(78493) & CommissionBox.Text.Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & App.StringTable.ReadInternedString(78516), _auditUser, _isLoaded, App.StringTable.ReadInternedString(78519) & _employee.codigo, App.NumericConstants.ReadInt32(15764) <> 0, "", "", "", App.NumericConstants.ReadInt32(15768))
+            _connection.Update_BD_Local(App.StringTable.ReadInternedString(78478), App.StringTable.ReadInternedString(78493) & CommissionBox.Text.Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & App.StringTable.ReadInternedString(78516), _auditUser, _isLoaded, App.StringTable.ReadInternedString(78519) & Replace(_employee.codigo, "'", "''"), App.NumericConstants.ReadInt32(15764) <> 0, "", "", "", App.NumericConstants.ReadInt32(15768))
         Else
-            Dim SqlInsert As String = App.StringTable.ReadInternedString(78548) & _employee.codigo & App.StringTable.ReadInternedString(78516)
-            SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78493) & CDbl(IIf(CommissionBox.Text.Length = App.NumericConstants.ReadInt32(15772), App.StringTable.ReadInternedString(22545), CommissionBox.Text)) & App.StringTable.ReadInternedString(78516)
+            Dim SqlInsert As String = App.StringTable.ReadInternedString(78548) & Replace(_employee.codigo, "'", "''") & App.StringTable.ReadInternedString(78516)
+            SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78493) & CStr(CDbl(IIf(CommissionBox.Text.Length = App.NumericConstants.ReadInt32(15772), App.StringTable.ReadInternedString(22545), CommissionBox.Text))).Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & App.StringTable.ReadInternedString(78516)
             SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78573)
             SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78612)
             SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78651)
@@ -43,6 +43,7 @@ Partial Public Class frmCalculo
             SqlInsert = SqlInsert & App.StringTable.ReadInternedString(78781)
             _connection.Insert_BD_Local(App.StringTable.ReadInternedString(78478), SqlInsert, _auditUser, App.NumericConstants.ReadInt32(15776) <> 0, "")
         End If
+        Lector.Close()
 
         BaseAmountBox.Text = CommissionBox.Text
         ClearButton_Click(sender, e)

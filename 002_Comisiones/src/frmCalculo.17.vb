@@ -18,6 +18,7 @@ Partial Public Class frmCalculo
         Dim frmEsp As New frmEspera(AppState.MainConnection, posReporte, ChartPanel.Size, AppState.ColoringHelper, AppState.Resizer, AppState.ReportFooter)
         ' ShowDialog blocks here, so the chart form is only created after the wait dialog closes.
         frmEsp.ShowDialog()
+        frmEsp.Dispose()
         frmGrf = New frmGrafico
         frmGrf.ReportViewer1.LocalReport.ReportEmbeddedResource = rpt
         frmGrf.Show()

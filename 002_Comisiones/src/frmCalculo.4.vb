@@ -94,7 +94,7 @@ Partial Public Class frmCalculo
             ' _decimalPlaces keeps whatever it held before.
             _decimalPlaces = CInt(IIf(IsDBNull(rdr(App.StringTable.ReadInternedString(26933))), App.NumericConstants.ReadInt32(11448), rdr(App.StringTable.ReadInternedString(26933))))
         End If
-        Dim sql = App.StringTable.ReadInternedString(26958) & _employee.codigo
+        Dim sql = App.StringTable.ReadInternedString(26958) & Replace(_employee.codigo, "'", "''")
         rdr = _connection.ConsultaBD_DataTableReader(sql)
         If rdr.Read Then
             ' FormatNumber's three TriState arguments are leading digit, parentheses for negatives

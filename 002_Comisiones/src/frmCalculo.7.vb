@@ -49,7 +49,7 @@ Partial Public Class frmCalculo
               App.StringTable.ReadInternedString(29207) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
               App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
               App.StringTable.ReadInternedString(29604) & campo & _
-              App.StringTable.ReadInternedString(29625) & _employee.codigo & _
+              App.StringTable.ReadInternedString(29625) & Replace(_employee.codigo, "'", "''") & _
               App.StringTable.ReadInternedString(29704)
 
         ' For this tier the whole query built above is thrown away and replaced, and the closing
@@ -60,7 +60,7 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(30169) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29604) & campo & _
-                  App.StringTable.ReadInternedString(29625) & _employee.codigo
+                  App.StringTable.ReadInternedString(29625) & Replace(_employee.codigo, "'", "''")
         End If
 
         ' Accents are stripped here only when the pattern matches, while the later queries always
@@ -85,7 +85,7 @@ Partial Public Class frmCalculo
                   CStr(porcentaje / App.NumericConstants.GetDouble(12564)).Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & _
                   App.StringTable.ReadInternedString(31600) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                  App.StringTable.ReadInternedString(32132) & _employee.codigo
+                  App.StringTable.ReadInternedString(32132) & Replace(_employee.codigo, "'", "''")
             sql = RemoveAccents(sql)
             da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
             da.Fill(ds, App.StringTable.ReadInternedString(30871))
@@ -100,7 +100,7 @@ Partial Public Class frmCalculo
                   CStr(porcentaje / App.NumericConstants.GetDouble(12636)).Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & _
                   App.StringTable.ReadInternedString(33108) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
-                  App.StringTable.ReadInternedString(33780) & _employee.codigo & _
+                  App.StringTable.ReadInternedString(33780) & Replace(_employee.codigo, "'", "''") & _
                   App.StringTable.ReadInternedString(34016) & _
                   CStr(porcentaje / App.NumericConstants.GetDouble(12676)).Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & _
                   App.StringTable.ReadInternedString(34626)
@@ -128,7 +128,7 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(35029) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29604) & campo2 & _
-                  App.StringTable.ReadInternedString(35595) & _employee.codigo
+                  App.StringTable.ReadInternedString(35595) & Replace(_employee.codigo, "'", "''")
             sql = RemoveAccents(sql)
             da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
             da.Fill(ds, App.StringTable.ReadInternedString(30871))

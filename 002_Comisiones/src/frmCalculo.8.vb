@@ -43,9 +43,9 @@ Partial Public Class frmCalculo
 
         End If
 
-        ' For US and MIX, a second total filtered on MIX is added to the first one.
+        ' US adds the total filtered on MIX, and MIX adds the one filtered on BRS.
         If uneg = "US" Or uneg = "MIX" Then
-            If uneg = "BRS" Then
+            If uneg = "MIX" Then
                 subConsulta = "Dim_Unidad_Negocio.BRS = 1"
             Else
                 subConsulta = "Dim_Unidad_Negocio.MIX = 1"
@@ -54,7 +54,7 @@ Partial Public Class frmCalculo
             consulta = "EXEC uspBuscarFacturacion '" + Replace(_employee.codigo, "'", "''") + "', '" + _
                 Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
                 Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subConsulta + "'"
-            dtr = _connection.ConsultaBD_DataTableReader(consulta)
+            dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
             If dtr.Read Then
                 If Not IsDBNull(dtr.Item("Facturacion_total")) Then
                     resultado = resultado + dtr.Item("Facturacion_total")
@@ -100,7 +100,7 @@ Partial Public Class frmCalculo
         ' Caso especial, para empresas bi-regionales se consideran las facturas de uno para sumárselas
         ' al vendedor de USA. Y suma al vendedor de MIX las facturas de BRS.
         If uneg = "US" Or uneg = "MIX" Then
-            If uneg = "BRS" Then
+            If uneg = "MIX" Then
                 subSql = "Dim_Unidad_Negocio.BRS = 1"
             Else
                 subSql = "Dim_Unidad_Negocio.MIX = 1"
@@ -109,7 +109,7 @@ Partial Public Class frmCalculo
             consulta = "EXEC uspBuscarLicensesFees '" + Replace(_employee.codigo, "'", "''") + "', '" + _
             Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
             Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subSql + "'"
-            dtr = _connection.ConsultaBD_DataTableReader(consulta)
+            dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
             If dtr.Read Then
                 If Not IsDBNull(dtr.Item("Licencias_FEES_total")) Then
                     resultado = resultado + dtr.Item("Licencias_FEES_total")

@@ -193,7 +193,7 @@ Partial Public Class frmCalculo
         ' bounds come from the numeric constants table. An employee with no surname object fails
         ' on Length.
         LabelUnit.Text = Me._employee.nombre & App.StringTable.ReadInternedString(17805) &
-            IIf(Me._employee.apellidos.Length > App.NumericConstants.GetInt32(16036), Me._employee.apellidos.Substring(App.NumericConstants.GetInt32(16040), App.NumericConstants.GetInt32(16044)) & App.StringTable.ReadInternedString(16024), "")
+            If(Me._employee.apellidos.Length > App.NumericConstants.GetInt32(16036), Me._employee.apellidos.Substring(App.NumericConstants.GetInt32(16040), App.NumericConstants.GetInt32(16044)) & App.StringTable.ReadInternedString(16024), "")
 
         ' This test runs after the defaults are read, so a match here replaces both the SQL Server
         ' flag and the date format. With no match, the values read at the top of the constructor

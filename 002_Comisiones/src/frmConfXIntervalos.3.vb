@@ -130,11 +130,13 @@ Partial Public Class frmConfXIntervalos
 #Region "Validación"
 
     ''' <summary>
-    ''' Runs on every keystroke. Once the box has enough characters, its text must parse as a
-    ''' number, because CDbl raises on anything else.
+    ''' Runs on every keystroke. Once the box has enough characters and its text parses as a
+    ''' number, the captions follow it.
     ''' </summary>
     Private Sub IncrementFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueBox.TextChanged
         If FirstValueBox.Text.Length > NumericConstants.GetInt32(20608) Then
+            ' Text that is not yet a number, such as a lone sign or separator, leaves the captions as they are.
+            If Not IsNumeric(FirstValueBox.Text) Then Exit Sub
             ' A value equal to the reset constant clears the row instead of updating the captions.
             If CDbl(FirstValueBox.Text) = NumericConstants.GetDouble(20612) Then
                 ResetRowFields(NumericConstants.GetInt32(20620))
@@ -187,6 +189,7 @@ Partial Public Class frmConfXIntervalos
     ''' </summary>
     Private Sub IncrementSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2Value1Box.TextChanged
         If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20684) Then
+            If Not IsNumeric(Interval2Value1Box.Text) Then Exit Sub
             If CDbl(Interval2Value1Box.Text) = NumericConstants.GetDouble(20688) Then
                 ResetRowFields(NumericConstants.GetInt32(20696))
                 Exit Sub
@@ -228,6 +231,7 @@ Partial Public Class frmConfXIntervalos
     ''' </summary>
     Private Sub IncrementThirdInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3Value1Box.TextChanged
         If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20760) Then
+            If Not IsNumeric(Interval3Value1Box.Text) Then Exit Sub
             If CDbl(Interval3Value1Box.Text) = NumericConstants.GetDouble(20764) Then
                 ResetRowFields(NumericConstants.GetInt32(20772))
                 Exit Sub

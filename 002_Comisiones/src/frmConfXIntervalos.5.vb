@@ -11,9 +11,9 @@ Partial Public Class frmConfXIntervalos
         Dim query As String
 
         'Borramos primero lo que hay
-        _dbConnection.Delete_BD_Local("HistComXLunas", _statusText, False, "Codigo='" & _employee.codigo & "'")
+        _dbConnection.Delete_BD_Local("HistComXLunas", _statusText, False, "Codigo='" & Replace(_employee.codigo, "'", "''") & "'")
 
-        query = "Codigo='" & _employee.codigo & "'"
+        query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         ' An empty box is stored as 0. CDbl parses with the current culture and throws on text
         ' that is not a number, and any rows already inserted stay.
         query = query & ",LunasVidrio='" & CDbl(IIf(Interval1Value1Box.Text.Length = 0, "0", Interval1Value1Box.Text)) & "'"
@@ -28,7 +28,7 @@ Partial Public Class frmConfXIntervalos
         query = query & ",MaxIntervalo='" & CDbl(IIf(FirstValueBox.Text.Length = 0, "0", FirstValueBox.Text)) & "'"
         _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
 
-        query = "Codigo='" & _employee.codigo & "'"
+        query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(Interval1Value1Box.Text.Length = 0, "0", Interval1Value1Box.Text)) & "'"
         query = query & ",LunasContraMarco='" & CDbl(IIf(EighteenthValueBox.Text.Length = 0, "0", EighteenthValueBox.Text)) & "'"
         query = query & ",CajaAislante='" & CDbl(IIf(Interval2Value3Box.Text.Length = 0, "0", Interval2Value3Box.Text)) & "'"
@@ -39,7 +39,7 @@ Partial Public Class frmConfXIntervalos
         query = query & ",MaxIntervalo='" & CDbl(IIf(Interval2Value1Box.Text.Length = 0, "0", Interval2Value1Box.Text)) & "'"
         _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
 
-        query = "Codigo='" & _employee.codigo & "'"
+        query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(Interval1Value1Box.Text.Length = 0, "0", Interval1Value1Box.Text)) & "'"
         query = query & ",LunasContraMarco='" & CDbl(IIf(Interval3Value2Box.Text.Length = 0, "0", Interval3Value2Box.Text)) & "'"
         query = query & ",CajaAislante='" & CDbl(IIf(EleventhValueBox.Text.Length = 0, "0", EleventhValueBox.Text)) & "'"
@@ -52,7 +52,7 @@ Partial Public Class frmConfXIntervalos
         query = query & ",MaxIntervalo='" & CDbl(IIf(Interval3Value1Box.Text.Length = 0, "0", Interval3Value1Box.Text)) & "'"
         _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
 
-        query = "Codigo='" & _employee.codigo & "'"
+        query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(Interval1Value1Box.Text.Length = 0, "0", Interval1Value1Box.Text)) & "'"
         query = query & ",LunasContraMarco='" & CDbl(IIf(FifthValueBox.Text.Length = 0, "0", FifthValueBox.Text)) & "'"
         query = query & ",CajaAislante='" & CDbl(IIf(FourthValueBox2.Text.Length = 0, "0", FourthValueBox2.Text)) & "'"

@@ -83,7 +83,7 @@ Partial Public Class frmConfXIntervalos
     End Sub
 
     Private Sub HandleRowUpdate(ByVal sender As Object, ByVal e As EventArgs) Handles Interval4Value7Box.TextChanged, FourthValueBox.TextChanged, FifthValueBox2.TextChanged, FourthValueBox2.TextChanged, FifthValueBox.TextChanged, EighthValueBox.TextChanged, Interval3Value6Box.TextChanged, Interval3Value5Box.TextChanged, EleventhValueBox.TextChanged, Interval3Value2Box.TextChanged, FourteenthValueBox.TextChanged, FifteenthValueBox.TextChanged, Interval2Value5Box.TextChanged, Interval2Value3Box.TextChanged, EighteenthValueBox.TextChanged, FirstBandField5.TextChanged, FirstBandField4.TextChanged, FirstBandField3.TextChanged, FirstBandField2.TextChanged, FifthValueTextBox.TextChanged
-        If sender.Text.Length > 0 Then
+        If sender.Text.Length > 0 AndAlso IsNumeric(sender.Text) Then
             ' A value over 100 is cut to its first two characters. For example, "150" becomes "15"
             ' and "100.5" becomes "10".
             If CDbl(sender.Text) > 100 Then

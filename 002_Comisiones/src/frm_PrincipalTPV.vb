@@ -322,7 +322,7 @@ Public Class frm_PrincipalTPV
         End Select
 
     End Sub
-    Private Sub cmd_btn_XInterv_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles IntervalButton.MouseLeave
+    Private Sub cmd_btn_XInterv_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles IntervalButton.MouseLeave, PercentButton.MouseLeave
         HelpTextBox.Text = ""
         HelpTextBox.Visible = False
     End Sub

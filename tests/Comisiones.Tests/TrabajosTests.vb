@@ -12,10 +12,10 @@ Public Class TrabajosTests
         CrearMenu()
     End Sub
 
-    ''' <summary>Configurar, intervalos y, en el diálogo de empleados, Ana Pérez.</summary>
-    Private Function AbrirIntervalos() As frmConfXIntervalos
+    ''' <summary>Configurar, intervalos y, en el diálogo de empleados, Ana Pérez u otro.</summary>
+    Private Function AbrirIntervalos(Optional ByVal empleado As String = "Ana Pérez") As frmConfXIntervalos
         Pulsar(Menu.ConfigButton)
-        ContestarDialogo(Of frmSeleccionEmpleados)(Sub(d) Pulsar(d.panelEmpleados.Controls.OfType(Of Button).First(Function(b) b.Text = "Ana Pérez")))
+        ContestarDialogo(Of frmSeleccionEmpleados)(Sub(d) Pulsar(d.panelEmpleados.Controls.OfType(Of Button).First(Function(b) b.Text = empleado)))
         Pulsar(Menu.IntervalButton)
         Return Application.OpenForms.OfType(Of frmConfXIntervalos).Single()
     End Function
@@ -74,6 +74,25 @@ Public Class TrabajosTests
         For b As Integer = 0 To 3
             Assert.AreEqual(Enumerable.Range(b * 10 + 1, 5).Select(Function(n) CStr(n)).ToArray(), Bandas(otra)(b).Select(Function(t) t.Text).ToArray(), "banda " & (b + 1))
         Next
+    End Sub
+
+    <Test>
+    Public Sub UnEmpleadoConApostrofoEnElCodigoGuardaSusIntervalos()
+        Ejecutar("INSERT INTO Empleados (codigo, nombre, apellidos) VALUES ('O''B', 'Luis', 'Gil')")
+        Pulsar(AbrirIntervalos("Luis Gil").btnGuardar)
+        Assert.AreEqual(4, CInt(Valor("SELECT COUNT(*) FROM HistComXLunas WHERE Codigo = 'O''B'")))
+    End Sub
+
+    <Test>
+    Public Sub UnSignoOUnSeparadorSolosNoSonAunUnaCifra()
+        Dim frm = AbrirIntervalos()
+        frm.FirstValueBox.Text = "1000"
+        For Each caja As TextBox In {frm.FirstValueBox, frm.Interval2Value1Box, frm.Interval3Value1Box, frm.FirstBandField2}
+            caja.Text = "-"
+            Assert.AreEqual("-", caja.Text)
+            caja.Text = "."
+        Next
+        Assert.AreEqual("1000", frm.CaptionLabel.Text)
     End Sub
 
     <Test>
