@@ -68,6 +68,7 @@ Partial Public Class frmStockBase
                     RealizarMovimientoStock()
 
                 End If
+                formulario.Dispose()
 
                 ' The reload and clearing run whether the notice was accepted or cancelled.
                 Me.Refresh()

@@ -19,7 +19,8 @@ Partial Public Class frmStockBase
         Dim QueryReferencias As String = ""
         Dim Query As String = ""
         QueryReferencias = QueryReferencias & CrearMensaje(35365) & Referencia & CrearMensaje(10540)
-        QueryReferencias = QueryReferencias & CrearMensaje(35380) & txtNomProd.Text & CrearMensaje(10540)
+        ' Los textos van entre comillas en las listas de campos: sus comillas simples se doblan.
+        QueryReferencias = QueryReferencias & CrearMensaje(35380) & Replace(txtNomProd.Text, "'", "''") & CrearMensaje(10540)
         QueryReferencias = QueryReferencias & CrearMensaje(35395) & intTipoMov & CrearMensaje(10540)
         'Segun el tipo de movimiento distinguimos cuantas unidades existen en la tienda, en el CI y en la clinica
         Select Case intTipoMov
@@ -138,9 +139,9 @@ Partial Public Class frmStockBase
                 End If
             End If
         End If
-        QueryReferencias = QueryReferencias & CrearMensaje(35677) & txtCoste.Text & CrearMensaje(10540)
+        QueryReferencias = QueryReferencias & CrearMensaje(35677) & Replace(txtCoste.Text, "'", "''") & CrearMensaje(10540)
 
-        QueryReferencias = QueryReferencias & CrearMensaje(35690) & IIf(txtObs.Text = "", CrearMensaje(10433), txtObs.Text) & CrearMensaje(10540)
+        QueryReferencias = QueryReferencias & CrearMensaje(35690) & IIf(txtObs.Text = "", CrearMensaje(10433), Replace(txtObs.Text, "'", "''")) & CrearMensaje(10540)
         QueryReferencias = QueryReferencias & CrearMensaje(35717) & System.DateTime.Now.ToShortDateString & CrearMensaje(10540)
 
 
@@ -154,8 +155,8 @@ Partial Public Class frmStockBase
         End If
         BD_Local.Insert_BD_Local(CrearMensaje(35788), QueryReferencias, strTipoMov, Actualiza, "")
 
-        Query = Query & CrearMensaje(35817) & txtCoste.Text & CrearMensaje(10540)
-        Query = Query & CrearMensaje(35830) & txtPrecio.Text & CrearMensaje(10540)
+        Query = Query & CrearMensaje(35817) & Replace(txtCoste.Text, "'", "''") & CrearMensaje(10540)
+        Query = Query & CrearMensaje(35830) & Replace(txtPrecio.Text, "'", "''") & CrearMensaje(10540)
 
         If (sGrupoU.Contains(CrearMensaje(855)) Or sGrupoU.Contains(CrearMensaje(910)) Or sGrupoU.Contains(CrearMensaje(891)) Or sGrupoU.Contains(CrearMensaje(876))) And strAlmacen <> CrearMensaje(3608) Then
             BD_Local.Update_BD_Local(CrearMensaje(35845), Query, strTipoMov, Actualiza, CrearMensaje(35876) & Referencia & CrearMensaje(35905) & strAlmacen & CrearMensaje(24999), False, "", "", "", -1)

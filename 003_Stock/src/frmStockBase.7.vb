@@ -150,6 +150,7 @@ Partial Public Class frmStockBase
             End If
             ConsultaFamiliasInventario()
         End If
+        frm.Dispose()
     End Sub
     ''' <summary>
     ''' Lista los artículos de las familias del inventario.
@@ -163,10 +164,10 @@ Partial Public Class frmStockBase
     ''' cleared.
     ''' </summary>
     Private Sub txt_udCI_TextChanged(sender As Object, e As EventArgs) Handles text_Unidades.TextChanged, txt_udCI.TextChanged
-        If sender.Text.Length > 0 Then
+        If IsNumeric(sender.Text) Then
             If CDbl(sender.Text) > 10000 Then
-                ' Clearing the text raises TextChanged again. The empty-length check ends that
-                ' second pass.
+                ' Clearing the text raises TextChanged again. The numeric check ends that second
+                ' pass.
                 sender.Text = ""
             End If
         End If

@@ -162,6 +162,17 @@ Public Class PantallasStockTests
     End Sub
 
     <Test>
+    Public Sub LasUnidadesPuedenEmpezarPorElSeparadorDecimal()
+        ' Escribir ".5" sobre el "0" seleccionado deja primero "." en el cuadro.
+        DatosDePrueba()
+        Dim frm = AbrirStock(3, "Baja")
+        ElegirTelaAzul(frm)
+        frm.text_Unidades.Text = "."
+        frm.text_Unidades.Text = ".5"
+        Assert.AreEqual(".5", frm.text_Unidades.Text)
+    End Sub
+
+    <Test>
     Public Sub UnaBajaMayorQueElStockSeRechaza()
         DatosDePrueba()
         Main.intTipoMov = 0
