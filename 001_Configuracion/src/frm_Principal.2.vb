@@ -170,8 +170,8 @@ Partial Public Class frm_Principal
             If IsInvoiceRegistryEnabled() = True Then
                 lblTapaFacturas.Top = cmdFacturas.Top + 2
                 lblTapaFacturas.Left = cmdFacturas.Left + 1
-                lblTapaFacturas.Visible = True
-                cmdFacturas.Visible = False
+                lblTapaFacturas.Visible = False
+                cmdFacturas.Visible = True
             Else
                 lblTapaFacturas.Top = cmdFacturas.Top + 2
                 lblTapaFacturas.Left = cmdFacturas.Left + 1
@@ -297,8 +297,8 @@ Partial Public Class frm_Principal
         rs = _connectionDb.ConsultaBD_DataTableReader(strB)
         If rs.Read Then
             If Not IsDBNull(rs("Impresora")) Then
-                If LCase(rs.Item("Impresora")) = "Impre. com Cop" _
-                    Or LCase(rs.Item("Impresora")) = "Virtual PrintManag" Then
+                If LCase(rs.Item("Impresora")) = "impre. com cop" _
+                    Or LCase(rs.Item("Impresora")) = "virtual printmanag" Then
                     chkDobleNumeracion.Checked = False
                     Label23.Visible = False
                     Label26.Visible = False
@@ -353,9 +353,9 @@ Partial Public Class frm_Principal
         strConsulta1 = "SELECT * FROM Opciones"
         registros = _connectionDb.ConsultaBD_DataTableReader(strConsulta1)
         If registros.Read Then
-            If Not IsDBNull(registros.Item("ConteoCierreCaja")) Then
-                If registros.Item("ConteoCierreCaja").ToString.Length > 0 Then
-                    If registros.Item("ConteoCierreCaja").ToString = "Si" Then
+            If Not IsDBNull(registros.Item("CierreCiego")) Then
+                If registros.Item("CierreCiego").ToString.Length > 0 Then
+                    If registros.Item("CierreCiego").ToString = "Si" Then
                         chkCierreCiego.Checked = True
                     End If
                 End If

@@ -157,6 +157,7 @@ Partial Public Class frm_Principal
             ' The terminal filter is read only when this value exceeds 1; otherwise the box stays
             ' unchecked.
             If DataReader.Item(Cadena23780) > 1 Then
+                DataReader.Close()
                 DataReader = ConsultaBD_DataTableReader(Cadena23807)
                 If DataReader.Read Then
                     If DataReader.Item(Cadena18992) = Cadena22479 Then

@@ -32,9 +32,8 @@ Partial Public Class frm_Principal
         sSql = sSql & "Email=" & Chr(39) & TextoSql(txtEmail.Text) & Chr(39) & ", "
 
         ' Errors from reading the logo path and copying the file are ignored until On Error GoTo
-        ' 0, so a missing, locked or unset logo never stops the save. Non-numeric starting numbers
-        ' further down are not covered by this, and CLng then throws after the earlier tables are
-        ' already written.
+        ' 0, so a missing, locked or unset logo never stops the save. Starting numbers further down
+        ' are converted only when IsNumeric accepts them, so other text leaves them unchanged.
         On Error Resume Next
         Dim Archivo As String = piclogo.Tag
         Dim SinDirectorio = Path.GetFileName(Archivo)
@@ -114,7 +113,7 @@ Partial Public Class frm_Principal
         Call _connectionDb.Insert_BD_Local("VarGlobal", Valor2, "Configuracion", False, "")
 
         'Comprobamos si los números de factura posteriores al actual estan libres, si no es asi avisamos;
-        If txtNumFacInicial.Text.Length > 0 Then
+        If IsNumeric(txtNumFacInicial.Text) Then
             ' The invoice number is written only when it differs from _lastSaleId and is above
             ' UltimoNumFactura. For example, with the last number at 420, entering 500 is stored
             ' and logged, while entering 400 only shows the message.
@@ -136,7 +135,7 @@ Partial Public Class frm_Principal
 
         'Comprobamos si los números de rectificativas posteriores al actual estan libres, si no es asi avisamos;
         'solo que no se haya hecho antes una realificativa
-        If txtNumRectInicial.Text.Length > 0 Then
+        If IsNumeric(txtNumRectInicial.Text) Then
             ' Unlike the invoice number, there is no comparison with a previous value here. A
             ' number still above UltimoNumRect is written and logged again on every save.
             If CLng(txtNumRectInicial.Text) > UltimoNumRect() Then 'si no se ha hecho factura o albaran con un super-numero inferior
@@ -188,7 +187,7 @@ Partial Public Class frm_Principal
         'guardamos si activamos el filtro por terminal, y si el cierre de caja es ciego (se lee de Opciones)
         GrabarOpcion("UPDATE VarGlobal SET Valor_VarGlobal=? WHERE Nom_VarGlobal='Opcion_Filtro_Terminal'",
                      "INSERT INTO VarGlobal (Nom_VarGlobal,Valor_VarGlobal) VALUES ('Opcion_Filtro_Terminal',?)", IIf(chkActivarFiltroTerminal.Checked, "1", "0"))
-        GrabarOpcion("UPDATE Opciones SET ConteoCierreCaja=?", "INSERT INTO Opciones (ConteoCierreCaja) VALUES (?)", IIf(chkCierreCiego.Checked, "Si", "No"))
+        GrabarOpcion("UPDATE Opciones SET CierreCiego=?", "INSERT INTO Opciones (CierreCiego) VALUES (?)", IIf(chkCierreCiego.Checked, "Si", "No"))
 
         'guardamos si usamos doble numeración
         If chkDobleNumeracion.Checked = True Then
@@ -196,9 +195,11 @@ Partial Public Class frm_Principal
             _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "ESDIe" & Chr(39))
         Else
             _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "ESDIa" & Chr(39))
+            _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=0 WHERE codigo_Permiso=" & Chr(39) & "ESDIe" & Chr(39))
         End If
 
         'guardamos si usaremos Ticket Bai
+        _connectionDb.GrabacionBD("DELETE FROM VarGlobal WHERE Nom_VarGlobal=" & Chr(39) & "Opcion_TicketBai" & Chr(39))
         If chkTicketBai.Checked Then
 
             'nos ôermitimos seran usuarios los que tengan el permiso ESDIa -> Emision Simplificada Directa Ticket
@@ -222,7 +223,7 @@ Partial Public Class frm_Principal
             End If
         Else
 
-            _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "TICKETB" & Chr(39))
+            _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=0 WHERE codigo_Permiso=" & Chr(39) & "TICKETB" & Chr(39))
 
             _connectionDb.GrabacionBD("INSERT INTO VarGlobal (Nom_VarGlobal,Valor_VarGlobal) VALUES (" & Chr(39) & "Opcion_TicketBai" & Chr(39) & "," & Chr(39) &
                                             IIf(chkTicketBai.Checked = True, "1", "0") &
@@ -235,6 +236,7 @@ Partial Public Class frm_Principal
         End If
 
         'guardamos si usaremos VeriFactu
+        _connectionDb.GrabacionBD("DELETE FROM VarGlobal WHERE Nom_VarGlobal=" & Chr(39) & "Opcion_VeriFactu" & Chr(39))
         If chkVeriFactu.Checked Then
 
             _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "ESDIa" & Chr(39))
@@ -256,7 +258,7 @@ Partial Public Class frm_Principal
             End If
         Else
 
-            _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=1 WHERE codigo_Permiso=" & Chr(39) & "VERIFACTU" & Chr(39))
+            _connectionDb.GrabacionBD("UPDATE Permisos_Usuarios SET PermitidoVer=0 WHERE codigo_Permiso=" & Chr(39) & "VERIFACTU" & Chr(39))
 
             _connectionDb.GrabacionBD("INSERT INTO VarGlobal (Nom_VarGlobal,Valor_VarGlobal) VALUES (" & Chr(39) & "Opcion_VeriFactu" & Chr(39) & "," & Chr(39) &
                                             IIf(chkVeriFactu.Checked = True, "1", "0") &
@@ -268,7 +270,7 @@ Partial Public Class frm_Principal
         End If
 
         'Comprobamos si los números de boleta posteriores al actual estan libres, si no es asi avisamos;
-        If txtBoletaInicial.Text.Length > 0 Then
+        If IsNumeric(txtBoletaInicial.Text) Then
             ' The receipt number follows the same rule as credit notes, but no incident is
             ' generated for it.
             If CLng(txtBoletaInicial.Text) > UltimoNumBoleta() Then 'si no se ha hecho factura o albaran con un super-numero inferior

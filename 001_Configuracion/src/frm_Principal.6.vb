@@ -210,6 +210,7 @@ Partial Public Class frm_Principal
         ' caller sees the same result.
         Dim CopiaSeg As New CopiaSeguridad.frm_copiaSeguridad(_connection, _companyName, _appPath, _resizer, _appLanguage)
         Dim res As DialogResult = CopiaSeg.ShowDialog()
+        CopiaSeg.Dispose()
         If res = DialogResult.OK Then
             Me.DialogResult = DialogResult.OK
             Me.Close()
@@ -416,7 +417,9 @@ Partial Public Class frm_Principal
     Private Function IsInvoiceRegistryEnabled() As Boolean
         Dim DatosBase As DataTableReader = _connectionDb.ConsultaBD_DataTableReader(StringLookup.GetString(34718))
         If DatosBase.Read Then
-            Return CBool(DatosBase.Item(StringLookup.GetString(34789)))
+            IsInvoiceRegistryEnabled = CBool(DatosBase.Item(StringLookup.GetString(34789)))
+            DatosBase.Close()
+            Return IsInvoiceRegistryEnabled
         Else
             DatosBase.Close()
             Return False

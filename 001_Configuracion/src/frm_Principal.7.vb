@@ -91,15 +91,15 @@ Partial Public Class frm_Principal
         If Rs.Read Then
 
             'Inicializa
-            txtDesde.Text = "00:01"
-            txtDesdeMinutos.Text = "00"
+            txtDesde.Text = "00"
+            txtDesdeMinutos.Text = "01"
             ' An empty or null Desde gives an empty string here and keeps the defaults above.
             If Rs("Desde").ToString.Length > 0 Then
                 txtDesde.Text = Format(CDate(Rs("Desde")), "HH")
                 txtDesdeMinutos.Text = Format(CDate(Rs("Desde")), "mm")
             End If
 
-            txtHasta.Text = "00:00"
+            txtHasta.Text = "00"
             txtHastaMinutos.Text = "00"
             If Rs("Hasta").ToString.Length > 0 Then
                 txtHasta.Text = Format(CDate(Rs("Hasta")), "HH")
@@ -107,10 +107,10 @@ Partial Public Class frm_Principal
             End If
 
         Else
-            txtDesde.Text = "00:01"
-            txtHasta.Text = "00:00"
+            txtDesde.Text = "00"
+            txtHasta.Text = "00"
 
-            txtDesdeMinutos.Text = "00"
+            txtDesdeMinutos.Text = "01"
             txtHastaMinutos.Text = "00"
         End If
         Rs.Close()

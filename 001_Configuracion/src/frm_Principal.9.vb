@@ -33,10 +33,14 @@ Partial Public Class frm_Principal
         _discountRate = Me.Height
     End Sub
 
+    Private _lastWindowState As FormWindowState = FormWindowState.Normal
+
     Private Sub ScaleWhenMaximized(sender As Object, e As EventArgs) Handles Me.Resize
-        ' ResizeEnd is not raised when the form is maximised, so that case is scaled here. Other
-        ' size changes are left to ResizeEnd.
-        If Me.WindowState = FormWindowState.Maximized Then
+        ' ResizeEnd is not raised when the form is maximised or restored, so those cases are scaled
+        ' here. Other size changes are left to ResizeEnd.
+        Dim restaurada As Boolean = _lastWindowState = FormWindowState.Maximized And Me.WindowState = FormWindowState.Normal
+        _lastWindowState = Me.WindowState
+        If Me.WindowState = FormWindowState.Maximized Or restaurada Then
             'Recuperamos los valores de redimension al minimo ( que esdonde se han colocado los controles originalmente)
             Dim anchoForm As Double = Me.Width
             Dim altoForm As Double = Me.Height

@@ -2,7 +2,7 @@ CREATE TABLE Identificacion (NombreFiscal TEXT, Impresora TEXT);
 CREATE TABLE migracion (Configurado TEXT, Ruta TEXT);
 CREATE TABLE Tarifas (Cod_Tarifa TEXT);
 CREATE TABLE Configuracion (Impresora TEXT);
-CREATE TABLE Opciones (ConteoCierreCaja TEXT);
+CREATE TABLE Opciones (ConteoCierreCaja TEXT, CierreCiego TEXT);
 CREATE TABLE Rectificativas (ConteoCierreCaja TEXT);
 CREATE TABLE Datos_Empresa (Nombre_Empresa TEXT, Direccion TEXT, Poblacion TEXT, Provincia TEXT, CodPostal TEXT, CIF TEXT, Telefono TEXT, Privacidad BOOLEAN, Iva_Incluido BOOLEAN, EsFactura BOOLEAN, EsAlbaran BOOLEAN, Email TEXT, Logo TEXT, EspancionDinamicaDepartamentos BOOLEAN, VerContrasenyas BOOLEAN, NumCopias TEXT);
 CREATE TABLE Clientes_Configuracion (Id_Cliente TEXT, Animaciones BOOLEAN);

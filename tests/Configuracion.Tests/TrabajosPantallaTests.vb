@@ -50,6 +50,32 @@ Public Class TrabajosPantallaTests
     End Sub
 
     <Test>
+    Public Sub LasImpresorasSinBoletasQuitanLaDobleNumeracion()
+        Ejecutar("INSERT INTO Tarifas (Cod_Tarifa) VALUES ('99')")
+        Ejecutar("INSERT INTO Configuracion (Impresora) VALUES ('Impre. com Cop')")
+        Dim frm = AbrirPantalla()
+        Assert.IsFalse(frm.chkDobleNumeracion.Checked)
+        Assert.IsFalse(frm.txtBoletaInicial.Visible)
+    End Sub
+
+    <Test>
+    Public Sub GuardarSinLasOpcionesQuitaSusPermisosYNoRepiteFilas()
+        Ejecutar("INSERT INTO Tarifas (Cod_Tarifa) VALUES ('99')")
+        Ejecutar("INSERT INTO Permisos_Usuarios (codigo_Permiso, PermitidoVer) VALUES ('ESDIa', 1), ('ESDIe', 1), ('TICKETB', 1), ('VERIFACTU', 1)")
+        Dim frm = AbrirPantalla()
+        For guardado As Integer = 1 To 2
+            frm.chkDobleNumeracion.Checked = False
+            frm.cmdAceptar.PerformClick()
+        Next
+        Assert.AreEqual(True, Valor("SELECT PermitidoVer FROM Permisos_Usuarios WHERE codigo_Permiso='ESDIa'"))
+        For Each permiso As String In {"ESDIe", "TICKETB", "VERIFACTU"}
+            Assert.AreEqual(False, Valor("SELECT PermitidoVer FROM Permisos_Usuarios WHERE codigo_Permiso='" & permiso & "'"), permiso)
+        Next
+        Assert.AreEqual(1L, Valor("SELECT COUNT(*) FROM VarGlobal WHERE Nom_VarGlobal='Opcion_TicketBai'"))
+        Assert.AreEqual(1L, Valor("SELECT COUNT(*) FROM VarGlobal WHERE Nom_VarGlobal='Opcion_VeriFactu'"))
+    End Sub
+
+    <Test>
     Public Sub TicketBaiQuitaLaDobleNumeracion()
         Ejecutar("INSERT INTO Tarifas (Cod_Tarifa) VALUES ('99')")
         Dim frm = AbrirPantalla()
@@ -96,15 +122,24 @@ Public Class TrabajosPantallaTests
 
     <Test>
     Public Sub ElCierreCiegoSeGuardaDondeSeCarga()
-        Ejecutar("INSERT INTO Opciones (ConteoCierreCaja) VALUES ('Si')")
+        Ejecutar("INSERT INTO Opciones (ConteoCierreCaja, CierreCiego) VALUES ('Si', 'Si')")
         Dim frm = AbrirPantalla()
         Assert.IsTrue(frm.chkCierreCiego.Checked)
         Assert.IsFalse(frm.fm_boton.Visible)
         frm.chkCierreCiego.Checked = False
         Assert.IsTrue(frm.fm_boton.Visible)
         frm.cmdAceptar.PerformClick()
-        Assert.AreEqual("No", Valor("SELECT ConteoCierreCaja FROM Opciones"))
+        Assert.AreEqual("No", Valor("SELECT CierreCiego FROM Opciones"))
+        Assert.AreEqual("Si", Valor("SELECT ConteoCierreCaja FROM Opciones"))
         Assert.AreEqual(1L, Valor("SELECT COUNT(*) FROM Opciones"))
+    End Sub
+
+    <Test>
+    Public Sub ElCierreCiegoNoSigueAlConteoDeCaja()
+        Ejecutar("INSERT INTO Opciones (ConteoCierreCaja) VALUES ('Si')")
+        Dim frm = AbrirPantalla()
+        Assert.IsTrue(frm.chkConteoCierre.Checked)
+        Assert.IsFalse(frm.chkCierreCiego.Checked)
     End Sub
 
     <Test>
@@ -193,6 +228,18 @@ Public Class TrabajosPantallaTests
     End Sub
 
     <Test>
+    Public Sub UnHorarioSinHorasGuardaLasHorasPorDefecto()
+        Ejecutar("INSERT INTO Usuarios (IdUsuario) VALUES (1)")
+        Dim frm = AbrirPantalla()
+        Lanzar(frm.cmdHorario, "OnClick")
+        frm.cmdAceptarHorario.PerformClick()
+        Assert.AreEqual("00:01", Valor("SELECT Desde FROM Usuarios WHERE IdUsuario=1"))
+        Assert.AreEqual("00:00", Valor("SELECT Hasta FROM Usuarios WHERE IdUsuario=1"))
+        Lanzar(frm.cmdHorario, "OnClick")
+        Assert.AreEqual("01", frm.txtDesdeMinutos.Text)
+    End Sub
+
+    <Test>
     Public Sub UnNumeroDeFacturaNoSuperiorAlUltimoNoSeGuarda()
         Ejecutar("INSERT INTO VarGlobal (idVarGlobal, Nom_VarGlobal) VALUES (7, 'ComoSerunaNumFactura')")
         Dim frm = AbrirPantalla()
@@ -202,6 +249,18 @@ Public Class TrabajosPantallaTests
             Assert.IsNotEmpty(contestador.Contestados)
         End Using
         Assert.AreEqual(7L, Valor("SELECT idVarGlobal FROM VarGlobal WHERE Nom_VarGlobal='ComoSerunaNumFactura'"))
+    End Sub
+
+    <Test>
+    Public Sub LosNumerosInicialesQueNoSonNumerosNoCortanElGuardado()
+        Dim frm = AbrirPantalla()
+        frm.txtNumFacInicial.Text = "12a"
+        frm.txtNumRectInicial.Text = "12a"
+        frm.txtBoletaInicial.Text = "12a"
+        frm.cmdAceptar.PerformClick()
+        Assert.IsFalse(frm.fm_boton.Visible)
+        Assert.AreEqual(1L, Valor("SELECT COUNT(*) FROM VarGlobal WHERE Nom_VarGlobal='Opcion_VeriFactu'"))
+        Assert.AreEqual(0L, Valor("SELECT COUNT(*) FROM Incidencias WHERE Codigo=113"))
     End Sub
 
     <Test>
