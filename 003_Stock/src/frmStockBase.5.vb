@@ -31,7 +31,7 @@ Partial Public Class frmStockBase
             ' la cantidad del producto recambio.
             If codigoTipoMovimiento = 7 Or codigoTipoMovimiento = 8 Or codigoTipoMovimiento = 9 Then
                 ' For types 7, 8 and 9 the quantity moved comes from the interior cup box, which
-                ' validarDatos has already required to be non-empty for these types.
+                ' validarDatos has already required to hold a number for these types.
                 cantidadAut = txt_udCI.Text
             Else
                 cantidadAut = Me.text_Unidades.Text
@@ -130,8 +130,7 @@ Partial Public Class frmStockBase
     End Function
 
     ''' <summary>
-    ''' Returns True only when every box required by the movement type is non-empty. The contents
-    ''' are not checked for being numeric.
+    ''' Returns True only when every box required by the movement type holds a number.
     ''' </summary>
     Private Function validarDatos() As Boolean
 
@@ -139,7 +138,7 @@ Partial Public Class frmStockBase
 
         ' si es cancelarpedido(7), servirpedido(8) o anularservir(9) necesitamos las unidades de copa interior
         If codigoTipoMovimiento = 7 Or codigoTipoMovimiento = 8 Or codigoTipoMovimiento = 9 Then
-            If txt_udCI.Text.Length > 0 Then
+            If IsNumeric(txt_udCI.Text) Then
                 datosValidos = True
             Else
                 Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
@@ -148,8 +147,8 @@ Partial Public Class frmStockBase
             ' si es reponertelaycomplementosuelto u identificarstockfisico, debe rellenar el input de unidades aut y si pide ..de copainterior, tb 
         ElseIf codigoTipoMovimiento = 4 Or codigoTipoMovimiento = 1 Then
             ' The units box is checked first, so its message takes priority when both are empty.
-            If text_Unidades.Text.Length > 0 Then
-                If txt_udCI.Text.Length > 0 Then
+            If IsNumeric(text_Unidades.Text) Then
+                If IsNumeric(txt_udCI.Text) Then
                     datosValidos = True
                 Else
                     MsgBox("Debes informar de las unidades de copa interior. ", MsgBoxStyle.Information, "Atención")
@@ -159,7 +158,7 @@ Partial Public Class frmStockBase
                 Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
                 text_Unidades.Focus()
             End If
-        ElseIf text_Unidades.Text.Length > 0 Then
+        ElseIf IsNumeric(text_Unidades.Text) Then
             datosValidos = True
         Else
             Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")

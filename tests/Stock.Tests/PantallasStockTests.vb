@@ -153,10 +153,13 @@ Public Class PantallasStockTests
         Main.intTipoMov = 0
         Dim frm = AbrirStock(3, "Baja")
         ElegirTelaAzul(frm)
-        frm.text_Unidades.Text = ""
-        Dim mensaje = ResponderVentana("OK")
-        frm.cmdAceptar.PerformClick()
-        StringAssert.StartsWith("Atención", mensaje())
+        ' Un separador solo tampoco es una cantidad.
+        For Each unidades As String In {"", "."}
+            frm.text_Unidades.Text = unidades
+            Dim mensaje = ResponderVentana("OK")
+            frm.cmdAceptar.PerformClick()
+            StringAssert.StartsWith("Atención", mensaje())
+        Next
         Assert.AreEqual(0, Main.intTipoMov)
         Assert.IsTrue(frm.frDatos.Visible)
     End Sub
