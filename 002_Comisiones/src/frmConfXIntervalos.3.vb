@@ -135,7 +135,8 @@ Partial Public Class frmConfXIntervalos
     ''' </summary>
     Private Sub IncrementFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueBox.TextChanged
         If FirstValueBox.Text.Length > NumericConstants.GetInt32(20608) Then
-            ' Text that is not yet a number, such as a lone sign or separator, leaves the captions as they are.
+            ' Text that is not yet a number, such as a lone sign or separator, leaves the captions
+            ' as they are.
             If Not IsNumeric(FirstValueBox.Text) Then Exit Sub
             ' A value equal to the reset constant clears the row instead of updating the captions.
             If CDbl(FirstValueBox.Text) = NumericConstants.GetDouble(20612) Then
