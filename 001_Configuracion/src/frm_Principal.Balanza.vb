@@ -114,24 +114,24 @@ Partial Public Class frm_Principal
         _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigoean13, "1", "0") & "',visible='0',nombre='ean13'", _configKey, _isLoaded, "")
     End Sub
 
-    Private Sub OnBlankHandler(sender As Object, e As EventArgs) Handles Label27.Click
+    Private Sub OnScaleInfoClick(sender As Object, e As EventArgs) Handles Label27.Click
 
     End Sub
 
     ''' <summary>
     ''' Label27 and bt_cerrar are always shown and hidden together.
     ''' </summary>
-    Private Sub ShowCloseButton(sender As Object, e As EventArgs) Handles PictureBox1.Click
+    Private Sub ShowScaleInfo(sender As Object, e As EventArgs) Handles PictureBox1.Click
         Label27.Visible = True
         bt_cerrar.Visible = True
     End Sub
 
-    Private Sub HideCloseButton(sender As Object, e As EventArgs) Handles bt_cerrar.Click
+    Private Sub HideScaleInfo(sender As Object, e As EventArgs) Handles bt_cerrar.Click
         Label27.Visible = False
         bt_cerrar.Visible = False
     End Sub
 
-    Private Sub ShowHelpText(sender As Object, e As MouseEventArgs) Handles ChkPedirEmpleado.MouseMove
+    Private Sub ShowAskEmployeeHelp(sender As Object, e As MouseEventArgs) Handles ChkPedirEmpleado.MouseMove
         txtHelp.Text = "Opción para activar o desactivar la obligación de iniciar sesión al iniciar el sistema PV. Esta opción NO DEBERÍA DESACTIVARSE nunca."
     End Sub
 

@@ -31,39 +31,39 @@ Partial Public Class frm_Principal
     ''' MouseMove fires repeatedly while the pointer is over the control, so the help text is set
     ''' again on every move.
     ''' </summary>
-    Private Sub ShowFirstHelp(sender As Object, e As MouseEventArgs) Handles cmdImpresoras.MouseMove
+    Private Sub ShowPrintersHelp(sender As Object, e As MouseEventArgs) Handles cmdImpresoras.MouseMove
         txtHelp.Text = StringLookup.GetString(31081)
     End Sub
 
-    Private Sub ShowSecondHelp(sender As Object, e As MouseEventArgs) Handles cmdIncidencias.MouseMove
+    Private Sub ShowIncidentsHelp(sender As Object, e As MouseEventArgs) Handles cmdIncidencias.MouseMove
         txtHelp.Text = StringLookup.GetString(31136)
     End Sub
 
-    Private Sub ShowThirdHelp(sender As Object, e As MouseEventArgs) Handles cmdPermisos.MouseMove
+    Private Sub ShowPermissionsHelp(sender As Object, e As MouseEventArgs) Handles cmdPermisos.MouseMove
         txtHelp.Text = StringLookup.GetString(31396)
     End Sub
 
-    Private Sub ShowFourthHelp(sender As Object, e As MouseEventArgs) Handles cmdPWDireccion.MouseMove
+    Private Sub ShowPasswordChangeHelp(sender As Object, e As MouseEventArgs) Handles cmdPWDireccion.MouseMove
         txtHelp.Text = StringLookup.GetString(31572)
     End Sub
 
-    Private Sub ShowFifthHelp(sender As Object, e As MouseEventArgs) Handles cmdTicket.MouseMove
+    Private Sub ShowTicketLayoutHelp(sender As Object, e As MouseEventArgs) Handles cmdTicket.MouseMove
         txtHelp.Text = StringLookup.GetString(31665)
     End Sub
 
-    Private Sub ShowSixthHelp(sender As Object, e As MouseEventArgs) Handles cmdConfCajetin.MouseMove
+    Private Sub ShowTicketBoxHelp(sender As Object, e As MouseEventArgs) Handles cmdConfCajetin.MouseMove
         txtHelp.Text = StringLookup.GetString(31807)
     End Sub
 
-    Private Sub ShowSeventhHelp(sender As Object, e As MouseEventArgs) Handles cmdIdiomas.MouseMove
+    Private Sub ShowLanguagesHelp(sender As Object, e As MouseEventArgs) Handles cmdIdiomas.MouseMove
         txtHelp.Text = StringLookup.GetString(31878)
     End Sub
 
-    Private Sub ShowEighthHelp(sender As Object, e As MouseEventArgs) Handles cmdContratro.MouseMove
+    Private Sub ShowContractHelp(sender As Object, e As MouseEventArgs) Handles cmdContratro.MouseMove
         txtHelp.Text = StringLookup.GetString(31971)
     End Sub
 
-    Private Sub ShowNinthHelp(sender As Object, e As MouseEventArgs) Handles cmdConfigVisor.MouseMove
+    Private Sub ShowViewerHelp(sender As Object, e As MouseEventArgs) Handles cmdConfigVisor.MouseMove
         txtHelp.Text = StringLookup.GetString(32167)
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class frm_Principal
 #End Region
 
 
-    Private Sub OnFirstValueChanged(sender As Object, e As EventArgs) Handles chkAnimaciones.CheckedChanged
+    Private Sub OnAnimationsChanged(sender As Object, e As EventArgs) Handles chkAnimaciones.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -144,7 +144,7 @@ Partial Public Class frm_Principal
     End Sub
 
 #Region "Chk y Opt buttons"
-    Private Sub OnSecondValueChanged(sender As Object, e As EventArgs) Handles optIncluido.CheckedChanged
+    Private Sub OnTaxIncludedChanged(sender As Object, e As EventArgs) Handles optIncluido.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -152,7 +152,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnThirdValueChanged(sender As Object, e As EventArgs) Handles optNoIncluido.CheckedChanged
+    Private Sub OnTaxExcludedChanged(sender As Object, e As EventArgs) Handles optNoIncluido.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -160,7 +160,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnFourthValueChanged(sender As Object, e As EventArgs) Handles optTickets.CheckedChanged
+    Private Sub OnTicketsChanged(sender As Object, e As EventArgs) Handles optTickets.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -168,7 +168,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnFifthValueChanged(sender As Object, e As EventArgs) Handles optFacturas.CheckedChanged
+    Private Sub OnInvoicesChanged(sender As Object, e As EventArgs) Handles optFacturas.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -176,7 +176,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnSixthValueChanged(sender As Object, e As EventArgs) Handles optAlbaran.CheckedChanged
+    Private Sub OnDeliveryNotesChanged(sender As Object, e As EventArgs) Handles optAlbaran.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -184,7 +184,7 @@ Partial Public Class frm_Principal
         End If
     End Sub
 
-    Private Sub OnSeventhValueChanged(sender As Object, e As EventArgs) Handles chkVariosPrecios.CheckedChanged, chkPrivacidad.CheckedChanged, chkEspDinDep.CheckedChanged, chkContraseñas.CheckedChanged, chkBloqueoSinStock.CheckedChanged, chkCajaDiaria.CheckedChanged, chkNoCambiarFechaVenta.CheckedChanged, chkActivarFiltroTerminal.CheckedChanged, chkCierreCiego.CheckedChanged
+    Private Sub OnOptionChanged(sender As Object, e As EventArgs) Handles chkVariosPrecios.CheckedChanged, chkPrivacidad.CheckedChanged, chkEspDinDep.CheckedChanged, chkContraseñas.CheckedChanged, chkBloqueoSinStock.CheckedChanged, chkCajaDiaria.CheckedChanged, chkNoCambiarFechaVenta.CheckedChanged, chkActivarFiltroTerminal.CheckedChanged, chkCierreCiego.CheckedChanged
         If _changesAllowed Then
             If _changeModeActive Then
                 ModoCambios()
@@ -249,7 +249,7 @@ Partial Public Class frm_Principal
             cmdHorario.Visible = True
         End If
         ' The cash-count box is made visible before its state is loaded. Loading can change
-        ' Checked, which runs LogConfigurationChange and writes to the database.
+        ' Checked, which runs SaveCashCountSetting and writes to the database.
         chkConteoCierre.Visible = True
         LocucionVozMini6.Visible = True
         CargarCheckConteoCierreCaja()
@@ -308,36 +308,36 @@ Partial Public Class frm_Principal
     ''' Any change to Checked raises this handler and writes to the database twice, in order. That
     ''' includes a change made in code while the box is being loaded, not just a user click.
     ''' </summary>
-    Private Sub LogConfigurationChange(sender As Object, e As EventArgs) Handles chkConteoCierre.CheckedChanged
+    Private Sub SaveCashCountSetting(sender As Object, e As EventArgs) Handles chkConteoCierre.CheckedChanged
         _connectionDb.GrabacionBD(StringLookup.GetString(32674))
         _connectionDb.GrabacionBD(StringLookup.GetString(32804) &
                                   IIf(chkConteoCierre.Checked, StringLookup.GetString(22479), StringLookup.GetString(28094)) &
                                   StringLookup.GetString(10185))
     End Sub
 
-    Private Sub ShowTenthHelp(sender As Object, e As MouseEventArgs) Handles chkConteoCierre.MouseMove
+    Private Sub ShowCashCountHelp(sender As Object, e As MouseEventArgs) Handles chkConteoCierre.MouseMove
         txtHelp.Text = StringLookup.GetString(32954)
     End Sub
 
-    Private Sub ShowEleventhHelp(sender As Object, e As MouseEventArgs) Handles chkContraseñas.MouseMove
+    Private Sub ShowPasswordsHelp(sender As Object, e As MouseEventArgs) Handles chkContraseñas.MouseMove
         txtHelp.Text = StringLookup.GetString(33568)
     End Sub
 
 
-    Private Sub ShowTwelfthHelp(sender As Object, e As MouseEventArgs) Handles chkEspDinDep.MouseMove
+    Private Sub ShowDynamicDepartmentsHelp(sender As Object, e As MouseEventArgs) Handles chkEspDinDep.MouseMove
         txtHelp.Text = StringLookup.GetString(33758)
     End Sub
 
-    Private Sub ShowThirteenthHelp(sender As Object, e As MouseEventArgs) Handles chkPrivacidad.MouseMove
+    Private Sub ShowPrivacyHelp(sender As Object, e As MouseEventArgs) Handles chkPrivacidad.MouseMove
         txtHelp.Text = StringLookup.GetString(33938)
     End Sub
 
 
-    Private Sub ShowFourteenthHelp(sender As Object, e As MouseEventArgs) Handles chkCajaDiaria.MouseMove
+    Private Sub ShowDailyCashHelp(sender As Object, e As MouseEventArgs) Handles chkCajaDiaria.MouseMove
         txtHelp.Text = StringLookup.GetString(34174)
     End Sub
 
-    Private Sub ShowFifteenthHelp(sender As Object, e As MouseEventArgs) Handles chkActivarFiltroTerminal.MouseMove
+    Private Sub ShowTerminalFilterHelp(sender As Object, e As MouseEventArgs) Handles chkActivarFiltroTerminal.MouseMove
         txtHelp.Text = StringLookup.GetString(34444)
     End Sub
 

@@ -28,7 +28,7 @@ Partial Public Class frm_Principal
         fm_boton.Visible = True
     End Sub
 
-    Private Sub OnSettingsClick(sender As System.Object, e As System.EventArgs) Handles cmdCancelar.Click
+    Private Sub OnCancelClick(sender As System.Object, e As System.EventArgs) Handles cmdCancelar.Click
         HidePanelAndShowSettings()
     End Sub
     Private Sub HidePanelAndShowSettings()

@@ -93,7 +93,7 @@ Partial Public Class frm_Principal
     End Sub
 
 
-    Private Sub OnReservedEventOne(sender As Object, e As EventArgs) Handles fr_Zoom4.Click
+    Private Sub OnZoom4Click(sender As Object, e As EventArgs) Handles fr_Zoom4.Click
 
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class frm_Principal
         lblInfo_bandera.Visible = False
     End Sub
 
-    Private Sub ColorizeFormOnLoad(sender As Object, e As EventArgs) Handles fr_Zoom2.Click, LblInfo_Zoom2.Click
+    Private Sub ApplyNextColorScheme(sender As Object, e As EventArgs) Handles fr_Zoom2.Click, LblInfo_Zoom2.Click
         ' The index moves on before colouring, so each click shows the next colour scheme.
         _colorPalette.AumentarIndicecol()
         _colorPalette.ColorearFormulario(Me)
@@ -113,7 +113,7 @@ Partial Public Class frm_Principal
         Panel4.BackColor = Color.White
     End Sub
 
-    Private Sub OnReservedEventTwo(sender As Object, e As EventArgs) Handles fr_Zoom3.Click
+    Private Sub OnZoom3Click(sender As Object, e As EventArgs) Handles fr_Zoom3.Click
 
     End Sub
 
