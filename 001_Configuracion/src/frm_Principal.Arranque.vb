@@ -28,7 +28,7 @@ Partial Public Class frm_Principal
         _connection = conexion
         _companyName = disco
         _appPath = proc
-        _logoPath = _companyName & _appPath
+        _diskProc = _companyName & _appPath
         _appLanguage = idiomaTrad
         _resizer = tamaño
         AbroConexionInformes()
@@ -50,7 +50,7 @@ Partial Public Class frm_Principal
         ' This constructor opens its own connection and loads the language from the database
         ' instead of receiving them from the caller.
         AppStartup.StartupLoader.LoadStartupValues(_companyName, _appPath)
-        _logoPath = _companyName & _appPath
+        _diskProc = _companyName & _appPath
         AbroConexionInformes()
         _connectionDb = Utilidades.ConexionBD.AbrirConexion
         _connection = _connectionDb._conexion

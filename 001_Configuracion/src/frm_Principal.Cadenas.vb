@@ -80,10 +80,10 @@ Partial Public Class frm_Principal
         InitializeComponent()
         _colorPalette = New Colorear(_connection, _companyName, _appPath, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & "." & Me.GetType.ToString)
         _colorPalette.ColorearFormulario(Me)
-        _resizer.ObtenerDimensiones(_taxRate, _discountRate)
-        _resizer.CambiarTamaño(Me, Me.Width, Me.Height, _taxRate, _discountRate, False)
-        _taxRate = Me.Width
-        _discountRate = Me.Height
+        _resizer.ObtenerDimensiones(_formWidth, _formHeight)
+        _resizer.CambiarTamaño(Me, Me.Width, Me.Height, _formWidth, _formHeight, False)
+        _formWidth = Me.Width
+        _formHeight = Me.Height
     End Sub
 
     ''' <summary>
@@ -94,8 +94,8 @@ Partial Public Class frm_Principal
     End Function
 
     Public Sub AbroConexionInformes()
-        _backupConnection = New OleDbConnection(ConfigurationManager.ConnectionStrings("Informes").ConnectionString)
-        _backupConnection.Open()
+        _reportsConnection = New OleDbConnection(ConfigurationManager.ConnectionStrings("Informes").ConnectionString)
+        _reportsConnection.Open()
     End Sub
 
     ''' <summary>

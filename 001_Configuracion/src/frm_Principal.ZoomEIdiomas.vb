@@ -7,8 +7,8 @@ Partial Public Class frm_Principal
 
     Private Sub RememberFormSize(sender As Object, e As EventArgs) Handles Me.ResizeBegin
         'Recueperamos los valores de redimension al minimo ( que esdonde se han colocado los controles originalmente)
-        _taxRate = Me.Width
-        _discountRate = Me.Height
+        _formWidth = Me.Width
+        _formHeight = Me.Height
     End Sub
 
     ''' <summary>
@@ -22,15 +22,15 @@ Partial Public Class frm_Principal
         Dim altoForm As Double = Me.Height
 
         'redimension del ancho
-        Me.Width = _taxRate
-        Me.Height = _discountRate
+        Me.Width = _formWidth
+        Me.Height = _formHeight
 
-        Call _resizer.CambiarTamaño(Me, _taxRate, _discountRate, anchoForm, altoForm, True)
+        Call _resizer.CambiarTamaño(Me, _formWidth, _formHeight, anchoForm, altoForm, True)
 
         ' Keep the size after scaling so the next maximise scales from it and not from a stale
         ' size.
-        _taxRate = Me.Width
-        _discountRate = Me.Height
+        _formWidth = Me.Width
+        _formHeight = Me.Height
     End Sub
 
     Private _lastWindowState As FormWindowState = FormWindowState.Normal
@@ -46,13 +46,13 @@ Partial Public Class frm_Principal
             Dim altoForm As Double = Me.Height
 
             'redimension del ancho
-            Me.Width = _taxRate
-            Me.Height = _discountRate
+            Me.Width = _formWidth
+            Me.Height = _formHeight
 
-            Call _resizer.CambiarTamaño(Me, _taxRate, _discountRate, anchoForm, altoForm, True)
+            Call _resizer.CambiarTamaño(Me, _formWidth, _formHeight, anchoForm, altoForm, True)
 
-            _taxRate = Me.Width
-            _discountRate = Me.Height
+            _formWidth = Me.Width
+            _formHeight = Me.Height
         End If
     End Sub
 

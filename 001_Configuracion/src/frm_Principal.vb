@@ -22,15 +22,15 @@ Partial Public Class frm_Principal
     ''' Both connection fields start as Nothing.
     ''' </summary>
     Dim _connection As OleDbConnection
-    Dim _backupConnection As OleDbConnection
+    Dim _reportsConnection As OleDbConnection
     Dim _resizer As Redimensionar
     Dim _colorPalette As Colorear
     Dim _companyName As String
     Dim _appPath As String
-    Dim _taxRate As Double
-    Dim _discountRate As Double
+    Dim _formWidth As Double
+    Dim _formHeight As Double
     Dim _appLanguage As String
-    Dim _logoPath As String
+    Dim _diskProc As String
     Dim _helpText As String
     Dim _languages As Utilidades.Idiomas
     ''' <summary>
