@@ -5,8 +5,8 @@ Imports Utilidades
 Partial Public Class frm_Principal
     Inherits Form
 
-    Private _isLoaded As Boolean = False
-    Private _configKey As String = ""
+    Private _isMigrated As Boolean = False
+    Private _migrationPath As String = ""
     Private _lastValue As String = ""
     Private _changesAllowed As Boolean = True
     Private _changeModeActive As Boolean = False
@@ -14,13 +14,13 @@ Partial Public Class frm_Principal
     Public venderConBalanza As Boolean = False
     Public codigoean13 As Boolean = True
     Public codigocode128 As Boolean = False
-    Private _barcodeText As String = "TEXTO"
+    Private _fiscalIdName As String = "TEXTO"
     Private _printerName As String = ""
-    Private _printOnSale As Boolean = False
-    Private _isPrivacyMode As Boolean = False
-    Private _lastSaleId As Long = 1
-    Private _keepTicketOpen As Boolean = False
-    Private _confirmClose As Boolean = False
+    Private _loadedCorrectiveInvoices As Boolean = False
+    Private _loadedTicketBai As Boolean = False
+    Private _loadedFirstInvoiceNumber As Long = 1
+    Private _loadedTaxIncluded As Boolean = False
+    Private _loadedVeriFactu As Boolean = False
     Private _initialVariables As New Utilidades.VariablesIniciales
 
     Public Sub New(conexion As OleDbConnection, disco As String, proc As String, tamaño As Utilidades.Redimensionar, idiomaTrad As String)
@@ -70,13 +70,13 @@ Partial Public Class frm_Principal
         ' With no Identificacion row the label falls back to "IDFiscal" and _printerName keeps its
         ' prior value.
         If registrosidentificacion.Read = True Then
-            _barcodeText = IIf(IsDBNull(registrosidentificacion.Item("NombreFiscal")), "IDFiscal", registrosidentificacion.Item("NombreFiscal"))
+            _fiscalIdName = IIf(IsDBNull(registrosidentificacion.Item("NombreFiscal")), "IDFiscal", registrosidentificacion.Item("NombreFiscal"))
             _printerName = IIf(IsDBNull(registrosidentificacion.Item("Impresora")), "", registrosidentificacion.Item("Impresora"))
         Else
-            _barcodeText = "IDFiscal"
+            _fiscalIdName = "IDFiscal"
         End If
         registrosidentificacion.Close()
-        lblIdFiscal.Text = _barcodeText
+        lblIdFiscal.Text = _fiscalIdName
     End Sub
 
     Public Sub CargarDatosMigracion()
@@ -84,24 +84,24 @@ Partial Public Class frm_Principal
         Dim str As String = "SELECT * FROM migracion"
 
         ' Reset first so that an empty migracion table, a null or empty Configurado, or any value
-        ' other than "Ninguno" or "TPV" leaves the form marked not loaded with an empty key.
-        _configKey = "" : _isLoaded = False
+        ' other than "Ninguno" or "TPV" leaves the form marked not migrated with an empty path.
+        _migrationPath = "" : _isMigrated = False
         rs = _connectionDb.ConsultaBD_DataTableReader(str)
         If rs.Read Then
             If IsDBNull(rs.Item("Configurado")) Then
-                _isLoaded = False : _configKey = ""
+                _isMigrated = False : _migrationPath = ""
             Else
 
                 If rs.Item("Configurado") = "" Then
-                    _isLoaded = False : _configKey = ""
+                    _isMigrated = False : _migrationPath = ""
                 End If
                 If rs.Item("Configurado") = "Ninguno" Then
-                    _isLoaded = True
-                    _configKey = rs.Item("Ruta")
+                    _isMigrated = True
+                    _migrationPath = rs.Item("Ruta")
                 End If
                 If rs.Item("Configurado") = "TPV" Then
-                    _isLoaded = True
-                    _configKey = rs.Item("Ruta")
+                    _isMigrated = True
+                    _migrationPath = rs.Item("Ruta")
                 End If
             End If
         End If

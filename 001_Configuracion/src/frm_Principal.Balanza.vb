@@ -7,8 +7,8 @@ Partial Public Class frm_Principal
         venderConBalanza = chkBalanza.Checked
         ' The "balanza" row is deleted and re-inserted on every toggle rather than updated,
         ' storing "1" or "0".
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='balanza'")
-        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(venderConBalanza, "1", "0") & "',visible='0',nombre='balanza'", _configKey, _isLoaded, "")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _migrationPath, _isMigrated, "nombre='balanza'")
+        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(venderConBalanza, "1", "0") & "',visible='0',nombre='balanza'", _migrationPath, _isMigrated, "")
 
         ' If EAN-13 is the chosen format, toggling the scale also clears the Code 128 box. When
         ' that box was ticked, this raises OnCode128Changed, which rewrites the stored barcode
@@ -90,10 +90,10 @@ Partial Public Class frm_Principal
         ' Both format rows are removed before only the code128 row is written back, so at most one
         ' of "code128" and "ean13" is stored at a time. Unticking stores code128 as "0" rather
         ' than leaving no row.
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='code128'")
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='ean13'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _migrationPath, _isMigrated, "nombre='code128'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _migrationPath, _isMigrated, "nombre='ean13'")
 
-        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigocode128, "1", "0") & "',visible='0',nombre='code128'", _configKey, _isLoaded, "")
+        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigocode128, "1", "0") & "',visible='0',nombre='code128'", _migrationPath, _isMigrated, "")
     End Sub
 
     Private Sub OnEan13Changed(sender As Object, e As EventArgs) Handles check_ean13.CheckedChanged
@@ -108,10 +108,10 @@ Partial Public Class frm_Principal
 
         ' Same rule as the Code 128 handler: both rows are cleared and only the ean13 row is
         ' written, holding "1" or "0".
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='code128'")
-        _connectionDb.Delete_BD_Local("tbl_configuracion", _configKey, _isLoaded, "nombre='ean13'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _migrationPath, _isMigrated, "nombre='code128'")
+        _connectionDb.Delete_BD_Local("tbl_configuracion", _migrationPath, _isMigrated, "nombre='ean13'")
 
-        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigoean13, "1", "0") & "',visible='0',nombre='ean13'", _configKey, _isLoaded, "")
+        _connectionDb.Insert_BD_Local("tbl_configuracion", "valor_configuracion='" & IIf(codigoean13, "1", "0") & "',visible='0',nombre='ean13'", _migrationPath, _isMigrated, "")
     End Sub
 
     Private Sub OnScaleInfoClick(sender As Object, e As EventArgs) Handles Label27.Click

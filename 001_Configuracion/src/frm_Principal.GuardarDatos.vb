@@ -52,20 +52,20 @@ Partial Public Class frm_Principal
         ' An empty copies box is saved as '1', and any other text is saved as typed. For example,
         ' an empty box stores '1' and 3 stores '3'.
         sSql = sSql & "NumCopias=" & Chr(39) & IIf(txtNumCopias.Text.Length = 0, "1", TextoSql(txtNumCopias.Text)) & Chr(39) & ", "
-        _connectionDb.Update_BD_Local("Datos_Empresa", sSql, _configKey, False, "", False, "", "", "", -1)
+        _connectionDb.Update_BD_Local("Datos_Empresa", sSql, _migrationPath, False, "", False, "", "", "", -1)
 
         sSql = "Animaciones=" & Chr(39) & chkAnimaciones.Checked & Chr(39) & ", "
         ' The row is selected by Id_Cliente, the text of _companyName and _appPath joined together.
-        _connectionDb.Update_BD_Local("Clientes_Configuracion", sSql, _configKey, False, "Id_Cliente='" & _companyName & _appPath & "'", False, "", "", "", -1)
+        _connectionDb.Update_BD_Local("Clientes_Configuracion", sSql, _migrationPath, False, "Id_Cliente='" & _companyName & _appPath & "'", False, "", "", "", -1)
 
         'Si nos habían puesto como demo equipos, y se ha desmarcado la opción
-        If _useScale = True And Not optIncluido.Checked Then
-            _connectionDb.GenerarIncidencia("Datos_Empresa", "", "", "", 111, _maxCopies, "Se deshabilitó el uso de Contoso TPV el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss")) 'generamos incidencia para dar de alta el nuevo equipo
+        If _storedTaxIncluded = True And Not optIncluido.Checked Then
+            _connectionDb.GenerarIncidencia("Datos_Empresa", "", "", "", 111, _terminalNumber, "Se deshabilitó el uso de Contoso TPV el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss")) 'generamos incidencia para dar de alta el nuevo equipo
         End If
 
         'El equipo de demostración no estaba habilitado, y se ha marcado la opción
-        If _useScale = False And optIncluido.Checked Then
-            _connectionDb.GenerarIncidencia("Datos_Empresa", "", "", "", 112, _maxCopies, "Se habilitó el uso de Contoso TPV el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss")) 'generamos incidencia para dar de alta el nuevo equipo
+        If _storedTaxIncluded = False And optIncluido.Checked Then
+            _connectionDb.GenerarIncidencia("Datos_Empresa", "", "", "", 112, _terminalNumber, "Se habilitó el uso de Contoso TPV el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss")) 'generamos incidencia para dar de alta el nuevo equipo
         End If
 
         Dim Valor As String = ""
@@ -73,10 +73,10 @@ Partial Public Class frm_Principal
         'guardamos si usamos espansion dinámica de departamentos, o no
         If chkEspDinDep.Checked = True Then
             Valor = "Valor_VarGlobal=" & Chr(39) & "Grande" & Chr(39)
-            _connectionDb.Update_BD_Local("VarGlobal", Valor, _configKey, False, "", False, "", "", "", -1)
+            _connectionDb.Update_BD_Local("VarGlobal", Valor, _migrationPath, False, "", False, "", "", "", -1)
         Else
             Valor = "Valor_VarGlobal=" & Chr(39) & "Pequenya" & Chr(39)
-            _connectionDb.Update_BD_Local("VarGlobal", Valor, _configKey, False, "", False, "", "", "", -1)
+            _connectionDb.Update_BD_Local("VarGlobal", Valor, _migrationPath, False, "", False, "", "", "", -1)
         End If
 
         Dim Valor2 As String = ""
@@ -114,10 +114,10 @@ Partial Public Class frm_Principal
 
         'Comprobamos si los números de factura posteriores al actual estan libres, si no es asi avisamos;
         If IsNumeric(txtNumFacInicial.Text) Then
-            ' The invoice number is written only when it differs from _lastSaleId and is above
-            ' UltimoNumFactura. For example, with the last number at 420, entering 500 is stored
+            ' The invoice number is written only when it differs from _loadedFirstInvoiceNumber and is
+            ' above UltimoNumFactura. For example, with the last number at 420, entering 500 is stored
             ' and logged, while entering 400 only shows the message.
-            If CLng(txtNumFacInicial.Text) <> _lastSaleId Then
+            If CLng(txtNumFacInicial.Text) <> _loadedFirstInvoiceNumber Then
                 If CLng(txtNumFacInicial.Text) > UltimoNumFactura() Then 'si no se ha hecho factura o albaran con un super-numero inferior
                     ' The new number goes into the idVarGlobal column of the row named
                     ' ComoSerunaNumFactura, so that row's id carries the counter.
@@ -126,7 +126,7 @@ Partial Public Class frm_Principal
                     _connectionDb.Update_BD_Local("VarGlobal", Campos, "", False, Lugar, False, "", "", "", -1)
 
                     'generamos incidencia para dejar en el log el nuevo número de factura
-                    _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 113, _maxCopies, "Se actualizó a mano el número de la primera factura de a aplicación el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                    _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 113, _terminalNumber, "Se actualizó a mano el número de la primera factura de a aplicación el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
                 Else
                     MsgBox("Ya existen facturas, albaranes o retiradas de caja con números iguales o superiores, seleccione otro número para proseguir", vbInformation, "Información")
                 End If
@@ -144,7 +144,7 @@ Partial Public Class frm_Principal
                 _connectionDb.Update_BD_Local("VarGlobal", Campos, "", False, Lugar, False, "", "", "", -1)
 
                 'generamos incidencia para dejar en el log el nuevo número de rectificadas
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 113, _maxCopies, "Se actualizó a mano el número de la primera rectificativa de la aplicación el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 113, _terminalNumber, "Se actualizó a mano el número de la primera rectificativa de la aplicación el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             Else
                 MsgBox("Ya existen facturas, albaranes o retiradas de caja con números iguales o superiores, seleccione otro número para proseguir", vbInformation, "Información")
             End If
@@ -216,10 +216,10 @@ Partial Public Class frm_Principal
                    "Para activarlos haga clic derecho en el ticket y seleccionar activar", vbInformation, "Atencion")
 
             'Registramos la autorizacion para firmar el ticket original
-            If _isPrivacyMode <> chkTicketBai.Checked Then
-                ' This is logged only when the checkbox differs from _isPrivacyMode, so a repeated
+            If _loadedTicketBai <> chkTicketBai.Checked Then
+                ' This is logged only when the checkbox differs from _loadedTicketBai, so a repeated
                 ' save with the option already on adds no incident.
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 70, _maxCopies, "Activación de la opción firmar tickets originales automaticamente el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 70, _terminalNumber, "Activación de la opción firmar tickets originales automaticamente el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             End If
         Else
 
@@ -230,8 +230,8 @@ Partial Public Class frm_Principal
                                Chr(39) & ")")
 
             'Registramos la autorizacion para firmar el ticket original
-            If _isPrivacyMode <> chkTicketBai.Checked Then
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 71, _maxCopies, "Desactivación de la opción firmar tickets originales automaticamente el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+            If _loadedTicketBai <> chkTicketBai.Checked Then
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 71, _terminalNumber, "Desactivación de la opción firmar tickets originales automaticamente el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             End If
         End If
 
@@ -251,10 +251,10 @@ Partial Public Class frm_Principal
                    "Para activarlos haga clic derecho en el ticket y seleccionar activar", vbInformation, "Atencion")
 
             'Registramos en las Incidencias la activacion de VeriFactu
-            If _confirmClose <> chkVeriFactu.Checked Then
-                ' This is logged only when the checkbox differs from _confirmClose, so only a real
+            If _loadedVeriFactu <> chkVeriFactu.Checked Then
+                ' This is logged only when the checkbox differs from _loadedVeriFactu, so only a real
                 ' change of the option is recorded.
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 120, _maxCopies, "Activación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 120, _terminalNumber, "Activación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             End If
         Else
 
@@ -264,8 +264,8 @@ Partial Public Class frm_Principal
                                             IIf(chkVeriFactu.Checked = True, "1", "0") &
                                Chr(39) & ")")
             'Registramos en las Incidencias la desactivacion de VeriFactu
-            If _confirmClose <> chkVeriFactu.Checked Then
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 121, _maxCopies, "Desactivación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+            If _loadedVeriFactu <> chkVeriFactu.Checked Then
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 121, _terminalNumber, "Desactivación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             End If
         End If
 
@@ -307,10 +307,10 @@ Partial Public Class frm_Principal
                    "Para activarlos haga clic derecho en el ticket y seleccionar activar", vbInformation, "Atencion")
 
                 'Registramos en las Incidencias la activacion de Facturas Rectificativas automáticas
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 106, _maxCopies, "Activación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 106, _terminalNumber, "Activación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             Else
                 'Registramos en las Incidencias la desactivacion de Facturas Rectificativas automáticas
-                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 107, _maxCopies, "Desactivación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
+                _connectionDb.GenerarIncidencia("VarGlobal", "", "", "", 107, _terminalNumber, "Desactivación de la opción VeriFactu el " & Date.Now.ToString("dd/MM/yyyy HH:mm:ss"))
             End If
         End If
 

@@ -118,10 +118,10 @@ Partial Public Class frm_Principal
 
             If DataReader.Item(Cadena23403) = True Then
                 optIncluido.Checked = True
-                _useScale = True
+                _storedTaxIncluded = True
             Else
                 optNoIncluido.Checked = True
-                _useScale = False
+                _storedTaxIncluded = False
             End If
 
 
@@ -146,8 +146,8 @@ Partial Public Class frm_Principal
         If DataReader.Read Then
             chkAnimaciones.Checked = DataReader.Item(Cadena23590)
             _minCopies = DataReader.Item(Cadena23627)
-            ' A null maximum is stored as -1.
-            _maxCopies = IIf(IsDBNull(DataReader.Item(Cadena18699)), -1, DataReader.Item(Cadena18699))
+            ' A null terminal number is stored as -1.
+            _terminalNumber = IIf(IsDBNull(DataReader.Item(Cadena18699)), -1, DataReader.Item(Cadena18699))
         End If
         DataReader.Close()
 
@@ -320,12 +320,12 @@ Partial Public Class frm_Principal
         CargarCheckFacturasRect()
         ' These copies must come after every control is loaded, because they read the loaded
         ' values.
-        _printOnSale = chkFacturasRect.Checked
+        _loadedCorrectiveInvoices = chkFacturasRect.Checked
 
-        _isPrivacyMode = chkTicketBai.Checked
-        _lastSaleId = CLng(txtNumFacInicial.Text)
-        _keepTicketOpen = optIncluido.Checked
-        _confirmClose = chkVeriFactu.Checked
+        _loadedTicketBai = chkTicketBai.Checked
+        _loadedFirstInvoiceNumber = CLng(txtNumFacInicial.Text)
+        _loadedTaxIncluded = optIncluido.Checked
+        _loadedVeriFactu = chkVeriFactu.Checked
         _changeModeActive = True
 
     End Sub

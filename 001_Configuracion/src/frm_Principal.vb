@@ -15,8 +15,8 @@ Partial Public Class frm_Principal
     Dim _accessLevel As Integer
     Dim _receiptText As String
     Dim _minCopies As Integer
-    Dim _maxCopies As Integer
-    Dim _useScale As Boolean
+    Dim _terminalNumber As Integer
+    Dim _storedTaxIncluded As Boolean
     ''' <summary>
     ''' An opened OleDbConnection keeps its database handle until Close or Dispose is called on it.
     ''' Both connection fields start as Nothing.
