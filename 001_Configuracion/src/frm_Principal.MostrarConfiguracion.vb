@@ -338,7 +338,7 @@ Partial Public Class frm_Principal
         Dim sql As String
         Dim DataReader As DataTableReader
 
-        UltimoNumFactura = CLng(0)
+        UltimoNumFactura = 0
         sql = Cadena26063
 
         DataReader = ConsultaBD_DataTableReader(sql)
@@ -358,7 +358,7 @@ Partial Public Class frm_Principal
         Dim sql As String
         Dim DataReader As DataTableReader
 
-        UltimoNumRect = CLng(0)
+        UltimoNumRect = 0
         sql = Cadena26177
 
         DataReader = ConsultaBD_DataTableReader(sql)
@@ -379,7 +379,7 @@ Partial Public Class frm_Principal
         Dim sql As String
         Dim DataReader As DataTableReader
 
-        UltimoNumBoleta = CLng(0)
+        UltimoNumBoleta = 0
         sql = Cadena26274
 
         DataReader = ConsultaBD_DataTableReader(sql)
