@@ -8,7 +8,7 @@ Partial Public Class frmStockBase
     Private IdLoteSeleccionado As String
     Private IdEmpleadoRespMovimiento As Long
 
-    Private codigaProducto As String = ""
+    Private codigoProducto As String = ""
 #End Region
 
 
@@ -24,7 +24,7 @@ Partial Public Class frmStockBase
                 nombreProducto = txtnombre.Text
             End If
             If txtCodigo.Text.Length > 0 Then
-                codigaProducto = txtCodigo.Text
+                codigoProducto = txtCodigo.Text
             End If
 
             'Obtenemos la cantidad a disminuir del producto y, en caso de recambio, se obtiene
@@ -88,9 +88,9 @@ Partial Public Class frmStockBase
                 End If
                 ' The code is restored after the name, so when both were set, focus ends on the
                 ' code box.
-                If codigaProducto.Length > 0 Then
-                    txtCodigo.Text = codigaProducto
-                    codigaProducto = ""
+                If codigoProducto.Length > 0 Then
+                    txtCodigo.Text = codigoProducto
+                    codigoProducto = ""
                     txtCodigo.Focus()
                     txtCodigo.SelectAll()
                     RegistroTactil("Buscador codigo: ", txtCodigo.Text)

@@ -91,6 +91,5 @@ Partial Class frmStockBase
     ''' class needs the same qualification.
     ''' </summary>
     Private colorFondo As Global.System.Drawing.Color
-    Private codigoProducto As String
     Private nombreProducto As String = ""
 End Class
