@@ -4,10 +4,8 @@ Partial Class frmMovimientos
     Private cc7efd3d3e400843e40e68c8b9bd9675b As Double
     Private c250888d658ed5b415afaea00b825901f As Double
     Private c2fb978bca6a2b767fe6b0913503787e2 As Boolean = False
-    Private Shared c8f25c05ebad364a54bfbba6597b9b4de As frmMovimientos
     Private c4b6aa4633bcbe779f0e8de7c7f05fe7d As String = ""
     Private c8f47a029a1b10b9cd899904c82925c43 As Boolean = False
-    Private c1bee7b5dac13398b4207f9ca0ee29c87 As System.ComponentModel.IContainer
     Private c730e7ef77e88143c5374d0170c72860c As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionGlobal)
     Private c89812aec4fbe4aa7b17c02c7d0f8968f As List(Of System.Windows.Forms.Button) = New List(Of System.Windows.Forms.Button)
     Public numDecimales As Integer = 2
@@ -56,12 +54,12 @@ Partial Class frmMovimientos
 
     Public Shared ReadOnly Property Instance(ByVal _ConsumoInterno As Boolean, ByVal titulo As String) As frmMovimientos
         Get
-            If c8f25c05ebad364a54bfbba6597b9b4de Is Nothing Then
-                c8f25c05ebad364a54bfbba6597b9b4de = New frmMovimientos(_ConsumoInterno, titulo)
+            If instancia Is Nothing Then
+                instancia = New frmMovimientos(_ConsumoInterno, titulo)
             Else
-                c8f25c05ebad364a54bfbba6597b9b4de.Activate()
+                instancia.Activate()
             End If
-            Return c8f25c05ebad364a54bfbba6597b9b4de
+            Return instancia
         End Get
     End Property
 
@@ -88,8 +86,8 @@ Partial Class frmMovimientos
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
-            If disposing AndAlso c1bee7b5dac13398b4207f9ca0ee29c87 IsNot Nothing Then
-                c1bee7b5dac13398b4207f9ca0ee29c87.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

@@ -38,7 +38,7 @@ Partial Public Class frmMovimientos
 
     Private Sub frmMovimientos_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         'Al cerrar se libera la instancia, para que Instance abra un formulario nuevo
-        c8f25c05ebad364a54bfbba6597b9b4de = Nothing
+        instancia = Nothing
     End Sub
 
 #End Region
