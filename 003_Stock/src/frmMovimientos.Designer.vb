@@ -1,13 +1,13 @@
 Partial Class frmMovimientos
     Inherits System.Windows.Forms.Form
 
-    Private cc7efd3d3e400843e40e68c8b9bd9675b As Double
-    Private c250888d658ed5b415afaea00b825901f As Double
-    Private c2fb978bca6a2b767fe6b0913503787e2 As Boolean = False
-    Private c4b6aa4633bcbe779f0e8de7c7f05fe7d As String = ""
-    Private c8f47a029a1b10b9cd899904c82925c43 As Boolean = False
-    Private c730e7ef77e88143c5374d0170c72860c As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionGlobal)
-    Private c89812aec4fbe4aa7b17c02c7d0f8968f As List(Of System.Windows.Forms.Button) = New List(Of System.Windows.Forms.Button)
+    Private anchoForm As Double
+    Private altoForm As Double
+    Private consumoInterno As Boolean = False
+    Private textoConexion As String = ""
+    Private cadenaConexionCoincide As Boolean = False
+    Private conexionFormulario As Utilidades.ConexionBD = New Utilidades.ConexionBD(conexionGlobal)
+    Private botonesLeyenda As List(Of System.Windows.Forms.Button) = New List(Of System.Windows.Forms.Button)
     Public numDecimales As Integer = 2
 
     Friend WithEvents cmdStock As System.Windows.Forms.Button
@@ -28,8 +28,8 @@ Partial Class frmMovimientos
     Public Sub New(ByVal _ConsumoInterno As Boolean, ByVal titulo As String)
         rutaCompleta = rutaBase & nombreBase
         lanzarPrincipal()
-        c2fb978bca6a2b767fe6b0913503787e2 = _ConsumoInterno
-        If c2fb978bca6a2b767fe6b0913503787e2 Then
+        consumoInterno = _ConsumoInterno
+        If consumoInterno Then
             lblTitulo.Text = titulo
             Me.Text = titulo
             cmdEntradas.Visible = False
@@ -46,9 +46,9 @@ Partial Class frmMovimientos
             gridStock.Top = CInt(gridStock.Top - desplazamiento)
             cmdValInventarios.Visible = False
         End If
-        If LCase(c730e7ef77e88143c5374d0170c72860c._conexion.ConnectionString).Contains("") Or LCase(c730e7ef77e88143c5374d0170c72860c._conexion.ConnectionString).Contains("") Then
-            c8f47a029a1b10b9cd899904c82925c43 = True
-            c4b6aa4633bcbe779f0e8de7c7f05fe7d = ""
+        If LCase(conexionFormulario._conexion.ConnectionString).Contains("") Or LCase(conexionFormulario._conexion.ConnectionString).Contains("") Then
+            cadenaConexionCoincide = True
+            textoConexion = ""
         End If
     End Sub
 
@@ -67,10 +67,10 @@ Partial Class frmMovimientos
         InitializeComponent()
         objColorear = New Utilidades.Colorear(conexionGlobal, rutaBase, nombreBase, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "" & Me.GetType().ToString())
         objColorear.ColorearFormulario(Me)
-        objRedimensionar.ObtenerDimensiones(cc7efd3d3e400843e40e68c8b9bd9675b, c250888d658ed5b415afaea00b825901f)
-        objRedimensionar.CambiarTamaño(Me, Me.Width, Me.Height, cc7efd3d3e400843e40e68c8b9bd9675b, c250888d658ed5b415afaea00b825901f, True)
-        Me.cc7efd3d3e400843e40e68c8b9bd9675b = Me.Width
-        c250888d658ed5b415afaea00b825901f = Me.Height
+        objRedimensionar.ObtenerDimensiones(anchoForm, altoForm)
+        objRedimensionar.CambiarTamaño(Me, Me.Width, Me.Height, anchoForm, altoForm, True)
+        Me.anchoForm = Me.Width
+        altoForm = Me.Height
         traducirFormulario()
         colorLetra = objColorear.Obtenercolorletra
         colorBorde = cmd_Salir.FlatAppearance.BorderColor

@@ -12,9 +12,9 @@ Partial Public Class frmMovimientos
     Private Sub frmMovimientos_Load(sender As Object, e As EventArgs) Handles Me.Load
         formatoFecha = "yyyy-MM-dd"
         'Las listas de botones y las conexiones son las creadas con el formulario
-        botones = c89812aec4fbe4aa7b17c02c7d0f8968f
+        botones = botonesLeyenda
         BotonesBusqueda = botones
-        conexion = c730e7ef77e88143c5374d0170c72860c
+        conexion = conexionFormulario
         BD = conexion
         cmdLimpiar_Click(sender, e)
     End Sub
