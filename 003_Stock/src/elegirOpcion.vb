@@ -16,7 +16,7 @@ Module elegirOpcion
     ''' <summary>
     ''' Código interno del artículo, o cadena vacía si no tiene.
     ''' </summary>
-    Public Function obetenerCodigoInterno(ByVal conexion As ConexionBD, ByVal idArticulo As Long) As String
+    Public Function obtenerCodigoInterno(ByVal conexion As ConexionBD, ByVal idArticulo As Long) As String
         Dim codigo As String = ""
         Dim dtr As DataTableReader = ConsultaBD_DataTableReader("SELECT codigo_interno FROM articulos WHERE id_articulo = ?", idArticulo)
         If dtr.Read Then codigo = dtr("codigo_interno").ToString

@@ -237,7 +237,7 @@ Partial Public Class frmStockBase
             Dim row As DataGridViewRow = Me.grid_Stock.Rows(e.RowIndex)
             Dim cod_interno As String
             ' A non-empty internal code takes priority over the msgArticulo column.
-            cod_interno = elegirOpcion.obetenerCodigoInterno(oConexion, CLng(row.Cells("id_articulo").Value))
+            cod_interno = elegirOpcion.obtenerCodigoInterno(oConexion, CLng(row.Cells("id_articulo").Value))
 
             If cod_interno.Length > 0 Then
                 txtCodBarras.Text = cod_interno
