@@ -242,10 +242,10 @@ Partial Public Class frmStockBase
 
     Private Sub txtnombre_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtnombre.KeyPress
         Select Case e.KeyChar
-            ' Enter (13) runs the name search and Escape (27) clears the box.
-            Case Convert.ToChar(13)
+            ' Enter runs the name search and Escape clears the box.
+            Case Convert.ToChar(Keys.Enter)
                 cmdBuscarNombre_Click(sender, Nothing)
-            Case Convert.ToChar(27)
+            Case Convert.ToChar(Keys.Escape)
                 Limpiar_Nombre(sender, Nothing)
         End Select
     End Sub
@@ -365,9 +365,9 @@ Partial Public Class frmStockBase
     Private Sub txtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo.KeyPress
         Select Case e.KeyChar
             ' Enter runs the code search and Escape clears the box, matching the name box.
-            Case Convert.ToChar(13)
+            Case Convert.ToChar(Keys.Enter)
                 cmdBuscarCodigo_Click(sender, Nothing)
-            Case Convert.ToChar(27)
+            Case Convert.ToChar(Keys.Escape)
                 cmdLimpiarCodigo_Click(sender, Nothing)
         End Select
     End Sub
