@@ -19,7 +19,7 @@ Partial Public Class frmMovimientos
         sql &= ""
         Dim lector As DataTableReader = conexion.ConsultaBD_DataTableReader(sql)
         While lector.Read()
-            Dim nuevaFila As Integer = gridStock.Rows.Add()
+            gridStock.Rows.Add()
             Dim indice As Integer = gridStock.Rows.Count - 1
             With gridStock.Rows(indice)
                 .Cells("").Value = lector("")

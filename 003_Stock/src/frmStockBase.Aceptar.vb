@@ -121,7 +121,7 @@ Partial Public Class frmStockBase
             'Comprobamos que la cantidad a disminuir tenga existencias
             If cantidad > Me.txtStocActual.Text Then
                 bJustificado = False
-                Dim resultado As MsgBoxResult = MsgBox("Debes mover una cantidad de Stock Actual inferior o igual a ", MsgBoxStyle.Information, "Atención")
+                MsgBox("Debes mover una cantidad de Stock Actual inferior o igual a ", MsgBoxStyle.Information, "Atención")
             End If
         End If
 
@@ -141,7 +141,7 @@ Partial Public Class frmStockBase
             If IsNumeric(txt_udCI.Text) Then
                 datosValidos = True
             Else
-                Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
+                MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
                 txt_udCI.Focus()
             End If
             ' si es reponertelaycomplementosuelto u identificarstockfisico, debe rellenar el input de unidades aut y si pide ..de copainterior, tb 
@@ -152,17 +152,17 @@ Partial Public Class frmStockBase
                     datosValidos = True
                 Else
                     MsgBox("Debes informar de las unidades de copa interior. ", MsgBoxStyle.Information, "Atención")
-                    Dim resultado As Boolean = txt_udCI.Focus
+                    txt_udCI.Focus()
                 End If
             Else
-                Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
+                MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
                 text_Unidades.Focus()
             End If
         ElseIf IsNumeric(text_Unidades.Text) Then
             datosValidos = True
         Else
-            Dim resultado As MsgBoxResult = MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
-            Dim resultado2 As Boolean = text_Unidades.Focus()
+            MsgBox("Debes informar del producto y la cantidad deseada. ", MsgBoxStyle.Information, "Atención")
+            text_Unidades.Focus()
         End If
         Return datosValidos
     End Function

@@ -321,7 +321,7 @@ Partial Public Class frmStockBase
         Dim da As New OleDbDataAdapter(sql, conexionBD())
         ds.Reset()
         ' The table is named "Stock" and the grid binds to that name.
-        Dim Recib As Integer = da.Fill(ds, "Stock")
+        da.Fill(ds, "Stock")
         grid_Stock.DataSource = ds.Tables("Stock")
         ' Clearing the selection leaves no row highlighted after each search.
         grid_Stock.ClearSelection()
