@@ -94,7 +94,6 @@ Partial Public Class frmStockBase
         Loop
         dtrProveedores.Close()
 
-        Dim moncal As New MonthCalendar
         panelProveedor.MostrarLista(lisObj)
     End Sub
 
@@ -146,7 +145,6 @@ Partial Public Class frmStockBase
         Loop
         dtrSecciones.Close()
 
-        Dim moncal As New MonthCalendar
         panelSeccion.MostrarLista(lisObj)
     End Sub
 
@@ -171,7 +169,7 @@ Partial Public Class frmStockBase
 
 
     Private Sub presionarBoton_CodProv(ByVal sender As System.Object, ByVal e As System.Object)
-        Dim objpanel As New ObjetoPanel
+        Dim objpanel As ObjetoPanel
         objpanel = e
         Dim sCodProv As String
         If objpanel.Valor Is Nothing Then
@@ -188,7 +186,7 @@ Partial Public Class frmStockBase
     ''' hold a cValorSecc.
     ''' </summary>
     Private Sub PulsadoBoton_SEcc(ByVal sender As System.Object, ByVal e As System.Object)
-        Dim objpanel As New ObjetoPanel
+        Dim objpanel As ObjetoPanel
         objpanel = e
         Dim sCodSecc As String
         If objpanel.Valor Is Nothing Then
