@@ -22,12 +22,12 @@ Partial Public Class frmStockBase
 
     '*******************PanelTactil**********************************
 
-    Private Sub panelProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProveedor.Click
+    Private Sub cmdProveedor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProveedor.Click
         panelSeccion.Visible = False
         panelProveedor.Visible = True
     End Sub
 
-    Private Sub panelSeccion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSecciones.Click
+    Private Sub cmdSecciones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSecciones.Click
         panelSeccion.Visible = True
         panelProveedor.Visible = False
     End Sub
@@ -117,7 +117,7 @@ Partial Public Class frmStockBase
         objpanel_Secc.ColorMarcoBoton = colorMarcoPanelTactil
         objpanel_Secc.Anchor = (AnchorStyles.Top + AnchorStyles.Left + AnchorStyles.Right + AnchorStyles.Bottom)
         objpanel_Secc.Valor = Nothing
-        AddHandler objpanel_Secc.ClickBoton, AddressOf PulsadoBoton_SEcc
+        AddHandler objpanel_Secc.ClickBoton, AddressOf PulsadoBoton_Secc
         lisObj.Add(objpanel_Secc)
         f = f + 1
         Do While dtrSecciones.Read() = True
@@ -139,7 +139,7 @@ Partial Public Class frmStockBase
 
             Dim cSecc As New cValorSecc(dtrSecciones("cod_seccion").ToString, dtrSecciones("nombre").ToString, dtrSecciones("nombrefiscal").ToString, dtrSecciones("direccion").ToString, dtrSecciones("telefono").ToString)
             objpanel_Secc.Valor = cSecc
-            AddHandler objpanel_Secc.ClickBoton, AddressOf PulsadoBoton_SEcc
+            AddHandler objpanel_Secc.ClickBoton, AddressOf PulsadoBoton_Secc
             lisObj.Add(objpanel_Secc)
             f = f + 1
         Loop
@@ -185,7 +185,7 @@ Partial Public Class frmStockBase
     ''' Same rule as for suppliers: TODAS has Valor Nothing and maps to "t"; any other button must
     ''' hold a cValorSecc.
     ''' </summary>
-    Private Sub PulsadoBoton_SEcc(ByVal sender As System.Object, ByVal e As System.Object)
+    Private Sub PulsadoBoton_Secc(ByVal sender As System.Object, ByVal e As System.Object)
         Dim objpanel As ObjetoPanel
         objpanel = e
         Dim sCodSecc As String
@@ -230,7 +230,7 @@ Partial Public Class frmStockBase
     ''' <summary>
     ''' RowIndex is -1 for the column header, so header clicks change nothing.
     ''' </summary>
-    Private Sub grid_Stock_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grid_Stock.CellClick
+    Private Sub grid_Stock_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grid_Stock.CellClick
         If e.RowIndex > -1 Then
             Dim row As DataGridViewRow = Me.grid_Stock.Rows(e.RowIndex)
             Dim cod_interno As String
