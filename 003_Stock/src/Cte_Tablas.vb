@@ -8,7 +8,7 @@ Module Cte_Tablas
     Public Const Caja As Integer = 1
     Public Const almacen_principal As String = "PRINCIPAL"
 
-    Public ReadOnly Property Fecha_Ventanas As String
+    Public ReadOnly Property Fecha_Venta As String
         Get
             Return Date.Now.ToShortDateString
         End Get

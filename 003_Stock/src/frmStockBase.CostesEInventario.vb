@@ -140,7 +140,7 @@ Partial Public Class frmStockBase
             ' Value order is box, main warehouse, sale date. Only the last two are quoted as text.
             values = values & Cte_Tablas.Caja & ""   'caja --> valor predeterminado
             values = values & ",'" & Cte_Tablas.almacen_principal & "'"   '--> almacen principal
-            values = values & ",'" & Cte_Tablas.Fecha_Ventanas & "'"   'Fecha_venta
+            values = values & ",'" & Cte_Tablas.Fecha_Venta & "'"   'Fecha_venta
             conec.Update_BD_Local(Cte_Tablas.TablaArticulos_Lin_Alm_Temp, values, "", False, "", False, "", "", "", -1)
 
             If UCase(EntornoApp.TextoEstado).Contains("INVENTARIO") Or UCase(EntornoApp.TextoEstado).Contains("CANCELAR") Or EntornoApp.TextoEstado.Contains("ANULAR") Or EntornoApp.TextoEstado.Contains("") Then
