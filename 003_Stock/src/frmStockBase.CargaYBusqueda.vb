@@ -242,10 +242,10 @@ Partial Public Class frmStockBase
 
     Private Sub txtnombre_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtnombre.KeyPress
         Select Case e.KeyChar
-            ' Enter (13) runs the name search and Escape (27) clears the box.
-            Case Convert.ToChar(13)
+            ' Enter runs the name search and Escape clears the box.
+            Case Convert.ToChar(Keys.Enter)
                 cmdBuscarNombre_Click(sender, Nothing)
-            Case Convert.ToChar(27)
+            Case Convert.ToChar(Keys.Escape)
                 Limpiar_Nombre(sender, Nothing)
         End Select
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class frmStockBase
         Dim da As New OleDbDataAdapter(sql, conexionBD())
         ds.Reset()
         ' The table is named "Stock" and the grid binds to that name.
-        Dim Recib As Integer = da.Fill(ds, "Stock")
+        da.Fill(ds, "Stock")
         grid_Stock.DataSource = ds.Tables("Stock")
         ' Clearing the selection leaves no row highlighted after each search.
         grid_Stock.ClearSelection()
@@ -365,9 +365,9 @@ Partial Public Class frmStockBase
     Private Sub txtCodigo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCodigo.KeyPress
         Select Case e.KeyChar
             ' Enter runs the code search and Escape clears the box, matching the name box.
-            Case Convert.ToChar(13)
+            Case Convert.ToChar(Keys.Enter)
                 cmdBuscarCodigo_Click(sender, Nothing)
-            Case Convert.ToChar(27)
+            Case Convert.ToChar(Keys.Escape)
                 cmdLimpiarCodigo_Click(sender, Nothing)
         End Select
     End Sub
