@@ -3,7 +3,7 @@ Option Explicit On
 
 ''' <summary>
 ''' Conjunto de datos de los informes: una tabla, Informes, con las columnas genéricas que crea
-''' InitializeColumns (DataSetInformes.2.Designer.vb) y enlaza InitializeColumns2
+''' InitializeColumns (DataSetInformes.Columnas.Designer.vb) y enlaza InitializeColumns2
 ''' (DataSetInformes.designer.vb).
 ''' </summary>
 Partial Public Class DataSetInformes
