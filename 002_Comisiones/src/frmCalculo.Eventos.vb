@@ -43,30 +43,30 @@ Partial Public Class frmCalculo
     ''' Runs on every text change, including changes made in code, and copies the text as is,
     ''' without parsing.
     ''' </summary>
-    Private Sub CopyFourthSource(sender As Object, e As EventArgs) Handles FourthSourceBox.TextChanged
+    Private Sub FourthSourceBox_TextChanged(sender As Object, e As EventArgs) Handles FourthSourceBox.TextChanged
         FourthTargetBox.Text = FourthSourceBox.Text
     End Sub
 
-    Private Sub CopyThirdSource(sender As Object, e As EventArgs) Handles BaseAmountBox2.TextChanged
+    Private Sub BaseAmountBox2_TextChanged(sender As Object, e As EventArgs) Handles BaseAmountBox2.TextChanged
         TextBoxThird.Text = BaseAmountBox2.Text
     End Sub
 
-    Private Sub CopySecondSource(sender As Object, e As EventArgs) Handles SalesAmountBox.TextChanged
+    Private Sub SalesAmountBox_TextChanged(sender As Object, e As EventArgs) Handles SalesAmountBox.TextChanged
         SecondTargetBox.Text = SalesAmountBox.Text
     End Sub
 
-    Private Sub CopyFirstSource(sender As Object, e As EventArgs) Handles CommissionTextBox.TextChanged
+    Private Sub CommissionTextBox_TextChanged(sender As Object, e As EventArgs) Handles CommissionTextBox.TextChanged
         FirstTargetBox.Text = CommissionTextBox.Text
     End Sub
 
     Private Sub HandleUnusedEvent(sender As Object, e As EventArgs) Handles UnusedTextBox.TextChanged
     End Sub
 
-    Private Sub CopySixthSource(sender As Object, e As EventArgs) Handles DiscountBox.TextChanged
+    Private Sub DiscountBox_TextChanged(sender As Object, e As EventArgs) Handles DiscountBox.TextChanged
         SixthTargetBox.Text = DiscountBox.Text
     End Sub
 
-    Private Sub CopyFifthSource(sender As Object, e As EventArgs) Handles AmountBox.TextChanged
+    Private Sub AmountBox_TextChanged(sender As Object, e As EventArgs) Handles AmountBox.TextChanged
         FifthTargetBox.Text = AmountBox.Text
     End Sub
 
