@@ -3,7 +3,7 @@ Partial Public Class frmCalculo
     Inherits System.Windows.Forms.Form
 
 #Region "Calculo Acumulado"
-    Private Sub CalculateTotals2()
+    Private Sub CalculateAccumulatedCommission()
         'Suma las ventas del periodo y calcula la comision de cada importe segun el porcentaje alcanzado
 
         Dim acumulado As Double
