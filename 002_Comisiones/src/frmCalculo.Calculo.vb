@@ -41,9 +41,9 @@ Partial Public Class frmCalculo
 
             IncrementProgress()
             AmountTextBox.Text = FormatNumber(totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11952), TriState), CType(App.NumericConstants.GetInt32(11956), TriState), CType(App.NumericConstants.GetInt32(11960), TriState))
-            ' CDbl needs BaseAmountBox to hold a number in the current culture's format; empty or
+            ' CDbl needs SalaryBox to hold a number in the current culture's format; empty or
             ' non-numeric text raises InvalidCastException before any total is shown.
-            QuantityBox.Text = FormatNumber(CDbl(BaseAmountBox.Text) + totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11964), TriState), CType(App.NumericConstants.GetInt32(11968), TriState), CType(App.NumericConstants.GetInt32(11972), TriState))
+            QuantityBox.Text = FormatNumber(CDbl(SalaryBox.Text) + totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11964), TriState), CType(App.NumericConstants.GetInt32(11968), TriState), CType(App.NumericConstants.GetInt32(11972), TriState))
         Else
             ' Without percentage mode, no grid is loaded and the amount boxes are cleared instead.
             reseteaImportes()

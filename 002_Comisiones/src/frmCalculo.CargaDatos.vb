@@ -100,13 +100,13 @@ Partial Public Class frmCalculo
             ' FormatNumber's three TriState arguments are leading digit, parentheses for negatives
             ' and digit grouping; for example 1234.5 with 2 places and grouping on gives
             ' "1,234.50" under a culture with comma grouping.
-            BaseAmountBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
+            SalaryBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
                                               _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11452), TriState),
                                               CType(App.NumericConstants.ReadInt32(11456), TriState),
                                               CType(App.NumericConstants.ReadInt32(11460), TriState))
 
-            CommissionBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
+            BaseSalaryBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
                                               _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11464), TriState),
                                               CType(App.NumericConstants.ReadInt32(11468), TriState),
@@ -114,11 +114,11 @@ Partial Public Class frmCalculo
         Else
             ' With no record for this seller, both boxes show fixed defaults rounded to the same
             ' decimal places.
-            BaseAmountBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11476), _decimalPlaces,
+            SalaryBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11476), _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11480), TriState),
                                               CType(App.NumericConstants.ReadInt32(11484), TriState),
                                               CType(App.NumericConstants.ReadInt32(11488), TriState))
-            CommissionBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11492), _decimalPlaces,
+            BaseSalaryBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11492), _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11496), TriState),
                                               CType(App.NumericConstants.ReadInt32(11500), TriState),
                                               CType(App.NumericConstants.ReadInt32(11504), TriState))

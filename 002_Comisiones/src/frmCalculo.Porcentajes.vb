@@ -81,7 +81,7 @@ Partial Public Class frmCalculo
         ' NameBox must be set first because QuantityBox adds its formatted value, rounded to
         ' _decimalPlaces, back in.
         NameBox.Text = FormatNumber(CDbl(FirstTierBox.Text) + CDbl(BaseAmountBox2.Text) + CDbl(TextBoxRegion.Text) + CDbl(FourthTierBox.Text) + CDbl(CommissionTextBox.Text), _decimalPlaces)
-        QuantityBox.Text = FormatNumber(CDbl(BaseAmountBox.Text) + CDbl(NameBox.Text), _decimalPlaces)
+        QuantityBox.Text = FormatNumber(CDbl(SalaryBox.Text) + CDbl(NameBox.Text), _decimalPlaces)
     End Sub
 
     Private Sub FillRowsInRange(ByVal ColumnName As String, ByVal txGanAcumulada As TextBox, ByVal txMetaSemana As TextBox)

@@ -82,7 +82,7 @@ Partial Public Class frmCalculo
         End If
     End Sub
 
-    Private Sub HandleCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseOnAcceptSalary(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcceptSalaryButton.Click
         ' Stores the slot's current value in the shared field before the form closes.
         _defaultInstance = App.CalculoFormSlot.Value
         Close()

@@ -87,17 +87,17 @@ Partial Class frmCalculo
         Me.DateBox = New System.Windows.Forms.TextBox()
         Me.ResultLabel = New System.Windows.Forms.Label()
         Me.AmountTextBox = New System.Windows.Forms.TextBox()
-        Me.BaseAmountLabel = New System.Windows.Forms.Label()
-        Me.BaseAmountBox = New System.Windows.Forms.TextBox()
+        Me.SalaryLabel = New System.Windows.Forms.Label()
+        Me.SalaryBox = New System.Windows.Forms.TextBox()
         Me.NameLabel = New System.Windows.Forms.Label()
         Me.QuantityBox = New System.Windows.Forms.TextBox()
         Me.NameBox = New System.Windows.Forms.TextBox()
         Me.FooterPanel = New System.Windows.Forms.Panel()
-        Me.CommissionLabel = New System.Windows.Forms.Label()
-        Me.CommissionBox = New System.Windows.Forms.TextBox()
-        Me.CalculateButton = New System.Windows.Forms.Button()
-        Me.CloseButton = New System.Windows.Forms.Button()
-        Me.ClearButton = New System.Windows.Forms.Button()
+        Me.BaseSalaryLabel = New System.Windows.Forms.Label()
+        Me.BaseSalaryBox = New System.Windows.Forms.TextBox()
+        Me.EditSalaryButton = New System.Windows.Forms.Button()
+        Me.AcceptSalaryButton = New System.Windows.Forms.Button()
+        Me.CancelSalaryButton = New System.Windows.Forms.Button()
         Me.PanelTop.SuspendLayout()
         Me.PanelLeft.SuspendLayout()
         Me.OverlayPanel.SuspendLayout()
@@ -931,8 +931,8 @@ Partial Class frmCalculo
         Me.InputPanel.Controls.Add(Me.DateBox)
         Me.InputPanel.Controls.Add(Me.ResultLabel)
         Me.InputPanel.Controls.Add(Me.AmountTextBox)
-        Me.InputPanel.Controls.Add(Me.BaseAmountLabel)
-        Me.InputPanel.Controls.Add(Me.BaseAmountBox)
+        Me.InputPanel.Controls.Add(Me.SalaryLabel)
+        Me.InputPanel.Controls.Add(Me.SalaryBox)
         Me.InputPanel.Controls.Add(Me.NameLabel)
         Me.InputPanel.Controls.Add(Me.QuantityBox)
         Me.InputPanel.Controls.Add(Me.NameBox)
@@ -1001,25 +1001,25 @@ Partial Class frmCalculo
         Me.AmountTextBox.TabIndex = 5
         Me.AmountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'BaseAmountLabel
+        'SalaryLabel
         '
-        Me.BaseAmountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BaseAmountLabel.Location = New System.Drawing.Point(250, 40)
-        Me.BaseAmountLabel.Name = "BaseAmountLabel"
-        Me.BaseAmountLabel.Size = New System.Drawing.Size(135, 16)
-        Me.BaseAmountLabel.TabIndex = 6
-        Me.BaseAmountLabel.Text = "Sueldo"
+        Me.SalaryLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.SalaryLabel.Location = New System.Drawing.Point(250, 40)
+        Me.SalaryLabel.Name = "SalaryLabel"
+        Me.SalaryLabel.Size = New System.Drawing.Size(135, 16)
+        Me.SalaryLabel.TabIndex = 6
+        Me.SalaryLabel.Text = "Sueldo"
         '
-        'BaseAmountBox
+        'SalaryBox
         '
-        Me.BaseAmountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BaseAmountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BaseAmountBox.Location = New System.Drawing.Point(385, 38)
-        Me.BaseAmountBox.Name = "BaseAmountBox"
-        Me.BaseAmountBox.ReadOnly = True
-        Me.BaseAmountBox.Size = New System.Drawing.Size(90, 20)
-        Me.BaseAmountBox.TabIndex = 7
-        Me.BaseAmountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.SalaryBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SalaryBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.SalaryBox.Location = New System.Drawing.Point(385, 38)
+        Me.SalaryBox.Name = "SalaryBox"
+        Me.SalaryBox.ReadOnly = True
+        Me.SalaryBox.Size = New System.Drawing.Size(90, 20)
+        Me.SalaryBox.TabIndex = 7
+        Me.SalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'NameLabel
         '
@@ -1056,76 +1056,76 @@ Partial Class frmCalculo
         'FooterPanel
         '
         Me.FooterPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.FooterPanel.Controls.Add(Me.CommissionLabel)
-        Me.FooterPanel.Controls.Add(Me.CommissionBox)
-        Me.FooterPanel.Controls.Add(Me.CalculateButton)
-        Me.FooterPanel.Controls.Add(Me.CloseButton)
-        Me.FooterPanel.Controls.Add(Me.ClearButton)
+        Me.FooterPanel.Controls.Add(Me.BaseSalaryLabel)
+        Me.FooterPanel.Controls.Add(Me.BaseSalaryBox)
+        Me.FooterPanel.Controls.Add(Me.EditSalaryButton)
+        Me.FooterPanel.Controls.Add(Me.AcceptSalaryButton)
+        Me.FooterPanel.Controls.Add(Me.CancelSalaryButton)
         Me.FooterPanel.Location = New System.Drawing.Point(270, 610)
         Me.FooterPanel.Name = "FooterPanel"
         Me.FooterPanel.Size = New System.Drawing.Size(720, 50)
         Me.FooterPanel.TabIndex = 13
         '
-        'CommissionLabel
+        'BaseSalaryLabel
         '
-        Me.CommissionLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CommissionLabel.Location = New System.Drawing.Point(10, 17)
-        Me.CommissionLabel.Name = "CommissionLabel"
-        Me.CommissionLabel.Size = New System.Drawing.Size(130, 16)
-        Me.CommissionLabel.TabIndex = 0
-        Me.CommissionLabel.Text = "Sueldo base"
+        Me.BaseSalaryLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BaseSalaryLabel.Location = New System.Drawing.Point(10, 17)
+        Me.BaseSalaryLabel.Name = "BaseSalaryLabel"
+        Me.BaseSalaryLabel.Size = New System.Drawing.Size(130, 16)
+        Me.BaseSalaryLabel.TabIndex = 0
+        Me.BaseSalaryLabel.Text = "Sueldo base"
         '
-        'CommissionBox
+        'BaseSalaryBox
         '
-        Me.CommissionBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CommissionBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CommissionBox.Location = New System.Drawing.Point(145, 14)
-        Me.CommissionBox.Name = "CommissionBox"
-        Me.CommissionBox.ReadOnly = True
-        Me.CommissionBox.Size = New System.Drawing.Size(100, 20)
-        Me.CommissionBox.TabIndex = 1
-        Me.CommissionBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.BaseSalaryBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BaseSalaryBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.BaseSalaryBox.Location = New System.Drawing.Point(145, 14)
+        Me.BaseSalaryBox.Name = "BaseSalaryBox"
+        Me.BaseSalaryBox.ReadOnly = True
+        Me.BaseSalaryBox.Size = New System.Drawing.Size(100, 20)
+        Me.BaseSalaryBox.TabIndex = 1
+        Me.BaseSalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CalculateButton
+        'EditSalaryButton
         '
-        Me.CalculateButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.CalculateButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CalculateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalculateButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.CalculateButton.Location = New System.Drawing.Point(260, 8)
-        Me.CalculateButton.Name = "CalculateButton"
-        Me.CalculateButton.Size = New System.Drawing.Size(120, 34)
-        Me.CalculateButton.TabIndex = 2
-        Me.CalculateButton.Text = "Cambiar"
-        Me.CalculateButton.UseVisualStyleBackColor = False
+        Me.EditSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.EditSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.EditSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EditSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.EditSalaryButton.Location = New System.Drawing.Point(260, 8)
+        Me.EditSalaryButton.Name = "EditSalaryButton"
+        Me.EditSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.EditSalaryButton.TabIndex = 2
+        Me.EditSalaryButton.Text = "Cambiar"
+        Me.EditSalaryButton.UseVisualStyleBackColor = False
         '
-        'CloseButton
+        'AcceptSalaryButton
         '
-        Me.CloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CloseButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.CloseButton.Location = New System.Drawing.Point(390, 8)
-        Me.CloseButton.Name = "CloseButton"
-        Me.CloseButton.Size = New System.Drawing.Size(120, 34)
-        Me.CloseButton.TabIndex = 3
-        Me.CloseButton.Text = "Aceptar"
-        Me.CloseButton.UseVisualStyleBackColor = False
-        Me.CloseButton.Visible = False
+        Me.AcceptSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.AcceptSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AcceptSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AcceptSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.AcceptSalaryButton.Location = New System.Drawing.Point(390, 8)
+        Me.AcceptSalaryButton.Name = "AcceptSalaryButton"
+        Me.AcceptSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.AcceptSalaryButton.TabIndex = 3
+        Me.AcceptSalaryButton.Text = "Aceptar"
+        Me.AcceptSalaryButton.UseVisualStyleBackColor = False
+        Me.AcceptSalaryButton.Visible = False
         '
-        'ClearButton
+        'CancelSalaryButton
         '
-        Me.ClearButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ClearButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.ClearButton.Location = New System.Drawing.Point(520, 8)
-        Me.ClearButton.Name = "ClearButton"
-        Me.ClearButton.Size = New System.Drawing.Size(120, 34)
-        Me.ClearButton.TabIndex = 4
-        Me.ClearButton.Text = "Cancelar"
-        Me.ClearButton.UseVisualStyleBackColor = False
-        Me.ClearButton.Visible = False
+        Me.CancelSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.CancelSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CancelSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelSalaryButton.Location = New System.Drawing.Point(520, 8)
+        Me.CancelSalaryButton.Name = "CancelSalaryButton"
+        Me.CancelSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.CancelSalaryButton.TabIndex = 4
+        Me.CancelSalaryButton.Text = "Cancelar"
+        Me.CancelSalaryButton.UseVisualStyleBackColor = False
+        Me.CancelSalaryButton.Visible = False
         '
         'frmCalculo
         '
@@ -1167,7 +1167,7 @@ Partial Class frmCalculo
 
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents BaseAmountBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents BaseAmountLabel As System.Windows.Forms.Label
+    Friend WithEvents SalaryLabel As System.Windows.Forms.Label
     Friend WithEvents FourthSourceBox As System.Windows.Forms.TextBox
     Friend WithEvents RateLabel As System.Windows.Forms.Label
     Friend WithEvents FirstTierBox As System.Windows.Forms.TextBox
@@ -1175,12 +1175,12 @@ Partial Class frmCalculo
     Friend WithEvents SalesBox As System.Windows.Forms.TextBox
     Friend WithEvents SalesLabel As System.Windows.Forms.Label
     Friend WithEvents InputPanel As System.Windows.Forms.Panel
-    Friend WithEvents CommissionLabel As System.Windows.Forms.Label
+    Friend WithEvents BaseSalaryLabel As System.Windows.Forms.Label
     Friend WithEvents NotesLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents QuantityBox As System.Windows.Forms.TextBox
     Friend WithEvents NameBox As System.Windows.Forms.TextBox
-    Friend WithEvents BaseAmountBox As System.Windows.Forms.TextBox
+    Friend WithEvents SalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents CodeLabel As System.Windows.Forms.Label
     Friend WithEvents NameLabel As System.Windows.Forms.Label
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
@@ -1206,11 +1206,11 @@ Partial Class frmCalculo
     Friend WithEvents BoxE As System.Windows.Forms.TextBox
     Friend WithEvents LabelE As System.Windows.Forms.Label
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
-    Friend WithEvents CalculateButton As System.Windows.Forms.Button
-    Friend WithEvents CommissionBox As System.Windows.Forms.TextBox
+    Friend WithEvents EditSalaryButton As System.Windows.Forms.Button
+    Friend WithEvents BaseSalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents ClearButton As System.Windows.Forms.Button
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents CancelSalaryButton As System.Windows.Forms.Button
+    Friend WithEvents AcceptSalaryButton As System.Windows.Forms.Button
     Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents ItemColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents QuantityColumn As System.Windows.Forms.DataGridViewTextBoxColumn
