@@ -32,18 +32,18 @@ Partial Public Class frmCalculo
             totalAux += importe
 
             IncrementProgress()
-            CustomerBox.Text = FormatNumber(TotalCommission, _decimalPlaces, CType(App.NumericConstants.GetInt32(11928), TriState), CType(App.NumericConstants.GetInt32(11932), TriState), CType(App.NumericConstants.GetInt32(11936), TriState))
-            DateBox.Text = FormatNumber(GrandTotal, _decimalPlaces, CType(App.NumericConstants.GetInt32(11940), TriState), CType(App.NumericConstants.GetInt32(11944), TriState), CType(App.NumericConstants.GetInt32(11948), TriState))
+            UnreconciledCreditBox.Text = FormatNumber(TotalCommission, _decimalPlaces, CType(App.NumericConstants.GetInt32(11928), TriState), CType(App.NumericConstants.GetInt32(11932), TriState), CType(App.NumericConstants.GetInt32(11936), TriState))
+            UnreconciledDebitBox.Text = FormatNumber(GrandTotal, _decimalPlaces, CType(App.NumericConstants.GetInt32(11940), TriState), CType(App.NumericConstants.GetInt32(11944), TriState), CType(App.NumericConstants.GetInt32(11948), TriState))
             ' Only GrandTotal joins the running sum; TotalCommission is displayed above but never
             ' added. With grid amounts 100, 50 and 25 and GrandTotal 10, totalAux ends 185 above
             ' its starting value.
             totalAux += GrandTotal
 
             IncrementProgress()
-            AmountTextBox.Text = FormatNumber(totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11952), TriState), CType(App.NumericConstants.GetInt32(11956), TriState), CType(App.NumericConstants.GetInt32(11960), TriState))
+            TotalCommissionsBox.Text = FormatNumber(totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11952), TriState), CType(App.NumericConstants.GetInt32(11956), TriState), CType(App.NumericConstants.GetInt32(11960), TriState))
             ' CDbl needs SalaryBox to hold a number in the current culture's format; empty or
             ' non-numeric text raises InvalidCastException before any total is shown.
-            QuantityBox.Text = FormatNumber(CDbl(SalaryBox.Text) + totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11964), TriState), CType(App.NumericConstants.GetInt32(11968), TriState), CType(App.NumericConstants.GetInt32(11972), TriState))
+            TotalPayBox.Text = FormatNumber(CDbl(SalaryBox.Text) + totalAux, _decimalPlaces, CType(App.NumericConstants.GetInt32(11964), TriState), CType(App.NumericConstants.GetInt32(11968), TriState), CType(App.NumericConstants.GetInt32(11972), TriState))
         Else
             ' Without percentage mode, no grid is loaded and the amount boxes are cleared instead.
             reseteaImportes()

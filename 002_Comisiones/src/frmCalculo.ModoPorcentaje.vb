@@ -16,7 +16,7 @@ Partial Public Class frmCalculo
     ''' Pone a cero los importes que llena el cálculo por porcentaje.
     ''' </summary>
     Private Sub reseteaImportes()
-        For Each caja As TextBox In {BoxE, BoxF, DiscountBox, AmountBox, PercentBox, ValueBoxD, CustomerBox, DateBox, AmountTextBox, QuantityBox}
+        For Each caja As TextBox In {BoxE, BoxF, DiscountBox, AmountBox, PercentBox, ValueBoxD, UnreconciledCreditBox, UnreconciledDebitBox, TotalCommissionsBox, TotalPayBox}
             caja.Text = FormatNumber(0, _decimalPlaces)
         Next
     End Sub

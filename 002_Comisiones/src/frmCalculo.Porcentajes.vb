@@ -78,10 +78,10 @@ Partial Public Class frmCalculo
     End Sub
 
     Private Sub CalculateTotals()
-        ' NameBox must be set first because QuantityBox adds its formatted value, rounded to
-        ' _decimalPlaces, back in.
-        NameBox.Text = FormatNumber(CDbl(FirstTierBox.Text) + CDbl(BaseAmountBox2.Text) + CDbl(TextBoxRegion.Text) + CDbl(FourthTierBox.Text) + CDbl(CommissionTextBox.Text), _decimalPlaces)
-        QuantityBox.Text = FormatNumber(CDbl(SalaryBox.Text) + CDbl(NameBox.Text), _decimalPlaces)
+        ' CommissionsSumBox must be set first because TotalPayBox adds its formatted value,
+        ' rounded to _decimalPlaces, back in.
+        CommissionsSumBox.Text = FormatNumber(CDbl(FirstTierBox.Text) + CDbl(BaseAmountBox2.Text) + CDbl(TextBoxRegion.Text) + CDbl(FourthTierBox.Text) + CDbl(CommissionTextBox.Text), _decimalPlaces)
+        TotalPayBox.Text = FormatNumber(CDbl(SalaryBox.Text) + CDbl(CommissionsSumBox.Text), _decimalPlaces)
     End Sub
 
     Private Sub FillRowsInRange(ByVal ColumnName As String, ByVal txGanAcumulada As TextBox, ByVal txMetaSemana As TextBox)

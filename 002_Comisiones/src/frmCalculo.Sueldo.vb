@@ -63,10 +63,10 @@ Partial Public Class frmCalculo
         BaseSalaryBox.BackColor = App.AppState.ColoringHelper.ObtenercolorTextBox
     End Sub
 
-    Private Sub AmountTextBox_TextChanged(sender As Object, e As EventArgs) Handles AmountTextBox.TextChanged
-        NameBox.Text = AmountTextBox.Text
-        If NameBox.Text.Length > App.NumericConstants.ReadInt32(15780) And SalaryBox.Text.Length > App.NumericConstants.ReadInt32(15784) Then
-            QuantityBox.Text = FormatNumber(CDbl(SalaryBox.Text) + CDbl(NameBox.Text), _decimalPlaces, CType(App.NumericConstants.ReadInt32(15788), TriState), CType(App.NumericConstants.ReadInt32(15792), TriState), CType(App.NumericConstants.ReadInt32(15796), TriState))
+    Private Sub TotalCommissionsBox_TextChanged(sender As Object, e As EventArgs) Handles TotalCommissionsBox.TextChanged
+        CommissionsSumBox.Text = TotalCommissionsBox.Text
+        If CommissionsSumBox.Text.Length > App.NumericConstants.ReadInt32(15780) And SalaryBox.Text.Length > App.NumericConstants.ReadInt32(15784) Then
+            TotalPayBox.Text = FormatNumber(CDbl(SalaryBox.Text) + CDbl(CommissionsSumBox.Text), _decimalPlaces, CType(App.NumericConstants.ReadInt32(15788), TriState), CType(App.NumericConstants.ReadInt32(15792), TriState), CType(App.NumericConstants.ReadInt32(15796), TriState))
         End If
 
     End Sub

@@ -48,7 +48,7 @@ Partial Public Class frmCalculo
             BoxE.Visible = App.NumericConstants.ReadInt32(11744) <> 0
             LabelF.Visible = App.NumericConstants.ReadInt32(11748) <> 0
             BoxF.Visible = App.NumericConstants.ReadInt32(11752) <> 0
-            CustomerLabel.Visible = App.NumericConstants.ReadInt32(11756) <> 0
+            UnreconciledCreditLabel.Visible = App.NumericConstants.ReadInt32(11756) <> 0
             LabelSales.Visible = App.NumericConstants.ReadInt32(11760) <> 0
             GridSales.Visible = App.NumericConstants.ReadInt32(11764) <> 0
             LabelStatus.Visible = App.NumericConstants.ReadInt32(11768) <> 0

@@ -81,17 +81,17 @@ Partial Class frmCalculo
         Me.ValueBoxD = New System.Windows.Forms.TextBox()
         Me.HintPanel = New System.Windows.Forms.Panel()
         Me.InputPanel = New System.Windows.Forms.Panel()
-        Me.CustomerLabel = New System.Windows.Forms.Label()
-        Me.CustomerBox = New System.Windows.Forms.TextBox()
-        Me.DateLabel = New System.Windows.Forms.Label()
-        Me.DateBox = New System.Windows.Forms.TextBox()
-        Me.ResultLabel = New System.Windows.Forms.Label()
-        Me.AmountTextBox = New System.Windows.Forms.TextBox()
+        Me.UnreconciledCreditLabel = New System.Windows.Forms.Label()
+        Me.UnreconciledCreditBox = New System.Windows.Forms.TextBox()
+        Me.UnreconciledDebitLabel = New System.Windows.Forms.Label()
+        Me.UnreconciledDebitBox = New System.Windows.Forms.TextBox()
+        Me.TotalCommissionsLabel = New System.Windows.Forms.Label()
+        Me.TotalCommissionsBox = New System.Windows.Forms.TextBox()
         Me.SalaryLabel = New System.Windows.Forms.Label()
         Me.SalaryBox = New System.Windows.Forms.TextBox()
-        Me.NameLabel = New System.Windows.Forms.Label()
-        Me.QuantityBox = New System.Windows.Forms.TextBox()
-        Me.NameBox = New System.Windows.Forms.TextBox()
+        Me.TotalPayLabel = New System.Windows.Forms.Label()
+        Me.TotalPayBox = New System.Windows.Forms.TextBox()
+        Me.CommissionsSumBox = New System.Windows.Forms.TextBox()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.BaseSalaryLabel = New System.Windows.Forms.Label()
         Me.BaseSalaryBox = New System.Windows.Forms.TextBox()
@@ -925,81 +925,81 @@ Partial Class frmCalculo
         'InputPanel
         '
         Me.InputPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.InputPanel.Controls.Add(Me.CustomerLabel)
-        Me.InputPanel.Controls.Add(Me.CustomerBox)
-        Me.InputPanel.Controls.Add(Me.DateLabel)
-        Me.InputPanel.Controls.Add(Me.DateBox)
-        Me.InputPanel.Controls.Add(Me.ResultLabel)
-        Me.InputPanel.Controls.Add(Me.AmountTextBox)
+        Me.InputPanel.Controls.Add(Me.UnreconciledCreditLabel)
+        Me.InputPanel.Controls.Add(Me.UnreconciledCreditBox)
+        Me.InputPanel.Controls.Add(Me.UnreconciledDebitLabel)
+        Me.InputPanel.Controls.Add(Me.UnreconciledDebitBox)
+        Me.InputPanel.Controls.Add(Me.TotalCommissionsLabel)
+        Me.InputPanel.Controls.Add(Me.TotalCommissionsBox)
         Me.InputPanel.Controls.Add(Me.SalaryLabel)
         Me.InputPanel.Controls.Add(Me.SalaryBox)
-        Me.InputPanel.Controls.Add(Me.NameLabel)
-        Me.InputPanel.Controls.Add(Me.QuantityBox)
-        Me.InputPanel.Controls.Add(Me.NameBox)
+        Me.InputPanel.Controls.Add(Me.TotalPayLabel)
+        Me.InputPanel.Controls.Add(Me.TotalPayBox)
+        Me.InputPanel.Controls.Add(Me.CommissionsSumBox)
         Me.InputPanel.Location = New System.Drawing.Point(270, 533)
         Me.InputPanel.Name = "InputPanel"
         Me.InputPanel.Size = New System.Drawing.Size(720, 69)
         Me.InputPanel.TabIndex = 12
         '
-        'CustomerLabel
+        'UnreconciledCreditLabel
         '
-        Me.CustomerLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CustomerLabel.Location = New System.Drawing.Point(10, 10)
-        Me.CustomerLabel.Name = "CustomerLabel"
-        Me.CustomerLabel.Size = New System.Drawing.Size(135, 16)
-        Me.CustomerLabel.TabIndex = 0
-        Me.CustomerLabel.Text = "Acreditado sin conciliar"
+        Me.UnreconciledCreditLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledCreditLabel.Location = New System.Drawing.Point(10, 10)
+        Me.UnreconciledCreditLabel.Name = "UnreconciledCreditLabel"
+        Me.UnreconciledCreditLabel.Size = New System.Drawing.Size(135, 16)
+        Me.UnreconciledCreditLabel.TabIndex = 0
+        Me.UnreconciledCreditLabel.Text = "Acreditado sin conciliar"
         '
-        'CustomerBox
+        'UnreconciledCreditBox
         '
-        Me.CustomerBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CustomerBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CustomerBox.Location = New System.Drawing.Point(145, 8)
-        Me.CustomerBox.Name = "CustomerBox"
-        Me.CustomerBox.ReadOnly = True
-        Me.CustomerBox.Size = New System.Drawing.Size(90, 20)
-        Me.CustomerBox.TabIndex = 1
-        Me.CustomerBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.UnreconciledCreditBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UnreconciledCreditBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledCreditBox.Location = New System.Drawing.Point(145, 8)
+        Me.UnreconciledCreditBox.Name = "UnreconciledCreditBox"
+        Me.UnreconciledCreditBox.ReadOnly = True
+        Me.UnreconciledCreditBox.Size = New System.Drawing.Size(90, 20)
+        Me.UnreconciledCreditBox.TabIndex = 1
+        Me.UnreconciledCreditBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DateLabel
+        'UnreconciledDebitLabel
         '
-        Me.DateLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DateLabel.Location = New System.Drawing.Point(250, 10)
-        Me.DateLabel.Name = "DateLabel"
-        Me.DateLabel.Size = New System.Drawing.Size(135, 16)
-        Me.DateLabel.TabIndex = 2
-        Me.DateLabel.Text = "Debitado sin conciliar"
+        Me.UnreconciledDebitLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledDebitLabel.Location = New System.Drawing.Point(250, 10)
+        Me.UnreconciledDebitLabel.Name = "UnreconciledDebitLabel"
+        Me.UnreconciledDebitLabel.Size = New System.Drawing.Size(135, 16)
+        Me.UnreconciledDebitLabel.TabIndex = 2
+        Me.UnreconciledDebitLabel.Text = "Debitado sin conciliar"
         '
-        'DateBox
+        'UnreconciledDebitBox
         '
-        Me.DateBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DateBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DateBox.Location = New System.Drawing.Point(385, 8)
-        Me.DateBox.Name = "DateBox"
-        Me.DateBox.ReadOnly = True
-        Me.DateBox.Size = New System.Drawing.Size(90, 20)
-        Me.DateBox.TabIndex = 3
-        Me.DateBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.UnreconciledDebitBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UnreconciledDebitBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledDebitBox.Location = New System.Drawing.Point(385, 8)
+        Me.UnreconciledDebitBox.Name = "UnreconciledDebitBox"
+        Me.UnreconciledDebitBox.ReadOnly = True
+        Me.UnreconciledDebitBox.Size = New System.Drawing.Size(90, 20)
+        Me.UnreconciledDebitBox.TabIndex = 3
+        Me.UnreconciledDebitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ResultLabel
+        'TotalCommissionsLabel
         '
-        Me.ResultLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ResultLabel.Location = New System.Drawing.Point(10, 40)
-        Me.ResultLabel.Name = "ResultLabel"
-        Me.ResultLabel.Size = New System.Drawing.Size(135, 16)
-        Me.ResultLabel.TabIndex = 4
-        Me.ResultLabel.Text = "Total comisiones"
+        Me.TotalCommissionsLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalCommissionsLabel.Location = New System.Drawing.Point(10, 40)
+        Me.TotalCommissionsLabel.Name = "TotalCommissionsLabel"
+        Me.TotalCommissionsLabel.Size = New System.Drawing.Size(135, 16)
+        Me.TotalCommissionsLabel.TabIndex = 4
+        Me.TotalCommissionsLabel.Text = "Total comisiones"
         '
-        'AmountTextBox
+        'TotalCommissionsBox
         '
-        Me.AmountTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmountTextBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountTextBox.Location = New System.Drawing.Point(145, 38)
-        Me.AmountTextBox.Name = "AmountTextBox"
-        Me.AmountTextBox.ReadOnly = True
-        Me.AmountTextBox.Size = New System.Drawing.Size(90, 20)
-        Me.AmountTextBox.TabIndex = 5
-        Me.AmountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TotalCommissionsBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TotalCommissionsBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalCommissionsBox.Location = New System.Drawing.Point(145, 38)
+        Me.TotalCommissionsBox.Name = "TotalCommissionsBox"
+        Me.TotalCommissionsBox.ReadOnly = True
+        Me.TotalCommissionsBox.Size = New System.Drawing.Size(90, 20)
+        Me.TotalCommissionsBox.TabIndex = 5
+        Me.TotalCommissionsBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'SalaryLabel
         '
@@ -1021,37 +1021,37 @@ Partial Class frmCalculo
         Me.SalaryBox.TabIndex = 7
         Me.SalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'NameLabel
+        'TotalPayLabel
         '
-        Me.NameLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.NameLabel.Location = New System.Drawing.Point(490, 40)
-        Me.NameLabel.Name = "NameLabel"
-        Me.NameLabel.Size = New System.Drawing.Size(135, 16)
-        Me.NameLabel.TabIndex = 8
-        Me.NameLabel.Text = "Total a cobrar"
+        Me.TotalPayLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalPayLabel.Location = New System.Drawing.Point(490, 40)
+        Me.TotalPayLabel.Name = "TotalPayLabel"
+        Me.TotalPayLabel.Size = New System.Drawing.Size(135, 16)
+        Me.TotalPayLabel.TabIndex = 8
+        Me.TotalPayLabel.Text = "Total a cobrar"
         '
-        'QuantityBox
+        'TotalPayBox
         '
-        Me.QuantityBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.QuantityBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.QuantityBox.Location = New System.Drawing.Point(625, 38)
-        Me.QuantityBox.Name = "QuantityBox"
-        Me.QuantityBox.ReadOnly = True
-        Me.QuantityBox.Size = New System.Drawing.Size(90, 20)
-        Me.QuantityBox.TabIndex = 9
-        Me.QuantityBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TotalPayBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TotalPayBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalPayBox.Location = New System.Drawing.Point(625, 38)
+        Me.TotalPayBox.Name = "TotalPayBox"
+        Me.TotalPayBox.ReadOnly = True
+        Me.TotalPayBox.Size = New System.Drawing.Size(90, 20)
+        Me.TotalPayBox.TabIndex = 9
+        Me.TotalPayBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'NameBox
+        'CommissionsSumBox
         '
-        Me.NameBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NameBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.NameBox.Location = New System.Drawing.Point(625, 8)
-        Me.NameBox.Name = "NameBox"
-        Me.NameBox.ReadOnly = True
-        Me.NameBox.Size = New System.Drawing.Size(90, 20)
-        Me.NameBox.TabIndex = 10
-        Me.NameBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.NameBox.Visible = False
+        Me.CommissionsSumBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CommissionsSumBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CommissionsSumBox.Location = New System.Drawing.Point(625, 8)
+        Me.CommissionsSumBox.Name = "CommissionsSumBox"
+        Me.CommissionsSumBox.ReadOnly = True
+        Me.CommissionsSumBox.Size = New System.Drawing.Size(90, 20)
+        Me.CommissionsSumBox.TabIndex = 10
+        Me.CommissionsSumBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CommissionsSumBox.Visible = False
         '
         'FooterPanel
         '
@@ -1178,21 +1178,21 @@ Partial Class frmCalculo
     Friend WithEvents BaseSalaryLabel As System.Windows.Forms.Label
     Friend WithEvents NotesLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents QuantityBox As System.Windows.Forms.TextBox
-    Friend WithEvents NameBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalPayBox As System.Windows.Forms.TextBox
+    Friend WithEvents CommissionsSumBox As System.Windows.Forms.TextBox
     Friend WithEvents SalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents CodeLabel As System.Windows.Forms.Label
-    Friend WithEvents NameLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalPayLabel As System.Windows.Forms.Label
     Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
     Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
     Friend WithEvents ProgressLabel As System.Windows.Forms.Label
     Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
-    Friend WithEvents AmountTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ResultLabel As System.Windows.Forms.Label
-    Friend WithEvents DateBox As System.Windows.Forms.TextBox
-    Friend WithEvents DateLabel As System.Windows.Forms.Label
-    Friend WithEvents CustomerBox As System.Windows.Forms.TextBox
-    Friend WithEvents CustomerLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalCommissionsBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalCommissionsLabel As System.Windows.Forms.Label
+    Friend WithEvents UnreconciledDebitBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnreconciledDebitLabel As System.Windows.Forms.Label
+    Friend WithEvents UnreconciledCreditBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnreconciledCreditLabel As System.Windows.Forms.Label
     Friend WithEvents ValueBoxD As System.Windows.Forms.TextBox
     Friend WithEvents ValueLabelD As System.Windows.Forms.Label
     Friend WithEvents PercentBox As System.Windows.Forms.TextBox
