@@ -43,10 +43,10 @@ Partial Public Class frmCalculo
         ' The overlay takes PanelLeft's size so it covers that panel exactly.
         Me.OverlayPanel.Size = Me.PanelLeft.Size
         Me.OverlayPanel.Visible = App.NumericConstants.ReadInt32(11412) <> 0
-        Me.LabelCommission.Left = Me.EndCalendar.Left
-        Me.LabelCommission.Width = Me.EndCalendar.Width
-        Me.LabelTotal.Left = Me.StartCalendar.Left
-        Me.LabelTotal.Width = Me.StartCalendar.Width
+        Me.LabelEndCalendar.Left = Me.EndCalendar.Left
+        Me.LabelEndCalendar.Width = Me.EndCalendar.Width
+        Me.LabelStartCalendar.Left = Me.StartCalendar.Left
+        Me.LabelStartCalendar.Width = Me.StartCalendar.Width
     End Sub
     ''' <summary>
     ''' Both fields are reset first so a previous call's user never carries over; if the query

@@ -4,7 +4,7 @@ Partial Class frmCalculo
     Friend WithEvents PanelTop As System.Windows.Forms.Panel
     Friend WithEvents ButtonReset As System.Windows.Forms.Button
     Friend WithEvents ChartPanel As System.Windows.Forms.Panel
-    Friend WithEvents CalculateButton2 As System.Windows.Forms.Button
+    Friend WithEvents CalculateButton As System.Windows.Forms.Button
     Friend WithEvents ClearButton2 As System.Windows.Forms.Button
     Friend WithEvents SaveButton As System.Windows.Forms.Button
     Friend WithEvents LogoPictureBox As System.Windows.Forms.PictureBox
@@ -13,8 +13,8 @@ Partial Class frmCalculo
     Friend WithEvents PanelRight As System.Windows.Forms.Panel
     Friend WithEvents PanelFooter As System.Windows.Forms.Panel
     Friend WithEvents PanelSummary As System.Windows.Forms.Panel
-    Friend WithEvents LabelTotal As System.Windows.Forms.Label
-    Friend WithEvents LabelCommission As System.Windows.Forms.Label
+    Friend WithEvents LabelStartCalendar As System.Windows.Forms.Label
+    Friend WithEvents LabelEndCalendar As System.Windows.Forms.Label
     Friend WithEvents StartCalendar As System.Windows.Forms.MonthCalendar
     Friend WithEvents EndCalendar As System.Windows.Forms.MonthCalendar
     Friend WithEvents LabelStartDate As System.Windows.Forms.Label
@@ -24,9 +24,9 @@ Partial Class frmCalculo
     Friend WithEvents OverlayPanel As System.Windows.Forms.Panel
     Friend WithEvents PanelGrid As System.Windows.Forms.Panel
     Friend WithEvents LabelSales As System.Windows.Forms.Label
-    Friend WithEvents LabelTax As System.Windows.Forms.Label
+    Friend WithEvents LabelStartDateValue As System.Windows.Forms.Label
     Friend WithEvents LabelNet As System.Windows.Forms.Label
-    Friend WithEvents LabelBase As System.Windows.Forms.Label
+    Friend WithEvents LabelEndDateValue As System.Windows.Forms.Label
     Friend WithEvents LabelBonus As System.Windows.Forms.Label
     Friend WithEvents GridSales As System.Windows.Forms.DataGridView
 
@@ -80,7 +80,7 @@ Partial Class frmCalculo
     Friend WithEvents LabelStatus As System.Windows.Forms.Label
     Friend WithEvents MiddleInputBox As System.Windows.Forms.TextBox
     Friend WithEvents GridCommissions As System.Windows.Forms.DataGridView
-    Friend WithEvents LabelPeriod As System.Windows.Forms.Label
+    Friend WithEvents LabelEndDate As System.Windows.Forms.Label
     Friend WithEvents GridTiers As System.Windows.Forms.DataGridView
     Friend WithEvents LabelTier As System.Windows.Forms.Label
     Friend WithEvents RightInputBox As System.Windows.Forms.TextBox

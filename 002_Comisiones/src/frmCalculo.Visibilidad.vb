@@ -91,16 +91,16 @@ Partial Public Class frmCalculo
 
 
     ''' <summary>
-    ''' Runs when CalculateButton2 is clicked. Both labels take each calendar's SelectionEnd, the
+    ''' Runs when CalculateButton is clicked. Both labels take each calendar's SelectionEnd, the
     ''' last day of its selection, formatted as a short date in the current culture.
     ''' </summary>
-    Private Sub HandleDatesChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateButton2.Click
-        LabelBase.Text = EndCalendar.SelectionEnd.ToShortDateString()
-        LabelTax.Text = StartCalendar.SelectionEnd.ToShortDateString
-        CalculateButton2.Visible = App.NumericConstants.ReadInt32(11808) <> 0
+    Private Sub CalculateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalculateButton.Click
+        LabelEndDateValue.Text = EndCalendar.SelectionEnd.ToShortDateString()
+        LabelStartDateValue.Text = StartCalendar.SelectionEnd.ToShortDateString
+        CalculateButton.Visible = App.NumericConstants.ReadInt32(11808) <> 0
         ' The panel takes the button's place and size while the calculation runs.
-        ButtonPanel.Location = CalculateButton2.Location
-        ButtonPanel.Size = CalculateButton2.Size
+        ButtonPanel.Location = CalculateButton.Location
+        ButtonPanel.Size = CalculateButton.Size
         ButtonPanel.Visible = App.NumericConstants.ReadInt32(11812) <> 0
 
         ' A ProgressBar throws ArgumentOutOfRangeException when the value falls outside Minimum to
@@ -118,7 +118,7 @@ Partial Public Class frmCalculo
 
         OverlayPanel.Visible = App.NumericConstants.ReadInt32(11824) <> 0
         ' The print button appears where the calculate button was.
-        PrintButton.Location = CalculateButton2.Location
+        PrintButton.Location = CalculateButton.Location
         PrintButton.Visible = App.NumericConstants.ReadInt32(11828) <> 0
     End Sub
 

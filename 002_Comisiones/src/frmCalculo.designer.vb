@@ -13,12 +13,12 @@ Partial Class frmCalculo
         Me.PanelLeft = New System.Windows.Forms.Panel()
         Me.OverlayPanel = New System.Windows.Forms.Panel()
         Me.LabelStartDate = New System.Windows.Forms.Label()
-        Me.LabelTax = New System.Windows.Forms.Label()
-        Me.LabelPeriod = New System.Windows.Forms.Label()
-        Me.LabelBase = New System.Windows.Forms.Label()
-        Me.LabelTotal = New System.Windows.Forms.Label()
+        Me.LabelStartDateValue = New System.Windows.Forms.Label()
+        Me.LabelEndDate = New System.Windows.Forms.Label()
+        Me.LabelEndDateValue = New System.Windows.Forms.Label()
+        Me.LabelStartCalendar = New System.Windows.Forms.Label()
         Me.StartCalendar = New System.Windows.Forms.MonthCalendar()
-        Me.LabelCommission = New System.Windows.Forms.Label()
+        Me.LabelEndCalendar = New System.Windows.Forms.Label()
         Me.EndCalendar = New System.Windows.Forms.MonthCalendar()
         Me.RateRadioButton = New System.Windows.Forms.RadioButton()
         Me.AmountRadioButton = New System.Windows.Forms.RadioButton()
@@ -43,7 +43,7 @@ Partial Class frmCalculo
         Me.SixthTargetBox = New System.Windows.Forms.TextBox()
         Me.OptionsPanel = New System.Windows.Forms.Panel()
         Me.PanelButtons = New System.Windows.Forms.Panel()
-        Me.CalculateButton2 = New System.Windows.Forms.Button()
+        Me.CalculateButton = New System.Windows.Forms.Button()
         Me.PrintButton = New System.Windows.Forms.Button()
         Me.ButtonPanel = New System.Windows.Forms.Panel()
         Me.ProgressLabel = New System.Windows.Forms.Label()
@@ -129,7 +129,7 @@ Partial Class frmCalculo
         Me.PanelTop.Controls.Add(Me.DetailOverlayPanel)
         Me.PanelTop.Controls.Add(Me.OptionsPanel)
         Me.PanelTop.Controls.Add(Me.PanelButtons)
-        Me.PanelTop.Controls.Add(Me.CalculateButton2)
+        Me.PanelTop.Controls.Add(Me.CalculateButton)
         Me.PanelTop.Controls.Add(Me.PrintButton)
         Me.PanelTop.Controls.Add(Me.ButtonPanel)
         Me.PanelTop.Controls.Add(Me.ChartPanel)
@@ -177,9 +177,9 @@ Partial Class frmCalculo
         '
         Me.PanelLeft.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.PanelLeft.Controls.Add(Me.OverlayPanel)
-        Me.PanelLeft.Controls.Add(Me.LabelTotal)
+        Me.PanelLeft.Controls.Add(Me.LabelStartCalendar)
         Me.PanelLeft.Controls.Add(Me.StartCalendar)
-        Me.PanelLeft.Controls.Add(Me.LabelCommission)
+        Me.PanelLeft.Controls.Add(Me.LabelEndCalendar)
         Me.PanelLeft.Controls.Add(Me.EndCalendar)
         Me.PanelLeft.Controls.Add(Me.RateRadioButton)
         Me.PanelLeft.Controls.Add(Me.AmountRadioButton)
@@ -193,9 +193,9 @@ Partial Class frmCalculo
         '
         Me.OverlayPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.OverlayPanel.Controls.Add(Me.LabelStartDate)
-        Me.OverlayPanel.Controls.Add(Me.LabelTax)
-        Me.OverlayPanel.Controls.Add(Me.LabelPeriod)
-        Me.OverlayPanel.Controls.Add(Me.LabelBase)
+        Me.OverlayPanel.Controls.Add(Me.LabelStartDateValue)
+        Me.OverlayPanel.Controls.Add(Me.LabelEndDate)
+        Me.OverlayPanel.Controls.Add(Me.LabelEndDateValue)
         Me.OverlayPanel.Location = New System.Drawing.Point(0, 0)
         Me.OverlayPanel.Name = "OverlayPanel"
         Me.OverlayPanel.Size = New System.Drawing.Size(250, 470)
@@ -212,47 +212,47 @@ Partial Class frmCalculo
         Me.LabelStartDate.Text = "Fecha desde"
         Me.LabelStartDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelTax
+        'LabelStartDateValue
         '
-        Me.LabelTax.BackColor = System.Drawing.Color.White
-        Me.LabelTax.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelTax.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTax.Location = New System.Drawing.Point(12, 40)
-        Me.LabelTax.Name = "LabelTax"
-        Me.LabelTax.Size = New System.Drawing.Size(226, 30)
-        Me.LabelTax.TabIndex = 1
-        Me.LabelTax.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelStartDateValue.BackColor = System.Drawing.Color.White
+        Me.LabelStartDateValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabelStartDateValue.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelStartDateValue.Location = New System.Drawing.Point(12, 40)
+        Me.LabelStartDateValue.Name = "LabelStartDateValue"
+        Me.LabelStartDateValue.Size = New System.Drawing.Size(226, 30)
+        Me.LabelStartDateValue.TabIndex = 1
+        Me.LabelStartDateValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPeriod
+        'LabelEndDate
         '
-        Me.LabelPeriod.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelPeriod.Location = New System.Drawing.Point(12, 200)
-        Me.LabelPeriod.Name = "LabelPeriod"
-        Me.LabelPeriod.Size = New System.Drawing.Size(226, 18)
-        Me.LabelPeriod.TabIndex = 2
-        Me.LabelPeriod.Text = "Fecha hasta"
-        Me.LabelPeriod.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndDate.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndDate.Location = New System.Drawing.Point(12, 200)
+        Me.LabelEndDate.Name = "LabelEndDate"
+        Me.LabelEndDate.Size = New System.Drawing.Size(226, 18)
+        Me.LabelEndDate.TabIndex = 2
+        Me.LabelEndDate.Text = "Fecha hasta"
+        Me.LabelEndDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelBase
+        'LabelEndDateValue
         '
-        Me.LabelBase.BackColor = System.Drawing.Color.White
-        Me.LabelBase.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelBase.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelBase.Location = New System.Drawing.Point(12, 232)
-        Me.LabelBase.Name = "LabelBase"
-        Me.LabelBase.Size = New System.Drawing.Size(226, 30)
-        Me.LabelBase.TabIndex = 3
-        Me.LabelBase.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndDateValue.BackColor = System.Drawing.Color.White
+        Me.LabelEndDateValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabelEndDateValue.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndDateValue.Location = New System.Drawing.Point(12, 232)
+        Me.LabelEndDateValue.Name = "LabelEndDateValue"
+        Me.LabelEndDateValue.Size = New System.Drawing.Size(226, 30)
+        Me.LabelEndDateValue.TabIndex = 3
+        Me.LabelEndDateValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelTotal
+        'LabelStartCalendar
         '
-        Me.LabelTotal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTotal.Location = New System.Drawing.Point(12, 8)
-        Me.LabelTotal.Name = "LabelTotal"
-        Me.LabelTotal.Size = New System.Drawing.Size(226, 18)
-        Me.LabelTotal.TabIndex = 1
-        Me.LabelTotal.Text = "Fecha desde"
-        Me.LabelTotal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelStartCalendar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelStartCalendar.Location = New System.Drawing.Point(12, 8)
+        Me.LabelStartCalendar.Name = "LabelStartCalendar"
+        Me.LabelStartCalendar.Size = New System.Drawing.Size(226, 18)
+        Me.LabelStartCalendar.TabIndex = 1
+        Me.LabelStartCalendar.Text = "Fecha desde"
+        Me.LabelStartCalendar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'StartCalendar
         '
@@ -262,15 +262,15 @@ Partial Class frmCalculo
         Me.StartCalendar.Name = "StartCalendar"
         Me.StartCalendar.TabIndex = 2
         '
-        'LabelCommission
+        'LabelEndCalendar
         '
-        Me.LabelCommission.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelCommission.Location = New System.Drawing.Point(12, 200)
-        Me.LabelCommission.Name = "LabelCommission"
-        Me.LabelCommission.Size = New System.Drawing.Size(226, 18)
-        Me.LabelCommission.TabIndex = 3
-        Me.LabelCommission.Text = "Fecha hasta"
-        Me.LabelCommission.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndCalendar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndCalendar.Location = New System.Drawing.Point(12, 200)
+        Me.LabelEndCalendar.Name = "LabelEndCalendar"
+        Me.LabelEndCalendar.Size = New System.Drawing.Size(226, 18)
+        Me.LabelEndCalendar.TabIndex = 3
+        Me.LabelEndCalendar.Text = "Fecha hasta"
+        Me.LabelEndCalendar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'EndCalendar
         '
@@ -522,17 +522,17 @@ Partial Class frmCalculo
         Me.PanelButtons.Size = New System.Drawing.Size(250, 54)
         Me.PanelButtons.TabIndex = 7
         '
-        'CalculateButton2
+        'CalculateButton
         '
-        Me.CalculateButton2.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.CalculateButton2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CalculateButton2.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalculateButton2.Location = New System.Drawing.Point(10, 610)
-        Me.CalculateButton2.Name = "CalculateButton2"
-        Me.CalculateButton2.Size = New System.Drawing.Size(250, 50)
-        Me.CalculateButton2.TabIndex = 8
-        Me.CalculateButton2.Text = "Calcular"
-        Me.CalculateButton2.UseVisualStyleBackColor = False
+        Me.CalculateButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.CalculateButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CalculateButton.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalculateButton.Location = New System.Drawing.Point(10, 610)
+        Me.CalculateButton.Name = "CalculateButton"
+        Me.CalculateButton.Size = New System.Drawing.Size(250, 50)
+        Me.CalculateButton.TabIndex = 8
+        Me.CalculateButton.Text = "Calcular"
+        Me.CalculateButton.UseVisualStyleBackColor = False
         '
         'PrintButton
         '
