@@ -14,21 +14,21 @@ Partial Public Class frmCalculo
             IncrementProgress()
             ' The boxes that follow show cantidad and importe as they stand after this call, so
             ' each grid's figures must be written before the next grid is loaded.
-            LoadCalculationGrid(App.StringTable.ReadInternedString(26835), GridSales, cantidad, importe)
-            BoxE.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11856), TriState), CType(App.NumericConstants.GetInt32(11860), TriState), CType(App.NumericConstants.GetInt32(11864), TriState))
-            BoxF.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11868), TriState), CType(App.NumericConstants.GetInt32(11872), TriState), CType(App.NumericConstants.GetInt32(11876), TriState))
+            LoadCalculationGrid(App.StringTable.ReadInternedString(26835), GridCardDiscount, cantidad, importe)
+            CardCreditedBox.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11856), TriState), CType(App.NumericConstants.GetInt32(11860), TriState), CType(App.NumericConstants.GetInt32(11864), TriState))
+            CardDebitedBox.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11868), TriState), CType(App.NumericConstants.GetInt32(11872), TriState), CType(App.NumericConstants.GetInt32(11876), TriState))
             totalAux += importe
 
             IncrementProgress()
-            LoadCalculationGrid(App.StringTable.ReadInternedString(27356), GridHistory, cantidad, importe)
-            DiscountBox.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11880), TriState), CType(App.NumericConstants.GetInt32(11884), TriState), CType(App.NumericConstants.GetInt32(11888), TriState))
-            AmountBox.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11892), TriState), CType(App.NumericConstants.GetInt32(11896), TriState), CType(App.NumericConstants.GetInt32(11900), TriState))
+            LoadCalculationGrid(App.StringTable.ReadInternedString(27356), GridAffinity, cantidad, importe)
+            AffinityCreditedBox.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11880), TriState), CType(App.NumericConstants.GetInt32(11884), TriState), CType(App.NumericConstants.GetInt32(11888), TriState))
+            AffinityDebitedBox.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11892), TriState), CType(App.NumericConstants.GetInt32(11896), TriState), CType(App.NumericConstants.GetInt32(11900), TriState))
             totalAux += importe
 
             IncrementProgress()
-            LoadCalculationGrid(App.StringTable.ReadInternedString(27359), GridTiers, cantidad, importe)
-            PercentBox.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11904), TriState), CType(App.NumericConstants.GetInt32(11908), TriState), CType(App.NumericConstants.GetInt32(11912), TriState))
-            ValueBoxD.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11916), TriState), CType(App.NumericConstants.GetInt32(11920), TriState), CType(App.NumericConstants.GetInt32(11924), TriState))
+            LoadCalculationGrid(App.StringTable.ReadInternedString(27359), GridAutoDebit, cantidad, importe)
+            AutoDebitCreditedBox.Text = FormatNumber(cantidad, _decimalPlaces, CType(App.NumericConstants.GetInt32(11904), TriState), CType(App.NumericConstants.GetInt32(11908), TriState), CType(App.NumericConstants.GetInt32(11912), TriState))
+            AutoDebitDebitedBox.Text = FormatNumber(importe, _decimalPlaces, CType(App.NumericConstants.GetInt32(11916), TriState), CType(App.NumericConstants.GetInt32(11920), TriState), CType(App.NumericConstants.GetInt32(11924), TriState))
             totalAux += importe
 
             IncrementProgress()
@@ -52,9 +52,9 @@ Partial Public Class frmCalculo
         ' Relabelling runs whether or not amounts are shown, so the headers change even after the
         ' amounts are cleared.
         If RateRadioButton.Checked Then
-            GridSales.Columns(App.StringTable.ReadInternedString(27362)).HeaderText = App.StringTable.ReadInternedString(27379)
-            GridHistory.Columns(App.StringTable.ReadInternedString(25323)).HeaderText = App.StringTable.ReadInternedString(27379)
-            GridTiers.Columns(App.StringTable.ReadInternedString(26558)).HeaderText = App.StringTable.ReadInternedString(27379)
+            GridCardDiscount.Columns(App.StringTable.ReadInternedString(27362)).HeaderText = App.StringTable.ReadInternedString(27379)
+            GridAffinity.Columns(App.StringTable.ReadInternedString(25323)).HeaderText = App.StringTable.ReadInternedString(27379)
+            GridAutoDebit.Columns(App.StringTable.ReadInternedString(26558)).HeaderText = App.StringTable.ReadInternedString(27379)
         End If
     End Sub
 

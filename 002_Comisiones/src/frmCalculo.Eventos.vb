@@ -62,12 +62,12 @@ Partial Public Class frmCalculo
     Private Sub HandleUnusedEvent(sender As Object, e As EventArgs) Handles UnusedTextBox.TextChanged
     End Sub
 
-    Private Sub DiscountBox_TextChanged(sender As Object, e As EventArgs) Handles DiscountBox.TextChanged
-        SixthTargetBox.Text = DiscountBox.Text
+    Private Sub AffinityCreditedBox_TextChanged(sender As Object, e As EventArgs) Handles AffinityCreditedBox.TextChanged
+        SixthTargetBox.Text = AffinityCreditedBox.Text
     End Sub
 
-    Private Sub AmountBox_TextChanged(sender As Object, e As EventArgs) Handles AmountBox.TextChanged
-        FifthTargetBox.Text = AmountBox.Text
+    Private Sub AffinityDebitedBox_TextChanged(sender As Object, e As EventArgs) Handles AffinityDebitedBox.TextChanged
+        FifthTargetBox.Text = AffinityDebitedBox.Text
     End Sub
 
     Private Sub SaveInstanceOnClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

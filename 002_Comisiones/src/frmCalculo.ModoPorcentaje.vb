@@ -7,16 +7,16 @@ Partial Public Class frmCalculo
     ''' </summary>
     Private Sub ConfigurePercentageMode()
         GridCommissions.Visible = False
-        GridSales.Visible = True
-        GridHistory.Visible = True
-        GridTiers.Visible = True
+        GridCardDiscount.Visible = True
+        GridAffinity.Visible = True
+        GridAutoDebit.Visible = True
     End Sub
 
     ''' <summary>
     ''' Pone a cero los importes que llena el cálculo por porcentaje.
     ''' </summary>
     Private Sub reseteaImportes()
-        For Each caja As TextBox In {BoxE, BoxF, DiscountBox, AmountBox, PercentBox, ValueBoxD, UnreconciledCreditBox, UnreconciledDebitBox, TotalCommissionsBox, TotalPayBox}
+        For Each caja As TextBox In {CardCreditedBox, CardDebitedBox, AffinityCreditedBox, AffinityDebitedBox, AutoDebitCreditedBox, AutoDebitDebitedBox, UnreconciledCreditBox, UnreconciledDebitBox, TotalCommissionsBox, TotalPayBox}
             caja.Text = FormatNumber(0, _decimalPlaces)
         Next
     End Sub

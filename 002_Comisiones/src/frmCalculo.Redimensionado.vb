@@ -23,12 +23,12 @@ Partial Class frmCalculo
     Friend WithEvents LabelRate As System.Windows.Forms.Label
     Friend WithEvents OverlayPanel As System.Windows.Forms.Panel
     Friend WithEvents PanelGrid As System.Windows.Forms.Panel
-    Friend WithEvents LabelSales As System.Windows.Forms.Label
+    Friend WithEvents LabelCardDiscount As System.Windows.Forms.Label
     Friend WithEvents LabelStartDateValue As System.Windows.Forms.Label
     Friend WithEvents LabelNet As System.Windows.Forms.Label
     Friend WithEvents LabelEndDateValue As System.Windows.Forms.Label
     Friend WithEvents LabelBonus As System.Windows.Forms.Label
-    Friend WithEvents GridSales As System.Windows.Forms.DataGridView
+    Friend WithEvents GridCardDiscount As System.Windows.Forms.DataGridView
 
     ''' <summary>
     ''' Records the size at the start of a drag so that ApplyFormResize can pass both the old and
@@ -77,18 +77,18 @@ Partial Class frmCalculo
         End If
     End Sub
 
-    Friend WithEvents LabelStatus As System.Windows.Forms.Label
-    Friend WithEvents MiddleInputBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCardPercent As System.Windows.Forms.Label
+    Friend WithEvents CardPercentBox As System.Windows.Forms.TextBox
     Friend WithEvents GridCommissions As System.Windows.Forms.DataGridView
     Friend WithEvents LabelEndDate As System.Windows.Forms.Label
-    Friend WithEvents GridTiers As System.Windows.Forms.DataGridView
-    Friend WithEvents LabelTier As System.Windows.Forms.Label
-    Friend WithEvents RightInputBox As System.Windows.Forms.TextBox
-    Friend WithEvents LabelPercent As System.Windows.Forms.Label
-    Friend WithEvents GridHistory As System.Windows.Forms.DataGridView
-    Friend WithEvents LabelAmount As System.Windows.Forms.Label
-    Friend WithEvents MiddleFooterBox As System.Windows.Forms.TextBox
-    Friend WithEvents LabelFee As System.Windows.Forms.Label
+    Friend WithEvents GridAutoDebit As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelAutoDebitPercent As System.Windows.Forms.Label
+    Friend WithEvents AutoDebitPercentBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAutoDebit As System.Windows.Forms.Label
+    Friend WithEvents GridAffinity As System.Windows.Forms.DataGridView
+    Friend WithEvents LabelAffinityPercent As System.Windows.Forms.Label
+    Friend WithEvents AffinityPercentBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAffinity As System.Windows.Forms.Label
     Friend WithEvents CommissionTextBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelMinimum As System.Windows.Forms.Label
     Friend WithEvents SalesAmountBox As System.Windows.Forms.TextBox

@@ -9,10 +9,10 @@ Partial Public Class frmCalculo
             TextBoxCode.Visible = App.NumericConstants.ReadInt32(11512) <> 0
             LabelCode.Visible = App.NumericConstants.ReadInt32(11516) <> 0
             TextBoxRegion.Visible = App.NumericConstants.ReadInt32(11520) <> 0
-            PercentLabel.Visible = App.NumericConstants.ReadInt32(11524) <> 0
-            PercentBox.Visible = App.NumericConstants.ReadInt32(11528) <> 0
-            ValueLabelD.Visible = App.NumericConstants.ReadInt32(11532) <> 0
-            ValueBoxD.Visible = App.NumericConstants.ReadInt32(11536) <> 0
+            LabelAutoDebitCredited.Visible = App.NumericConstants.ReadInt32(11524) <> 0
+            AutoDebitCreditedBox.Visible = App.NumericConstants.ReadInt32(11528) <> 0
+            LabelAutoDebitDebited.Visible = App.NumericConstants.ReadInt32(11532) <> 0
+            AutoDebitDebitedBox.Visible = App.NumericConstants.ReadInt32(11536) <> 0
         End If
         ' If a filter also matches the next block, that block sets these same four controls again
         ' and its values win.
@@ -22,10 +22,10 @@ Partial Public Class frmCalculo
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27144) Or
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21641) Or
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20781) Then
-            LabelPercent.Visible = App.NumericConstants.ReadInt32(11588) <> 0
-            GridTiers.Visible = App.NumericConstants.ReadInt32(11592) <> 0
-            LabelTier.Visible = App.NumericConstants.ReadInt32(11596) <> 0
-            RightInputBox.Visible = App.NumericConstants.ReadInt32(11600) <> 0
+            LabelAutoDebit.Visible = App.NumericConstants.ReadInt32(11588) <> 0
+            GridAutoDebit.Visible = App.NumericConstants.ReadInt32(11592) <> 0
+            LabelAutoDebitPercent.Visible = App.NumericConstants.ReadInt32(11596) <> 0
+            AutoDebitPercentBox.Visible = App.NumericConstants.ReadInt32(11600) <> 0
         End If
         If App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27161) Or
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27186) Or
@@ -44,19 +44,19 @@ Partial Public Class frmCalculo
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21003) Or
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21851) Or
             App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27341) Then
-            LabelE.Visible = App.NumericConstants.ReadInt32(11740) <> 0
-            BoxE.Visible = App.NumericConstants.ReadInt32(11744) <> 0
-            LabelF.Visible = App.NumericConstants.ReadInt32(11748) <> 0
-            BoxF.Visible = App.NumericConstants.ReadInt32(11752) <> 0
+            LabelCardCredited.Visible = App.NumericConstants.ReadInt32(11740) <> 0
+            CardCreditedBox.Visible = App.NumericConstants.ReadInt32(11744) <> 0
+            LabelCardDebited.Visible = App.NumericConstants.ReadInt32(11748) <> 0
+            CardDebitedBox.Visible = App.NumericConstants.ReadInt32(11752) <> 0
             UnreconciledCreditLabel.Visible = App.NumericConstants.ReadInt32(11756) <> 0
-            LabelSales.Visible = App.NumericConstants.ReadInt32(11760) <> 0
-            GridSales.Visible = App.NumericConstants.ReadInt32(11764) <> 0
-            LabelStatus.Visible = App.NumericConstants.ReadInt32(11768) <> 0
-            MiddleInputBox.Visible = App.NumericConstants.ReadInt32(11772) <> 0
-            LabelPercent.Visible = App.NumericConstants.ReadInt32(11776) <> 0
-            GridTiers.Visible = App.NumericConstants.ReadInt32(11780) <> 0
-            LabelTier.Visible = App.NumericConstants.ReadInt32(11784) <> 0
-            RightInputBox.Visible = App.NumericConstants.ReadInt32(11788) <> 0
+            LabelCardDiscount.Visible = App.NumericConstants.ReadInt32(11760) <> 0
+            GridCardDiscount.Visible = App.NumericConstants.ReadInt32(11764) <> 0
+            LabelCardPercent.Visible = App.NumericConstants.ReadInt32(11768) <> 0
+            CardPercentBox.Visible = App.NumericConstants.ReadInt32(11772) <> 0
+            LabelAutoDebit.Visible = App.NumericConstants.ReadInt32(11776) <> 0
+            GridAutoDebit.Visible = App.NumericConstants.ReadInt32(11780) <> 0
+            LabelAutoDebitPercent.Visible = App.NumericConstants.ReadInt32(11784) <> 0
+            AutoDebitPercentBox.Visible = App.NumericConstants.ReadInt32(11788) <> 0
             ' The branch depends on OptionsPanel's visibility at the time of the call, so set that
             ' before calling this method.
             If OptionsPanel.Visible = False Then
@@ -67,18 +67,18 @@ Partial Public Class frmCalculo
                 DetailPanel.Visible = App.NumericConstants.ReadInt32(11792) <> 0
                 DetailOverlayPanel.Visible = App.NumericConstants.ReadInt32(11796) <> 0
             Else
-                ' The hint panel lines up vertically with BoxF, and its horizontal position comes
-                ' from a constant.
-                HintPanel.Top = BoxF.Top
+                ' The hint panel lines up vertically with CardDebitedBox, and its horizontal position
+                ' comes from a constant.
+                HintPanel.Top = CardDebitedBox.Top
                 HintPanel.Left = App.NumericConstants.ReadInt32(11800)
                 HintPanel.Visible = App.NumericConstants.ReadInt32(11804) <> 0
             End If
-            ' In both branches, the history controls move onto the sales controls' positions and
-            ' take over the same layout slots.
-            LabelFee.Location = LabelSales.Location
-            GridHistory.Location = GridSales.Location
-            LabelAmount.Location = LabelStatus.Location
-            MiddleFooterBox.Location = MiddleInputBox.Location
+            ' In both branches, the affinity controls move onto the card discount controls'
+            ' positions and take over the same layout slots.
+            LabelAffinity.Location = LabelCardDiscount.Location
+            GridAffinity.Location = GridCardDiscount.Location
+            LabelAffinityPercent.Location = LabelCardPercent.Location
+            AffinityPercentBox.Location = CardPercentBox.Location
         End If
     End Sub
 

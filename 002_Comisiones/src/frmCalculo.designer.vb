@@ -52,33 +52,33 @@ Partial Class frmCalculo
         Me.PanelGrid = New System.Windows.Forms.Panel()
         Me.GridCommissions = New System.Windows.Forms.DataGridView()
         Me.PanelSummary = New System.Windows.Forms.Panel()
-        Me.LabelSales = New System.Windows.Forms.Label()
-        Me.GridSales = New System.Windows.Forms.DataGridView()
+        Me.LabelCardDiscount = New System.Windows.Forms.Label()
+        Me.GridCardDiscount = New System.Windows.Forms.DataGridView()
         Me.GridColumnFirst = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelStatus = New System.Windows.Forms.Label()
-        Me.MiddleInputBox = New System.Windows.Forms.TextBox()
-        Me.LabelE = New System.Windows.Forms.Label()
-        Me.BoxE = New System.Windows.Forms.TextBox()
-        Me.LabelF = New System.Windows.Forms.Label()
-        Me.BoxF = New System.Windows.Forms.TextBox()
-        Me.LabelFee = New System.Windows.Forms.Label()
-        Me.GridHistory = New System.Windows.Forms.DataGridView()
+        Me.LabelCardPercent = New System.Windows.Forms.Label()
+        Me.CardPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelCardCredited = New System.Windows.Forms.Label()
+        Me.CardCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelCardDebited = New System.Windows.Forms.Label()
+        Me.CardDebitedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinity = New System.Windows.Forms.Label()
+        Me.GridAffinity = New System.Windows.Forms.DataGridView()
         Me.GridColumnSecond = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelAmount = New System.Windows.Forms.Label()
-        Me.MiddleFooterBox = New System.Windows.Forms.TextBox()
-        Me.DiscountLabel = New System.Windows.Forms.Label()
-        Me.DiscountBox = New System.Windows.Forms.TextBox()
-        Me.AmountLabel = New System.Windows.Forms.Label()
-        Me.AmountBox = New System.Windows.Forms.TextBox()
-        Me.LabelPercent = New System.Windows.Forms.Label()
-        Me.GridTiers = New System.Windows.Forms.DataGridView()
+        Me.LabelAffinityPercent = New System.Windows.Forms.Label()
+        Me.AffinityPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinityCredited = New System.Windows.Forms.Label()
+        Me.AffinityCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinityDebited = New System.Windows.Forms.Label()
+        Me.AffinityDebitedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebit = New System.Windows.Forms.Label()
+        Me.GridAutoDebit = New System.Windows.Forms.DataGridView()
         Me.GridColumnThird = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelTier = New System.Windows.Forms.Label()
-        Me.RightInputBox = New System.Windows.Forms.TextBox()
-        Me.PercentLabel = New System.Windows.Forms.Label()
-        Me.PercentBox = New System.Windows.Forms.TextBox()
-        Me.ValueLabelD = New System.Windows.Forms.Label()
-        Me.ValueBoxD = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebitPercent = New System.Windows.Forms.Label()
+        Me.AutoDebitPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebitCredited = New System.Windows.Forms.Label()
+        Me.AutoDebitCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebitDebited = New System.Windows.Forms.Label()
+        Me.AutoDebitDebitedBox = New System.Windows.Forms.TextBox()
         Me.HintPanel = New System.Windows.Forms.Panel()
         Me.InputPanel = New System.Windows.Forms.Panel()
         Me.UnreconciledCreditLabel = New System.Windows.Forms.Label()
@@ -110,9 +110,9 @@ Partial Class frmCalculo
         Me.PanelGrid.SuspendLayout()
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelSummary.SuspendLayout()
-        CType(Me.GridSales, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridHistory, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridTiers, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridCardDiscount, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.HintPanel.SuspendLayout()
         Me.InputPanel.SuspendLayout()
         Me.FooterPanel.SuspendLayout()
@@ -608,60 +608,60 @@ Partial Class frmCalculo
         '
         'PanelSummary
         '
-        Me.PanelSummary.Controls.Add(Me.LabelSales)
-        Me.PanelSummary.Controls.Add(Me.GridSales)
-        Me.PanelSummary.Controls.Add(Me.LabelStatus)
-        Me.PanelSummary.Controls.Add(Me.MiddleInputBox)
-        Me.PanelSummary.Controls.Add(Me.LabelE)
-        Me.PanelSummary.Controls.Add(Me.BoxE)
-        Me.PanelSummary.Controls.Add(Me.LabelF)
-        Me.PanelSummary.Controls.Add(Me.BoxF)
-        Me.PanelSummary.Controls.Add(Me.LabelFee)
-        Me.PanelSummary.Controls.Add(Me.GridHistory)
-        Me.PanelSummary.Controls.Add(Me.LabelAmount)
-        Me.PanelSummary.Controls.Add(Me.MiddleFooterBox)
-        Me.PanelSummary.Controls.Add(Me.DiscountLabel)
-        Me.PanelSummary.Controls.Add(Me.DiscountBox)
-        Me.PanelSummary.Controls.Add(Me.AmountLabel)
-        Me.PanelSummary.Controls.Add(Me.AmountBox)
-        Me.PanelSummary.Controls.Add(Me.LabelPercent)
-        Me.PanelSummary.Controls.Add(Me.GridTiers)
-        Me.PanelSummary.Controls.Add(Me.LabelTier)
-        Me.PanelSummary.Controls.Add(Me.RightInputBox)
-        Me.PanelSummary.Controls.Add(Me.PercentLabel)
-        Me.PanelSummary.Controls.Add(Me.PercentBox)
-        Me.PanelSummary.Controls.Add(Me.ValueLabelD)
-        Me.PanelSummary.Controls.Add(Me.ValueBoxD)
+        Me.PanelSummary.Controls.Add(Me.LabelCardDiscount)
+        Me.PanelSummary.Controls.Add(Me.GridCardDiscount)
+        Me.PanelSummary.Controls.Add(Me.LabelCardPercent)
+        Me.PanelSummary.Controls.Add(Me.CardPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelCardCredited)
+        Me.PanelSummary.Controls.Add(Me.CardCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelCardDebited)
+        Me.PanelSummary.Controls.Add(Me.CardDebitedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinity)
+        Me.PanelSummary.Controls.Add(Me.GridAffinity)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityPercent)
+        Me.PanelSummary.Controls.Add(Me.AffinityPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityCredited)
+        Me.PanelSummary.Controls.Add(Me.AffinityCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityDebited)
+        Me.PanelSummary.Controls.Add(Me.AffinityDebitedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebit)
+        Me.PanelSummary.Controls.Add(Me.GridAutoDebit)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitPercent)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitCredited)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitDebited)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitDebitedBox)
         Me.PanelSummary.Controls.Add(Me.HintPanel)
         Me.PanelSummary.Location = New System.Drawing.Point(5, 140)
         Me.PanelSummary.Name = "PanelSummary"
         Me.PanelSummary.Size = New System.Drawing.Size(710, 310)
         Me.PanelSummary.TabIndex = 1
         '
-        'LabelSales
+        'LabelCardDiscount
         '
-        Me.LabelSales.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSales.Location = New System.Drawing.Point(0, 0)
-        Me.LabelSales.Name = "LabelSales"
-        Me.LabelSales.Size = New System.Drawing.Size(232, 18)
-        Me.LabelSales.TabIndex = 0
-        Me.LabelSales.Text = "Descuento con tarjeta"
-        Me.LabelSales.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelCardDiscount.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelCardDiscount.Location = New System.Drawing.Point(0, 0)
+        Me.LabelCardDiscount.Name = "LabelCardDiscount"
+        Me.LabelCardDiscount.Size = New System.Drawing.Size(232, 18)
+        Me.LabelCardDiscount.TabIndex = 0
+        Me.LabelCardDiscount.Text = "Descuento con tarjeta"
+        Me.LabelCardDiscount.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridSales
+        'GridCardDiscount
         '
-        Me.GridSales.AllowUserToAddRows = False
-        Me.GridSales.AllowUserToDeleteRows = False
-        Me.GridSales.BackgroundColor = System.Drawing.Color.White
-        Me.GridSales.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridSales.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnFirst})
-        Me.GridSales.Location = New System.Drawing.Point(0, 20)
-        Me.GridSales.Name = "GridSales"
-        Me.GridSales.ReadOnly = True
-        Me.GridSales.RowHeadersVisible = False
-        Me.GridSales.Size = New System.Drawing.Size(232, 190)
-        Me.GridSales.TabIndex = 1
-        Me.GridSales.Visible = False
+        Me.GridCardDiscount.AllowUserToAddRows = False
+        Me.GridCardDiscount.AllowUserToDeleteRows = False
+        Me.GridCardDiscount.BackgroundColor = System.Drawing.Color.White
+        Me.GridCardDiscount.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridCardDiscount.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnFirst})
+        Me.GridCardDiscount.Location = New System.Drawing.Point(0, 20)
+        Me.GridCardDiscount.Name = "GridCardDiscount"
+        Me.GridCardDiscount.ReadOnly = True
+        Me.GridCardDiscount.RowHeadersVisible = False
+        Me.GridCardDiscount.Size = New System.Drawing.Size(232, 190)
+        Me.GridCardDiscount.TabIndex = 1
+        Me.GridCardDiscount.Visible = False
         '
         'GridColumnFirst
         '
@@ -670,90 +670,90 @@ Partial Class frmCalculo
         Me.GridColumnFirst.Name = "tjcod"
         Me.GridColumnFirst.ReadOnly = True
         '
-        'LabelStatus
+        'LabelCardPercent
         '
-        Me.LabelStatus.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelStatus.Location = New System.Drawing.Point(0, 218)
-        Me.LabelStatus.Name = "LabelStatus"
-        Me.LabelStatus.Size = New System.Drawing.Size(125, 16)
-        Me.LabelStatus.TabIndex = 2
-        Me.LabelStatus.Text = "Porcentaje"
+        Me.LabelCardPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardPercent.Location = New System.Drawing.Point(0, 218)
+        Me.LabelCardPercent.Name = "LabelCardPercent"
+        Me.LabelCardPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardPercent.TabIndex = 2
+        Me.LabelCardPercent.Text = "Porcentaje"
         '
-        'MiddleInputBox
+        'CardPercentBox
         '
-        Me.MiddleInputBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MiddleInputBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.MiddleInputBox.Location = New System.Drawing.Point(132, 216)
-        Me.MiddleInputBox.Name = "MiddleInputBox"
-        Me.MiddleInputBox.ReadOnly = True
-        Me.MiddleInputBox.Size = New System.Drawing.Size(100, 20)
-        Me.MiddleInputBox.TabIndex = 3
-        Me.MiddleInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardPercentBox.Location = New System.Drawing.Point(132, 216)
+        Me.CardPercentBox.Name = "CardPercentBox"
+        Me.CardPercentBox.ReadOnly = True
+        Me.CardPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardPercentBox.TabIndex = 3
+        Me.CardPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelE
+        'LabelCardCredited
         '
-        Me.LabelE.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelE.Location = New System.Drawing.Point(0, 244)
-        Me.LabelE.Name = "LabelE"
-        Me.LabelE.Size = New System.Drawing.Size(125, 16)
-        Me.LabelE.TabIndex = 4
-        Me.LabelE.Text = "Acreditado"
+        Me.LabelCardCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardCredited.Location = New System.Drawing.Point(0, 244)
+        Me.LabelCardCredited.Name = "LabelCardCredited"
+        Me.LabelCardCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardCredited.TabIndex = 4
+        Me.LabelCardCredited.Text = "Acreditado"
         '
-        'BoxE
+        'CardCreditedBox
         '
-        Me.BoxE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BoxE.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BoxE.Location = New System.Drawing.Point(132, 242)
-        Me.BoxE.Name = "BoxE"
-        Me.BoxE.ReadOnly = True
-        Me.BoxE.Size = New System.Drawing.Size(100, 20)
-        Me.BoxE.TabIndex = 5
-        Me.BoxE.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardCreditedBox.Location = New System.Drawing.Point(132, 242)
+        Me.CardCreditedBox.Name = "CardCreditedBox"
+        Me.CardCreditedBox.ReadOnly = True
+        Me.CardCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardCreditedBox.TabIndex = 5
+        Me.CardCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelF
+        'LabelCardDebited
         '
-        Me.LabelF.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelF.Location = New System.Drawing.Point(0, 270)
-        Me.LabelF.Name = "LabelF"
-        Me.LabelF.Size = New System.Drawing.Size(125, 16)
-        Me.LabelF.TabIndex = 6
-        Me.LabelF.Text = "Debitado"
+        Me.LabelCardDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardDebited.Location = New System.Drawing.Point(0, 270)
+        Me.LabelCardDebited.Name = "LabelCardDebited"
+        Me.LabelCardDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardDebited.TabIndex = 6
+        Me.LabelCardDebited.Text = "Debitado"
         '
-        'BoxF
+        'CardDebitedBox
         '
-        Me.BoxF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BoxF.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BoxF.Location = New System.Drawing.Point(132, 268)
-        Me.BoxF.Name = "BoxF"
-        Me.BoxF.ReadOnly = True
-        Me.BoxF.Size = New System.Drawing.Size(100, 20)
-        Me.BoxF.TabIndex = 7
-        Me.BoxF.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardDebitedBox.Location = New System.Drawing.Point(132, 268)
+        Me.CardDebitedBox.Name = "CardDebitedBox"
+        Me.CardDebitedBox.ReadOnly = True
+        Me.CardDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardDebitedBox.TabIndex = 7
+        Me.CardDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelFee
+        'LabelAffinity
         '
-        Me.LabelFee.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelFee.Location = New System.Drawing.Point(238, 0)
-        Me.LabelFee.Name = "LabelFee"
-        Me.LabelFee.Size = New System.Drawing.Size(232, 18)
-        Me.LabelFee.TabIndex = 8
-        Me.LabelFee.Text = "Afinidad"
-        Me.LabelFee.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelAffinity.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAffinity.Location = New System.Drawing.Point(238, 0)
+        Me.LabelAffinity.Name = "LabelAffinity"
+        Me.LabelAffinity.Size = New System.Drawing.Size(232, 18)
+        Me.LabelAffinity.TabIndex = 8
+        Me.LabelAffinity.Text = "Afinidad"
+        Me.LabelAffinity.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridHistory
+        'GridAffinity
         '
-        Me.GridHistory.AllowUserToAddRows = False
-        Me.GridHistory.AllowUserToDeleteRows = False
-        Me.GridHistory.BackgroundColor = System.Drawing.Color.White
-        Me.GridHistory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnSecond})
-        Me.GridHistory.Location = New System.Drawing.Point(238, 20)
-        Me.GridHistory.Name = "GridHistory"
-        Me.GridHistory.ReadOnly = True
-        Me.GridHistory.RowHeadersVisible = False
-        Me.GridHistory.Size = New System.Drawing.Size(232, 190)
-        Me.GridHistory.TabIndex = 9
-        Me.GridHistory.Visible = False
+        Me.GridAffinity.AllowUserToAddRows = False
+        Me.GridAffinity.AllowUserToDeleteRows = False
+        Me.GridAffinity.BackgroundColor = System.Drawing.Color.White
+        Me.GridAffinity.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridAffinity.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnSecond})
+        Me.GridAffinity.Location = New System.Drawing.Point(238, 20)
+        Me.GridAffinity.Name = "GridAffinity"
+        Me.GridAffinity.ReadOnly = True
+        Me.GridAffinity.RowHeadersVisible = False
+        Me.GridAffinity.Size = New System.Drawing.Size(232, 190)
+        Me.GridAffinity.TabIndex = 9
+        Me.GridAffinity.Visible = False
         '
         'GridColumnSecond
         '
@@ -762,90 +762,90 @@ Partial Class frmCalculo
         Me.GridColumnSecond.Name = "afcod"
         Me.GridColumnSecond.ReadOnly = True
         '
-        'LabelAmount
+        'LabelAffinityPercent
         '
-        Me.LabelAmount.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelAmount.Location = New System.Drawing.Point(238, 218)
-        Me.LabelAmount.Name = "LabelAmount"
-        Me.LabelAmount.Size = New System.Drawing.Size(125, 16)
-        Me.LabelAmount.TabIndex = 10
-        Me.LabelAmount.Text = "Porcentaje"
+        Me.LabelAffinityPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityPercent.Location = New System.Drawing.Point(238, 218)
+        Me.LabelAffinityPercent.Name = "LabelAffinityPercent"
+        Me.LabelAffinityPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityPercent.TabIndex = 10
+        Me.LabelAffinityPercent.Text = "Porcentaje"
         '
-        'MiddleFooterBox
+        'AffinityPercentBox
         '
-        Me.MiddleFooterBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MiddleFooterBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.MiddleFooterBox.Location = New System.Drawing.Point(370, 216)
-        Me.MiddleFooterBox.Name = "MiddleFooterBox"
-        Me.MiddleFooterBox.ReadOnly = True
-        Me.MiddleFooterBox.Size = New System.Drawing.Size(100, 20)
-        Me.MiddleFooterBox.TabIndex = 11
-        Me.MiddleFooterBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityPercentBox.Location = New System.Drawing.Point(370, 216)
+        Me.AffinityPercentBox.Name = "AffinityPercentBox"
+        Me.AffinityPercentBox.ReadOnly = True
+        Me.AffinityPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityPercentBox.TabIndex = 11
+        Me.AffinityPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DiscountLabel
+        'LabelAffinityCredited
         '
-        Me.DiscountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DiscountLabel.Location = New System.Drawing.Point(238, 244)
-        Me.DiscountLabel.Name = "DiscountLabel"
-        Me.DiscountLabel.Size = New System.Drawing.Size(125, 16)
-        Me.DiscountLabel.TabIndex = 12
-        Me.DiscountLabel.Text = "Acreditado"
+        Me.LabelAffinityCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityCredited.Location = New System.Drawing.Point(238, 244)
+        Me.LabelAffinityCredited.Name = "LabelAffinityCredited"
+        Me.LabelAffinityCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityCredited.TabIndex = 12
+        Me.LabelAffinityCredited.Text = "Acreditado"
         '
-        'DiscountBox
+        'AffinityCreditedBox
         '
-        Me.DiscountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DiscountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DiscountBox.Location = New System.Drawing.Point(370, 242)
-        Me.DiscountBox.Name = "DiscountBox"
-        Me.DiscountBox.ReadOnly = True
-        Me.DiscountBox.Size = New System.Drawing.Size(100, 20)
-        Me.DiscountBox.TabIndex = 13
-        Me.DiscountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityCreditedBox.Location = New System.Drawing.Point(370, 242)
+        Me.AffinityCreditedBox.Name = "AffinityCreditedBox"
+        Me.AffinityCreditedBox.ReadOnly = True
+        Me.AffinityCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityCreditedBox.TabIndex = 13
+        Me.AffinityCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'AmountLabel
+        'LabelAffinityDebited
         '
-        Me.AmountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountLabel.Location = New System.Drawing.Point(238, 270)
-        Me.AmountLabel.Name = "AmountLabel"
-        Me.AmountLabel.Size = New System.Drawing.Size(125, 16)
-        Me.AmountLabel.TabIndex = 14
-        Me.AmountLabel.Text = "Debitado"
+        Me.LabelAffinityDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityDebited.Location = New System.Drawing.Point(238, 270)
+        Me.LabelAffinityDebited.Name = "LabelAffinityDebited"
+        Me.LabelAffinityDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityDebited.TabIndex = 14
+        Me.LabelAffinityDebited.Text = "Debitado"
         '
-        'AmountBox
+        'AffinityDebitedBox
         '
-        Me.AmountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountBox.Location = New System.Drawing.Point(370, 268)
-        Me.AmountBox.Name = "AmountBox"
-        Me.AmountBox.ReadOnly = True
-        Me.AmountBox.Size = New System.Drawing.Size(100, 20)
-        Me.AmountBox.TabIndex = 15
-        Me.AmountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityDebitedBox.Location = New System.Drawing.Point(370, 268)
+        Me.AffinityDebitedBox.Name = "AffinityDebitedBox"
+        Me.AffinityDebitedBox.ReadOnly = True
+        Me.AffinityDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityDebitedBox.TabIndex = 15
+        Me.AffinityDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelPercent
+        'LabelAutoDebit
         '
-        Me.LabelPercent.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelPercent.Location = New System.Drawing.Point(476, 0)
-        Me.LabelPercent.Name = "LabelPercent"
-        Me.LabelPercent.Size = New System.Drawing.Size(232, 18)
-        Me.LabelPercent.TabIndex = 16
-        Me.LabelPercent.Text = "Débito automático"
-        Me.LabelPercent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelAutoDebit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAutoDebit.Location = New System.Drawing.Point(476, 0)
+        Me.LabelAutoDebit.Name = "LabelAutoDebit"
+        Me.LabelAutoDebit.Size = New System.Drawing.Size(232, 18)
+        Me.LabelAutoDebit.TabIndex = 16
+        Me.LabelAutoDebit.Text = "Débito automático"
+        Me.LabelAutoDebit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridTiers
+        'GridAutoDebit
         '
-        Me.GridTiers.AllowUserToAddRows = False
-        Me.GridTiers.AllowUserToDeleteRows = False
-        Me.GridTiers.BackgroundColor = System.Drawing.Color.White
-        Me.GridTiers.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridTiers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnThird})
-        Me.GridTiers.Location = New System.Drawing.Point(476, 20)
-        Me.GridTiers.Name = "GridTiers"
-        Me.GridTiers.ReadOnly = True
-        Me.GridTiers.RowHeadersVisible = False
-        Me.GridTiers.Size = New System.Drawing.Size(232, 190)
-        Me.GridTiers.TabIndex = 17
-        Me.GridTiers.Visible = False
+        Me.GridAutoDebit.AllowUserToAddRows = False
+        Me.GridAutoDebit.AllowUserToDeleteRows = False
+        Me.GridAutoDebit.BackgroundColor = System.Drawing.Color.White
+        Me.GridAutoDebit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridAutoDebit.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnThird})
+        Me.GridAutoDebit.Location = New System.Drawing.Point(476, 20)
+        Me.GridAutoDebit.Name = "GridAutoDebit"
+        Me.GridAutoDebit.ReadOnly = True
+        Me.GridAutoDebit.RowHeadersVisible = False
+        Me.GridAutoDebit.Size = New System.Drawing.Size(232, 190)
+        Me.GridAutoDebit.TabIndex = 17
+        Me.GridAutoDebit.Visible = False
         '
         'GridColumnThird
         '
@@ -854,65 +854,65 @@ Partial Class frmCalculo
         Me.GridColumnThird.Name = "bancod"
         Me.GridColumnThird.ReadOnly = True
         '
-        'LabelTier
+        'LabelAutoDebitPercent
         '
-        Me.LabelTier.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelTier.Location = New System.Drawing.Point(476, 218)
-        Me.LabelTier.Name = "LabelTier"
-        Me.LabelTier.Size = New System.Drawing.Size(125, 16)
-        Me.LabelTier.TabIndex = 18
-        Me.LabelTier.Text = "Porcentaje"
+        Me.LabelAutoDebitPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitPercent.Location = New System.Drawing.Point(476, 218)
+        Me.LabelAutoDebitPercent.Name = "LabelAutoDebitPercent"
+        Me.LabelAutoDebitPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitPercent.TabIndex = 18
+        Me.LabelAutoDebitPercent.Text = "Porcentaje"
         '
-        'RightInputBox
+        'AutoDebitPercentBox
         '
-        Me.RightInputBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.RightInputBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.RightInputBox.Location = New System.Drawing.Point(608, 216)
-        Me.RightInputBox.Name = "RightInputBox"
-        Me.RightInputBox.ReadOnly = True
-        Me.RightInputBox.Size = New System.Drawing.Size(100, 20)
-        Me.RightInputBox.TabIndex = 19
-        Me.RightInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitPercentBox.Location = New System.Drawing.Point(608, 216)
+        Me.AutoDebitPercentBox.Name = "AutoDebitPercentBox"
+        Me.AutoDebitPercentBox.ReadOnly = True
+        Me.AutoDebitPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitPercentBox.TabIndex = 19
+        Me.AutoDebitPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'PercentLabel
+        'LabelAutoDebitCredited
         '
-        Me.PercentLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.PercentLabel.Location = New System.Drawing.Point(476, 244)
-        Me.PercentLabel.Name = "PercentLabel"
-        Me.PercentLabel.Size = New System.Drawing.Size(125, 16)
-        Me.PercentLabel.TabIndex = 20
-        Me.PercentLabel.Text = "Acreditado"
+        Me.LabelAutoDebitCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitCredited.Location = New System.Drawing.Point(476, 244)
+        Me.LabelAutoDebitCredited.Name = "LabelAutoDebitCredited"
+        Me.LabelAutoDebitCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitCredited.TabIndex = 20
+        Me.LabelAutoDebitCredited.Text = "Acreditado"
         '
-        'PercentBox
+        'AutoDebitCreditedBox
         '
-        Me.PercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.PercentBox.Location = New System.Drawing.Point(608, 242)
-        Me.PercentBox.Name = "PercentBox"
-        Me.PercentBox.ReadOnly = True
-        Me.PercentBox.Size = New System.Drawing.Size(100, 20)
-        Me.PercentBox.TabIndex = 21
-        Me.PercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitCreditedBox.Location = New System.Drawing.Point(608, 242)
+        Me.AutoDebitCreditedBox.Name = "AutoDebitCreditedBox"
+        Me.AutoDebitCreditedBox.ReadOnly = True
+        Me.AutoDebitCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitCreditedBox.TabIndex = 21
+        Me.AutoDebitCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ValueLabelD
+        'LabelAutoDebitDebited
         '
-        Me.ValueLabelD.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ValueLabelD.Location = New System.Drawing.Point(476, 270)
-        Me.ValueLabelD.Name = "ValueLabelD"
-        Me.ValueLabelD.Size = New System.Drawing.Size(125, 16)
-        Me.ValueLabelD.TabIndex = 22
-        Me.ValueLabelD.Text = "Debitado"
+        Me.LabelAutoDebitDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitDebited.Location = New System.Drawing.Point(476, 270)
+        Me.LabelAutoDebitDebited.Name = "LabelAutoDebitDebited"
+        Me.LabelAutoDebitDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitDebited.TabIndex = 22
+        Me.LabelAutoDebitDebited.Text = "Debitado"
         '
-        'ValueBoxD
+        'AutoDebitDebitedBox
         '
-        Me.ValueBoxD.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ValueBoxD.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ValueBoxD.Location = New System.Drawing.Point(608, 268)
-        Me.ValueBoxD.Name = "ValueBoxD"
-        Me.ValueBoxD.ReadOnly = True
-        Me.ValueBoxD.Size = New System.Drawing.Size(100, 20)
-        Me.ValueBoxD.TabIndex = 23
-        Me.ValueBoxD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitDebitedBox.Location = New System.Drawing.Point(608, 268)
+        Me.AutoDebitDebitedBox.Name = "AutoDebitDebitedBox"
+        Me.AutoDebitDebitedBox.ReadOnly = True
+        Me.AutoDebitDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitDebitedBox.TabIndex = 23
+        Me.AutoDebitDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'HintPanel
         '
@@ -1153,9 +1153,9 @@ Partial Class frmCalculo
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelSummary.ResumeLayout(False)
         Me.PanelSummary.PerformLayout()
-        CType(Me.GridSales, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridTiers, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridCardDiscount, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.HintPanel.ResumeLayout(False)
         Me.InputPanel.ResumeLayout(False)
         Me.InputPanel.PerformLayout()
@@ -1193,18 +1193,18 @@ Partial Class frmCalculo
     Friend WithEvents UnreconciledDebitLabel As System.Windows.Forms.Label
     Friend WithEvents UnreconciledCreditBox As System.Windows.Forms.TextBox
     Friend WithEvents UnreconciledCreditLabel As System.Windows.Forms.Label
-    Friend WithEvents ValueBoxD As System.Windows.Forms.TextBox
-    Friend WithEvents ValueLabelD As System.Windows.Forms.Label
-    Friend WithEvents PercentBox As System.Windows.Forms.TextBox
-    Friend WithEvents PercentLabel As System.Windows.Forms.Label
-    Friend WithEvents AmountBox As System.Windows.Forms.TextBox
-    Friend WithEvents AmountLabel As System.Windows.Forms.Label
-    Friend WithEvents DiscountBox As System.Windows.Forms.TextBox
-    Friend WithEvents DiscountLabel As System.Windows.Forms.Label
-    Friend WithEvents BoxF As System.Windows.Forms.TextBox
-    Friend WithEvents LabelF As System.Windows.Forms.Label
-    Friend WithEvents BoxE As System.Windows.Forms.TextBox
-    Friend WithEvents LabelE As System.Windows.Forms.Label
+    Friend WithEvents AutoDebitDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAutoDebitDebited As System.Windows.Forms.Label
+    Friend WithEvents AutoDebitCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAutoDebitCredited As System.Windows.Forms.Label
+    Friend WithEvents AffinityDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAffinityDebited As System.Windows.Forms.Label
+    Friend WithEvents AffinityCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAffinityCredited As System.Windows.Forms.Label
+    Friend WithEvents CardDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCardDebited As System.Windows.Forms.Label
+    Friend WithEvents CardCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCardCredited As System.Windows.Forms.Label
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
     Friend WithEvents EditSalaryButton As System.Windows.Forms.Button
     Friend WithEvents BaseSalaryBox As System.Windows.Forms.TextBox
