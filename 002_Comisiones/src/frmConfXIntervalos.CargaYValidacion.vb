@@ -19,10 +19,10 @@ Partial Public Class frmConfXIntervalos
             LabelTimeout.Visible = CBool(NumericConstants.GetInt32(20360))
             LabelEnd.Visible = CBool(NumericConstants.GetInt32(20364))
             PrefixLabel.Visible = CBool(NumericConstants.GetInt32(20368))
-            FirstBandField3.Visible = CBool(NumericConstants.GetInt32(20372))
-            Interval2Value5Box.Visible = CBool(NumericConstants.GetInt32(20376))
-            Interval3Value5Box.Visible = CBool(NumericConstants.GetInt32(20380))
-            FifthValueBox2.Visible = CBool(NumericConstants.GetInt32(20384))
+            Interval1Percent3Box.Visible = CBool(NumericConstants.GetInt32(20372))
+            Interval2Percent3Box.Visible = CBool(NumericConstants.GetInt32(20376))
+            Interval3Percent3Box.Visible = CBool(NumericConstants.GetInt32(20380))
+            Interval4Percent3Box.Visible = CBool(NumericConstants.GetInt32(20384))
             CaptionLabel3.Visible = CBool(NumericConstants.GetInt32(20388))
             LabelVersion.Visible = CBool(NumericConstants.GetInt32(20392))
             LabelMinimum.Visible = CBool(NumericConstants.GetInt32(20396))
@@ -48,18 +48,18 @@ Partial Public Class frmConfXIntervalos
             LabelModified.Visible = CBool(NumericConstants.GetInt32(20496))
             LabelRange.Visible = CBool(NumericConstants.GetInt32(20500))
             UnitLabel.Visible = CBool(NumericConstants.GetInt32(20504))
-            FifthValueTextBox.Visible = CBool(NumericConstants.GetInt32(20508))
-            EighteenthValueBox.Visible = CBool(NumericConstants.GetInt32(20512))
-            Interval3Value2Box.Visible = CBool(NumericConstants.GetInt32(20516))
-            FifthValueBox.Visible = CBool(NumericConstants.GetInt32(20520))
+            Interval1Percent1Box.Visible = CBool(NumericConstants.GetInt32(20508))
+            Interval2Percent1Box.Visible = CBool(NumericConstants.GetInt32(20512))
+            Interval3Percent1Box.Visible = CBool(NumericConstants.GetInt32(20516))
+            Interval4Percent1Box.Visible = CBool(NumericConstants.GetInt32(20520))
             SecondValueLabel.Visible = CBool(NumericConstants.GetInt32(20524))
             LabelDelay.Visible = CBool(NumericConstants.GetInt32(20528))
             LabelStart.Visible = CBool(NumericConstants.GetInt32(20532))
             SuffixLabel.Visible = CBool(NumericConstants.GetInt32(20536))
-            FirstBandField4.Visible = CBool(NumericConstants.GetInt32(20540))
-            FifteenthValueBox.Visible = CBool(NumericConstants.GetInt32(20544))
-            Interval3Value6Box.Visible = CBool(NumericConstants.GetInt32(20548))
-            FourthValueBox.Visible = CBool(NumericConstants.GetInt32(20552))
+            Interval1Percent4Box.Visible = CBool(NumericConstants.GetInt32(20540))
+            Interval2Percent4Box.Visible = CBool(NumericConstants.GetInt32(20544))
+            Interval3Percent4Box.Visible = CBool(NumericConstants.GetInt32(20548))
+            Interval4Percent4Box.Visible = CBool(NumericConstants.GetInt32(20552))
             CaptionLabel2.Visible = CBool(NumericConstants.GetInt32(20556))
             LabelStatus.Visible = CBool(NumericConstants.GetInt32(20560))
             LabelAverage.Visible = CBool(NumericConstants.GetInt32(20564))
@@ -133,19 +133,19 @@ Partial Public Class frmConfXIntervalos
     ''' Runs on every keystroke. Once the box has enough characters and its text parses as a
     ''' number, the captions follow it.
     ''' </summary>
-    Private Sub IncrementFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstValueBox.TextChanged
-        If FirstValueBox.Text.Length > NumericConstants.GetInt32(20608) Then
+    Private Sub IncrementFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval1LimitBox.TextChanged
+        If Interval1LimitBox.Text.Length > NumericConstants.GetInt32(20608) Then
             ' Text that is not yet a number, such as a lone sign or separator, leaves the captions
             ' as they are.
-            If Not IsNumeric(FirstValueBox.Text) Then Exit Sub
+            If Not IsNumeric(Interval1LimitBox.Text) Then Exit Sub
             ' A value equal to the reset constant clears the row instead of updating the captions.
-            If CDbl(FirstValueBox.Text) = NumericConstants.GetDouble(20612) Then
+            If CDbl(Interval1LimitBox.Text) = NumericConstants.GetDouble(20612) Then
                 ResetRowFields(NumericConstants.GetInt32(20620))
                 Exit Sub
             Else
                 ' The caption mirrors the typed start value. The following label shows that value
                 ' plus a fixed step.
-                CaptionLabel.Text = FirstValueBox.Text
+                CaptionLabel.Text = Interval1LimitBox.Text
                 CaptionLabel8.Text = CStr(CDbl(CaptionLabel.Text) + NumericConstants.GetDouble(20624))
             End If
         Else
@@ -159,26 +159,26 @@ Partial Public Class frmConfXIntervalos
     ''' interval's start. Together with ValidateSecondInterval, it keeps the starts strictly
     ''' increasing.
     ''' </summary>
-    Private Sub ValidateFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2Value1Box.LostFocus
-        If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20636) Then
+    Private Sub ValidateFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2LimitBox.LostFocus
+        If Interval2LimitBox.Text.Length > NumericConstants.GetInt32(20636) Then
             ' When both boxes hold this same text, the check is skipped.
-            If Interval2Value1Box.Text = StringTable.ReadInternedString(22545) And FirstValueBox.Text = StringTable.ReadInternedString(22545) Then
+            If Interval2LimitBox.Text = StringTable.ReadInternedString(22545) And Interval1LimitBox.Text = StringTable.ReadInternedString(22545) Then
             Else
                 Dim vDblValorSiguiente As Double = NumericConstants.GetDouble(20656)
                 Dim vDblValorAnterior As Double = NumericConstants.GetDouble(20664)
 
                 ' An empty box keeps its default, so a blank previous start is compared as that
                 ' default.
-                If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20672) Then vDblValorSiguiente = CDbl(Interval2Value1Box.Text)
-                If FirstValueBox.Text.Length > NumericConstants.GetInt32(20676) Then vDblValorAnterior = CDbl(FirstValueBox.Text)
+                If Interval2LimitBox.Text.Length > NumericConstants.GetInt32(20672) Then vDblValorSiguiente = CDbl(Interval2LimitBox.Text)
+                If Interval1LimitBox.Text.Length > NumericConstants.GetInt32(20676) Then vDblValorAnterior = CDbl(Interval1LimitBox.Text)
 
                 ' Equal values are rejected too, so each start must be strictly greater than the
                 ' previous one.
                 If vDblValorSiguiente <= vDblValorAnterior Then
-                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85483) & FirstValueBox.Text, CType(NumericConstants.GetInt32(20680), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85483) & Interval1LimitBox.Text, CType(NumericConstants.GetInt32(20680), MsgBoxStyle), StringTable.ReadInternedString(85617))
                     ' Focus goes back to the offending box, which keeps the user on it until the
                     ' value is corrected.
-                    Interval2Value1Box.Focus()
+                    Interval2LimitBox.Focus()
                 End If
             End If
         End If
@@ -188,14 +188,14 @@ Partial Public Class frmConfXIntervalos
     ''' This has the same pattern as IncrementFirstInterval, applied to the second interval's
     ''' captions.
     ''' </summary>
-    Private Sub IncrementSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2Value1Box.TextChanged
-        If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20684) Then
-            If Not IsNumeric(Interval2Value1Box.Text) Then Exit Sub
-            If CDbl(Interval2Value1Box.Text) = NumericConstants.GetDouble(20688) Then
+    Private Sub IncrementSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2LimitBox.TextChanged
+        If Interval2LimitBox.Text.Length > NumericConstants.GetInt32(20684) Then
+            If Not IsNumeric(Interval2LimitBox.Text) Then Exit Sub
+            If CDbl(Interval2LimitBox.Text) = NumericConstants.GetDouble(20688) Then
                 ResetRowFields(NumericConstants.GetInt32(20696))
                 Exit Sub
             Else
-                LabelSource.Text = Interval2Value1Box.Text
+                LabelSource.Text = Interval2LimitBox.Text
                 CaptionLabel6.Text = CStr(CDbl(LabelSource.Text) + NumericConstants.GetDouble(20700))
             End If
         Else
@@ -208,19 +208,19 @@ Partial Public Class frmConfXIntervalos
     ''' This applies the same strict ordering rule, this time between the third and second interval
     ''' starts.
     ''' </summary>
-    Private Sub ValidateSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3Value1Box.LostFocus
-        If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20712) Then
-            If Interval3Value1Box.Text = StringTable.ReadInternedString(22545) And Interval2Value1Box.Text = StringTable.ReadInternedString(22545) Then
+    Private Sub ValidateSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3LimitBox.LostFocus
+        If Interval3LimitBox.Text.Length > NumericConstants.GetInt32(20712) Then
+            If Interval3LimitBox.Text = StringTable.ReadInternedString(22545) And Interval2LimitBox.Text = StringTable.ReadInternedString(22545) Then
             Else
                 Dim vDblValorAnterior As Double = NumericConstants.GetDouble(20732)
                 Dim vDblValorSiguiente As Double = NumericConstants.GetDouble(20740)
 
-                If Interval2Value1Box.Text.Length > NumericConstants.GetInt32(20748) Then vDblValorAnterior = CDbl(Interval2Value1Box.Text)
-                If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20752) Then vDblValorSiguiente = CDbl(Interval3Value1Box.Text)
+                If Interval2LimitBox.Text.Length > NumericConstants.GetInt32(20748) Then vDblValorAnterior = CDbl(Interval2LimitBox.Text)
+                If Interval3LimitBox.Text.Length > NumericConstants.GetInt32(20752) Then vDblValorSiguiente = CDbl(Interval3LimitBox.Text)
 
                 If vDblValorSiguiente <= vDblValorAnterior Then
-                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85674) & Interval2Value1Box.Text, CType(NumericConstants.GetInt32(20756), MsgBoxStyle), StringTable.ReadInternedString(85617))
-                    Interval3Value1Box.Focus()
+                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85674) & Interval2LimitBox.Text, CType(NumericConstants.GetInt32(20756), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    Interval3LimitBox.Focus()
                 End If
             End If
         End If
@@ -230,14 +230,14 @@ Partial Public Class frmConfXIntervalos
     ''' This has the same pattern as IncrementFirstInterval, applied to the third interval's
     ''' captions.
     ''' </summary>
-    Private Sub IncrementThirdInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3Value1Box.TextChanged
-        If Interval3Value1Box.Text.Length > NumericConstants.GetInt32(20760) Then
-            If Not IsNumeric(Interval3Value1Box.Text) Then Exit Sub
-            If CDbl(Interval3Value1Box.Text) = NumericConstants.GetDouble(20764) Then
+    Private Sub IncrementThirdInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3LimitBox.TextChanged
+        If Interval3LimitBox.Text.Length > NumericConstants.GetInt32(20760) Then
+            If Not IsNumeric(Interval3LimitBox.Text) Then Exit Sub
+            If CDbl(Interval3LimitBox.Text) = NumericConstants.GetDouble(20764) Then
                 ResetRowFields(NumericConstants.GetInt32(20772))
                 Exit Sub
             Else
-                LabelNotes.Text = Interval3Value1Box.Text
+                LabelNotes.Text = Interval3LimitBox.Text
                 AmountLabel.Text = CStr(CDbl(LabelNotes.Text) + NumericConstants.GetDouble(20776))
             End If
         Else

@@ -2,24 +2,24 @@ Partial Public Class frmConfXIntervalos
     Inherits System.Windows.Forms.Form
 
     Private Sub ApplyFocusColor(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
-        FirstValueBox.GotFocus, Interval1Value1Box.GotFocus, Interval4Value7Box.GotFocus, FourthValueBox.GotFocus, _
-        FifthValueBox2.GotFocus, FourthValueBox2.GotFocus, FifthValueBox.GotFocus, EighthValueBox.GotFocus, _
-        Interval3Value6Box.GotFocus, Interval3Value5Box.GotFocus, EleventhValueBox.GotFocus, Interval3Value2Box.GotFocus, _
-        Interval3Value1Box.GotFocus, FourteenthValueBox.GotFocus, FifteenthValueBox.GotFocus, Interval2Value5Box.GotFocus, _
-        Interval2Value3Box.GotFocus, EighteenthValueBox.GotFocus, Interval2Value1Box.GotFocus, FirstBandField5.GotFocus, _
-        FirstBandField4.GotFocus, FirstBandField3.GotFocus, FirstBandField2.GotFocus, FifthValueTextBox.GotFocus
+        Interval1LimitBox.GotFocus, BaseSalaryBox.GotFocus, Interval4Percent5Box.GotFocus, Interval4Percent4Box.GotFocus, _
+        Interval4Percent3Box.GotFocus, Interval4Percent2Box.GotFocus, Interval4Percent1Box.GotFocus, Interval3Percent5Box.GotFocus, _
+        Interval3Percent4Box.GotFocus, Interval3Percent3Box.GotFocus, Interval3Percent2Box.GotFocus, Interval3Percent1Box.GotFocus, _
+        Interval3LimitBox.GotFocus, Interval2Percent5Box.GotFocus, Interval2Percent4Box.GotFocus, Interval2Percent3Box.GotFocus, _
+        Interval2Percent2Box.GotFocus, Interval2Percent1Box.GotFocus, Interval2LimitBox.GotFocus, Interval1Percent5Box.GotFocus, _
+        Interval1Percent4Box.GotFocus, Interval1Percent3Box.GotFocus, Interval1Percent2Box.GotFocus, Interval1Percent1Box.GotFocus
         ' BackColor is set through late binding on sender, so this relies on Option Strict being
         ' off.
         sender.backcolor = App.AppState.ColoringHelper.ObtenerColor_Foco
     End Sub
 
     Private Sub NumericOnlyKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
-        Interval1Value1Box.KeyPress, Interval4Value7Box.KeyPress, FourthValueBox.KeyPress, FifthValueBox2.KeyPress, _
-        FourthValueBox2.KeyPress, FifthValueBox.KeyPress, EighthValueBox.KeyPress, Interval3Value6Box.KeyPress, _
-        Interval3Value5Box.KeyPress, EleventhValueBox.KeyPress, Interval3Value2Box.KeyPress, FourteenthValueBox.KeyPress, _
-        FifteenthValueBox.KeyPress, Interval2Value5Box.KeyPress, Interval2Value3Box.KeyPress, EighteenthValueBox.KeyPress, _
-        FirstBandField5.KeyPress, FirstBandField4.KeyPress, FirstBandField3.KeyPress, FirstBandField2.KeyPress, _
-        FifthValueTextBox.KeyPress
+        BaseSalaryBox.KeyPress, Interval4Percent5Box.KeyPress, Interval4Percent4Box.KeyPress, Interval4Percent3Box.KeyPress, _
+        Interval4Percent2Box.KeyPress, Interval4Percent1Box.KeyPress, Interval3Percent5Box.KeyPress, Interval3Percent4Box.KeyPress, _
+        Interval3Percent3Box.KeyPress, Interval3Percent2Box.KeyPress, Interval3Percent1Box.KeyPress, Interval2Percent5Box.KeyPress, _
+        Interval2Percent4Box.KeyPress, Interval2Percent3Box.KeyPress, Interval2Percent2Box.KeyPress, Interval2Percent1Box.KeyPress, _
+        Interval1Percent5Box.KeyPress, Interval1Percent4Box.KeyPress, Interval1Percent3Box.KeyPress, Interval1Percent2Box.KeyPress, _
+        Interval1Percent1Box.KeyPress
         Dim Cp As New Utilidades.Comprobaciones
 
         ' The returned character replaces the typed one, so the key is filtered through
@@ -28,12 +28,12 @@ Partial Public Class frmConfXIntervalos
     End Sub
 
     Private Sub ApplyTextBoxColor(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
-        FirstValueBox.LostFocus, Interval1Value1Box.LostFocus, Interval4Value7Box.LostFocus, FourthValueBox.LostFocus, _
-        FifthValueBox2.LostFocus, FourthValueBox2.LostFocus, FifthValueBox.LostFocus, EighthValueBox.LostFocus, _
-        Interval3Value6Box.LostFocus, Interval3Value5Box.LostFocus, EleventhValueBox.LostFocus, Interval3Value2Box.LostFocus, _
-        FourteenthValueBox.LostFocus, FifteenthValueBox.LostFocus, Interval2Value5Box.LostFocus, Interval2Value3Box.LostFocus, _
-        EighteenthValueBox.LostFocus, FirstBandField5.LostFocus, FirstBandField4.LostFocus, FirstBandField3.LostFocus, _
-        FirstBandField2.LostFocus, FifthValueTextBox.LostFocus
+        Interval1LimitBox.LostFocus, BaseSalaryBox.LostFocus, Interval4Percent5Box.LostFocus, Interval4Percent4Box.LostFocus, _
+        Interval4Percent3Box.LostFocus, Interval4Percent2Box.LostFocus, Interval4Percent1Box.LostFocus, Interval3Percent5Box.LostFocus, _
+        Interval3Percent4Box.LostFocus, Interval3Percent3Box.LostFocus, Interval3Percent2Box.LostFocus, Interval3Percent1Box.LostFocus, _
+        Interval2Percent5Box.LostFocus, Interval2Percent4Box.LostFocus, Interval2Percent3Box.LostFocus, Interval2Percent2Box.LostFocus, _
+        Interval2Percent1Box.LostFocus, Interval1Percent5Box.LostFocus, Interval1Percent4Box.LostFocus, Interval1Percent3Box.LostFocus, _
+        Interval1Percent2Box.LostFocus, Interval1Percent1Box.LostFocus
         sender.backcolor = App.AppState.ColoringHelper.ObtenercolorTextBox
     End Sub
 
@@ -73,34 +73,34 @@ Partial Public Class frmConfXIntervalos
         If tbReader.Read Then
             ' Only the first row supplies Seguro0. Later rows start at Seguro1, and the fourth row
             ' starts at Seguro0Replace, so each band has fewer boxes than the one before.
-            Interval1Value1Box.Text = tbReader.Item("Seguro0")
-            FirstValueBox.Text = tbReader.Item("Seguro1")
-            FifthValueTextBox.Text = tbReader.Item("Seguro0Replace")
-            FirstBandField2.Text = tbReader.Item("Seguro1Replace")
-            FirstBandField3.Text = tbReader.Item("Seguro0Raton")
-            FirstBandField4.Text = tbReader.Item("Seguro1Raton")
-            FirstBandField5.Text = tbReader.Item("Seguro0RD")
+            BaseSalaryBox.Text = tbReader.Item("Seguro0")
+            Interval1LimitBox.Text = tbReader.Item("Seguro1")
+            Interval1Percent1Box.Text = tbReader.Item("Seguro0Replace")
+            Interval1Percent2Box.Text = tbReader.Item("Seguro1Replace")
+            Interval1Percent3Box.Text = tbReader.Item("Seguro0Raton")
+            Interval1Percent4Box.Text = tbReader.Item("Seguro1Raton")
+            Interval1Percent5Box.Text = tbReader.Item("Seguro0RD")
             ' Nesting means a band is only loaded when every earlier band also had a row.
             If tbReader.Read Then
-                Interval2Value1Box.Text = tbReader.Item("Seguro1")
-                EighteenthValueBox.Text = tbReader.Item("Seguro0Replace")
-                Interval2Value3Box.Text = tbReader.Item("Seguro1Replace")
-                Interval2Value5Box.Text = tbReader.Item("Seguro0Raton")
-                FifteenthValueBox.Text = tbReader.Item("Seguro1Raton")
-                FourteenthValueBox.Text = tbReader.Item("Seguro0RD")
+                Interval2LimitBox.Text = tbReader.Item("Seguro1")
+                Interval2Percent1Box.Text = tbReader.Item("Seguro0Replace")
+                Interval2Percent2Box.Text = tbReader.Item("Seguro1Replace")
+                Interval2Percent3Box.Text = tbReader.Item("Seguro0Raton")
+                Interval2Percent4Box.Text = tbReader.Item("Seguro1Raton")
+                Interval2Percent5Box.Text = tbReader.Item("Seguro0RD")
                 If tbReader.Read Then
-                    Interval3Value1Box.Text = tbReader.Item("Seguro1")
-                    Interval3Value2Box.Text = tbReader.Item("Seguro0Replace")
-                    EleventhValueBox.Text = tbReader.Item("Seguro1Replace")
-                    Interval3Value5Box.Text = tbReader.Item("Seguro0Raton")
-                    Interval3Value6Box.Text = tbReader.Item("Seguro1Raton")
-                    EighthValueBox.Text = tbReader.Item("Seguro0RD")
+                    Interval3LimitBox.Text = tbReader.Item("Seguro1")
+                    Interval3Percent1Box.Text = tbReader.Item("Seguro0Replace")
+                    Interval3Percent2Box.Text = tbReader.Item("Seguro1Replace")
+                    Interval3Percent3Box.Text = tbReader.Item("Seguro0Raton")
+                    Interval3Percent4Box.Text = tbReader.Item("Seguro1Raton")
+                    Interval3Percent5Box.Text = tbReader.Item("Seguro0RD")
                     If tbReader.Read Then
-                        FifthValueBox.Text = tbReader.Item("Seguro0Replace")
-                        FourthValueBox2.Text = tbReader.Item("Seguro1Replace")
-                        FifthValueBox2.Text = tbReader.Item("Seguro0Raton")
-                        FourthValueBox.Text = tbReader.Item("Seguro1Raton")
-                        Interval4Value7Box.Text = tbReader.Item("Seguro0RD")
+                        Interval4Percent1Box.Text = tbReader.Item("Seguro0Replace")
+                        Interval4Percent2Box.Text = tbReader.Item("Seguro1Replace")
+                        Interval4Percent3Box.Text = tbReader.Item("Seguro0Raton")
+                        Interval4Percent4Box.Text = tbReader.Item("Seguro1Raton")
+                        Interval4Percent5Box.Text = tbReader.Item("Seguro0RD")
                     End If
                 End If
             End If

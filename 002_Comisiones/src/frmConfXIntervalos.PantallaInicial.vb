@@ -4,15 +4,15 @@ Imports App
 Partial Public Class frmConfXIntervalos
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents FirstBandField5 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1Percent5Box As System.Windows.Forms.TextBox
     Friend WithEvents FirstValueLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstBandField4 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1Percent4Box As System.Windows.Forms.TextBox
     Friend WithEvents SecondValueLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstBandField3 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1Percent3Box As System.Windows.Forms.TextBox
     Friend WithEvents ThirdValueLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstBandField2 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1Percent2Box As System.Windows.Forms.TextBox
     Friend WithEvents FourthValueLabel As System.Windows.Forms.Label
-    Friend WithEvents FifthValueTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1Percent1Box As System.Windows.Forms.TextBox
     Friend WithEvents FifthValueLabel As System.Windows.Forms.Label
     Friend WithEvents CaptionLabel1 As System.Windows.Forms.Label
     Friend WithEvents CaptionLabel2 As System.Windows.Forms.Label

@@ -8,16 +8,16 @@ Partial Public Class frmConfXIntervalos
         ' filled box must be numeric for CDbl.
         Dim valor1 As Double = 0.0, valor2 As Double = 0.0, valor3 As Double = 0.0
 
-        If FirstValueBox.Text.Length > 0 Then
-            valor1 = CDbl(FirstValueBox.Text)
+        If Interval1LimitBox.Text.Length > 0 Then
+            valor1 = CDbl(Interval1LimitBox.Text)
         End If
 
-        If Interval2Value1Box.Text.Length > 0 Then
-            valor2 = CDbl(Interval2Value1Box.Text)
+        If Interval2LimitBox.Text.Length > 0 Then
+            valor2 = CDbl(Interval2LimitBox.Text)
         End If
 
-        If Interval3Value1Box.Text.Length > 0 Then
-            valor3 = CDbl(Interval3Value1Box.Text)
+        If Interval3LimitBox.Text.Length > 0 Then
+            valor3 = CDbl(Interval3LimitBox.Text)
         End If
 
         ValidateIntervals = False
@@ -33,12 +33,12 @@ Partial Public Class frmConfXIntervalos
             Else
                 MsgBox("NO SE PODE ASIGNAR UN VALOR MENOR AL ANTERIOR. ES " & CStr(valor2), MsgBoxStyle.Critical, "ERROR")
 
-                Interval3Value1Box.Focus()
+                Interval3LimitBox.Focus()
             End If
         Else
             MsgBox("NO SE PUEDE ASIGNAR UN VALOR MENOR AL ANTERIOR. ES " & CStr(valor1), MsgBoxStyle.Critical, "ERROR")
             ' Focus goes to the tier that broke the order, so the user can correct it there.
-            Interval2Value1Box.Focus()
+            Interval2LimitBox.Focus()
         End If
     End Function
 
@@ -49,40 +49,40 @@ Partial Public Class frmConfXIntervalos
 
         Select Case Limpiartxt
             Case 1
-                FirstValueBox.Text = "0"
+                Interval1LimitBox.Text = "0"
                 ' The labels copy the box's new "0" so they show the same value as the box.
-                CaptionLabel.Text = FirstValueBox.Text
-                CaptionLabel8.Text = FirstValueBox.Text
-                FifthValueTextBox.Text = "0"
-                FirstBandField2.Text = "0"
-                FirstBandField3.Text = "0"
-                FirstBandField4.Text = "0"
-                FirstBandField5.Text = "0"
+                CaptionLabel.Text = Interval1LimitBox.Text
+                CaptionLabel8.Text = Interval1LimitBox.Text
+                Interval1Percent1Box.Text = "0"
+                Interval1Percent2Box.Text = "0"
+                Interval1Percent3Box.Text = "0"
+                Interval1Percent4Box.Text = "0"
+                Interval1Percent5Box.Text = "0"
 
             Case 2
-                Interval2Value1Box.Text = "0"
-                LabelSource.Text = Interval2Value1Box.Text
-                CaptionLabel6.Text = Interval2Value1Box.Text
-                EighteenthValueBox.Text = "0"
-                Interval2Value3Box.Text = "0"
-                Interval2Value5Box.Text = "0"
-                FifteenthValueBox.Text = "0"
-                FourteenthValueBox.Text = "0"
+                Interval2LimitBox.Text = "0"
+                LabelSource.Text = Interval2LimitBox.Text
+                CaptionLabel6.Text = Interval2LimitBox.Text
+                Interval2Percent1Box.Text = "0"
+                Interval2Percent2Box.Text = "0"
+                Interval2Percent3Box.Text = "0"
+                Interval2Percent4Box.Text = "0"
+                Interval2Percent5Box.Text = "0"
 
             Case 3
-                Interval3Value1Box.Text = "0"
-                LabelNotes.Text = Interval3Value1Box.Text
-                AmountLabel.Text = Interval3Value1Box.Text
-                Interval3Value2Box.Text = "0"
-                EleventhValueBox.Text = "0"
-                Interval3Value5Box.Text = "0"
-                Interval3Value6Box.Text = "0"
-                EighthValueBox.Text = "0"
+                Interval3LimitBox.Text = "0"
+                LabelNotes.Text = Interval3LimitBox.Text
+                AmountLabel.Text = Interval3LimitBox.Text
+                Interval3Percent1Box.Text = "0"
+                Interval3Percent2Box.Text = "0"
+                Interval3Percent3Box.Text = "0"
+                Interval3Percent4Box.Text = "0"
+                Interval3Percent5Box.Text = "0"
         End Select
 
     End Sub
 
-    Private Sub HandleRowUpdate(ByVal sender As Object, ByVal e As EventArgs) Handles Interval4Value7Box.TextChanged, FourthValueBox.TextChanged, FifthValueBox2.TextChanged, FourthValueBox2.TextChanged, FifthValueBox.TextChanged, EighthValueBox.TextChanged, Interval3Value6Box.TextChanged, Interval3Value5Box.TextChanged, EleventhValueBox.TextChanged, Interval3Value2Box.TextChanged, FourteenthValueBox.TextChanged, FifteenthValueBox.TextChanged, Interval2Value5Box.TextChanged, Interval2Value3Box.TextChanged, EighteenthValueBox.TextChanged, FirstBandField5.TextChanged, FirstBandField4.TextChanged, FirstBandField3.TextChanged, FirstBandField2.TextChanged, FifthValueTextBox.TextChanged
+    Private Sub HandleRowUpdate(ByVal sender As Object, ByVal e As EventArgs) Handles Interval4Percent5Box.TextChanged, Interval4Percent4Box.TextChanged, Interval4Percent3Box.TextChanged, Interval4Percent2Box.TextChanged, Interval4Percent1Box.TextChanged, Interval3Percent5Box.TextChanged, Interval3Percent4Box.TextChanged, Interval3Percent3Box.TextChanged, Interval3Percent2Box.TextChanged, Interval3Percent1Box.TextChanged, Interval2Percent5Box.TextChanged, Interval2Percent4Box.TextChanged, Interval2Percent3Box.TextChanged, Interval2Percent2Box.TextChanged, Interval2Percent1Box.TextChanged, Interval1Percent5Box.TextChanged, Interval1Percent4Box.TextChanged, Interval1Percent3Box.TextChanged, Interval1Percent2Box.TextChanged, Interval1Percent1Box.TextChanged
         If sender.Text.Length > 0 AndAlso IsNumeric(sender.Text) Then
             ' A value over 100 is cut to its first two characters. For example, "150" becomes "15"
             ' and "100.5" becomes "10".
@@ -96,7 +96,7 @@ Partial Public Class frmConfXIntervalos
         End If
     End Sub
 
-    Private Sub HandleLoad(ByVal sender As Object, ByVal e As EventArgs) Handles IntervalTextBox.TextChanged
+    Private Sub IntervalTextBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles IntervalTextBox.TextChanged
     End Sub
 
     Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing

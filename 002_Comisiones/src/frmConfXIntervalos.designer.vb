@@ -15,85 +15,85 @@ Partial Class frmConfXIntervalos
         Me.ReduceResolutionButton = New System.Windows.Forms.Button()
         Me.ContentPanel = New System.Windows.Forms.Panel()
         Me.MinLabel = New System.Windows.Forms.Label()
-        Me.Interval1Value1Box = New System.Windows.Forms.TextBox()
+        Me.BaseSalaryBox = New System.Windows.Forms.TextBox()
         Me.MaxLabel = New System.Windows.Forms.Label()
-        Me.FirstValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval1LimitBox = New System.Windows.Forms.TextBox()
         Me.LimitLabel = New System.Windows.Forms.Label()
-        Me.Interval2Value1Box = New System.Windows.Forms.TextBox()
+        Me.Interval2LimitBox = New System.Windows.Forms.TextBox()
         Me.DescriptionLabel = New System.Windows.Forms.Label()
-        Me.Interval3Value1Box = New System.Windows.Forms.TextBox()
+        Me.Interval3LimitBox = New System.Windows.Forms.TextBox()
         Me.LabelTotal = New System.Windows.Forms.Label()
         Me.LabelTarget = New System.Windows.Forms.Label()
         Me.RateLabel = New System.Windows.Forms.Label()
         Me.CaptionLabel = New System.Windows.Forms.Label()
         Me.FifthValueLabel = New System.Windows.Forms.Label()
-        Me.FifthValueTextBox = New System.Windows.Forms.TextBox()
+        Me.Interval1Percent1Box = New System.Windows.Forms.TextBox()
         Me.CaptionLabel5 = New System.Windows.Forms.Label()
         Me.FourthValueLabel = New System.Windows.Forms.Label()
-        Me.FirstBandField2 = New System.Windows.Forms.TextBox()
+        Me.Interval1Percent2Box = New System.Windows.Forms.TextBox()
         Me.CaptionLabel4 = New System.Windows.Forms.Label()
         Me.ThirdValueLabel = New System.Windows.Forms.Label()
-        Me.FirstBandField3 = New System.Windows.Forms.TextBox()
+        Me.Interval1Percent3Box = New System.Windows.Forms.TextBox()
         Me.CaptionLabel3 = New System.Windows.Forms.Label()
         Me.SecondValueLabel = New System.Windows.Forms.Label()
-        Me.FirstBandField4 = New System.Windows.Forms.TextBox()
+        Me.Interval1Percent4Box = New System.Windows.Forms.TextBox()
         Me.CaptionLabel2 = New System.Windows.Forms.Label()
         Me.FirstValueLabel = New System.Windows.Forms.Label()
-        Me.FirstBandField5 = New System.Windows.Forms.TextBox()
+        Me.Interval1Percent5Box = New System.Windows.Forms.TextBox()
         Me.CaptionLabel1 = New System.Windows.Forms.Label()
         Me.LabelPriority = New System.Windows.Forms.Label()
         Me.CaptionLabel8 = New System.Windows.Forms.Label()
         Me.LabelSource = New System.Windows.Forms.Label()
         Me.LabelBatch = New System.Windows.Forms.Label()
-        Me.EighteenthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval2Percent1Box = New System.Windows.Forms.TextBox()
         Me.LabelModified = New System.Windows.Forms.Label()
         Me.LabelRetry = New System.Windows.Forms.Label()
-        Me.Interval2Value3Box = New System.Windows.Forms.TextBox()
+        Me.Interval2Percent2Box = New System.Windows.Forms.TextBox()
         Me.LabelCreated = New System.Windows.Forms.Label()
         Me.LabelTimeout = New System.Windows.Forms.Label()
-        Me.Interval2Value5Box = New System.Windows.Forms.TextBox()
+        Me.Interval2Percent3Box = New System.Windows.Forms.TextBox()
         Me.LabelVersion = New System.Windows.Forms.Label()
         Me.LabelDelay = New System.Windows.Forms.Label()
-        Me.FifteenthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval2Percent4Box = New System.Windows.Forms.TextBox()
         Me.LabelStatus = New System.Windows.Forms.Label()
         Me.LabelLimit = New System.Windows.Forms.Label()
-        Me.FourteenthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval2Percent5Box = New System.Windows.Forms.TextBox()
         Me.LabelOwner = New System.Windows.Forms.Label()
         Me.CaptionLabel7 = New System.Windows.Forms.Label()
         Me.CaptionLabel6 = New System.Windows.Forms.Label()
         Me.LabelNotes = New System.Windows.Forms.Label()
         Me.LabelUnit = New System.Windows.Forms.Label()
-        Me.Interval3Value2Box = New System.Windows.Forms.TextBox()
+        Me.Interval3Percent1Box = New System.Windows.Forms.TextBox()
         Me.LabelRange = New System.Windows.Forms.Label()
         Me.LabelStep = New System.Windows.Forms.Label()
-        Me.EleventhValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval3Percent2Box = New System.Windows.Forms.TextBox()
         Me.LabelMaximum = New System.Windows.Forms.Label()
         Me.LabelEnd = New System.Windows.Forms.Label()
-        Me.Interval3Value5Box = New System.Windows.Forms.TextBox()
+        Me.Interval3Percent3Box = New System.Windows.Forms.TextBox()
         Me.LabelMinimum = New System.Windows.Forms.Label()
         Me.LabelStart = New System.Windows.Forms.Label()
-        Me.Interval3Value6Box = New System.Windows.Forms.TextBox()
+        Me.Interval3Percent4Box = New System.Windows.Forms.TextBox()
         Me.LabelAverage = New System.Windows.Forms.Label()
         Me.ExtraLabel = New System.Windows.Forms.Label()
-        Me.EighthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval3Percent5Box = New System.Windows.Forms.TextBox()
         Me.LabelCount = New System.Windows.Forms.Label()
         Me.CaptionLabel9 = New System.Windows.Forms.Label()
         Me.AmountLabel = New System.Windows.Forms.Label()
         Me.CaptionLabel10 = New System.Windows.Forms.Label()
         Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.FifthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval4Percent1Box = New System.Windows.Forms.TextBox()
         Me.UnitLabel = New System.Windows.Forms.Label()
         Me.NoteLabel = New System.Windows.Forms.Label()
-        Me.FourthValueBox2 = New System.Windows.Forms.TextBox()
+        Me.Interval4Percent2Box = New System.Windows.Forms.TextBox()
         Me.SubtotalLabel = New System.Windows.Forms.Label()
         Me.PrefixLabel = New System.Windows.Forms.Label()
-        Me.FifthValueBox2 = New System.Windows.Forms.TextBox()
+        Me.Interval4Percent3Box = New System.Windows.Forms.TextBox()
         Me.RangeLabel = New System.Windows.Forms.Label()
         Me.SuffixLabel = New System.Windows.Forms.Label()
-        Me.FourthValueBox = New System.Windows.Forms.TextBox()
+        Me.Interval4Percent4Box = New System.Windows.Forms.TextBox()
         Me.CommissionLabel = New System.Windows.Forms.Label()
         Me.RateCaptionLabel = New System.Windows.Forms.Label()
-        Me.Interval4Value7Box = New System.Windows.Forms.TextBox()
+        Me.Interval4Percent5Box = New System.Windows.Forms.TextBox()
         Me.TotalLabel = New System.Windows.Forms.Label()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.btnAyuda = New System.Windows.Forms.Button()
@@ -187,85 +187,85 @@ Partial Class frmConfXIntervalos
         '
         Me.ContentPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.ContentPanel.Controls.Add(Me.MinLabel)
-        Me.ContentPanel.Controls.Add(Me.Interval1Value1Box)
+        Me.ContentPanel.Controls.Add(Me.BaseSalaryBox)
         Me.ContentPanel.Controls.Add(Me.MaxLabel)
-        Me.ContentPanel.Controls.Add(Me.FirstValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval1LimitBox)
         Me.ContentPanel.Controls.Add(Me.LimitLabel)
-        Me.ContentPanel.Controls.Add(Me.Interval2Value1Box)
+        Me.ContentPanel.Controls.Add(Me.Interval2LimitBox)
         Me.ContentPanel.Controls.Add(Me.DescriptionLabel)
-        Me.ContentPanel.Controls.Add(Me.Interval3Value1Box)
+        Me.ContentPanel.Controls.Add(Me.Interval3LimitBox)
         Me.ContentPanel.Controls.Add(Me.LabelTotal)
         Me.ContentPanel.Controls.Add(Me.LabelTarget)
         Me.ContentPanel.Controls.Add(Me.RateLabel)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel)
         Me.ContentPanel.Controls.Add(Me.FifthValueLabel)
-        Me.ContentPanel.Controls.Add(Me.FifthValueTextBox)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent1Box)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel5)
         Me.ContentPanel.Controls.Add(Me.FourthValueLabel)
-        Me.ContentPanel.Controls.Add(Me.FirstBandField2)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent2Box)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel4)
         Me.ContentPanel.Controls.Add(Me.ThirdValueLabel)
-        Me.ContentPanel.Controls.Add(Me.FirstBandField3)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent3Box)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel3)
         Me.ContentPanel.Controls.Add(Me.SecondValueLabel)
-        Me.ContentPanel.Controls.Add(Me.FirstBandField4)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent4Box)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel2)
         Me.ContentPanel.Controls.Add(Me.FirstValueLabel)
-        Me.ContentPanel.Controls.Add(Me.FirstBandField5)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent5Box)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel1)
         Me.ContentPanel.Controls.Add(Me.LabelPriority)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel8)
         Me.ContentPanel.Controls.Add(Me.LabelSource)
         Me.ContentPanel.Controls.Add(Me.LabelBatch)
-        Me.ContentPanel.Controls.Add(Me.EighteenthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent1Box)
         Me.ContentPanel.Controls.Add(Me.LabelModified)
         Me.ContentPanel.Controls.Add(Me.LabelRetry)
-        Me.ContentPanel.Controls.Add(Me.Interval2Value3Box)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent2Box)
         Me.ContentPanel.Controls.Add(Me.LabelCreated)
         Me.ContentPanel.Controls.Add(Me.LabelTimeout)
-        Me.ContentPanel.Controls.Add(Me.Interval2Value5Box)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent3Box)
         Me.ContentPanel.Controls.Add(Me.LabelVersion)
         Me.ContentPanel.Controls.Add(Me.LabelDelay)
-        Me.ContentPanel.Controls.Add(Me.FifteenthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent4Box)
         Me.ContentPanel.Controls.Add(Me.LabelStatus)
         Me.ContentPanel.Controls.Add(Me.LabelLimit)
-        Me.ContentPanel.Controls.Add(Me.FourteenthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent5Box)
         Me.ContentPanel.Controls.Add(Me.LabelOwner)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel7)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel6)
         Me.ContentPanel.Controls.Add(Me.LabelNotes)
         Me.ContentPanel.Controls.Add(Me.LabelUnit)
-        Me.ContentPanel.Controls.Add(Me.Interval3Value2Box)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent1Box)
         Me.ContentPanel.Controls.Add(Me.LabelRange)
         Me.ContentPanel.Controls.Add(Me.LabelStep)
-        Me.ContentPanel.Controls.Add(Me.EleventhValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent2Box)
         Me.ContentPanel.Controls.Add(Me.LabelMaximum)
         Me.ContentPanel.Controls.Add(Me.LabelEnd)
-        Me.ContentPanel.Controls.Add(Me.Interval3Value5Box)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent3Box)
         Me.ContentPanel.Controls.Add(Me.LabelMinimum)
         Me.ContentPanel.Controls.Add(Me.LabelStart)
-        Me.ContentPanel.Controls.Add(Me.Interval3Value6Box)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent4Box)
         Me.ContentPanel.Controls.Add(Me.LabelAverage)
         Me.ContentPanel.Controls.Add(Me.ExtraLabel)
-        Me.ContentPanel.Controls.Add(Me.EighthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent5Box)
         Me.ContentPanel.Controls.Add(Me.LabelCount)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel9)
         Me.ContentPanel.Controls.Add(Me.AmountLabel)
         Me.ContentPanel.Controls.Add(Me.CaptionLabel10)
         Me.ContentPanel.Controls.Add(Me.StatusLabel)
-        Me.ContentPanel.Controls.Add(Me.FifthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent1Box)
         Me.ContentPanel.Controls.Add(Me.UnitLabel)
         Me.ContentPanel.Controls.Add(Me.NoteLabel)
-        Me.ContentPanel.Controls.Add(Me.FourthValueBox2)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent2Box)
         Me.ContentPanel.Controls.Add(Me.SubtotalLabel)
         Me.ContentPanel.Controls.Add(Me.PrefixLabel)
-        Me.ContentPanel.Controls.Add(Me.FifthValueBox2)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent3Box)
         Me.ContentPanel.Controls.Add(Me.RangeLabel)
         Me.ContentPanel.Controls.Add(Me.SuffixLabel)
-        Me.ContentPanel.Controls.Add(Me.FourthValueBox)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent4Box)
         Me.ContentPanel.Controls.Add(Me.CommissionLabel)
         Me.ContentPanel.Controls.Add(Me.RateCaptionLabel)
-        Me.ContentPanel.Controls.Add(Me.Interval4Value7Box)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent5Box)
         Me.ContentPanel.Controls.Add(Me.TotalLabel)
         Me.ContentPanel.Location = New System.Drawing.Point(10, 80)
         Me.ContentPanel.Name = "ContentPanel"
@@ -281,15 +281,15 @@ Partial Class frmConfXIntervalos
         Me.MinLabel.TabIndex = 0
         Me.MinLabel.Text = "Sueldo base"
         '
-        'Interval1Value1Box
+        'BaseSalaryBox
         '
-        Me.Interval1Value1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval1Value1Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval1Value1Box.Location = New System.Drawing.Point(105, 12)
-        Me.Interval1Value1Box.Name = "Interval1Value1Box"
-        Me.Interval1Value1Box.Size = New System.Drawing.Size(80, 20)
-        Me.Interval1Value1Box.TabIndex = 1
-        Me.Interval1Value1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.BaseSalaryBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BaseSalaryBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.BaseSalaryBox.Location = New System.Drawing.Point(105, 12)
+        Me.BaseSalaryBox.Name = "BaseSalaryBox"
+        Me.BaseSalaryBox.Size = New System.Drawing.Size(80, 20)
+        Me.BaseSalaryBox.TabIndex = 1
+        Me.BaseSalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'MaxLabel
         '
@@ -300,15 +300,15 @@ Partial Class frmConfXIntervalos
         Me.MaxLabel.TabIndex = 2
         Me.MaxLabel.Text = "Límite tramo 1"
         '
-        'FirstValueBox
+        'Interval1LimitBox
         '
-        Me.FirstValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FirstValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FirstValueBox.Location = New System.Drawing.Point(325, 12)
-        Me.FirstValueBox.Name = "FirstValueBox"
-        Me.FirstValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.FirstValueBox.TabIndex = 3
-        Me.FirstValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1LimitBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1LimitBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1LimitBox.Location = New System.Drawing.Point(325, 12)
+        Me.Interval1LimitBox.Name = "Interval1LimitBox"
+        Me.Interval1LimitBox.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1LimitBox.TabIndex = 3
+        Me.Interval1LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LimitLabel
         '
@@ -319,15 +319,15 @@ Partial Class frmConfXIntervalos
         Me.LimitLabel.TabIndex = 4
         Me.LimitLabel.Text = "Límite tramo 2"
         '
-        'Interval2Value1Box
+        'Interval2LimitBox
         '
-        Me.Interval2Value1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval2Value1Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval2Value1Box.Location = New System.Drawing.Point(525, 12)
-        Me.Interval2Value1Box.Name = "Interval2Value1Box"
-        Me.Interval2Value1Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval2Value1Box.TabIndex = 5
-        Me.Interval2Value1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2LimitBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2LimitBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2LimitBox.Location = New System.Drawing.Point(525, 12)
+        Me.Interval2LimitBox.Name = "Interval2LimitBox"
+        Me.Interval2LimitBox.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2LimitBox.TabIndex = 5
+        Me.Interval2LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'DescriptionLabel
         '
@@ -338,15 +338,15 @@ Partial Class frmConfXIntervalos
         Me.DescriptionLabel.TabIndex = 6
         Me.DescriptionLabel.Text = "Límite tramo 3"
         '
-        'Interval3Value1Box
+        'Interval3LimitBox
         '
-        Me.Interval3Value1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval3Value1Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval3Value1Box.Location = New System.Drawing.Point(725, 12)
-        Me.Interval3Value1Box.Name = "Interval3Value1Box"
-        Me.Interval3Value1Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval3Value1Box.TabIndex = 7
-        Me.Interval3Value1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3LimitBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3LimitBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3LimitBox.Location = New System.Drawing.Point(725, 12)
+        Me.Interval3LimitBox.Name = "Interval3LimitBox"
+        Me.Interval3LimitBox.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3LimitBox.TabIndex = 7
+        Me.Interval3LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelTotal
         '
@@ -397,15 +397,15 @@ Partial Class frmConfXIntervalos
         Me.FifthValueLabel.TabIndex = 12
         Me.FifthValueLabel.Text = "Porcentaje 1"
         '
-        'FifthValueTextBox
+        'Interval1Percent1Box
         '
-        Me.FifthValueTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FifthValueTextBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FifthValueTextBox.Location = New System.Drawing.Point(250, 96)
-        Me.FifthValueTextBox.Name = "FifthValueTextBox"
-        Me.FifthValueTextBox.Size = New System.Drawing.Size(70, 20)
-        Me.FifthValueTextBox.TabIndex = 13
-        Me.FifthValueTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1Percent1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1Percent1Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1Percent1Box.Location = New System.Drawing.Point(250, 96)
+        Me.Interval1Percent1Box.Name = "Interval1Percent1Box"
+        Me.Interval1Percent1Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1Percent1Box.TabIndex = 13
+        Me.Interval1Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CaptionLabel5
         '
@@ -425,15 +425,15 @@ Partial Class frmConfXIntervalos
         Me.FourthValueLabel.TabIndex = 15
         Me.FourthValueLabel.Text = "Porcentaje 2"
         '
-        'FirstBandField2
+        'Interval1Percent2Box
         '
-        Me.FirstBandField2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FirstBandField2.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FirstBandField2.Location = New System.Drawing.Point(375, 96)
-        Me.FirstBandField2.Name = "FirstBandField2"
-        Me.FirstBandField2.Size = New System.Drawing.Size(70, 20)
-        Me.FirstBandField2.TabIndex = 16
-        Me.FirstBandField2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1Percent2Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1Percent2Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1Percent2Box.Location = New System.Drawing.Point(375, 96)
+        Me.Interval1Percent2Box.Name = "Interval1Percent2Box"
+        Me.Interval1Percent2Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1Percent2Box.TabIndex = 16
+        Me.Interval1Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CaptionLabel4
         '
@@ -453,15 +453,15 @@ Partial Class frmConfXIntervalos
         Me.ThirdValueLabel.TabIndex = 18
         Me.ThirdValueLabel.Text = "Porcentaje 3"
         '
-        'FirstBandField3
+        'Interval1Percent3Box
         '
-        Me.FirstBandField3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FirstBandField3.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FirstBandField3.Location = New System.Drawing.Point(500, 96)
-        Me.FirstBandField3.Name = "FirstBandField3"
-        Me.FirstBandField3.Size = New System.Drawing.Size(70, 20)
-        Me.FirstBandField3.TabIndex = 19
-        Me.FirstBandField3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1Percent3Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1Percent3Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1Percent3Box.Location = New System.Drawing.Point(500, 96)
+        Me.Interval1Percent3Box.Name = "Interval1Percent3Box"
+        Me.Interval1Percent3Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1Percent3Box.TabIndex = 19
+        Me.Interval1Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CaptionLabel3
         '
@@ -481,15 +481,15 @@ Partial Class frmConfXIntervalos
         Me.SecondValueLabel.TabIndex = 21
         Me.SecondValueLabel.Text = "Porcentaje 4"
         '
-        'FirstBandField4
+        'Interval1Percent4Box
         '
-        Me.FirstBandField4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FirstBandField4.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FirstBandField4.Location = New System.Drawing.Point(625, 96)
-        Me.FirstBandField4.Name = "FirstBandField4"
-        Me.FirstBandField4.Size = New System.Drawing.Size(70, 20)
-        Me.FirstBandField4.TabIndex = 22
-        Me.FirstBandField4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1Percent4Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1Percent4Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1Percent4Box.Location = New System.Drawing.Point(625, 96)
+        Me.Interval1Percent4Box.Name = "Interval1Percent4Box"
+        Me.Interval1Percent4Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1Percent4Box.TabIndex = 22
+        Me.Interval1Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CaptionLabel2
         '
@@ -509,15 +509,15 @@ Partial Class frmConfXIntervalos
         Me.FirstValueLabel.TabIndex = 24
         Me.FirstValueLabel.Text = "Porcentaje 5"
         '
-        'FirstBandField5
+        'Interval1Percent5Box
         '
-        Me.FirstBandField5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FirstBandField5.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FirstBandField5.Location = New System.Drawing.Point(750, 96)
-        Me.FirstBandField5.Name = "FirstBandField5"
-        Me.FirstBandField5.Size = New System.Drawing.Size(70, 20)
-        Me.FirstBandField5.TabIndex = 25
-        Me.FirstBandField5.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval1Percent5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1Percent5Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1Percent5Box.Location = New System.Drawing.Point(750, 96)
+        Me.Interval1Percent5Box.Name = "Interval1Percent5Box"
+        Me.Interval1Percent5Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1Percent5Box.TabIndex = 25
+        Me.Interval1Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CaptionLabel1
         '
@@ -568,15 +568,15 @@ Partial Class frmConfXIntervalos
         Me.LabelBatch.TabIndex = 30
         Me.LabelBatch.Text = "Porcentaje 1"
         '
-        'EighteenthValueBox
+        'Interval2Percent1Box
         '
-        Me.EighteenthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EighteenthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.EighteenthValueBox.Location = New System.Drawing.Point(250, 166)
-        Me.EighteenthValueBox.Name = "EighteenthValueBox"
-        Me.EighteenthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.EighteenthValueBox.TabIndex = 31
-        Me.EighteenthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2Percent1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2Percent1Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2Percent1Box.Location = New System.Drawing.Point(250, 166)
+        Me.Interval2Percent1Box.Name = "Interval2Percent1Box"
+        Me.Interval2Percent1Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2Percent1Box.TabIndex = 31
+        Me.Interval2Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelModified
         '
@@ -596,15 +596,15 @@ Partial Class frmConfXIntervalos
         Me.LabelRetry.TabIndex = 33
         Me.LabelRetry.Text = "Porcentaje 2"
         '
-        'Interval2Value3Box
+        'Interval2Percent2Box
         '
-        Me.Interval2Value3Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval2Value3Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval2Value3Box.Location = New System.Drawing.Point(375, 166)
-        Me.Interval2Value3Box.Name = "Interval2Value3Box"
-        Me.Interval2Value3Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval2Value3Box.TabIndex = 34
-        Me.Interval2Value3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2Percent2Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2Percent2Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2Percent2Box.Location = New System.Drawing.Point(375, 166)
+        Me.Interval2Percent2Box.Name = "Interval2Percent2Box"
+        Me.Interval2Percent2Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2Percent2Box.TabIndex = 34
+        Me.Interval2Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelCreated
         '
@@ -624,15 +624,15 @@ Partial Class frmConfXIntervalos
         Me.LabelTimeout.TabIndex = 36
         Me.LabelTimeout.Text = "Porcentaje 3"
         '
-        'Interval2Value5Box
+        'Interval2Percent3Box
         '
-        Me.Interval2Value5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval2Value5Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval2Value5Box.Location = New System.Drawing.Point(500, 166)
-        Me.Interval2Value5Box.Name = "Interval2Value5Box"
-        Me.Interval2Value5Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval2Value5Box.TabIndex = 37
-        Me.Interval2Value5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2Percent3Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2Percent3Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2Percent3Box.Location = New System.Drawing.Point(500, 166)
+        Me.Interval2Percent3Box.Name = "Interval2Percent3Box"
+        Me.Interval2Percent3Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2Percent3Box.TabIndex = 37
+        Me.Interval2Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelVersion
         '
@@ -652,15 +652,15 @@ Partial Class frmConfXIntervalos
         Me.LabelDelay.TabIndex = 39
         Me.LabelDelay.Text = "Porcentaje 4"
         '
-        'FifteenthValueBox
+        'Interval2Percent4Box
         '
-        Me.FifteenthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FifteenthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FifteenthValueBox.Location = New System.Drawing.Point(625, 166)
-        Me.FifteenthValueBox.Name = "FifteenthValueBox"
-        Me.FifteenthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.FifteenthValueBox.TabIndex = 40
-        Me.FifteenthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2Percent4Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2Percent4Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2Percent4Box.Location = New System.Drawing.Point(625, 166)
+        Me.Interval2Percent4Box.Name = "Interval2Percent4Box"
+        Me.Interval2Percent4Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2Percent4Box.TabIndex = 40
+        Me.Interval2Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelStatus
         '
@@ -680,15 +680,15 @@ Partial Class frmConfXIntervalos
         Me.LabelLimit.TabIndex = 42
         Me.LabelLimit.Text = "Porcentaje 5"
         '
-        'FourteenthValueBox
+        'Interval2Percent5Box
         '
-        Me.FourteenthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FourteenthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FourteenthValueBox.Location = New System.Drawing.Point(750, 166)
-        Me.FourteenthValueBox.Name = "FourteenthValueBox"
-        Me.FourteenthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.FourteenthValueBox.TabIndex = 43
-        Me.FourteenthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval2Percent5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2Percent5Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2Percent5Box.Location = New System.Drawing.Point(750, 166)
+        Me.Interval2Percent5Box.Name = "Interval2Percent5Box"
+        Me.Interval2Percent5Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2Percent5Box.TabIndex = 43
+        Me.Interval2Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelOwner
         '
@@ -739,15 +739,15 @@ Partial Class frmConfXIntervalos
         Me.LabelUnit.TabIndex = 48
         Me.LabelUnit.Text = "Porcentaje 1"
         '
-        'Interval3Value2Box
+        'Interval3Percent1Box
         '
-        Me.Interval3Value2Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval3Value2Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval3Value2Box.Location = New System.Drawing.Point(250, 236)
-        Me.Interval3Value2Box.Name = "Interval3Value2Box"
-        Me.Interval3Value2Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval3Value2Box.TabIndex = 49
-        Me.Interval3Value2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3Percent1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3Percent1Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3Percent1Box.Location = New System.Drawing.Point(250, 236)
+        Me.Interval3Percent1Box.Name = "Interval3Percent1Box"
+        Me.Interval3Percent1Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3Percent1Box.TabIndex = 49
+        Me.Interval3Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelRange
         '
@@ -767,15 +767,15 @@ Partial Class frmConfXIntervalos
         Me.LabelStep.TabIndex = 51
         Me.LabelStep.Text = "Porcentaje 2"
         '
-        'EleventhValueBox
+        'Interval3Percent2Box
         '
-        Me.EleventhValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EleventhValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.EleventhValueBox.Location = New System.Drawing.Point(375, 236)
-        Me.EleventhValueBox.Name = "EleventhValueBox"
-        Me.EleventhValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.EleventhValueBox.TabIndex = 52
-        Me.EleventhValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3Percent2Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3Percent2Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3Percent2Box.Location = New System.Drawing.Point(375, 236)
+        Me.Interval3Percent2Box.Name = "Interval3Percent2Box"
+        Me.Interval3Percent2Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3Percent2Box.TabIndex = 52
+        Me.Interval3Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelMaximum
         '
@@ -795,15 +795,15 @@ Partial Class frmConfXIntervalos
         Me.LabelEnd.TabIndex = 54
         Me.LabelEnd.Text = "Porcentaje 3"
         '
-        'Interval3Value5Box
+        'Interval3Percent3Box
         '
-        Me.Interval3Value5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval3Value5Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval3Value5Box.Location = New System.Drawing.Point(500, 236)
-        Me.Interval3Value5Box.Name = "Interval3Value5Box"
-        Me.Interval3Value5Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval3Value5Box.TabIndex = 55
-        Me.Interval3Value5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3Percent3Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3Percent3Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3Percent3Box.Location = New System.Drawing.Point(500, 236)
+        Me.Interval3Percent3Box.Name = "Interval3Percent3Box"
+        Me.Interval3Percent3Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3Percent3Box.TabIndex = 55
+        Me.Interval3Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelMinimum
         '
@@ -823,15 +823,15 @@ Partial Class frmConfXIntervalos
         Me.LabelStart.TabIndex = 57
         Me.LabelStart.Text = "Porcentaje 4"
         '
-        'Interval3Value6Box
+        'Interval3Percent4Box
         '
-        Me.Interval3Value6Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval3Value6Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval3Value6Box.Location = New System.Drawing.Point(625, 236)
-        Me.Interval3Value6Box.Name = "Interval3Value6Box"
-        Me.Interval3Value6Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval3Value6Box.TabIndex = 58
-        Me.Interval3Value6Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3Percent4Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3Percent4Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3Percent4Box.Location = New System.Drawing.Point(625, 236)
+        Me.Interval3Percent4Box.Name = "Interval3Percent4Box"
+        Me.Interval3Percent4Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3Percent4Box.TabIndex = 58
+        Me.Interval3Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelAverage
         '
@@ -851,15 +851,15 @@ Partial Class frmConfXIntervalos
         Me.ExtraLabel.TabIndex = 60
         Me.ExtraLabel.Text = "Porcentaje 5"
         '
-        'EighthValueBox
+        'Interval3Percent5Box
         '
-        Me.EighthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.EighthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.EighthValueBox.Location = New System.Drawing.Point(750, 236)
-        Me.EighthValueBox.Name = "EighthValueBox"
-        Me.EighthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.EighthValueBox.TabIndex = 61
-        Me.EighthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval3Percent5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3Percent5Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3Percent5Box.Location = New System.Drawing.Point(750, 236)
+        Me.Interval3Percent5Box.Name = "Interval3Percent5Box"
+        Me.Interval3Percent5Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3Percent5Box.TabIndex = 61
+        Me.Interval3Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'LabelCount
         '
@@ -911,15 +911,15 @@ Partial Class frmConfXIntervalos
         Me.StatusLabel.TabIndex = 66
         Me.StatusLabel.Text = "Porcentaje 1"
         '
-        'FifthValueBox
+        'Interval4Percent1Box
         '
-        Me.FifthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FifthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FifthValueBox.Location = New System.Drawing.Point(250, 306)
-        Me.FifthValueBox.Name = "FifthValueBox"
-        Me.FifthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.FifthValueBox.TabIndex = 67
-        Me.FifthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval4Percent1Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4Percent1Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4Percent1Box.Location = New System.Drawing.Point(250, 306)
+        Me.Interval4Percent1Box.Name = "Interval4Percent1Box"
+        Me.Interval4Percent1Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4Percent1Box.TabIndex = 67
+        Me.Interval4Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'UnitLabel
         '
@@ -939,15 +939,15 @@ Partial Class frmConfXIntervalos
         Me.NoteLabel.TabIndex = 69
         Me.NoteLabel.Text = "Porcentaje 2"
         '
-        'FourthValueBox2
+        'Interval4Percent2Box
         '
-        Me.FourthValueBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FourthValueBox2.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FourthValueBox2.Location = New System.Drawing.Point(375, 306)
-        Me.FourthValueBox2.Name = "FourthValueBox2"
-        Me.FourthValueBox2.Size = New System.Drawing.Size(70, 20)
-        Me.FourthValueBox2.TabIndex = 70
-        Me.FourthValueBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval4Percent2Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4Percent2Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4Percent2Box.Location = New System.Drawing.Point(375, 306)
+        Me.Interval4Percent2Box.Name = "Interval4Percent2Box"
+        Me.Interval4Percent2Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4Percent2Box.TabIndex = 70
+        Me.Interval4Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'SubtotalLabel
         '
@@ -967,15 +967,15 @@ Partial Class frmConfXIntervalos
         Me.PrefixLabel.TabIndex = 72
         Me.PrefixLabel.Text = "Porcentaje 3"
         '
-        'FifthValueBox2
+        'Interval4Percent3Box
         '
-        Me.FifthValueBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FifthValueBox2.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FifthValueBox2.Location = New System.Drawing.Point(500, 306)
-        Me.FifthValueBox2.Name = "FifthValueBox2"
-        Me.FifthValueBox2.Size = New System.Drawing.Size(70, 20)
-        Me.FifthValueBox2.TabIndex = 73
-        Me.FifthValueBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval4Percent3Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4Percent3Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4Percent3Box.Location = New System.Drawing.Point(500, 306)
+        Me.Interval4Percent3Box.Name = "Interval4Percent3Box"
+        Me.Interval4Percent3Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4Percent3Box.TabIndex = 73
+        Me.Interval4Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'RangeLabel
         '
@@ -995,15 +995,15 @@ Partial Class frmConfXIntervalos
         Me.SuffixLabel.TabIndex = 75
         Me.SuffixLabel.Text = "Porcentaje 4"
         '
-        'FourthValueBox
+        'Interval4Percent4Box
         '
-        Me.FourthValueBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.FourthValueBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.FourthValueBox.Location = New System.Drawing.Point(625, 306)
-        Me.FourthValueBox.Name = "FourthValueBox"
-        Me.FourthValueBox.Size = New System.Drawing.Size(70, 20)
-        Me.FourthValueBox.TabIndex = 76
-        Me.FourthValueBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval4Percent4Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4Percent4Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4Percent4Box.Location = New System.Drawing.Point(625, 306)
+        Me.Interval4Percent4Box.Name = "Interval4Percent4Box"
+        Me.Interval4Percent4Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4Percent4Box.TabIndex = 76
+        Me.Interval4Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'CommissionLabel
         '
@@ -1023,15 +1023,15 @@ Partial Class frmConfXIntervalos
         Me.RateCaptionLabel.TabIndex = 78
         Me.RateCaptionLabel.Text = "Porcentaje 5"
         '
-        'Interval4Value7Box
+        'Interval4Percent5Box
         '
-        Me.Interval4Value7Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Interval4Value7Box.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.Interval4Value7Box.Location = New System.Drawing.Point(750, 306)
-        Me.Interval4Value7Box.Name = "Interval4Value7Box"
-        Me.Interval4Value7Box.Size = New System.Drawing.Size(70, 20)
-        Me.Interval4Value7Box.TabIndex = 79
-        Me.Interval4Value7Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Interval4Percent5Box.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4Percent5Box.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4Percent5Box.Location = New System.Drawing.Point(750, 306)
+        Me.Interval4Percent5Box.Name = "Interval4Percent5Box"
+        Me.Interval4Percent5Box.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4Percent5Box.TabIndex = 79
+        Me.Interval4Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'TotalLabel
         '
@@ -1125,21 +1125,21 @@ Partial Class frmConfXIntervalos
     Friend WithEvents GridPanel As System.Windows.Forms.Panel
     Friend WithEvents CaptionLabel As System.Windows.Forms.Label
     Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstValueBox As System.Windows.Forms.TextBox
+    Friend WithEvents Interval1LimitBox As System.Windows.Forms.TextBox
     Friend WithEvents MinLabel As System.Windows.Forms.Label
-    Friend WithEvents Interval1Value1Box As System.Windows.Forms.TextBox
+    Friend WithEvents BaseSalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents MaxLabel As System.Windows.Forms.Label
     Friend WithEvents MaxPanel As System.Windows.Forms.Panel
     Friend WithEvents RateLabel As System.Windows.Forms.Label
-    Friend WithEvents Interval4Value7Box As System.Windows.Forms.TextBox
+    Friend WithEvents Interval4Percent5Box As System.Windows.Forms.TextBox
     Friend WithEvents RateCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents FourthValueBox As System.Windows.Forms.TextBox
+    Friend WithEvents Interval4Percent4Box As System.Windows.Forms.TextBox
     Friend WithEvents SuffixLabel As System.Windows.Forms.Label
-    Friend WithEvents FifthValueBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval4Percent3Box As System.Windows.Forms.TextBox
     Friend WithEvents PrefixLabel As System.Windows.Forms.Label
-    Friend WithEvents FourthValueBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Interval4Percent2Box As System.Windows.Forms.TextBox
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
-    Friend WithEvents FifthValueBox As System.Windows.Forms.TextBox
+    Friend WithEvents Interval4Percent1Box As System.Windows.Forms.TextBox
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents AmountLabel As System.Windows.Forms.Label
     Friend WithEvents TotalLabel As System.Windows.Forms.Label
@@ -1149,8 +1149,8 @@ Partial Class frmConfXIntervalos
     Friend WithEvents LimitLabel As System.Windows.Forms.Label
     Friend WithEvents UnitLabel As System.Windows.Forms.Label
     Friend WithEvents SummaryPanel As System.Windows.Forms.Panel
-    Friend WithEvents EighthValueBox As System.Windows.Forms.TextBox
+    Friend WithEvents Interval3Percent5Box As System.Windows.Forms.TextBox
     Friend WithEvents ExtraLabel As System.Windows.Forms.Label
-    Friend WithEvents Interval3Value6Box As System.Windows.Forms.TextBox
+    Friend WithEvents Interval3Percent4Box As System.Windows.Forms.TextBox
     Friend WithEvents IntervalTextBox As System.Windows.Forms.TextBox
 End Class

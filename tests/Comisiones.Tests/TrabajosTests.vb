@@ -21,10 +21,10 @@ Public Class TrabajosTests
     End Function
 
     Private Function Bandas(ByVal frm As frmConfXIntervalos) As TextBox()()
-        Return {New TextBox() {frm.FifthValueTextBox, frm.FirstBandField2, frm.FirstBandField3, frm.FirstBandField4, frm.FirstBandField5},
-                New TextBox() {frm.EighteenthValueBox, frm.Interval2Value3Box, frm.Interval2Value5Box, frm.FifteenthValueBox, frm.FourteenthValueBox},
-                New TextBox() {frm.Interval3Value2Box, frm.EleventhValueBox, frm.Interval3Value5Box, frm.Interval3Value6Box, frm.EighthValueBox},
-                New TextBox() {frm.FifthValueBox, frm.FourthValueBox2, frm.FifthValueBox2, frm.FourthValueBox, frm.Interval4Value7Box}}
+        Return {New TextBox() {frm.Interval1Percent1Box, frm.Interval1Percent2Box, frm.Interval1Percent3Box, frm.Interval1Percent4Box, frm.Interval1Percent5Box},
+                New TextBox() {frm.Interval2Percent1Box, frm.Interval2Percent2Box, frm.Interval2Percent3Box, frm.Interval2Percent4Box, frm.Interval2Percent5Box},
+                New TextBox() {frm.Interval3Percent1Box, frm.Interval3Percent2Box, frm.Interval3Percent3Box, frm.Interval3Percent4Box, frm.Interval3Percent5Box},
+                New TextBox() {frm.Interval4Percent1Box, frm.Interval4Percent2Box, frm.Interval4Percent3Box, frm.Interval4Percent4Box, frm.Interval4Percent5Box}}
     End Function
 
     ''' <summary>Contesta con su botón cada mensaje modal que se abra; devuelve sus títulos.</summary>
@@ -53,10 +53,10 @@ Public Class TrabajosTests
     Public Sub LosIntervalosGuardadosSeVuelvenAMostrarAlReabrir()
         Dim frm = AbrirIntervalos()
         Assert.AreEqual("Ana Pérez", frm.EmployeeInfoLabel.Text)
-        frm.Interval1Value1Box.Text = "900"
-        frm.FirstValueBox.Text = "1000"
-        frm.Interval2Value1Box.Text = "2000"
-        frm.Interval3Value1Box.Text = "3000"
+        frm.BaseSalaryBox.Text = "900"
+        frm.Interval1LimitBox.Text = "1000"
+        frm.Interval2LimitBox.Text = "2000"
+        frm.Interval3LimitBox.Text = "3000"
         For b As Integer = 0 To 3
             For c As Integer = 0 To 4
                 Bandas(frm)(b)(c).Text = CStr(b * 10 + c + 1)
@@ -70,7 +70,7 @@ Public Class TrabajosTests
 
         Dim otra = AbrirIntervalos()
         Assert.AreNotSame(frm, otra)
-        Assert.AreEqual({"900", "1000", "2000", "3000"}, {otra.Interval1Value1Box.Text, otra.FirstValueBox.Text, otra.Interval2Value1Box.Text, otra.Interval3Value1Box.Text})
+        Assert.AreEqual({"900", "1000", "2000", "3000"}, {otra.BaseSalaryBox.Text, otra.Interval1LimitBox.Text, otra.Interval2LimitBox.Text, otra.Interval3LimitBox.Text})
         For b As Integer = 0 To 3
             Assert.AreEqual(Enumerable.Range(b * 10 + 1, 5).Select(Function(n) CStr(n)).ToArray(), Bandas(otra)(b).Select(Function(t) t.Text).ToArray(), "banda " & (b + 1))
         Next
@@ -86,8 +86,8 @@ Public Class TrabajosTests
     <Test>
     Public Sub UnSignoOUnSeparadorSolosNoSonAunUnaCifra()
         Dim frm = AbrirIntervalos()
-        frm.FirstValueBox.Text = "1000"
-        For Each caja As TextBox In {frm.FirstValueBox, frm.Interval2Value1Box, frm.Interval3Value1Box, frm.FirstBandField2}
+        frm.Interval1LimitBox.Text = "1000"
+        For Each caja As TextBox In {frm.Interval1LimitBox, frm.Interval2LimitBox, frm.Interval3LimitBox, frm.Interval1Percent2Box}
             caja.Text = "-"
             Assert.AreEqual("-", caja.Text)
             caja.Text = "."
@@ -98,30 +98,30 @@ Public Class TrabajosTests
     <Test>
     Public Sub UnLimiteMenorQueElAnteriorAvisaYNoGuarda()
         Dim frm = AbrirIntervalos()
-        frm.FirstValueBox.Text = "2000"
-        frm.Interval2Value1Box.Text = "1000"
-        frm.Interval3Value1Box.Text = "3000"
+        frm.Interval1LimitBox.Text = "2000"
+        frm.Interval2LimitBox.Text = "1000"
+        frm.Interval3LimitBox.Text = "3000"
         Dim titulos = ContestarMensajes()
         Pulsar(frm.btnGuardar)
         Assert.AreEqual({"ERROR"}, titulos.ToArray())
         Assert.AreEqual(0, CInt(Valor("SELECT COUNT(*) FROM HistComXLunas")))
         Assert.IsTrue(frm.Visible)
-        Assert.IsTrue(frm.Interval2Value1Box.Focused)
+        Assert.IsTrue(frm.Interval2LimitBox.Focused)
         ' Al dejar el segundo límite, que sigue por debajo del primero, vuelve a avisar.
-        frm.Interval3Value1Box.Focus()
+        frm.Interval3LimitBox.Focus()
         Esperar(Function() titulos.Count = 2)
         Assert.AreEqual(2, titulos.Count)
         ' El foco vuelve al límite erróneo: se corrige para que la pantalla pueda cerrarse sin aviso.
-        frm.Interval2Value1Box.Text = "2500"
+        frm.Interval2LimitBox.Text = "2500"
     End Sub
 
     <Test>
     Public Sub UnPorcentajeMayorQue100SeCorta()
         Dim frm = AbrirIntervalos()
-        frm.FirstBandField2.Text = "150"
-        frm.Interval4Value7Box.Text = "250"
-        Assert.AreEqual("15", frm.FirstBandField2.Text)
-        Assert.AreEqual("25", frm.Interval4Value7Box.Text)
+        frm.Interval1Percent2Box.Text = "150"
+        frm.Interval4Percent5Box.Text = "250"
+        Assert.AreEqual("15", frm.Interval1Percent2Box.Text)
+        Assert.AreEqual("25", frm.Interval4Percent5Box.Text)
     End Sub
 
     <Test>
@@ -129,8 +129,8 @@ Public Class TrabajosTests
         Dim frm = AbrirIntervalos()
         Dim letra As New KeyPressEventArgs("a"c), cifra As New KeyPressEventArgs("7"c)
         Dim alPulsar = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        alPulsar.Invoke(frm.FirstValueBox, New Object() {letra})
-        alPulsar.Invoke(frm.FirstValueBox, New Object() {cifra})
+        alPulsar.Invoke(frm.Interval1LimitBox, New Object() {letra})
+        alPulsar.Invoke(frm.Interval1LimitBox, New Object() {cifra})
         Assert.AreEqual(ControlChars.NullChar, letra.KeyChar)
         Assert.AreEqual("7"c, cifra.KeyChar)
     End Sub
@@ -138,7 +138,7 @@ Public Class TrabajosTests
     <Test>
     Public Sub CancelarCierraSinGuardar()
         Dim frm = AbrirIntervalos()
-        frm.FirstValueBox.Text = "1000"
+        frm.Interval1LimitBox.Text = "1000"
         Pulsar(frm.btnSalir)
         Assert.IsEmpty(Application.OpenForms.OfType(Of frmConfXIntervalos)())
         Assert.AreEqual(0, CInt(Valor("SELECT COUNT(*) FROM HistComXLunas")))
