@@ -15,18 +15,18 @@ Partial Public Class frmConfXIntervalos
         ' needs exact equality. Any filter not matched keeps the visibility set in the designer.
         If AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27082)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27099)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27106)) Then
             ' CBool turns any nonzero constant into True and zero into False.
-            ThirdValueLabel.Visible = CBool(NumericConstants.GetInt32(20356))
-            LabelTimeout.Visible = CBool(NumericConstants.GetInt32(20360))
-            LabelEnd.Visible = CBool(NumericConstants.GetInt32(20364))
-            PrefixLabel.Visible = CBool(NumericConstants.GetInt32(20368))
+            Interval1Percent3Label.Visible = CBool(NumericConstants.GetInt32(20356))
+            Interval2Percent3Label.Visible = CBool(NumericConstants.GetInt32(20360))
+            Interval3Percent3Label.Visible = CBool(NumericConstants.GetInt32(20364))
+            Interval4Percent3Label.Visible = CBool(NumericConstants.GetInt32(20368))
             Interval1Percent3Box.Visible = CBool(NumericConstants.GetInt32(20372))
             Interval2Percent3Box.Visible = CBool(NumericConstants.GetInt32(20376))
             Interval3Percent3Box.Visible = CBool(NumericConstants.GetInt32(20380))
             Interval4Percent3Box.Visible = CBool(NumericConstants.GetInt32(20384))
-            CaptionLabel3.Visible = CBool(NumericConstants.GetInt32(20388))
-            LabelVersion.Visible = CBool(NumericConstants.GetInt32(20392))
-            LabelMinimum.Visible = CBool(NumericConstants.GetInt32(20396))
-            RangeLabel.Visible = CBool(NumericConstants.GetInt32(20400))
+            Interval1Percent3SignLabel.Visible = CBool(NumericConstants.GetInt32(20388))
+            Interval2Percent3SignLabel.Visible = CBool(NumericConstants.GetInt32(20392))
+            Interval3Percent3SignLabel.Visible = CBool(NumericConstants.GetInt32(20396))
+            Interval4Percent3SignLabel.Visible = CBool(NumericConstants.GetInt32(20400))
         End If
 
         ' Or evaluates every comparison even after a match. This is harmless because each one is a
@@ -40,30 +40,30 @@ Partial Public Class frmConfXIntervalos
             AppState.ActiveFilter = StringTable.ReadInternedString(21851) Or
             AppState.ActiveFilter = StringTable.ReadInternedString(21003) Or
             AppState.ActiveFilter = StringTable.ReadInternedString(27322) Then
-            FifthValueLabel.Visible = CBool(NumericConstants.GetInt32(20476))
-            LabelBatch.Visible = CBool(NumericConstants.GetInt32(20480))
-            LabelUnit.Visible = CBool(NumericConstants.GetInt32(20484))
-            StatusLabel.Visible = CBool(NumericConstants.GetInt32(20488))
-            CaptionLabel5.Visible = CBool(NumericConstants.GetInt32(20492))
-            LabelModified.Visible = CBool(NumericConstants.GetInt32(20496))
-            LabelRange.Visible = CBool(NumericConstants.GetInt32(20500))
-            UnitLabel.Visible = CBool(NumericConstants.GetInt32(20504))
+            Interval1Percent1Label.Visible = CBool(NumericConstants.GetInt32(20476))
+            Interval2Percent1Label.Visible = CBool(NumericConstants.GetInt32(20480))
+            Interval3Percent1Label.Visible = CBool(NumericConstants.GetInt32(20484))
+            Interval4Percent1Label.Visible = CBool(NumericConstants.GetInt32(20488))
+            Interval1Percent1SignLabel.Visible = CBool(NumericConstants.GetInt32(20492))
+            Interval2Percent1SignLabel.Visible = CBool(NumericConstants.GetInt32(20496))
+            Interval3Percent1SignLabel.Visible = CBool(NumericConstants.GetInt32(20500))
+            Interval4Percent1SignLabel.Visible = CBool(NumericConstants.GetInt32(20504))
             Interval1Percent1Box.Visible = CBool(NumericConstants.GetInt32(20508))
             Interval2Percent1Box.Visible = CBool(NumericConstants.GetInt32(20512))
             Interval3Percent1Box.Visible = CBool(NumericConstants.GetInt32(20516))
             Interval4Percent1Box.Visible = CBool(NumericConstants.GetInt32(20520))
-            SecondValueLabel.Visible = CBool(NumericConstants.GetInt32(20524))
-            LabelDelay.Visible = CBool(NumericConstants.GetInt32(20528))
-            LabelStart.Visible = CBool(NumericConstants.GetInt32(20532))
-            SuffixLabel.Visible = CBool(NumericConstants.GetInt32(20536))
+            Interval1Percent4Label.Visible = CBool(NumericConstants.GetInt32(20524))
+            Interval2Percent4Label.Visible = CBool(NumericConstants.GetInt32(20528))
+            Interval3Percent4Label.Visible = CBool(NumericConstants.GetInt32(20532))
+            Interval4Percent4Label.Visible = CBool(NumericConstants.GetInt32(20536))
             Interval1Percent4Box.Visible = CBool(NumericConstants.GetInt32(20540))
             Interval2Percent4Box.Visible = CBool(NumericConstants.GetInt32(20544))
             Interval3Percent4Box.Visible = CBool(NumericConstants.GetInt32(20548))
             Interval4Percent4Box.Visible = CBool(NumericConstants.GetInt32(20552))
-            CaptionLabel2.Visible = CBool(NumericConstants.GetInt32(20556))
-            LabelStatus.Visible = CBool(NumericConstants.GetInt32(20560))
-            LabelAverage.Visible = CBool(NumericConstants.GetInt32(20564))
-            CommissionLabel.Visible = CBool(NumericConstants.GetInt32(20568))
+            Interval1Percent4SignLabel.Visible = CBool(NumericConstants.GetInt32(20556))
+            Interval2Percent4SignLabel.Visible = CBool(NumericConstants.GetInt32(20560))
+            Interval3Percent4SignLabel.Visible = CBool(NumericConstants.GetInt32(20564))
+            Interval4Percent4SignLabel.Visible = CBool(NumericConstants.GetInt32(20568))
         End If
     End Sub
 
@@ -145,8 +145,8 @@ Partial Public Class frmConfXIntervalos
             Else
                 ' The caption mirrors the typed start value. The following label shows that value
                 ' plus a fixed step.
-                CaptionLabel.Text = Interval1LimitBox.Text
-                CaptionLabel8.Text = CStr(CDbl(CaptionLabel.Text) + NumericConstants.GetDouble(20624))
+                Interval1ToLabel.Text = Interval1LimitBox.Text
+                Interval2FromLabel.Text = CStr(CDbl(Interval1ToLabel.Text) + NumericConstants.GetDouble(20624))
             End If
         Else
             ResetRowFields(NumericConstants.GetInt32(20632))
@@ -195,8 +195,8 @@ Partial Public Class frmConfXIntervalos
                 ResetRowFields(NumericConstants.GetInt32(20696))
                 Exit Sub
             Else
-                LabelSource.Text = Interval2LimitBox.Text
-                CaptionLabel6.Text = CStr(CDbl(LabelSource.Text) + NumericConstants.GetDouble(20700))
+                Interval2ToLabel.Text = Interval2LimitBox.Text
+                Interval3FromLabel.Text = CStr(CDbl(Interval2ToLabel.Text) + NumericConstants.GetDouble(20700))
             End If
         Else
             ResetRowFields(NumericConstants.GetInt32(20708))
@@ -237,8 +237,8 @@ Partial Public Class frmConfXIntervalos
                 ResetRowFields(NumericConstants.GetInt32(20772))
                 Exit Sub
             Else
-                LabelNotes.Text = Interval3LimitBox.Text
-                AmountLabel.Text = CStr(CDbl(LabelNotes.Text) + NumericConstants.GetDouble(20776))
+                Interval3ToLabel.Text = Interval3LimitBox.Text
+                Interval4FromLabel.Text = CStr(CDbl(Interval3ToLabel.Text) + NumericConstants.GetDouble(20776))
             End If
         Else
             ResetRowFields(NumericConstants.GetInt32(20784))

@@ -5,35 +5,35 @@ Partial Public Class frmConfXIntervalos
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Interval1Percent5Box As System.Windows.Forms.TextBox
-    Friend WithEvents FirstValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent5Label As System.Windows.Forms.Label
     Friend WithEvents Interval1Percent4Box As System.Windows.Forms.TextBox
-    Friend WithEvents SecondValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent4Label As System.Windows.Forms.Label
     Friend WithEvents Interval1Percent3Box As System.Windows.Forms.TextBox
-    Friend WithEvents ThirdValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent3Label As System.Windows.Forms.Label
     Friend WithEvents Interval1Percent2Box As System.Windows.Forms.TextBox
-    Friend WithEvents FourthValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent2Label As System.Windows.Forms.Label
     Friend WithEvents Interval1Percent1Box As System.Windows.Forms.TextBox
-    Friend WithEvents FifthValueLabel As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel1 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel2 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel3 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel4 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel5 As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent1Label As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent5SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent4SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent3SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent2SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Percent1SignLabel As System.Windows.Forms.Label
     Friend WithEvents FirstActionButton As System.Windows.Forms.Button
     Friend WithEvents SecondActionButton As System.Windows.Forms.Button
-    Friend WithEvents CaptionLabel6 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel7 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel8 As System.Windows.Forms.Label
+    Friend WithEvents Interval3FromLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval3Label As System.Windows.Forms.Label
+    Friend WithEvents Interval2FromLabel As System.Windows.Forms.Label
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
     Friend WithEvents ValuesListBox As System.Windows.Forms.ListBox
-    Friend WithEvents OpenProcessButton As System.Windows.Forms.Button
+    Friend WithEvents ManualButton As System.Windows.Forms.Button
     Friend WithEvents EmptyClickButton As System.Windows.Forms.Button
     Friend WithEvents ColorizeFormButton As System.Windows.Forms.Button
     Friend WithEvents ReduceResolutionButton As System.Windows.Forms.Button
     Friend WithEvents LeftPanel As System.Windows.Forms.Panel
     Friend WithEvents RightPanel As System.Windows.Forms.Panel
-    Friend WithEvents CaptionLabel9 As System.Windows.Forms.Label
-    Friend WithEvents CaptionLabel10 As System.Windows.Forms.Label
+    Friend WithEvents Interval4Label As System.Windows.Forms.Label
+    Friend WithEvents Interval4ToLabel As System.Windows.Forms.Label
     Friend WithEvents BottomPanel As System.Windows.Forms.Panel
     Friend WithEvents ToolPanel As System.Windows.Forms.Panel
 
@@ -43,7 +43,7 @@ Partial Public Class frmConfXIntervalos
 
     End Sub
 
-    Private Sub OpenProcessClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenProcessButton.Click
+    Private Sub OpenManualClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManualButton.Click
 
         ' Process.Start returns Nothing when no new process is started, for example when an
         ' already running viewer opens the file, so the wait and close happen only for a process
@@ -134,10 +134,10 @@ Partial Public Class frmConfXIntervalos
     Public Sub PantallaInicial()
 
         ' The caption labels are blanked before any data is loaded.
-        Me.CaptionLabel.Text = cSpace
-        Me.LabelSource.Text = cSpace
-        Me.LabelNotes.Text = cSpace
-        Me.AmountLabel.Text = cSpace
+        Me.Interval1ToLabel.Text = cSpace
+        Me.Interval2ToLabel.Text = cSpace
+        Me.Interval3ToLabel.Text = cSpace
+        Me.Interval4FromLabel.Text = cSpace
 
         CargarDatosMigracion()
 

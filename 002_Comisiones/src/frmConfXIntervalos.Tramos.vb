@@ -51,8 +51,8 @@ Partial Public Class frmConfXIntervalos
             Case 1
                 Interval1LimitBox.Text = "0"
                 ' The labels copy the box's new "0" so they show the same value as the box.
-                CaptionLabel.Text = Interval1LimitBox.Text
-                CaptionLabel8.Text = Interval1LimitBox.Text
+                Interval1ToLabel.Text = Interval1LimitBox.Text
+                Interval2FromLabel.Text = Interval1LimitBox.Text
                 Interval1Percent1Box.Text = "0"
                 Interval1Percent2Box.Text = "0"
                 Interval1Percent3Box.Text = "0"
@@ -61,8 +61,8 @@ Partial Public Class frmConfXIntervalos
 
             Case 2
                 Interval2LimitBox.Text = "0"
-                LabelSource.Text = Interval2LimitBox.Text
-                CaptionLabel6.Text = Interval2LimitBox.Text
+                Interval2ToLabel.Text = Interval2LimitBox.Text
+                Interval3FromLabel.Text = Interval2LimitBox.Text
                 Interval2Percent1Box.Text = "0"
                 Interval2Percent2Box.Text = "0"
                 Interval2Percent3Box.Text = "0"
@@ -71,8 +71,8 @@ Partial Public Class frmConfXIntervalos
 
             Case 3
                 Interval3LimitBox.Text = "0"
-                LabelNotes.Text = Interval3LimitBox.Text
-                AmountLabel.Text = Interval3LimitBox.Text
+                Interval3ToLabel.Text = Interval3LimitBox.Text
+                Interval4FromLabel.Text = Interval3LimitBox.Text
                 Interval3Percent1Box.Text = "0"
                 Interval3Percent2Box.Text = "0"
                 Interval3Percent3Box.Text = "0"

@@ -10,91 +10,91 @@ Partial Class frmConfXIntervalos
         Me.DocumentLabel = New System.Windows.Forms.Label()
         Me.EmployeeInfoLabel = New System.Windows.Forms.Label()
         Me.MainPanel = New System.Windows.Forms.Panel()
-        Me.OpenProcessButton = New System.Windows.Forms.Button()
+        Me.ManualButton = New System.Windows.Forms.Button()
         Me.ColorizeFormButton = New System.Windows.Forms.Button()
         Me.ReduceResolutionButton = New System.Windows.Forms.Button()
         Me.ContentPanel = New System.Windows.Forms.Panel()
-        Me.MinLabel = New System.Windows.Forms.Label()
+        Me.BaseSalaryLabel = New System.Windows.Forms.Label()
         Me.BaseSalaryBox = New System.Windows.Forms.TextBox()
-        Me.MaxLabel = New System.Windows.Forms.Label()
+        Me.Interval1LimitLabel = New System.Windows.Forms.Label()
         Me.Interval1LimitBox = New System.Windows.Forms.TextBox()
-        Me.LimitLabel = New System.Windows.Forms.Label()
+        Me.Interval2LimitLabel = New System.Windows.Forms.Label()
         Me.Interval2LimitBox = New System.Windows.Forms.TextBox()
-        Me.DescriptionLabel = New System.Windows.Forms.Label()
+        Me.Interval3LimitLabel = New System.Windows.Forms.Label()
         Me.Interval3LimitBox = New System.Windows.Forms.TextBox()
-        Me.LabelTotal = New System.Windows.Forms.Label()
-        Me.LabelTarget = New System.Windows.Forms.Label()
-        Me.RateLabel = New System.Windows.Forms.Label()
-        Me.CaptionLabel = New System.Windows.Forms.Label()
-        Me.FifthValueLabel = New System.Windows.Forms.Label()
+        Me.FromLabel = New System.Windows.Forms.Label()
+        Me.ToLabel = New System.Windows.Forms.Label()
+        Me.Interval1Label = New System.Windows.Forms.Label()
+        Me.Interval1ToLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent1Label = New System.Windows.Forms.Label()
         Me.Interval1Percent1Box = New System.Windows.Forms.TextBox()
-        Me.CaptionLabel5 = New System.Windows.Forms.Label()
-        Me.FourthValueLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent1SignLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent2Label = New System.Windows.Forms.Label()
         Me.Interval1Percent2Box = New System.Windows.Forms.TextBox()
-        Me.CaptionLabel4 = New System.Windows.Forms.Label()
-        Me.ThirdValueLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent2SignLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent3Label = New System.Windows.Forms.Label()
         Me.Interval1Percent3Box = New System.Windows.Forms.TextBox()
-        Me.CaptionLabel3 = New System.Windows.Forms.Label()
-        Me.SecondValueLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent3SignLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent4Label = New System.Windows.Forms.Label()
         Me.Interval1Percent4Box = New System.Windows.Forms.TextBox()
-        Me.CaptionLabel2 = New System.Windows.Forms.Label()
-        Me.FirstValueLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent4SignLabel = New System.Windows.Forms.Label()
+        Me.Interval1Percent5Label = New System.Windows.Forms.Label()
         Me.Interval1Percent5Box = New System.Windows.Forms.TextBox()
-        Me.CaptionLabel1 = New System.Windows.Forms.Label()
-        Me.LabelPriority = New System.Windows.Forms.Label()
-        Me.CaptionLabel8 = New System.Windows.Forms.Label()
-        Me.LabelSource = New System.Windows.Forms.Label()
-        Me.LabelBatch = New System.Windows.Forms.Label()
+        Me.Interval1Percent5SignLabel = New System.Windows.Forms.Label()
+        Me.Interval2Label = New System.Windows.Forms.Label()
+        Me.Interval2FromLabel = New System.Windows.Forms.Label()
+        Me.Interval2ToLabel = New System.Windows.Forms.Label()
+        Me.Interval2Percent1Label = New System.Windows.Forms.Label()
         Me.Interval2Percent1Box = New System.Windows.Forms.TextBox()
-        Me.LabelModified = New System.Windows.Forms.Label()
-        Me.LabelRetry = New System.Windows.Forms.Label()
+        Me.Interval2Percent1SignLabel = New System.Windows.Forms.Label()
+        Me.Interval2Percent2Label = New System.Windows.Forms.Label()
         Me.Interval2Percent2Box = New System.Windows.Forms.TextBox()
-        Me.LabelCreated = New System.Windows.Forms.Label()
-        Me.LabelTimeout = New System.Windows.Forms.Label()
+        Me.Interval2Percent2SignLabel = New System.Windows.Forms.Label()
+        Me.Interval2Percent3Label = New System.Windows.Forms.Label()
         Me.Interval2Percent3Box = New System.Windows.Forms.TextBox()
-        Me.LabelVersion = New System.Windows.Forms.Label()
-        Me.LabelDelay = New System.Windows.Forms.Label()
+        Me.Interval2Percent3SignLabel = New System.Windows.Forms.Label()
+        Me.Interval2Percent4Label = New System.Windows.Forms.Label()
         Me.Interval2Percent4Box = New System.Windows.Forms.TextBox()
-        Me.LabelStatus = New System.Windows.Forms.Label()
-        Me.LabelLimit = New System.Windows.Forms.Label()
+        Me.Interval2Percent4SignLabel = New System.Windows.Forms.Label()
+        Me.Interval2Percent5Label = New System.Windows.Forms.Label()
         Me.Interval2Percent5Box = New System.Windows.Forms.TextBox()
-        Me.LabelOwner = New System.Windows.Forms.Label()
-        Me.CaptionLabel7 = New System.Windows.Forms.Label()
-        Me.CaptionLabel6 = New System.Windows.Forms.Label()
-        Me.LabelNotes = New System.Windows.Forms.Label()
-        Me.LabelUnit = New System.Windows.Forms.Label()
+        Me.Interval2Percent5SignLabel = New System.Windows.Forms.Label()
+        Me.Interval3Label = New System.Windows.Forms.Label()
+        Me.Interval3FromLabel = New System.Windows.Forms.Label()
+        Me.Interval3ToLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent1Label = New System.Windows.Forms.Label()
         Me.Interval3Percent1Box = New System.Windows.Forms.TextBox()
-        Me.LabelRange = New System.Windows.Forms.Label()
-        Me.LabelStep = New System.Windows.Forms.Label()
+        Me.Interval3Percent1SignLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent2Label = New System.Windows.Forms.Label()
         Me.Interval3Percent2Box = New System.Windows.Forms.TextBox()
-        Me.LabelMaximum = New System.Windows.Forms.Label()
-        Me.LabelEnd = New System.Windows.Forms.Label()
+        Me.Interval3Percent2SignLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent3Label = New System.Windows.Forms.Label()
         Me.Interval3Percent3Box = New System.Windows.Forms.TextBox()
-        Me.LabelMinimum = New System.Windows.Forms.Label()
-        Me.LabelStart = New System.Windows.Forms.Label()
+        Me.Interval3Percent3SignLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent4Label = New System.Windows.Forms.Label()
         Me.Interval3Percent4Box = New System.Windows.Forms.TextBox()
-        Me.LabelAverage = New System.Windows.Forms.Label()
-        Me.ExtraLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent4SignLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent5Label = New System.Windows.Forms.Label()
         Me.Interval3Percent5Box = New System.Windows.Forms.TextBox()
-        Me.LabelCount = New System.Windows.Forms.Label()
-        Me.CaptionLabel9 = New System.Windows.Forms.Label()
-        Me.AmountLabel = New System.Windows.Forms.Label()
-        Me.CaptionLabel10 = New System.Windows.Forms.Label()
-        Me.StatusLabel = New System.Windows.Forms.Label()
+        Me.Interval3Percent5SignLabel = New System.Windows.Forms.Label()
+        Me.Interval4Label = New System.Windows.Forms.Label()
+        Me.Interval4FromLabel = New System.Windows.Forms.Label()
+        Me.Interval4ToLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent1Label = New System.Windows.Forms.Label()
         Me.Interval4Percent1Box = New System.Windows.Forms.TextBox()
-        Me.UnitLabel = New System.Windows.Forms.Label()
-        Me.NoteLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent1SignLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent2Label = New System.Windows.Forms.Label()
         Me.Interval4Percent2Box = New System.Windows.Forms.TextBox()
-        Me.SubtotalLabel = New System.Windows.Forms.Label()
-        Me.PrefixLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent2SignLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent3Label = New System.Windows.Forms.Label()
         Me.Interval4Percent3Box = New System.Windows.Forms.TextBox()
-        Me.RangeLabel = New System.Windows.Forms.Label()
-        Me.SuffixLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent3SignLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent4Label = New System.Windows.Forms.Label()
         Me.Interval4Percent4Box = New System.Windows.Forms.TextBox()
-        Me.CommissionLabel = New System.Windows.Forms.Label()
-        Me.RateCaptionLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent4SignLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent5Label = New System.Windows.Forms.Label()
         Me.Interval4Percent5Box = New System.Windows.Forms.TextBox()
-        Me.TotalLabel = New System.Windows.Forms.Label()
+        Me.Interval4Percent5SignLabel = New System.Windows.Forms.Label()
         Me.FooterPanel = New System.Windows.Forms.Panel()
         Me.btnAyuda = New System.Windows.Forms.Button()
         Me.btnGuardar = New System.Windows.Forms.Button()
@@ -139,7 +139,7 @@ Partial Class frmConfXIntervalos
         '
         'MainPanel
         '
-        Me.MainPanel.Controls.Add(Me.OpenProcessButton)
+        Me.MainPanel.Controls.Add(Me.ManualButton)
         Me.MainPanel.Controls.Add(Me.ColorizeFormButton)
         Me.MainPanel.Controls.Add(Me.ReduceResolutionButton)
         Me.MainPanel.Location = New System.Drawing.Point(630, 18)
@@ -147,17 +147,17 @@ Partial Class frmConfXIntervalos
         Me.MainPanel.Size = New System.Drawing.Size(260, 34)
         Me.MainPanel.TabIndex = 2
         '
-        'OpenProcessButton
+        'ManualButton
         '
-        Me.OpenProcessButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.OpenProcessButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.OpenProcessButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpenProcessButton.Location = New System.Drawing.Point(0, 0)
-        Me.OpenProcessButton.Name = "OpenProcessButton"
-        Me.OpenProcessButton.Size = New System.Drawing.Size(82, 34)
-        Me.OpenProcessButton.TabIndex = 0
-        Me.OpenProcessButton.Text = "Manual"
-        Me.OpenProcessButton.UseVisualStyleBackColor = False
+        Me.ManualButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.ManualButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ManualButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ManualButton.Location = New System.Drawing.Point(0, 0)
+        Me.ManualButton.Name = "ManualButton"
+        Me.ManualButton.Size = New System.Drawing.Size(82, 34)
+        Me.ManualButton.TabIndex = 0
+        Me.ManualButton.Text = "Manual"
+        Me.ManualButton.UseVisualStyleBackColor = False
         '
         'ColorizeFormButton
         '
@@ -186,100 +186,100 @@ Partial Class frmConfXIntervalos
         'ContentPanel
         '
         Me.ContentPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ContentPanel.Controls.Add(Me.MinLabel)
+        Me.ContentPanel.Controls.Add(Me.BaseSalaryLabel)
         Me.ContentPanel.Controls.Add(Me.BaseSalaryBox)
-        Me.ContentPanel.Controls.Add(Me.MaxLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1LimitLabel)
         Me.ContentPanel.Controls.Add(Me.Interval1LimitBox)
-        Me.ContentPanel.Controls.Add(Me.LimitLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2LimitLabel)
         Me.ContentPanel.Controls.Add(Me.Interval2LimitBox)
-        Me.ContentPanel.Controls.Add(Me.DescriptionLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3LimitLabel)
         Me.ContentPanel.Controls.Add(Me.Interval3LimitBox)
-        Me.ContentPanel.Controls.Add(Me.LabelTotal)
-        Me.ContentPanel.Controls.Add(Me.LabelTarget)
-        Me.ContentPanel.Controls.Add(Me.RateLabel)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel)
-        Me.ContentPanel.Controls.Add(Me.FifthValueLabel)
+        Me.ContentPanel.Controls.Add(Me.FromLabel)
+        Me.ContentPanel.Controls.Add(Me.ToLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Label)
+        Me.ContentPanel.Controls.Add(Me.Interval1ToLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent1Label)
         Me.ContentPanel.Controls.Add(Me.Interval1Percent1Box)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel5)
-        Me.ContentPanel.Controls.Add(Me.FourthValueLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent1SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent2Label)
         Me.ContentPanel.Controls.Add(Me.Interval1Percent2Box)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel4)
-        Me.ContentPanel.Controls.Add(Me.ThirdValueLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent2SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent3Label)
         Me.ContentPanel.Controls.Add(Me.Interval1Percent3Box)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel3)
-        Me.ContentPanel.Controls.Add(Me.SecondValueLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent3SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent4Label)
         Me.ContentPanel.Controls.Add(Me.Interval1Percent4Box)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel2)
-        Me.ContentPanel.Controls.Add(Me.FirstValueLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent4SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent5Label)
         Me.ContentPanel.Controls.Add(Me.Interval1Percent5Box)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel1)
-        Me.ContentPanel.Controls.Add(Me.LabelPriority)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel8)
-        Me.ContentPanel.Controls.Add(Me.LabelSource)
-        Me.ContentPanel.Controls.Add(Me.LabelBatch)
+        Me.ContentPanel.Controls.Add(Me.Interval1Percent5SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Label)
+        Me.ContentPanel.Controls.Add(Me.Interval2FromLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2ToLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent1Label)
         Me.ContentPanel.Controls.Add(Me.Interval2Percent1Box)
-        Me.ContentPanel.Controls.Add(Me.LabelModified)
-        Me.ContentPanel.Controls.Add(Me.LabelRetry)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent1SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent2Label)
         Me.ContentPanel.Controls.Add(Me.Interval2Percent2Box)
-        Me.ContentPanel.Controls.Add(Me.LabelCreated)
-        Me.ContentPanel.Controls.Add(Me.LabelTimeout)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent2SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent3Label)
         Me.ContentPanel.Controls.Add(Me.Interval2Percent3Box)
-        Me.ContentPanel.Controls.Add(Me.LabelVersion)
-        Me.ContentPanel.Controls.Add(Me.LabelDelay)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent3SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent4Label)
         Me.ContentPanel.Controls.Add(Me.Interval2Percent4Box)
-        Me.ContentPanel.Controls.Add(Me.LabelStatus)
-        Me.ContentPanel.Controls.Add(Me.LabelLimit)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent4SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent5Label)
         Me.ContentPanel.Controls.Add(Me.Interval2Percent5Box)
-        Me.ContentPanel.Controls.Add(Me.LabelOwner)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel7)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel6)
-        Me.ContentPanel.Controls.Add(Me.LabelNotes)
-        Me.ContentPanel.Controls.Add(Me.LabelUnit)
+        Me.ContentPanel.Controls.Add(Me.Interval2Percent5SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Label)
+        Me.ContentPanel.Controls.Add(Me.Interval3FromLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3ToLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent1Label)
         Me.ContentPanel.Controls.Add(Me.Interval3Percent1Box)
-        Me.ContentPanel.Controls.Add(Me.LabelRange)
-        Me.ContentPanel.Controls.Add(Me.LabelStep)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent1SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent2Label)
         Me.ContentPanel.Controls.Add(Me.Interval3Percent2Box)
-        Me.ContentPanel.Controls.Add(Me.LabelMaximum)
-        Me.ContentPanel.Controls.Add(Me.LabelEnd)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent2SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent3Label)
         Me.ContentPanel.Controls.Add(Me.Interval3Percent3Box)
-        Me.ContentPanel.Controls.Add(Me.LabelMinimum)
-        Me.ContentPanel.Controls.Add(Me.LabelStart)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent3SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent4Label)
         Me.ContentPanel.Controls.Add(Me.Interval3Percent4Box)
-        Me.ContentPanel.Controls.Add(Me.LabelAverage)
-        Me.ContentPanel.Controls.Add(Me.ExtraLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent4SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent5Label)
         Me.ContentPanel.Controls.Add(Me.Interval3Percent5Box)
-        Me.ContentPanel.Controls.Add(Me.LabelCount)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel9)
-        Me.ContentPanel.Controls.Add(Me.AmountLabel)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel10)
-        Me.ContentPanel.Controls.Add(Me.StatusLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval3Percent5SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Label)
+        Me.ContentPanel.Controls.Add(Me.Interval4FromLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4ToLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent1Label)
         Me.ContentPanel.Controls.Add(Me.Interval4Percent1Box)
-        Me.ContentPanel.Controls.Add(Me.UnitLabel)
-        Me.ContentPanel.Controls.Add(Me.NoteLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent1SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent2Label)
         Me.ContentPanel.Controls.Add(Me.Interval4Percent2Box)
-        Me.ContentPanel.Controls.Add(Me.SubtotalLabel)
-        Me.ContentPanel.Controls.Add(Me.PrefixLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent2SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent3Label)
         Me.ContentPanel.Controls.Add(Me.Interval4Percent3Box)
-        Me.ContentPanel.Controls.Add(Me.RangeLabel)
-        Me.ContentPanel.Controls.Add(Me.SuffixLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent3SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent4Label)
         Me.ContentPanel.Controls.Add(Me.Interval4Percent4Box)
-        Me.ContentPanel.Controls.Add(Me.CommissionLabel)
-        Me.ContentPanel.Controls.Add(Me.RateCaptionLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent4SignLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent5Label)
         Me.ContentPanel.Controls.Add(Me.Interval4Percent5Box)
-        Me.ContentPanel.Controls.Add(Me.TotalLabel)
+        Me.ContentPanel.Controls.Add(Me.Interval4Percent5SignLabel)
         Me.ContentPanel.Location = New System.Drawing.Point(10, 80)
         Me.ContentPanel.Name = "ContentPanel"
         Me.ContentPanel.Size = New System.Drawing.Size(880, 360)
         Me.ContentPanel.TabIndex = 1
         '
-        'MinLabel
+        'BaseSalaryLabel
         '
-        Me.MinLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MinLabel.Location = New System.Drawing.Point(10, 14)
-        Me.MinLabel.Name = "MinLabel"
-        Me.MinLabel.Size = New System.Drawing.Size(90, 16)
-        Me.MinLabel.TabIndex = 0
-        Me.MinLabel.Text = "Sueldo base"
+        Me.BaseSalaryLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BaseSalaryLabel.Location = New System.Drawing.Point(10, 14)
+        Me.BaseSalaryLabel.Name = "BaseSalaryLabel"
+        Me.BaseSalaryLabel.Size = New System.Drawing.Size(90, 16)
+        Me.BaseSalaryLabel.TabIndex = 0
+        Me.BaseSalaryLabel.Text = "Sueldo base"
         '
         'BaseSalaryBox
         '
@@ -291,14 +291,14 @@ Partial Class frmConfXIntervalos
         Me.BaseSalaryBox.TabIndex = 1
         Me.BaseSalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'MaxLabel
+        'Interval1LimitLabel
         '
-        Me.MaxLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MaxLabel.Location = New System.Drawing.Point(220, 14)
-        Me.MaxLabel.Name = "MaxLabel"
-        Me.MaxLabel.Size = New System.Drawing.Size(100, 16)
-        Me.MaxLabel.TabIndex = 2
-        Me.MaxLabel.Text = "Límite tramo 1"
+        Me.Interval1LimitLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1LimitLabel.Location = New System.Drawing.Point(220, 14)
+        Me.Interval1LimitLabel.Name = "Interval1LimitLabel"
+        Me.Interval1LimitLabel.Size = New System.Drawing.Size(100, 16)
+        Me.Interval1LimitLabel.TabIndex = 2
+        Me.Interval1LimitLabel.Text = "Límite tramo 1"
         '
         'Interval1LimitBox
         '
@@ -310,14 +310,14 @@ Partial Class frmConfXIntervalos
         Me.Interval1LimitBox.TabIndex = 3
         Me.Interval1LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LimitLabel
+        'Interval2LimitLabel
         '
-        Me.LimitLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LimitLabel.Location = New System.Drawing.Point(420, 14)
-        Me.LimitLabel.Name = "LimitLabel"
-        Me.LimitLabel.Size = New System.Drawing.Size(100, 16)
-        Me.LimitLabel.TabIndex = 4
-        Me.LimitLabel.Text = "Límite tramo 2"
+        Me.Interval2LimitLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2LimitLabel.Location = New System.Drawing.Point(420, 14)
+        Me.Interval2LimitLabel.Name = "Interval2LimitLabel"
+        Me.Interval2LimitLabel.Size = New System.Drawing.Size(100, 16)
+        Me.Interval2LimitLabel.TabIndex = 4
+        Me.Interval2LimitLabel.Text = "Límite tramo 2"
         '
         'Interval2LimitBox
         '
@@ -329,14 +329,14 @@ Partial Class frmConfXIntervalos
         Me.Interval2LimitBox.TabIndex = 5
         Me.Interval2LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DescriptionLabel
+        'Interval3LimitLabel
         '
-        Me.DescriptionLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DescriptionLabel.Location = New System.Drawing.Point(620, 14)
-        Me.DescriptionLabel.Name = "DescriptionLabel"
-        Me.DescriptionLabel.Size = New System.Drawing.Size(100, 16)
-        Me.DescriptionLabel.TabIndex = 6
-        Me.DescriptionLabel.Text = "Límite tramo 3"
+        Me.Interval3LimitLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3LimitLabel.Location = New System.Drawing.Point(620, 14)
+        Me.Interval3LimitLabel.Name = "Interval3LimitLabel"
+        Me.Interval3LimitLabel.Size = New System.Drawing.Size(100, 16)
+        Me.Interval3LimitLabel.TabIndex = 6
+        Me.Interval3LimitLabel.Text = "Límite tramo 3"
         '
         'Interval3LimitBox
         '
@@ -348,54 +348,54 @@ Partial Class frmConfXIntervalos
         Me.Interval3LimitBox.TabIndex = 7
         Me.Interval3LimitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelTotal
+        'FromLabel
         '
-        Me.LabelTotal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTotal.Location = New System.Drawing.Point(90, 52)
-        Me.LabelTotal.Name = "LabelTotal"
-        Me.LabelTotal.Size = New System.Drawing.Size(70, 16)
-        Me.LabelTotal.TabIndex = 8
-        Me.LabelTotal.Text = "Desde"
-        Me.LabelTotal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.FromLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FromLabel.Location = New System.Drawing.Point(90, 52)
+        Me.FromLabel.Name = "FromLabel"
+        Me.FromLabel.Size = New System.Drawing.Size(70, 16)
+        Me.FromLabel.TabIndex = 8
+        Me.FromLabel.Text = "Desde"
+        Me.FromLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelTarget
+        'ToLabel
         '
-        Me.LabelTarget.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTarget.Location = New System.Drawing.Point(165, 52)
-        Me.LabelTarget.Name = "LabelTarget"
-        Me.LabelTarget.Size = New System.Drawing.Size(70, 16)
-        Me.LabelTarget.TabIndex = 9
-        Me.LabelTarget.Text = "Hasta"
-        Me.LabelTarget.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ToLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToLabel.Location = New System.Drawing.Point(165, 52)
+        Me.ToLabel.Name = "ToLabel"
+        Me.ToLabel.Size = New System.Drawing.Size(70, 16)
+        Me.ToLabel.TabIndex = 9
+        Me.ToLabel.Text = "Hasta"
+        Me.ToLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'RateLabel
+        'Interval1Label
         '
-        Me.RateLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RateLabel.Location = New System.Drawing.Point(10, 100)
-        Me.RateLabel.Name = "RateLabel"
-        Me.RateLabel.Size = New System.Drawing.Size(75, 16)
-        Me.RateLabel.TabIndex = 10
-        Me.RateLabel.Text = "Tramo 1"
+        Me.Interval1Label.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Label.Location = New System.Drawing.Point(10, 100)
+        Me.Interval1Label.Name = "Interval1Label"
+        Me.Interval1Label.Size = New System.Drawing.Size(75, 16)
+        Me.Interval1Label.TabIndex = 10
+        Me.Interval1Label.Text = "Tramo 1"
         '
-        'CaptionLabel
+        'Interval1ToLabel
         '
-        Me.CaptionLabel.BackColor = System.Drawing.Color.White
-        Me.CaptionLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CaptionLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CaptionLabel.Location = New System.Drawing.Point(165, 98)
-        Me.CaptionLabel.Name = "CaptionLabel"
-        Me.CaptionLabel.Size = New System.Drawing.Size(70, 20)
-        Me.CaptionLabel.TabIndex = 11
-        Me.CaptionLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval1ToLabel.BackColor = System.Drawing.Color.White
+        Me.Interval1ToLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval1ToLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval1ToLabel.Location = New System.Drawing.Point(165, 98)
+        Me.Interval1ToLabel.Name = "Interval1ToLabel"
+        Me.Interval1ToLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval1ToLabel.TabIndex = 11
+        Me.Interval1ToLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'FifthValueLabel
+        'Interval1Percent1Label
         '
-        Me.FifthValueLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.FifthValueLabel.Location = New System.Drawing.Point(250, 78)
-        Me.FifthValueLabel.Name = "FifthValueLabel"
-        Me.FifthValueLabel.Size = New System.Drawing.Size(110, 16)
-        Me.FifthValueLabel.TabIndex = 12
-        Me.FifthValueLabel.Text = "Porcentaje 1"
+        Me.Interval1Percent1Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval1Percent1Label.Location = New System.Drawing.Point(250, 78)
+        Me.Interval1Percent1Label.Name = "Interval1Percent1Label"
+        Me.Interval1Percent1Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval1Percent1Label.TabIndex = 12
+        Me.Interval1Percent1Label.Text = "Porcentaje 1"
         '
         'Interval1Percent1Box
         '
@@ -407,23 +407,23 @@ Partial Class frmConfXIntervalos
         Me.Interval1Percent1Box.TabIndex = 13
         Me.Interval1Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CaptionLabel5
+        'Interval1Percent1SignLabel
         '
-        Me.CaptionLabel5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel5.Location = New System.Drawing.Point(323, 98)
-        Me.CaptionLabel5.Name = "CaptionLabel5"
-        Me.CaptionLabel5.Size = New System.Drawing.Size(20, 16)
-        Me.CaptionLabel5.TabIndex = 14
-        Me.CaptionLabel5.Text = "%"
+        Me.Interval1Percent1SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Percent1SignLabel.Location = New System.Drawing.Point(323, 98)
+        Me.Interval1Percent1SignLabel.Name = "Interval1Percent1SignLabel"
+        Me.Interval1Percent1SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval1Percent1SignLabel.TabIndex = 14
+        Me.Interval1Percent1SignLabel.Text = "%"
         '
-        'FourthValueLabel
+        'Interval1Percent2Label
         '
-        Me.FourthValueLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.FourthValueLabel.Location = New System.Drawing.Point(375, 78)
-        Me.FourthValueLabel.Name = "FourthValueLabel"
-        Me.FourthValueLabel.Size = New System.Drawing.Size(110, 16)
-        Me.FourthValueLabel.TabIndex = 15
-        Me.FourthValueLabel.Text = "Porcentaje 2"
+        Me.Interval1Percent2Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval1Percent2Label.Location = New System.Drawing.Point(375, 78)
+        Me.Interval1Percent2Label.Name = "Interval1Percent2Label"
+        Me.Interval1Percent2Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval1Percent2Label.TabIndex = 15
+        Me.Interval1Percent2Label.Text = "Porcentaje 2"
         '
         'Interval1Percent2Box
         '
@@ -435,23 +435,23 @@ Partial Class frmConfXIntervalos
         Me.Interval1Percent2Box.TabIndex = 16
         Me.Interval1Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CaptionLabel4
+        'Interval1Percent2SignLabel
         '
-        Me.CaptionLabel4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel4.Location = New System.Drawing.Point(448, 98)
-        Me.CaptionLabel4.Name = "CaptionLabel4"
-        Me.CaptionLabel4.Size = New System.Drawing.Size(20, 16)
-        Me.CaptionLabel4.TabIndex = 17
-        Me.CaptionLabel4.Text = "%"
+        Me.Interval1Percent2SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Percent2SignLabel.Location = New System.Drawing.Point(448, 98)
+        Me.Interval1Percent2SignLabel.Name = "Interval1Percent2SignLabel"
+        Me.Interval1Percent2SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval1Percent2SignLabel.TabIndex = 17
+        Me.Interval1Percent2SignLabel.Text = "%"
         '
-        'ThirdValueLabel
+        'Interval1Percent3Label
         '
-        Me.ThirdValueLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.ThirdValueLabel.Location = New System.Drawing.Point(500, 78)
-        Me.ThirdValueLabel.Name = "ThirdValueLabel"
-        Me.ThirdValueLabel.Size = New System.Drawing.Size(110, 16)
-        Me.ThirdValueLabel.TabIndex = 18
-        Me.ThirdValueLabel.Text = "Porcentaje 3"
+        Me.Interval1Percent3Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval1Percent3Label.Location = New System.Drawing.Point(500, 78)
+        Me.Interval1Percent3Label.Name = "Interval1Percent3Label"
+        Me.Interval1Percent3Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval1Percent3Label.TabIndex = 18
+        Me.Interval1Percent3Label.Text = "Porcentaje 3"
         '
         'Interval1Percent3Box
         '
@@ -463,23 +463,23 @@ Partial Class frmConfXIntervalos
         Me.Interval1Percent3Box.TabIndex = 19
         Me.Interval1Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CaptionLabel3
+        'Interval1Percent3SignLabel
         '
-        Me.CaptionLabel3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel3.Location = New System.Drawing.Point(573, 98)
-        Me.CaptionLabel3.Name = "CaptionLabel3"
-        Me.CaptionLabel3.Size = New System.Drawing.Size(20, 16)
-        Me.CaptionLabel3.TabIndex = 20
-        Me.CaptionLabel3.Text = "%"
+        Me.Interval1Percent3SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Percent3SignLabel.Location = New System.Drawing.Point(573, 98)
+        Me.Interval1Percent3SignLabel.Name = "Interval1Percent3SignLabel"
+        Me.Interval1Percent3SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval1Percent3SignLabel.TabIndex = 20
+        Me.Interval1Percent3SignLabel.Text = "%"
         '
-        'SecondValueLabel
+        'Interval1Percent4Label
         '
-        Me.SecondValueLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.SecondValueLabel.Location = New System.Drawing.Point(625, 78)
-        Me.SecondValueLabel.Name = "SecondValueLabel"
-        Me.SecondValueLabel.Size = New System.Drawing.Size(110, 16)
-        Me.SecondValueLabel.TabIndex = 21
-        Me.SecondValueLabel.Text = "Porcentaje 4"
+        Me.Interval1Percent4Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval1Percent4Label.Location = New System.Drawing.Point(625, 78)
+        Me.Interval1Percent4Label.Name = "Interval1Percent4Label"
+        Me.Interval1Percent4Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval1Percent4Label.TabIndex = 21
+        Me.Interval1Percent4Label.Text = "Porcentaje 4"
         '
         'Interval1Percent4Box
         '
@@ -491,23 +491,23 @@ Partial Class frmConfXIntervalos
         Me.Interval1Percent4Box.TabIndex = 22
         Me.Interval1Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CaptionLabel2
+        'Interval1Percent4SignLabel
         '
-        Me.CaptionLabel2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel2.Location = New System.Drawing.Point(698, 98)
-        Me.CaptionLabel2.Name = "CaptionLabel2"
-        Me.CaptionLabel2.Size = New System.Drawing.Size(20, 16)
-        Me.CaptionLabel2.TabIndex = 23
-        Me.CaptionLabel2.Text = "%"
+        Me.Interval1Percent4SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Percent4SignLabel.Location = New System.Drawing.Point(698, 98)
+        Me.Interval1Percent4SignLabel.Name = "Interval1Percent4SignLabel"
+        Me.Interval1Percent4SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval1Percent4SignLabel.TabIndex = 23
+        Me.Interval1Percent4SignLabel.Text = "%"
         '
-        'FirstValueLabel
+        'Interval1Percent5Label
         '
-        Me.FirstValueLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.FirstValueLabel.Location = New System.Drawing.Point(750, 78)
-        Me.FirstValueLabel.Name = "FirstValueLabel"
-        Me.FirstValueLabel.Size = New System.Drawing.Size(110, 16)
-        Me.FirstValueLabel.TabIndex = 24
-        Me.FirstValueLabel.Text = "Porcentaje 5"
+        Me.Interval1Percent5Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval1Percent5Label.Location = New System.Drawing.Point(750, 78)
+        Me.Interval1Percent5Label.Name = "Interval1Percent5Label"
+        Me.Interval1Percent5Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval1Percent5Label.TabIndex = 24
+        Me.Interval1Percent5Label.Text = "Porcentaje 5"
         '
         'Interval1Percent5Box
         '
@@ -519,54 +519,54 @@ Partial Class frmConfXIntervalos
         Me.Interval1Percent5Box.TabIndex = 25
         Me.Interval1Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CaptionLabel1
+        'Interval1Percent5SignLabel
         '
-        Me.CaptionLabel1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel1.Location = New System.Drawing.Point(823, 98)
-        Me.CaptionLabel1.Name = "CaptionLabel1"
-        Me.CaptionLabel1.Size = New System.Drawing.Size(20, 16)
-        Me.CaptionLabel1.TabIndex = 26
-        Me.CaptionLabel1.Text = "%"
+        Me.Interval1Percent5SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval1Percent5SignLabel.Location = New System.Drawing.Point(823, 98)
+        Me.Interval1Percent5SignLabel.Name = "Interval1Percent5SignLabel"
+        Me.Interval1Percent5SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval1Percent5SignLabel.TabIndex = 26
+        Me.Interval1Percent5SignLabel.Text = "%"
         '
-        'LabelPriority
+        'Interval2Label
         '
-        Me.LabelPriority.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelPriority.Location = New System.Drawing.Point(10, 170)
-        Me.LabelPriority.Name = "LabelPriority"
-        Me.LabelPriority.Size = New System.Drawing.Size(75, 16)
-        Me.LabelPriority.TabIndex = 27
-        Me.LabelPriority.Text = "Tramo 2"
+        Me.Interval2Label.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Label.Location = New System.Drawing.Point(10, 170)
+        Me.Interval2Label.Name = "Interval2Label"
+        Me.Interval2Label.Size = New System.Drawing.Size(75, 16)
+        Me.Interval2Label.TabIndex = 27
+        Me.Interval2Label.Text = "Tramo 2"
         '
-        'CaptionLabel8
+        'Interval2FromLabel
         '
-        Me.CaptionLabel8.BackColor = System.Drawing.Color.White
-        Me.CaptionLabel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CaptionLabel8.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CaptionLabel8.Location = New System.Drawing.Point(90, 168)
-        Me.CaptionLabel8.Name = "CaptionLabel8"
-        Me.CaptionLabel8.Size = New System.Drawing.Size(70, 20)
-        Me.CaptionLabel8.TabIndex = 28
-        Me.CaptionLabel8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval2FromLabel.BackColor = System.Drawing.Color.White
+        Me.Interval2FromLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2FromLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2FromLabel.Location = New System.Drawing.Point(90, 168)
+        Me.Interval2FromLabel.Name = "Interval2FromLabel"
+        Me.Interval2FromLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2FromLabel.TabIndex = 28
+        Me.Interval2FromLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LabelSource
+        'Interval2ToLabel
         '
-        Me.LabelSource.BackColor = System.Drawing.Color.White
-        Me.LabelSource.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelSource.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelSource.Location = New System.Drawing.Point(165, 168)
-        Me.LabelSource.Name = "LabelSource"
-        Me.LabelSource.Size = New System.Drawing.Size(70, 20)
-        Me.LabelSource.TabIndex = 29
-        Me.LabelSource.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval2ToLabel.BackColor = System.Drawing.Color.White
+        Me.Interval2ToLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval2ToLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval2ToLabel.Location = New System.Drawing.Point(165, 168)
+        Me.Interval2ToLabel.Name = "Interval2ToLabel"
+        Me.Interval2ToLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval2ToLabel.TabIndex = 29
+        Me.Interval2ToLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LabelBatch
+        'Interval2Percent1Label
         '
-        Me.LabelBatch.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelBatch.Location = New System.Drawing.Point(250, 148)
-        Me.LabelBatch.Name = "LabelBatch"
-        Me.LabelBatch.Size = New System.Drawing.Size(110, 16)
-        Me.LabelBatch.TabIndex = 30
-        Me.LabelBatch.Text = "Porcentaje 1"
+        Me.Interval2Percent1Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval2Percent1Label.Location = New System.Drawing.Point(250, 148)
+        Me.Interval2Percent1Label.Name = "Interval2Percent1Label"
+        Me.Interval2Percent1Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval2Percent1Label.TabIndex = 30
+        Me.Interval2Percent1Label.Text = "Porcentaje 1"
         '
         'Interval2Percent1Box
         '
@@ -578,23 +578,23 @@ Partial Class frmConfXIntervalos
         Me.Interval2Percent1Box.TabIndex = 31
         Me.Interval2Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelModified
+        'Interval2Percent1SignLabel
         '
-        Me.LabelModified.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelModified.Location = New System.Drawing.Point(323, 168)
-        Me.LabelModified.Name = "LabelModified"
-        Me.LabelModified.Size = New System.Drawing.Size(20, 16)
-        Me.LabelModified.TabIndex = 32
-        Me.LabelModified.Text = "%"
+        Me.Interval2Percent1SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Percent1SignLabel.Location = New System.Drawing.Point(323, 168)
+        Me.Interval2Percent1SignLabel.Name = "Interval2Percent1SignLabel"
+        Me.Interval2Percent1SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval2Percent1SignLabel.TabIndex = 32
+        Me.Interval2Percent1SignLabel.Text = "%"
         '
-        'LabelRetry
+        'Interval2Percent2Label
         '
-        Me.LabelRetry.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelRetry.Location = New System.Drawing.Point(375, 148)
-        Me.LabelRetry.Name = "LabelRetry"
-        Me.LabelRetry.Size = New System.Drawing.Size(110, 16)
-        Me.LabelRetry.TabIndex = 33
-        Me.LabelRetry.Text = "Porcentaje 2"
+        Me.Interval2Percent2Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval2Percent2Label.Location = New System.Drawing.Point(375, 148)
+        Me.Interval2Percent2Label.Name = "Interval2Percent2Label"
+        Me.Interval2Percent2Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval2Percent2Label.TabIndex = 33
+        Me.Interval2Percent2Label.Text = "Porcentaje 2"
         '
         'Interval2Percent2Box
         '
@@ -606,23 +606,23 @@ Partial Class frmConfXIntervalos
         Me.Interval2Percent2Box.TabIndex = 34
         Me.Interval2Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelCreated
+        'Interval2Percent2SignLabel
         '
-        Me.LabelCreated.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelCreated.Location = New System.Drawing.Point(448, 168)
-        Me.LabelCreated.Name = "LabelCreated"
-        Me.LabelCreated.Size = New System.Drawing.Size(20, 16)
-        Me.LabelCreated.TabIndex = 35
-        Me.LabelCreated.Text = "%"
+        Me.Interval2Percent2SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Percent2SignLabel.Location = New System.Drawing.Point(448, 168)
+        Me.Interval2Percent2SignLabel.Name = "Interval2Percent2SignLabel"
+        Me.Interval2Percent2SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval2Percent2SignLabel.TabIndex = 35
+        Me.Interval2Percent2SignLabel.Text = "%"
         '
-        'LabelTimeout
+        'Interval2Percent3Label
         '
-        Me.LabelTimeout.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelTimeout.Location = New System.Drawing.Point(500, 148)
-        Me.LabelTimeout.Name = "LabelTimeout"
-        Me.LabelTimeout.Size = New System.Drawing.Size(110, 16)
-        Me.LabelTimeout.TabIndex = 36
-        Me.LabelTimeout.Text = "Porcentaje 3"
+        Me.Interval2Percent3Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval2Percent3Label.Location = New System.Drawing.Point(500, 148)
+        Me.Interval2Percent3Label.Name = "Interval2Percent3Label"
+        Me.Interval2Percent3Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval2Percent3Label.TabIndex = 36
+        Me.Interval2Percent3Label.Text = "Porcentaje 3"
         '
         'Interval2Percent3Box
         '
@@ -634,23 +634,23 @@ Partial Class frmConfXIntervalos
         Me.Interval2Percent3Box.TabIndex = 37
         Me.Interval2Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelVersion
+        'Interval2Percent3SignLabel
         '
-        Me.LabelVersion.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelVersion.Location = New System.Drawing.Point(573, 168)
-        Me.LabelVersion.Name = "LabelVersion"
-        Me.LabelVersion.Size = New System.Drawing.Size(20, 16)
-        Me.LabelVersion.TabIndex = 38
-        Me.LabelVersion.Text = "%"
+        Me.Interval2Percent3SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Percent3SignLabel.Location = New System.Drawing.Point(573, 168)
+        Me.Interval2Percent3SignLabel.Name = "Interval2Percent3SignLabel"
+        Me.Interval2Percent3SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval2Percent3SignLabel.TabIndex = 38
+        Me.Interval2Percent3SignLabel.Text = "%"
         '
-        'LabelDelay
+        'Interval2Percent4Label
         '
-        Me.LabelDelay.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelDelay.Location = New System.Drawing.Point(625, 148)
-        Me.LabelDelay.Name = "LabelDelay"
-        Me.LabelDelay.Size = New System.Drawing.Size(110, 16)
-        Me.LabelDelay.TabIndex = 39
-        Me.LabelDelay.Text = "Porcentaje 4"
+        Me.Interval2Percent4Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval2Percent4Label.Location = New System.Drawing.Point(625, 148)
+        Me.Interval2Percent4Label.Name = "Interval2Percent4Label"
+        Me.Interval2Percent4Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval2Percent4Label.TabIndex = 39
+        Me.Interval2Percent4Label.Text = "Porcentaje 4"
         '
         'Interval2Percent4Box
         '
@@ -662,23 +662,23 @@ Partial Class frmConfXIntervalos
         Me.Interval2Percent4Box.TabIndex = 40
         Me.Interval2Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelStatus
+        'Interval2Percent4SignLabel
         '
-        Me.LabelStatus.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelStatus.Location = New System.Drawing.Point(698, 168)
-        Me.LabelStatus.Name = "LabelStatus"
-        Me.LabelStatus.Size = New System.Drawing.Size(20, 16)
-        Me.LabelStatus.TabIndex = 41
-        Me.LabelStatus.Text = "%"
+        Me.Interval2Percent4SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Percent4SignLabel.Location = New System.Drawing.Point(698, 168)
+        Me.Interval2Percent4SignLabel.Name = "Interval2Percent4SignLabel"
+        Me.Interval2Percent4SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval2Percent4SignLabel.TabIndex = 41
+        Me.Interval2Percent4SignLabel.Text = "%"
         '
-        'LabelLimit
+        'Interval2Percent5Label
         '
-        Me.LabelLimit.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelLimit.Location = New System.Drawing.Point(750, 148)
-        Me.LabelLimit.Name = "LabelLimit"
-        Me.LabelLimit.Size = New System.Drawing.Size(110, 16)
-        Me.LabelLimit.TabIndex = 42
-        Me.LabelLimit.Text = "Porcentaje 5"
+        Me.Interval2Percent5Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval2Percent5Label.Location = New System.Drawing.Point(750, 148)
+        Me.Interval2Percent5Label.Name = "Interval2Percent5Label"
+        Me.Interval2Percent5Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval2Percent5Label.TabIndex = 42
+        Me.Interval2Percent5Label.Text = "Porcentaje 5"
         '
         'Interval2Percent5Box
         '
@@ -690,54 +690,54 @@ Partial Class frmConfXIntervalos
         Me.Interval2Percent5Box.TabIndex = 43
         Me.Interval2Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelOwner
+        'Interval2Percent5SignLabel
         '
-        Me.LabelOwner.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelOwner.Location = New System.Drawing.Point(823, 168)
-        Me.LabelOwner.Name = "LabelOwner"
-        Me.LabelOwner.Size = New System.Drawing.Size(20, 16)
-        Me.LabelOwner.TabIndex = 44
-        Me.LabelOwner.Text = "%"
+        Me.Interval2Percent5SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval2Percent5SignLabel.Location = New System.Drawing.Point(823, 168)
+        Me.Interval2Percent5SignLabel.Name = "Interval2Percent5SignLabel"
+        Me.Interval2Percent5SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval2Percent5SignLabel.TabIndex = 44
+        Me.Interval2Percent5SignLabel.Text = "%"
         '
-        'CaptionLabel7
+        'Interval3Label
         '
-        Me.CaptionLabel7.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel7.Location = New System.Drawing.Point(10, 240)
-        Me.CaptionLabel7.Name = "CaptionLabel7"
-        Me.CaptionLabel7.Size = New System.Drawing.Size(75, 16)
-        Me.CaptionLabel7.TabIndex = 45
-        Me.CaptionLabel7.Text = "Tramo 3"
+        Me.Interval3Label.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Label.Location = New System.Drawing.Point(10, 240)
+        Me.Interval3Label.Name = "Interval3Label"
+        Me.Interval3Label.Size = New System.Drawing.Size(75, 16)
+        Me.Interval3Label.TabIndex = 45
+        Me.Interval3Label.Text = "Tramo 3"
         '
-        'CaptionLabel6
+        'Interval3FromLabel
         '
-        Me.CaptionLabel6.BackColor = System.Drawing.Color.White
-        Me.CaptionLabel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CaptionLabel6.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CaptionLabel6.Location = New System.Drawing.Point(90, 238)
-        Me.CaptionLabel6.Name = "CaptionLabel6"
-        Me.CaptionLabel6.Size = New System.Drawing.Size(70, 20)
-        Me.CaptionLabel6.TabIndex = 46
-        Me.CaptionLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval3FromLabel.BackColor = System.Drawing.Color.White
+        Me.Interval3FromLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3FromLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3FromLabel.Location = New System.Drawing.Point(90, 238)
+        Me.Interval3FromLabel.Name = "Interval3FromLabel"
+        Me.Interval3FromLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3FromLabel.TabIndex = 46
+        Me.Interval3FromLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LabelNotes
+        'Interval3ToLabel
         '
-        Me.LabelNotes.BackColor = System.Drawing.Color.White
-        Me.LabelNotes.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelNotes.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelNotes.Location = New System.Drawing.Point(165, 238)
-        Me.LabelNotes.Name = "LabelNotes"
-        Me.LabelNotes.Size = New System.Drawing.Size(70, 20)
-        Me.LabelNotes.TabIndex = 47
-        Me.LabelNotes.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval3ToLabel.BackColor = System.Drawing.Color.White
+        Me.Interval3ToLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval3ToLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval3ToLabel.Location = New System.Drawing.Point(165, 238)
+        Me.Interval3ToLabel.Name = "Interval3ToLabel"
+        Me.Interval3ToLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval3ToLabel.TabIndex = 47
+        Me.Interval3ToLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'LabelUnit
+        'Interval3Percent1Label
         '
-        Me.LabelUnit.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelUnit.Location = New System.Drawing.Point(250, 218)
-        Me.LabelUnit.Name = "LabelUnit"
-        Me.LabelUnit.Size = New System.Drawing.Size(110, 16)
-        Me.LabelUnit.TabIndex = 48
-        Me.LabelUnit.Text = "Porcentaje 1"
+        Me.Interval3Percent1Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval3Percent1Label.Location = New System.Drawing.Point(250, 218)
+        Me.Interval3Percent1Label.Name = "Interval3Percent1Label"
+        Me.Interval3Percent1Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval3Percent1Label.TabIndex = 48
+        Me.Interval3Percent1Label.Text = "Porcentaje 1"
         '
         'Interval3Percent1Box
         '
@@ -749,23 +749,23 @@ Partial Class frmConfXIntervalos
         Me.Interval3Percent1Box.TabIndex = 49
         Me.Interval3Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelRange
+        'Interval3Percent1SignLabel
         '
-        Me.LabelRange.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelRange.Location = New System.Drawing.Point(323, 238)
-        Me.LabelRange.Name = "LabelRange"
-        Me.LabelRange.Size = New System.Drawing.Size(20, 16)
-        Me.LabelRange.TabIndex = 50
-        Me.LabelRange.Text = "%"
+        Me.Interval3Percent1SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Percent1SignLabel.Location = New System.Drawing.Point(323, 238)
+        Me.Interval3Percent1SignLabel.Name = "Interval3Percent1SignLabel"
+        Me.Interval3Percent1SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval3Percent1SignLabel.TabIndex = 50
+        Me.Interval3Percent1SignLabel.Text = "%"
         '
-        'LabelStep
+        'Interval3Percent2Label
         '
-        Me.LabelStep.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelStep.Location = New System.Drawing.Point(375, 218)
-        Me.LabelStep.Name = "LabelStep"
-        Me.LabelStep.Size = New System.Drawing.Size(110, 16)
-        Me.LabelStep.TabIndex = 51
-        Me.LabelStep.Text = "Porcentaje 2"
+        Me.Interval3Percent2Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval3Percent2Label.Location = New System.Drawing.Point(375, 218)
+        Me.Interval3Percent2Label.Name = "Interval3Percent2Label"
+        Me.Interval3Percent2Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval3Percent2Label.TabIndex = 51
+        Me.Interval3Percent2Label.Text = "Porcentaje 2"
         '
         'Interval3Percent2Box
         '
@@ -777,23 +777,23 @@ Partial Class frmConfXIntervalos
         Me.Interval3Percent2Box.TabIndex = 52
         Me.Interval3Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelMaximum
+        'Interval3Percent2SignLabel
         '
-        Me.LabelMaximum.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelMaximum.Location = New System.Drawing.Point(448, 238)
-        Me.LabelMaximum.Name = "LabelMaximum"
-        Me.LabelMaximum.Size = New System.Drawing.Size(20, 16)
-        Me.LabelMaximum.TabIndex = 53
-        Me.LabelMaximum.Text = "%"
+        Me.Interval3Percent2SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Percent2SignLabel.Location = New System.Drawing.Point(448, 238)
+        Me.Interval3Percent2SignLabel.Name = "Interval3Percent2SignLabel"
+        Me.Interval3Percent2SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval3Percent2SignLabel.TabIndex = 53
+        Me.Interval3Percent2SignLabel.Text = "%"
         '
-        'LabelEnd
+        'Interval3Percent3Label
         '
-        Me.LabelEnd.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelEnd.Location = New System.Drawing.Point(500, 218)
-        Me.LabelEnd.Name = "LabelEnd"
-        Me.LabelEnd.Size = New System.Drawing.Size(110, 16)
-        Me.LabelEnd.TabIndex = 54
-        Me.LabelEnd.Text = "Porcentaje 3"
+        Me.Interval3Percent3Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval3Percent3Label.Location = New System.Drawing.Point(500, 218)
+        Me.Interval3Percent3Label.Name = "Interval3Percent3Label"
+        Me.Interval3Percent3Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval3Percent3Label.TabIndex = 54
+        Me.Interval3Percent3Label.Text = "Porcentaje 3"
         '
         'Interval3Percent3Box
         '
@@ -805,23 +805,23 @@ Partial Class frmConfXIntervalos
         Me.Interval3Percent3Box.TabIndex = 55
         Me.Interval3Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelMinimum
+        'Interval3Percent3SignLabel
         '
-        Me.LabelMinimum.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelMinimum.Location = New System.Drawing.Point(573, 238)
-        Me.LabelMinimum.Name = "LabelMinimum"
-        Me.LabelMinimum.Size = New System.Drawing.Size(20, 16)
-        Me.LabelMinimum.TabIndex = 56
-        Me.LabelMinimum.Text = "%"
+        Me.Interval3Percent3SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Percent3SignLabel.Location = New System.Drawing.Point(573, 238)
+        Me.Interval3Percent3SignLabel.Name = "Interval3Percent3SignLabel"
+        Me.Interval3Percent3SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval3Percent3SignLabel.TabIndex = 56
+        Me.Interval3Percent3SignLabel.Text = "%"
         '
-        'LabelStart
+        'Interval3Percent4Label
         '
-        Me.LabelStart.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.LabelStart.Location = New System.Drawing.Point(625, 218)
-        Me.LabelStart.Name = "LabelStart"
-        Me.LabelStart.Size = New System.Drawing.Size(110, 16)
-        Me.LabelStart.TabIndex = 57
-        Me.LabelStart.Text = "Porcentaje 4"
+        Me.Interval3Percent4Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval3Percent4Label.Location = New System.Drawing.Point(625, 218)
+        Me.Interval3Percent4Label.Name = "Interval3Percent4Label"
+        Me.Interval3Percent4Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval3Percent4Label.TabIndex = 57
+        Me.Interval3Percent4Label.Text = "Porcentaje 4"
         '
         'Interval3Percent4Box
         '
@@ -833,23 +833,23 @@ Partial Class frmConfXIntervalos
         Me.Interval3Percent4Box.TabIndex = 58
         Me.Interval3Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelAverage
+        'Interval3Percent4SignLabel
         '
-        Me.LabelAverage.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelAverage.Location = New System.Drawing.Point(698, 238)
-        Me.LabelAverage.Name = "LabelAverage"
-        Me.LabelAverage.Size = New System.Drawing.Size(20, 16)
-        Me.LabelAverage.TabIndex = 59
-        Me.LabelAverage.Text = "%"
+        Me.Interval3Percent4SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Percent4SignLabel.Location = New System.Drawing.Point(698, 238)
+        Me.Interval3Percent4SignLabel.Name = "Interval3Percent4SignLabel"
+        Me.Interval3Percent4SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval3Percent4SignLabel.TabIndex = 59
+        Me.Interval3Percent4SignLabel.Text = "%"
         '
-        'ExtraLabel
+        'Interval3Percent5Label
         '
-        Me.ExtraLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.ExtraLabel.Location = New System.Drawing.Point(750, 218)
-        Me.ExtraLabel.Name = "ExtraLabel"
-        Me.ExtraLabel.Size = New System.Drawing.Size(110, 16)
-        Me.ExtraLabel.TabIndex = 60
-        Me.ExtraLabel.Text = "Porcentaje 5"
+        Me.Interval3Percent5Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval3Percent5Label.Location = New System.Drawing.Point(750, 218)
+        Me.Interval3Percent5Label.Name = "Interval3Percent5Label"
+        Me.Interval3Percent5Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval3Percent5Label.TabIndex = 60
+        Me.Interval3Percent5Label.Text = "Porcentaje 5"
         '
         'Interval3Percent5Box
         '
@@ -861,55 +861,55 @@ Partial Class frmConfXIntervalos
         Me.Interval3Percent5Box.TabIndex = 61
         Me.Interval3Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelCount
+        'Interval3Percent5SignLabel
         '
-        Me.LabelCount.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelCount.Location = New System.Drawing.Point(823, 238)
-        Me.LabelCount.Name = "LabelCount"
-        Me.LabelCount.Size = New System.Drawing.Size(20, 16)
-        Me.LabelCount.TabIndex = 62
-        Me.LabelCount.Text = "%"
+        Me.Interval3Percent5SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval3Percent5SignLabel.Location = New System.Drawing.Point(823, 238)
+        Me.Interval3Percent5SignLabel.Name = "Interval3Percent5SignLabel"
+        Me.Interval3Percent5SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval3Percent5SignLabel.TabIndex = 62
+        Me.Interval3Percent5SignLabel.Text = "%"
         '
-        'CaptionLabel9
+        'Interval4Label
         '
-        Me.CaptionLabel9.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CaptionLabel9.Location = New System.Drawing.Point(10, 310)
-        Me.CaptionLabel9.Name = "CaptionLabel9"
-        Me.CaptionLabel9.Size = New System.Drawing.Size(75, 16)
-        Me.CaptionLabel9.TabIndex = 63
-        Me.CaptionLabel9.Text = "Tramo 4"
+        Me.Interval4Label.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Label.Location = New System.Drawing.Point(10, 310)
+        Me.Interval4Label.Name = "Interval4Label"
+        Me.Interval4Label.Size = New System.Drawing.Size(75, 16)
+        Me.Interval4Label.TabIndex = 63
+        Me.Interval4Label.Text = "Tramo 4"
         '
-        'AmountLabel
+        'Interval4FromLabel
         '
-        Me.AmountLabel.BackColor = System.Drawing.Color.White
-        Me.AmountLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountLabel.Location = New System.Drawing.Point(90, 308)
-        Me.AmountLabel.Name = "AmountLabel"
-        Me.AmountLabel.Size = New System.Drawing.Size(70, 20)
-        Me.AmountLabel.TabIndex = 64
-        Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval4FromLabel.BackColor = System.Drawing.Color.White
+        Me.Interval4FromLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4FromLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4FromLabel.Location = New System.Drawing.Point(90, 308)
+        Me.Interval4FromLabel.Name = "Interval4FromLabel"
+        Me.Interval4FromLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4FromLabel.TabIndex = 64
+        Me.Interval4FromLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'CaptionLabel10
+        'Interval4ToLabel
         '
-        Me.CaptionLabel10.BackColor = System.Drawing.Color.White
-        Me.CaptionLabel10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CaptionLabel10.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CaptionLabel10.Location = New System.Drawing.Point(165, 308)
-        Me.CaptionLabel10.Name = "CaptionLabel10"
-        Me.CaptionLabel10.Size = New System.Drawing.Size(70, 20)
-        Me.CaptionLabel10.TabIndex = 65
-        Me.CaptionLabel10.Text = "Sin límite"
-        Me.CaptionLabel10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.Interval4ToLabel.BackColor = System.Drawing.Color.White
+        Me.Interval4ToLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Interval4ToLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.Interval4ToLabel.Location = New System.Drawing.Point(165, 308)
+        Me.Interval4ToLabel.Name = "Interval4ToLabel"
+        Me.Interval4ToLabel.Size = New System.Drawing.Size(70, 20)
+        Me.Interval4ToLabel.TabIndex = 65
+        Me.Interval4ToLabel.Text = "Sin límite"
+        Me.Interval4ToLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'StatusLabel
+        'Interval4Percent1Label
         '
-        Me.StatusLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.StatusLabel.Location = New System.Drawing.Point(250, 288)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(110, 16)
-        Me.StatusLabel.TabIndex = 66
-        Me.StatusLabel.Text = "Porcentaje 1"
+        Me.Interval4Percent1Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval4Percent1Label.Location = New System.Drawing.Point(250, 288)
+        Me.Interval4Percent1Label.Name = "Interval4Percent1Label"
+        Me.Interval4Percent1Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval4Percent1Label.TabIndex = 66
+        Me.Interval4Percent1Label.Text = "Porcentaje 1"
         '
         'Interval4Percent1Box
         '
@@ -921,23 +921,23 @@ Partial Class frmConfXIntervalos
         Me.Interval4Percent1Box.TabIndex = 67
         Me.Interval4Percent1Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'UnitLabel
+        'Interval4Percent1SignLabel
         '
-        Me.UnitLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnitLabel.Location = New System.Drawing.Point(323, 308)
-        Me.UnitLabel.Name = "UnitLabel"
-        Me.UnitLabel.Size = New System.Drawing.Size(20, 16)
-        Me.UnitLabel.TabIndex = 68
-        Me.UnitLabel.Text = "%"
+        Me.Interval4Percent1SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Percent1SignLabel.Location = New System.Drawing.Point(323, 308)
+        Me.Interval4Percent1SignLabel.Name = "Interval4Percent1SignLabel"
+        Me.Interval4Percent1SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval4Percent1SignLabel.TabIndex = 68
+        Me.Interval4Percent1SignLabel.Text = "%"
         '
-        'NoteLabel
+        'Interval4Percent2Label
         '
-        Me.NoteLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.NoteLabel.Location = New System.Drawing.Point(375, 288)
-        Me.NoteLabel.Name = "NoteLabel"
-        Me.NoteLabel.Size = New System.Drawing.Size(110, 16)
-        Me.NoteLabel.TabIndex = 69
-        Me.NoteLabel.Text = "Porcentaje 2"
+        Me.Interval4Percent2Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval4Percent2Label.Location = New System.Drawing.Point(375, 288)
+        Me.Interval4Percent2Label.Name = "Interval4Percent2Label"
+        Me.Interval4Percent2Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval4Percent2Label.TabIndex = 69
+        Me.Interval4Percent2Label.Text = "Porcentaje 2"
         '
         'Interval4Percent2Box
         '
@@ -949,23 +949,23 @@ Partial Class frmConfXIntervalos
         Me.Interval4Percent2Box.TabIndex = 70
         Me.Interval4Percent2Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'SubtotalLabel
+        'Interval4Percent2SignLabel
         '
-        Me.SubtotalLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SubtotalLabel.Location = New System.Drawing.Point(448, 308)
-        Me.SubtotalLabel.Name = "SubtotalLabel"
-        Me.SubtotalLabel.Size = New System.Drawing.Size(20, 16)
-        Me.SubtotalLabel.TabIndex = 71
-        Me.SubtotalLabel.Text = "%"
+        Me.Interval4Percent2SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Percent2SignLabel.Location = New System.Drawing.Point(448, 308)
+        Me.Interval4Percent2SignLabel.Name = "Interval4Percent2SignLabel"
+        Me.Interval4Percent2SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval4Percent2SignLabel.TabIndex = 71
+        Me.Interval4Percent2SignLabel.Text = "%"
         '
-        'PrefixLabel
+        'Interval4Percent3Label
         '
-        Me.PrefixLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.PrefixLabel.Location = New System.Drawing.Point(500, 288)
-        Me.PrefixLabel.Name = "PrefixLabel"
-        Me.PrefixLabel.Size = New System.Drawing.Size(110, 16)
-        Me.PrefixLabel.TabIndex = 72
-        Me.PrefixLabel.Text = "Porcentaje 3"
+        Me.Interval4Percent3Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval4Percent3Label.Location = New System.Drawing.Point(500, 288)
+        Me.Interval4Percent3Label.Name = "Interval4Percent3Label"
+        Me.Interval4Percent3Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval4Percent3Label.TabIndex = 72
+        Me.Interval4Percent3Label.Text = "Porcentaje 3"
         '
         'Interval4Percent3Box
         '
@@ -977,23 +977,23 @@ Partial Class frmConfXIntervalos
         Me.Interval4Percent3Box.TabIndex = 73
         Me.Interval4Percent3Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'RangeLabel
+        'Interval4Percent3SignLabel
         '
-        Me.RangeLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RangeLabel.Location = New System.Drawing.Point(573, 308)
-        Me.RangeLabel.Name = "RangeLabel"
-        Me.RangeLabel.Size = New System.Drawing.Size(20, 16)
-        Me.RangeLabel.TabIndex = 74
-        Me.RangeLabel.Text = "%"
+        Me.Interval4Percent3SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Percent3SignLabel.Location = New System.Drawing.Point(573, 308)
+        Me.Interval4Percent3SignLabel.Name = "Interval4Percent3SignLabel"
+        Me.Interval4Percent3SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval4Percent3SignLabel.TabIndex = 74
+        Me.Interval4Percent3SignLabel.Text = "%"
         '
-        'SuffixLabel
+        'Interval4Percent4Label
         '
-        Me.SuffixLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.SuffixLabel.Location = New System.Drawing.Point(625, 288)
-        Me.SuffixLabel.Name = "SuffixLabel"
-        Me.SuffixLabel.Size = New System.Drawing.Size(110, 16)
-        Me.SuffixLabel.TabIndex = 75
-        Me.SuffixLabel.Text = "Porcentaje 4"
+        Me.Interval4Percent4Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval4Percent4Label.Location = New System.Drawing.Point(625, 288)
+        Me.Interval4Percent4Label.Name = "Interval4Percent4Label"
+        Me.Interval4Percent4Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval4Percent4Label.TabIndex = 75
+        Me.Interval4Percent4Label.Text = "Porcentaje 4"
         '
         'Interval4Percent4Box
         '
@@ -1005,23 +1005,23 @@ Partial Class frmConfXIntervalos
         Me.Interval4Percent4Box.TabIndex = 76
         Me.Interval4Percent4Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CommissionLabel
+        'Interval4Percent4SignLabel
         '
-        Me.CommissionLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CommissionLabel.Location = New System.Drawing.Point(698, 308)
-        Me.CommissionLabel.Name = "CommissionLabel"
-        Me.CommissionLabel.Size = New System.Drawing.Size(20, 16)
-        Me.CommissionLabel.TabIndex = 77
-        Me.CommissionLabel.Text = "%"
+        Me.Interval4Percent4SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Percent4SignLabel.Location = New System.Drawing.Point(698, 308)
+        Me.Interval4Percent4SignLabel.Name = "Interval4Percent4SignLabel"
+        Me.Interval4Percent4SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval4Percent4SignLabel.TabIndex = 77
+        Me.Interval4Percent4SignLabel.Text = "%"
         '
-        'RateCaptionLabel
+        'Interval4Percent5Label
         '
-        Me.RateCaptionLabel.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.RateCaptionLabel.Location = New System.Drawing.Point(750, 288)
-        Me.RateCaptionLabel.Name = "RateCaptionLabel"
-        Me.RateCaptionLabel.Size = New System.Drawing.Size(110, 16)
-        Me.RateCaptionLabel.TabIndex = 78
-        Me.RateCaptionLabel.Text = "Porcentaje 5"
+        Me.Interval4Percent5Label.Font = New System.Drawing.Font("Arial", 8.25!)
+        Me.Interval4Percent5Label.Location = New System.Drawing.Point(750, 288)
+        Me.Interval4Percent5Label.Name = "Interval4Percent5Label"
+        Me.Interval4Percent5Label.Size = New System.Drawing.Size(110, 16)
+        Me.Interval4Percent5Label.TabIndex = 78
+        Me.Interval4Percent5Label.Text = "Porcentaje 5"
         '
         'Interval4Percent5Box
         '
@@ -1033,14 +1033,14 @@ Partial Class frmConfXIntervalos
         Me.Interval4Percent5Box.TabIndex = 79
         Me.Interval4Percent5Box.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TotalLabel
+        'Interval4Percent5SignLabel
         '
-        Me.TotalLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TotalLabel.Location = New System.Drawing.Point(823, 308)
-        Me.TotalLabel.Name = "TotalLabel"
-        Me.TotalLabel.Size = New System.Drawing.Size(20, 16)
-        Me.TotalLabel.TabIndex = 80
-        Me.TotalLabel.Text = "%"
+        Me.Interval4Percent5SignLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Interval4Percent5SignLabel.Location = New System.Drawing.Point(823, 308)
+        Me.Interval4Percent5SignLabel.Name = "Interval4Percent5SignLabel"
+        Me.Interval4Percent5SignLabel.Size = New System.Drawing.Size(20, 16)
+        Me.Interval4Percent5SignLabel.TabIndex = 80
+        Me.Interval4Percent5SignLabel.Text = "%"
         '
         'FooterPanel
         '
@@ -1123,34 +1123,34 @@ Partial Class frmConfXIntervalos
     Friend WithEvents RowPanel As System.Windows.Forms.Panel
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
     Friend WithEvents GridPanel As System.Windows.Forms.Panel
-    Friend WithEvents CaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1ToLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval3LimitLabel As System.Windows.Forms.Label
     Friend WithEvents Interval1LimitBox As System.Windows.Forms.TextBox
-    Friend WithEvents MinLabel As System.Windows.Forms.Label
+    Friend WithEvents BaseSalaryLabel As System.Windows.Forms.Label
     Friend WithEvents BaseSalaryBox As System.Windows.Forms.TextBox
-    Friend WithEvents MaxLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1LimitLabel As System.Windows.Forms.Label
     Friend WithEvents MaxPanel As System.Windows.Forms.Panel
-    Friend WithEvents RateLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval1Label As System.Windows.Forms.Label
     Friend WithEvents Interval4Percent5Box As System.Windows.Forms.TextBox
-    Friend WithEvents RateCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent5Label As System.Windows.Forms.Label
     Friend WithEvents Interval4Percent4Box As System.Windows.Forms.TextBox
-    Friend WithEvents SuffixLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent4Label As System.Windows.Forms.Label
     Friend WithEvents Interval4Percent3Box As System.Windows.Forms.TextBox
-    Friend WithEvents PrefixLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent3Label As System.Windows.Forms.Label
     Friend WithEvents Interval4Percent2Box As System.Windows.Forms.TextBox
-    Friend WithEvents NoteLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent2Label As System.Windows.Forms.Label
     Friend WithEvents Interval4Percent1Box As System.Windows.Forms.TextBox
-    Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents AmountLabel As System.Windows.Forms.Label
-    Friend WithEvents TotalLabel As System.Windows.Forms.Label
-    Friend WithEvents SubtotalLabel As System.Windows.Forms.Label
-    Friend WithEvents CommissionLabel As System.Windows.Forms.Label
-    Friend WithEvents RangeLabel As System.Windows.Forms.Label
-    Friend WithEvents LimitLabel As System.Windows.Forms.Label
-    Friend WithEvents UnitLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent1Label As System.Windows.Forms.Label
+    Friend WithEvents Interval4FromLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent5SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent2SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent4SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent3SignLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval2LimitLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval4Percent1SignLabel As System.Windows.Forms.Label
     Friend WithEvents SummaryPanel As System.Windows.Forms.Panel
     Friend WithEvents Interval3Percent5Box As System.Windows.Forms.TextBox
-    Friend WithEvents ExtraLabel As System.Windows.Forms.Label
+    Friend WithEvents Interval3Percent5Label As System.Windows.Forms.Label
     Friend WithEvents Interval3Percent4Box As System.Windows.Forms.TextBox
     Friend WithEvents IntervalTextBox As System.Windows.Forms.TextBox
 End Class

@@ -92,7 +92,7 @@ Public Class TrabajosTests
             Assert.AreEqual("-", caja.Text)
             caja.Text = "."
         Next
-        Assert.AreEqual("1000", frm.CaptionLabel.Text)
+        Assert.AreEqual("1000", frm.Interval1ToLabel.Text)
     End Sub
 
     <Test>
