@@ -156,10 +156,10 @@ Partial Public Class frmConfXIntervalos
 
     ''' <summary>
     ''' This runs on leaving the second interval's start box and checks it against the first
-    ''' interval's start. Together with ValidateSecondInterval, it keeps the starts strictly
+    ''' interval's start. Together with ValidateInterval3Limit, it keeps the starts strictly
     ''' increasing.
     ''' </summary>
-    Private Sub ValidateFirstInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2LimitBox.LostFocus
+    Private Sub ValidateInterval2Limit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval2LimitBox.LostFocus
         If Interval2LimitBox.Text.Length > NumericConstants.GetInt32(20636) Then
             ' When both boxes hold this same text, the check is skipped.
             If Interval2LimitBox.Text = StringTable.ReadInternedString(22545) And Interval1LimitBox.Text = StringTable.ReadInternedString(22545) Then
@@ -208,7 +208,7 @@ Partial Public Class frmConfXIntervalos
     ''' This applies the same strict ordering rule, this time between the third and second interval
     ''' starts.
     ''' </summary>
-    Private Sub ValidateSecondInterval(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3LimitBox.LostFocus
+    Private Sub ValidateInterval3Limit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Interval3LimitBox.LostFocus
         If Interval3LimitBox.Text.Length > NumericConstants.GetInt32(20712) Then
             If Interval3LimitBox.Text = StringTable.ReadInternedString(22545) And Interval2LimitBox.Text = StringTable.ReadInternedString(22545) Then
             Else

@@ -1,7 +1,7 @@
 Partial Public Class frmConfXPorcentaje
     Inherits System.Windows.Forms.Form
 
-    Private Sub ApplyPercentageOnClick(sender As Object, e As EventArgs) Handles txtPI.TextChanged
+    Private Sub LimitPercentageTo100(sender As Object, e As EventArgs) Handles txtPI.TextChanged
         ' AndAlso skips the comparison for blank or partial text that IsNumeric rejects, avoiding
         ' a conversion error.
         If IsNumeric(txtPI.Text) AndAlso txtPI.Text > 100 Then
