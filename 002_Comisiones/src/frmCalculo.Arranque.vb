@@ -30,7 +30,7 @@ Partial Public Class frmCalculo
 
         ' The key is this assembly's name plus the full type name, e.g.
         ' "X.dll:Comisiones.frmCalculo".
-        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & ".dll:" & Me.GetType.ToString)
+        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.Disk, AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name & ".dll:" & Me.GetType.ToString)
         AppState.ColoringHelper.ColorearFormulario(Me)
 
         AppState.Resizer.ObtenerDimensiones(Me._previousWidth, Me._previousHeight)
@@ -45,7 +45,7 @@ Partial Public Class frmCalculo
     Private Sub TraducirFormulario()
         ' Translation only runs outside design mode and when the language differs from the
         ' default.
-        If AppState.ReportFooter <> IDIOMA_DEFECTO And gc_ModoDisenio = False Then
+        If AppState.Language <> IDIOMA_DEFECTO And gc_ModoDisenio = False Then
             AppState.LanguageSetting = New Utilidades.Idiomas
             AppState.LanguageSetting.TraducirFormulario(AppState.MainConnection, Me)
         End If

@@ -98,39 +98,39 @@ Partial Public Class frmCalculo
             ' longer runs up to a next bound.
             GridCommissions.Columns.Item(GridCommissions.Columns.Count - App.NumericConstants.GetInt32(12032)).HeaderText = kk - App.NumericConstants.GetDouble(12036) & App.StringTable.ReadInternedString(27574)
 
-            ' Which criterion texts are written depends on ActiveFilter; the calls at 117 and 136
+            ' Which criterion texts are written depends on DatabaseName; the calls at 117 and 136
             ' always run when this block is reached.
-            If (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27082)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27123)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27099)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20323)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21155)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21219)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27144)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20781)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21641)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21507)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27106)) Then
+            If (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27082)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27123)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27099)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20323)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(21155)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(21219)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27144)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20781)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(21641)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(21507)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27106)) Then
                 sacaTextoCriterio(App.StringTable.ReadInternedString(26835))
             End If
 
             sacaTextoCriterio(App.StringTable.ReadInternedString(27356))
 
-            If (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27082)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27099)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27106)) Then
+            If (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27082)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27099)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27106)) Then
                 sacaTextoCriterio(App.StringTable.ReadInternedString(27359))
             End If
 
-            If (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27082)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27123)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27099)) Or
-                (App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27106)) Then
+            If (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27082)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27123)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27099)) Or
+                (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27106)) Then
                 sacaTextoCriterio(App.StringTable.ReadInternedString(26416))
             End If
 

@@ -15,7 +15,7 @@ Partial Public Class frmCalculo
         Dim posReporte As Point = New Point(Me.Left + ChartPanel.Left + My.Resources.Cons_Sep_Pixel, _
                                             Me.Top + PanelTop.Top + ChartPanel.Top + My.Resources.Cons_Sep_Pixel)
         Dim frmGrf As frmGrafico
-        Dim frmEsp As New frmEspera(AppState.MainConnection, posReporte, ChartPanel.Size, AppState.ColoringHelper, AppState.Resizer, AppState.ReportFooter)
+        Dim frmEsp As New frmEspera(AppState.MainConnection, posReporte, ChartPanel.Size, AppState.ColoringHelper, AppState.Resizer, AppState.Language)
         ' ShowDialog blocks here, so the chart form is only created after the wait dialog closes.
         frmEsp.ShowDialog()
         frmEsp.Dispose()

@@ -4,7 +4,7 @@ Partial Public Class frmCalculo
     Private Sub UpdateFieldVisibility()
         ' This block uses substring matches, while the two blocks below need an exact filter
         ' match. Every flag comes from NumericConstants, and any nonzero value shows the control.
-        If App.AppState.ActiveFilter.Contains(App.StringTable.ReadInternedString(27082)) Or App.AppState.ActiveFilter.Contains(App.StringTable.ReadInternedString(27099)) Or App.AppState.ActiveFilter.Contains(App.StringTable.ReadInternedString(27106)) Then
+        If App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27082)) Or App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27099)) Or App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27106)) Then
             TitleLabel.Visible = App.NumericConstants.ReadInt32(11508) <> 0
             TextBoxCode.Visible = App.NumericConstants.ReadInt32(11512) <> 0
             LabelCode.Visible = App.NumericConstants.ReadInt32(11516) <> 0
@@ -16,34 +16,34 @@ Partial Public Class frmCalculo
         End If
         ' If a filter also matches the next block, that block sets these same four controls again
         ' and its values win.
-        If App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27123) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20255) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21155) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27144) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21641) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(20781) Then
+        If App.AppState.DatabaseName = App.StringTable.ReadInternedString(27123) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21155) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27144) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21641) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(20781) Then
             LabelAutoDebit.Visible = App.NumericConstants.ReadInt32(11588) <> 0
             GridAutoDebit.Visible = App.NumericConstants.ReadInt32(11592) <> 0
             LabelAutoDebitPercent.Visible = App.NumericConstants.ReadInt32(11596) <> 0
             AutoDebitPercentBox.Visible = App.NumericConstants.ReadInt32(11600) <> 0
         End If
-        If App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27161) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27186) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27207) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27228) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27247) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21297) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21785) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21439) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21359) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21069) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27266) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27293) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21587) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27322) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21003) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(21851) Or
-            App.AppState.ActiveFilter = App.StringTable.ReadInternedString(27341) Then
+        If App.AppState.DatabaseName = App.StringTable.ReadInternedString(27161) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27186) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27207) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27228) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27247) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21297) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21785) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21439) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21359) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21069) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27266) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27293) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21587) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27322) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21003) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(21851) Or
+            App.AppState.DatabaseName = App.StringTable.ReadInternedString(27341) Then
             LabelCardCredited.Visible = App.NumericConstants.ReadInt32(11740) <> 0
             CardCreditedBox.Visible = App.NumericConstants.ReadInt32(11744) <> 0
             LabelCardDebited.Visible = App.NumericConstants.ReadInt32(11748) <> 0

@@ -13,7 +13,7 @@ Partial Public Class frmConfXIntervalos
     Private Sub UpdateControlVisibility()
         ' The first check matches substrings of the active filter, while the second block below
         ' needs exact equality. Any filter not matched keeps the visibility set in the designer.
-        If AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27082)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27099)) Or AppState.ActiveFilter.Contains(StringTable.ReadInternedString(27106)) Then
+        If AppState.DatabaseName.Contains(StringTable.ReadInternedString(27082)) Or AppState.DatabaseName.Contains(StringTable.ReadInternedString(27099)) Or AppState.DatabaseName.Contains(StringTable.ReadInternedString(27106)) Then
             ' CBool turns any nonzero constant into True and zero into False.
             Interval1Percent3Label.Visible = CBool(NumericConstants.GetInt32(20356))
             Interval2Percent3Label.Visible = CBool(NumericConstants.GetInt32(20360))
@@ -31,15 +31,15 @@ Partial Public Class frmConfXIntervalos
 
         ' Or evaluates every comparison even after a match. This is harmless because each one is a
         ' plain string compare.
-        If AppState.ActiveFilter = StringTable.ReadInternedString(27161) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27186) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27207) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27228) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27247) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27341) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(21851) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(21003) Or
-            AppState.ActiveFilter = StringTable.ReadInternedString(27322) Then
+        If AppState.DatabaseName = StringTable.ReadInternedString(27161) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27186) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27207) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27228) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27247) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27341) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(21851) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(21003) Or
+            AppState.DatabaseName = StringTable.ReadInternedString(27322) Then
             Interval1Percent1Label.Visible = CBool(NumericConstants.GetInt32(20476))
             Interval2Percent1Label.Visible = CBool(NumericConstants.GetInt32(20480))
             Interval3Percent1Label.Visible = CBool(NumericConstants.GetInt32(20484))

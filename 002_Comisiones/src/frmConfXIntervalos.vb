@@ -165,7 +165,7 @@ Partial Public Class frmConfXIntervalos
         ' A new Colorear is built on every opening and replaces the shared
         ' AppState.ColoringHelper. The key it receives is the assembly name, a dot, then the full
         ' type name of this form.
-        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType().ToString)
+        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.Disk, AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType().ToString)
         Call AppState.ColoringHelper.ColorearFormulario(Me)
 
         ' This call must come before CambiarTamaño, which receives _formWidth and _formHeight
@@ -186,7 +186,7 @@ Partial Public Class frmConfXIntervalos
     Private Sub ApplyTranslations()
         'Traducimos el formulario
         ' Identificamos el idioma y traducimos el formulario
-        If AppState.ReportFooter <> StringTable.ReadInternedString(16003) Then
+        If AppState.Language <> StringTable.ReadInternedString(16003) Then
             ' A new Idiomas replaces the shared AppState.LanguageSetting each time a form is
             ' translated.
             AppState.LanguageSetting = New Utilidades.Idiomas

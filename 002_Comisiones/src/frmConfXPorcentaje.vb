@@ -111,7 +111,7 @@ Partial Public Class frmConfXPorcentaje
         ' This replaces the shared colouring helper each time a form starts, so the form opened
         ' last decides what the helper refers to. Its name is the assembly name plus the form's
         ' full type name.
-        AppState.ColoringHelper = New Colorear(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & StringTable.ReadInternedString(15630) & Me.GetType().ToString())
+        AppState.ColoringHelper = New Colorear(AppState.MainConnection, AppState.Disk, AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & StringTable.ReadInternedString(15630) & Me.GetType().ToString())
         ' InitializeComponent must run first, since colouring and scaling act on controls that
         ' exist only after it.
         AppState.ColoringHelper.ColorearFormulario(Me)
@@ -128,7 +128,7 @@ Partial Public Class frmConfXPorcentaje
     Private Sub TranslateFormIfNeeded()
         ' Translation runs only when the footer text differs from the stored value. Otherwise the
         ' designer's texts stay as they are.
-        If AppState.ReportFooter <> StringTable.ReadInternedString(16003) Then
+        If AppState.Language <> StringTable.ReadInternedString(16003) Then
             ' A fresh language object replaces the shared one on every translated form.
             AppState.LanguageSetting = New Idiomas
             AppState.LanguageSetting.TraducirFormulario(AppState.MainConnection, Me)

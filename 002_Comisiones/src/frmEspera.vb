@@ -26,7 +26,7 @@ Public Class frmEspera
 
     Public Sub lanzarPrincipal(ByVal tamaño As Size, ByVal posicion As Point)
         InitializeComponent()
-        _color = New Utilidades.Colorear(App.AppState.MainConnection, App.AppState.ReportPath, App.AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType.ToString())
+        _color = New Utilidades.Colorear(App.AppState.MainConnection, App.AppState.Disk, App.AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType.ToString())
         _color.ColorearFormulario(Me)
         _tam.CambiarTamaño(Me, Me.Width, Me.Height, tamaño.Width, tamaño.Height, False)
         Me.Top = posicion.Y

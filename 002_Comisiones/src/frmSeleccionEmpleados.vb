@@ -16,11 +16,11 @@ Public Class frmSeleccionEmpleados
 
     Public Sub lanzarPrincipal()
         InitializeComponent()
-        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType().ToString)
+        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.Disk, AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "." & Me.GetType().ToString)
         AppState.ColoringHelper.ColorearFormulario(Me)
         AppState.Resizer.ObtenerDimensiones(_width, _height)
         AppState.Resizer.CambiarTamaño(Me, Me.Width, Me.Height, _width, _height, False)
-        If AppState.ReportFooter <> IDIOMA_DEFECTO Then
+        If AppState.Language <> IDIOMA_DEFECTO Then
             AppState.LanguageSetting = New Utilidades.Idiomas
             AppState.LanguageSetting.TraducirFormulario(AppState.MainConnection, Me)
         End If

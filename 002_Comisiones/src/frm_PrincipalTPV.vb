@@ -16,41 +16,41 @@ Public Class frm_PrincipalTPV
 #Region "Getters and Setters"
     ''' <summary>
     ''' The order matters: cn must exist before obtenerNombreBD reads its connection string,
-    ''' ActiveFilter must be set before lanzarPrincipal checks it for "_TPV", and ReportFooter must
+    ''' DatabaseName must be set before lanzarPrincipal checks it for "_TPV", and Language must
     ''' be set before comprobarIdiomaActual.
     ''' </summary>
     Public Sub New(conexion As OleDbConnection, disco As String, proc As String, tamaño As Utilidades.Redimensionar, idiomaTrad As String)
         AppState.MainConnection = conexion
         cn = New Utilidades.ConexionBD(AppState.MainConnection)
-        AppState.ReportPath = disco
-        AppState.ReportTitle = proc
+        AppState.Disk = disco
+        AppState.Processor = proc
         AppState.Resizer = tamaño
-        AppState.ReportFooter = idiomaTrad
-        AppState.ReportHeader = AppState.ReportPath & AppState.ReportTitle
-        AppState.ActiveFilter = obtenerNombreBD()
+        AppState.Language = idiomaTrad
+        AppState.DiskAndProcessor = AppState.Disk & AppState.Processor
+        AppState.DatabaseName = obtenerNombreBD()
         lanzarPrincipal()
         comprobarIdiomaActual()
     End Sub
 
 
     ''' <summary>
-    ''' Disk and processor are read from the startup-path database first, because ReportHeader and
-    ''' the Redimensionar object are built from them before lanzarPrincipal runs.
+    ''' Disk and processor are read from the startup-path database first, because DiskAndProcessor
+    ''' and the Redimensionar object are built from them before lanzarPrincipal runs.
     ''' </summary>
     Public Sub New()
-        ObtenerDisco_Procesador(AppState.ReportPath, AppState.ReportTitle)
-        AppState.ReportHeader = AppState.ReportPath & AppState.ReportTitle
+        ObtenerDisco_Procesador(AppState.Disk, AppState.Processor)
+        AppState.DiskAndProcessor = AppState.Disk & AppState.Processor
         cn = ConexionBD.AbrirConexion()
         AppState.MainConnection = cn._conexion
-        AppState.ActiveFilter = obtenerNombreBD()
-        AppState.Resizer = New Utilidades.Redimensionar(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle)
+        AppState.DatabaseName = obtenerNombreBD()
+        AppState.Resizer = New Utilidades.Redimensionar(AppState.MainConnection, AppState.Disk, AppState.Processor)
         lanzarPrincipal()
-        AppState.ReportFooter = ""
+        AppState.Language = ""
         Dim msRes As DataTableReader = cn.ConsultaBD_DataTableReader("SELECT IdiomaU FROM UsuariosTpv where codUsuario = ")
-        ' If there is no row or IdiomaU is NULL, ReportFooter stays empty and the form keeps its
+        ' If there is no row or IdiomaU is NULL, Language stays empty and the form keeps its
         ' designer texts.
         If msRes.Read Then
-            AppState.ReportFooter = IIf(IsDBNull(msRes("IdiomaU")), "", msRes("IdiomaU"))
+            AppState.Language = IIf(IsDBNull(msRes("IdiomaU")), "", msRes("IdiomaU"))
         End If
         comprobarIdiomaActual()
     End Sub
@@ -79,13 +79,13 @@ Public Class frm_PrincipalTPV
     ''' </summary>
     Public Sub lanzarPrincipal()
         InitializeComponent()
-        If AppState.ActiveFilter.Contains("_TPV") Then
+        If AppState.DatabaseName.Contains("_TPV") Then
             MelsaRexPanel.Location = TpvPanel.Location
             TpvPanel.Visible = False
             MelsaRexPanel.Visible = True
             CommercialNameLabel.Text = GetDatabaseTitle()
         End If
-        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "" & Me.GetType().ToString)
+        AppState.ColoringHelper = New Utilidades.Colorear(AppState.MainConnection, AppState.Disk, AppState.Processor, System.Reflection.Assembly.GetExecutingAssembly().GetName().Name & "" & Me.GetType().ToString)
         AppState.ColoringHelper.ColorearFormulario(Me)
         AppState.Resizer.ObtenerDimensiones(_width, _height)
         AppState.Resizer.CambiarTamaño(Me, Me.Width, Me.Height, _width, _height, False)
@@ -103,7 +103,7 @@ Public Class frm_PrincipalTPV
         AppState.TextColor = AppState.ColoringHelper.ObtenercolorZoom4
     End Sub
     Private Sub comprobarIdiomaActual()
-        If AppState.ReportFooter <> "" Then
+        If AppState.Language <> "" Then
             AppState.LanguageSetting = New Utilidades.Idiomas()
             AppState.LanguageSetting.TraducirFormulario(AppState.MainConnection, Me)
         End If
@@ -151,7 +151,7 @@ Public Class frm_PrincipalTPV
         ' If the licence has expired, the expiry dialog is shown modally. Clearing _instance lets
         ' Instance build a new form, because this one is being closed.
         If comprobarCaducidad() = False Then
-            Dim frmCaducado As New frmModCaducado(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, AppState.Resizer, AppState.ReportFooter)
+            Dim frmCaducado As New frmModCaducado(AppState.MainConnection, AppState.Disk, AppState.Processor, AppState.Resizer, AppState.Language)
             Dim result As DialogResult = frmCaducado.ShowDialog()
             _instance = Nothing
             Me.Close()
@@ -161,7 +161,7 @@ Public Class frm_PrincipalTPV
     ''' Licence type 8 skips the date check and always counts as valid.
     ''' </summary>
     Private Function comprobarCaducidad() As Boolean
-        Dim caduc As New Utilidades.Utilidades1(cn, AppState.ReportPath, AppState.ReportTitle, AppState.ActiveFilter, System.Windows.Forms.Application.StartupPath)
+        Dim caduc As New Utilidades.Utilidades1(cn, AppState.Disk, AppState.Processor, AppState.DatabaseName, System.Windows.Forms.Application.StartupPath)
         Dim licenciaTipo As String = caduc.ObtenerTipoLic()
         comprobarCaducidad = True
         If licenciaTipo <> 8 Then
@@ -172,7 +172,7 @@ Public Class frm_PrincipalTPV
     ''' A name that matches none of the cases is returned as it is.
     ''' </summary>
     Friend Function GetDatabaseTitle() As String
-        Dim titulo As String = AppState.ActiveFilter
+        Dim titulo As String = AppState.DatabaseName
         Select Case titulo
             Case ""
                 titulo = ""
@@ -253,7 +253,7 @@ Public Class frm_PrincipalTPV
     ''' as this form.
     ''' </summary>
     Private Sub Bandera_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlagPictureBox.Click
-        Dim ConfReg As New ConfRegional.frm_Principal(AppState.MainConnection, AppState.ReportPath, AppState.ReportTitle, AppState.Resizer, AppState.ReportFooter)
+        Dim ConfReg As New ConfRegional.frm_Principal(AppState.MainConnection, AppState.Disk, AppState.Processor, AppState.Resizer, AppState.Language)
         ConfReg.Show()
     End Sub
 

@@ -4,11 +4,11 @@ Module AppState
     Public MainConnection As OleDb.OleDbConnection
     Public SecondaryConnection As OleDb.OleDbConnection
     Public Resizer As Utilidades.Redimensionar
-    Public ReportPath As String
-    Public ReportTitle As String
-    Public ReportFooter As String
-    Public ReportHeader As String
-    Public ActiveFilter As String
+    Public Disk As String
+    Public Processor As String
+    Public Language As String
+    Public DiskAndProcessor As String
+    Public DatabaseName As String
     Public LanguageSetting As Utilidades.Idiomas
     Public HeaderColor As Color
     Public RowColor As Color
@@ -24,10 +24,10 @@ Module AppState
     Public InitialVariables As New Utilidades.VariablesIniciales
 
     Public Sub ApplyPanelVisibility(ByVal panel As Panel)
-        ' ActiveFilter must be set first, because Contains throws a NullReferenceException when it
+        ' DatabaseName must be set first, because Contains throws a NullReferenceException when it
         ' is Nothing. The match is ordinal and case-sensitive. When nothing matches, the panel
         ' keeps its current visibility.
-        If ActiveFilter.Contains(StringTable.ReadInternedString(20211)) Then
+        If DatabaseName.Contains(StringTable.ReadInternedString(20211)) Then
             panel.Visible = NumericConstants.GetInt32(25132)
         End If
     End Sub
