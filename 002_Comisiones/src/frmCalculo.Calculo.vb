@@ -98,8 +98,8 @@ Partial Public Class frmCalculo
             ' longer runs up to a next bound.
             GridCommissions.Columns.Item(GridCommissions.Columns.Count - App.NumericConstants.GetInt32(12032)).HeaderText = kk - App.NumericConstants.GetDouble(12036) & App.StringTable.ReadInternedString(27574)
 
-            ' Which criterion texts are written depends on DatabaseName; the calls at 117 and 136
-            ' always run when this block is reached.
+            ' Which criterion texts are written depends on DatabaseName; the two calls outside the
+            ' If blocks always run when this block is reached.
             If (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27082)) Or
                 (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27123)) Or
                 (App.AppState.DatabaseName = App.StringTable.ReadInternedString(27099)) Or
