@@ -5,8 +5,8 @@ Partial Public Class frmCalculo
     Inherits Form
 
     Private Sub LoadCalculationGrid(pConcepto As String, pGrilla As DataGridView, ByRef pImpAcre As Double, ByRef pImpDeb As Double)
-        pImpAcre = CDbl(0)
-        pImpDeb = CDbl(0)
+        pImpAcre = 0
+        pImpDeb = 0
         Dim da As OleDb.OleDbDataAdapter
         Dim sql_where As String
         Dim codigo As String = ""
@@ -180,11 +180,11 @@ Partial Public Class frmCalculo
         End If
         pGrilla.ClearSelection()
 
-        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL) > CInt(0) Then
+        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", strNULL) > 0 Then
             pImpAcre = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporte & ")", strNULL)
             pImpDeb = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporteDebito & ")", strNULL)
         End If
-        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo) > CInt(0) Then
+        If Not IsDBNull(ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo)) AndAlso ds.Tables(cTableDefault).Compute("SUM(" & cFieldMonto & ")", cFilterNoMatcheo) > 0 Then
             TotalCommission = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporte & ")", cFilterNoMatcheo)
             GrandTotal = ds.Tables(cTableDefault).Compute("SUM(" & cFieldImporteDebito & ")", cFilterNoMatcheo)
         End If

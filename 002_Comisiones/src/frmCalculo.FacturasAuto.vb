@@ -45,11 +45,10 @@ Partial Public Class frmCalculo
 
         While r.Read
             TotalCommission += r(impcomision)
-            Dim p As frmCalculo = Me
             ' base_factura holds the sum of impcomision from the rows already read, so each row
             ' gets its percentage before its own amount is added at the end of the loop. Moving
             ' that addition up would change every percentage.
-            fecha_factura = p.FindPercentage(base_factura, fecha)
+            fecha_factura = FindPercentage(base_factura, fecha)
             ' The advance is the amount times the percentage over 100; an amount of 1000 at 5
             ' gives 50.
             total_comision = (r(impcomision) * (fecha_factura / 100))

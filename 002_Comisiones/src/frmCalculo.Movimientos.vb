@@ -88,7 +88,7 @@ Partial Public Class frmCalculo
             dblTotal += dblComision
 
             'Add a new row to Grid
-            Dim dg = Grid.Rows.Add()
+            Grid.Rows.Add()
 
             ' Each write assumes the row just added is the last row of Grid.
             Grid.Rows(Grid.Rows.Count - 1).Cells(0).Value = dr.Item(App.StringTable.ReadInternedString(25113))
@@ -153,7 +153,7 @@ Partial Public Class frmCalculo
                 dblTotal += dblComision
 
                 'Add a new row to Grid
-                Dim kq = Grid.Rows.Add()
+                Grid.Rows.Add()
 
                 Grid.Rows(Grid.Rows.Count - 1).Cells(0).Value = dr.Item(App.StringTable.ReadInternedString(25113))
                 Grid.Rows(Grid.Rows.Count - 1).Cells(1).Value = CDate(dr.Item(App.StringTable.ReadInternedString(25160))).ToShortDateString

@@ -107,7 +107,7 @@ Partial Public Class frmCalculo
             dAD = New OleDbDataAdapter(sTexto, AppState.MainConnection)
             dAD.SelectCommand.Parameters.AddWithValue("?", RemoveAccents(_employee.codigo))
 
-            Dim X As Integer = dAD.Fill(ds, "Operaciones")
+            dAD.Fill(ds, "Operaciones")
 
         End If
 

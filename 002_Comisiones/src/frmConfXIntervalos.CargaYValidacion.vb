@@ -175,7 +175,7 @@ Partial Public Class frmConfXIntervalos
                 ' Equal values are rejected too, so each start must be strictly greater than the
                 ' previous one.
                 If vDblValorSiguiente <= vDblValorAnterior Then
-                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85483) & Interval1LimitBox.Text, CType(NumericConstants.GetInt32(20680), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    MsgBox(StringTable.ReadInternedString(85483) & Interval1LimitBox.Text, CType(NumericConstants.GetInt32(20680), MsgBoxStyle), StringTable.ReadInternedString(85617))
                     ' Focus goes back to the offending box, which keeps the user on it until the
                     ' value is corrected.
                     Interval2LimitBox.Focus()
@@ -219,7 +219,7 @@ Partial Public Class frmConfXIntervalos
                 If Interval3LimitBox.Text.Length > NumericConstants.GetInt32(20752) Then vDblValorSiguiente = CDbl(Interval3LimitBox.Text)
 
                 If vDblValorSiguiente <= vDblValorAnterior Then
-                    Dim vRsp As MsgBoxResult = MsgBox(StringTable.ReadInternedString(85674) & Interval2LimitBox.Text, CType(NumericConstants.GetInt32(20756), MsgBoxStyle), StringTable.ReadInternedString(85617))
+                    MsgBox(StringTable.ReadInternedString(85674) & Interval2LimitBox.Text, CType(NumericConstants.GetInt32(20756), MsgBoxStyle), StringTable.ReadInternedString(85617))
                     Interval3LimitBox.Focus()
                 End If
             End If

@@ -244,7 +244,7 @@ Public Class frm_PrincipalTPV
 
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If System.IO.File.Exists(Application.StartupPath & "\Apps\" & LCase(Replace(TitleLabel.Text, " ", "")) & "\frm_Principal.exe") Then
-            Dim proceso As Process = Process.Start(Application.StartupPath & "\Apps\" & LCase(Replace(TitleLabel.Text, " ", "")) & "\frm_Principal.exe")
+            Process.Start(Application.StartupPath & "\Apps\" & LCase(Replace(TitleLabel.Text, " ", "")) & "\frm_Principal.exe")
         End If
     End Sub
 
