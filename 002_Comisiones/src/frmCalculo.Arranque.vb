@@ -9,12 +9,12 @@ Partial Public Class frmCalculo
 
     'Requerido por el Diseñador de Windows Forms
 
-    Friend WithEvents ActiveCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CreditNotesCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents PanelButtons As System.Windows.Forms.Panel
     Friend WithEvents DetailPanel As System.Windows.Forms.Panel
 
     Private Sub VisibilidadModuloOtrasEmpresa()
-        Me.ActiveCheckBox.Visible = CBool(gl_DatosEmpresa("ModuloAbonos"))
+        Me.CreditNotesCheckBox.Visible = CBool(gl_DatosEmpresa("ModuloAbonos"))
 
         ' OptionsPanel takes DetailPanel's position, so it occupies that same spot whichever
         ' module flags are on.

@@ -8,7 +8,7 @@ Partial Class frmCalculo
     Private Sub InitializeComponent()
         Me.PanelTop = New System.Windows.Forms.Panel()
         Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.LabelUnit = New System.Windows.Forms.Label()
+        Me.LabelEmployee = New System.Windows.Forms.Label()
         Me.lbl_manual = New System.Windows.Forms.Label()
         Me.PanelLeft = New System.Windows.Forms.Panel()
         Me.OverlayPanel = New System.Windows.Forms.Panel()
@@ -22,7 +22,7 @@ Partial Class frmCalculo
         Me.EndCalendar = New System.Windows.Forms.MonthCalendar()
         Me.RateRadioButton = New System.Windows.Forms.RadioButton()
         Me.AmountRadioButton = New System.Windows.Forms.RadioButton()
-        Me.ActiveCheckBox = New System.Windows.Forms.CheckBox()
+        Me.CreditNotesCheckBox = New System.Windows.Forms.CheckBox()
         Me.DetailPanel = New System.Windows.Forms.Panel()
         Me.FirstTierBox = New System.Windows.Forms.TextBox()
         Me.BaseAmountBox2 = New System.Windows.Forms.TextBox()
@@ -122,7 +122,7 @@ Partial Class frmCalculo
         '
         Me.PanelTop.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
         Me.PanelTop.Controls.Add(Me.TitleLabel)
-        Me.PanelTop.Controls.Add(Me.LabelUnit)
+        Me.PanelTop.Controls.Add(Me.LabelEmployee)
         Me.PanelTop.Controls.Add(Me.lbl_manual)
         Me.PanelTop.Controls.Add(Me.PanelLeft)
         Me.PanelTop.Controls.Add(Me.DetailPanel)
@@ -151,15 +151,15 @@ Partial Class frmCalculo
         Me.TitleLabel.TabIndex = 0
         Me.TitleLabel.Text = "Cálculo de Comisiones"
         '
-        'LabelUnit
+        'LabelEmployee
         '
-        Me.LabelUnit.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelUnit.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.LabelUnit.Location = New System.Drawing.Point(72, 40)
-        Me.LabelUnit.Name = "LabelUnit"
-        Me.LabelUnit.Size = New System.Drawing.Size(500, 20)
-        Me.LabelUnit.TabIndex = 1
-        Me.LabelUnit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelEmployee.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEmployee.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.LabelEmployee.Location = New System.Drawing.Point(72, 40)
+        Me.LabelEmployee.Name = "LabelEmployee"
+        Me.LabelEmployee.Size = New System.Drawing.Size(500, 20)
+        Me.LabelEmployee.TabIndex = 1
+        Me.LabelEmployee.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl_manual
         '
@@ -183,7 +183,7 @@ Partial Class frmCalculo
         Me.PanelLeft.Controls.Add(Me.EndCalendar)
         Me.PanelLeft.Controls.Add(Me.RateRadioButton)
         Me.PanelLeft.Controls.Add(Me.AmountRadioButton)
-        Me.PanelLeft.Controls.Add(Me.ActiveCheckBox)
+        Me.PanelLeft.Controls.Add(Me.CreditNotesCheckBox)
         Me.PanelLeft.Location = New System.Drawing.Point(10, 70)
         Me.PanelLeft.Name = "PanelLeft"
         Me.PanelLeft.Size = New System.Drawing.Size(250, 470)
@@ -300,14 +300,14 @@ Partial Class frmCalculo
         Me.AmountRadioButton.TabStop = True
         Me.AmountRadioButton.Text = "Por importe"
         '
-        'ActiveCheckBox
+        'CreditNotesCheckBox
         '
-        Me.ActiveCheckBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ActiveCheckBox.Location = New System.Drawing.Point(12, 438)
-        Me.ActiveCheckBox.Name = "ActiveCheckBox"
-        Me.ActiveCheckBox.Size = New System.Drawing.Size(226, 20)
-        Me.ActiveCheckBox.TabIndex = 7
-        Me.ActiveCheckBox.Text = "Incluir abonos"
+        Me.CreditNotesCheckBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CreditNotesCheckBox.Location = New System.Drawing.Point(12, 438)
+        Me.CreditNotesCheckBox.Name = "CreditNotesCheckBox"
+        Me.CreditNotesCheckBox.Size = New System.Drawing.Size(226, 20)
+        Me.CreditNotesCheckBox.TabIndex = 7
+        Me.CreditNotesCheckBox.Text = "Incluir abonos"
         '
         'DetailPanel
         '

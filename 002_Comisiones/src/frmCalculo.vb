@@ -192,7 +192,7 @@ Partial Public Class frmCalculo
         ' the label shows the first name and separator alone. Both the length limit and the cut
         ' bounds come from the numeric constants table. An employee with no surname object fails
         ' on Length.
-        LabelUnit.Text = Me._employee.nombre & App.StringTable.ReadInternedString(17805) &
+        LabelEmployee.Text = Me._employee.nombre & App.StringTable.ReadInternedString(17805) &
             If(Me._employee.apellidos.Length > App.NumericConstants.GetInt32(16036), Me._employee.apellidos.Substring(App.NumericConstants.GetInt32(16040), App.NumericConstants.GetInt32(16044)) & App.StringTable.ReadInternedString(16024), "")
 
         ' This test runs after the defaults are read, so a match here replaces both the SQL Server
@@ -233,6 +233,6 @@ Partial Public Class frmCalculo
     Private TotalCommission As Double
     Private GrandTotal As Double
 
-    Friend WithEvents LabelUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelEmployee As System.Windows.Forms.Label
 
 End Class
