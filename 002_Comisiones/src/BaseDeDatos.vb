@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Modos de las consultas de puntos de frmCalculo (FillCommissionGrid). Son las claves que entienden
-''' QueryAmount ("R", "I", "M") y QueryAmountObject ("R", "M"): el mutuo transferido no llega a
-''' QueryAmountObject, así que es "I".
+''' QueryCreditNoteAmount ("R", "I", "M") y QueryInvoiceAmount ("R", "M"): el mutuo transferido no
+''' llega a QueryInvoiceAmount, así que es "I".
 ''' </summary>
 Module BaseDeDatos
     Public Const CUOTA_INDUSTRIAS As String = "R"

@@ -4,7 +4,7 @@ Partial Public Class frmCalculo
     ''' Sums Amount minus Disc_Amt over AR credit notes ('CM') that are not in status 'V', for this
     ''' employee, agent range and date range.
     ''' </summary>
-    Private Function QueryAmount(ByVal TipoReporte As String) As Double
+    Private Function QueryCreditNoteAmount(ByVal TipoReporte As String) As Double
         Dim ibaseComision As Double = Utilidades.nCero
         Dim lcwhereAgents As String = ""
         Dim lctitulo As String = ""
@@ -44,12 +44,12 @@ Partial Public Class frmCalculo
                 ibaseComision = CType(urReader.Item("Total"), Double)
             End If
         End If
-        QueryAmount = ibaseComision
+        QueryCreditNoteAmount = ibaseComision
     End Function
     ''' <summary>
     ''' This is the same sum over invoices ('IN'), returned as an Object holding a Double.
     ''' </summary>
-    Private Function QueryAmountObject(ByVal TipoReporte As String) As Object
+    Private Function QueryInvoiceAmount(ByVal TipoReporte As String) As Object
         Dim ibaseComision As Double = Utilidades.nCero
         Dim lcwhereAgents As String = ""
         Dim lctitulo As String = ""
@@ -80,6 +80,6 @@ Partial Public Class frmCalculo
                 ibaseComision = CType(urReader.Item("Total"), Double)
             End If
         End If
-        QueryAmountObject = ibaseComision
+        QueryInvoiceAmount = ibaseComision
     End Function
 End Class

@@ -11,7 +11,7 @@ Partial Public Class frmCalculo
     ''' Returns the invoicing total for the employee and unit, and zero when no row or a null total
     ''' comes back.
     ''' </summary>
-    Private Function GetCommissionTotal(ByVal uneg As String)
+    Private Function GetInvoicingTotal(ByVal uneg As String)
         Dim resultado As Double = 0
         Dim subConsulta As String = ""
 
@@ -67,7 +67,7 @@ Partial Public Class frmCalculo
         Return resultado
     End Function
 
-    Private Function GetCommissionTotalWithClose(ByVal uneg As String)
+    Private Function GetLicenseFeesTotal(ByVal uneg As String)
         ' Variable para almacenar el resultado de la función
         Dim resultado As Double = 0
         Dim subSql As String
@@ -121,7 +121,7 @@ Partial Public Class frmCalculo
         Return resultado
     End Function
 
-    Private Function GetCommissionBase(ByVal uneg As String)
+    Private Function GetSatisfactionInvoicing(ByVal uneg As String)
         ' Variable para almacenar el resultado de la función
         Dim resultado As Double = 0
 

@@ -17,13 +17,13 @@ Partial Public Class frmCalculo
         Dim porcentaje As Double
         Dim sql As String
         Dim ds As DataSet
-        ' For one tier the close amount is added before the percentage lookup, so the rate depends
-        ' on the combined total.
-        Dim total As Double = CDbl(GetCommissionTotal(cComis))
+        ' For one tier the licence fees total is added before the percentage lookup, so the rate
+        ' depends on the combined total.
+        Dim total As Double = CDbl(GetInvoicingTotal(cComis))
         Dim vnCobro As Double = App.NumericConstants.GetDouble(12356)
 
         If cComis = App.StringTable.ReadInternedString(26835) Then
-            vnCobro = CDbl(GetCommissionTotalWithClose(App.StringTable.ReadInternedString(26835)))
+            vnCobro = CDbl(GetLicenseFeesTotal(App.StringTable.ReadInternedString(26835)))
             total += vnCobro
         End If
 
@@ -115,7 +115,7 @@ Partial Public Class frmCalculo
         End If
 
         If cComis <> App.StringTable.ReadInternedString(27356) Then
-            total = CDbl(GetCommissionBase(cComis))
+            total = CDbl(GetSatisfactionInvoicing(cComis))
             ' This adds to whatever the box already holds, so calling the method again for another
             ' tier keeps increasing the accumulated figure. Text of the configured length is first
             ' replaced by the same default given to txtPendiente.

@@ -22,7 +22,7 @@ Partial Public Class frmCalculo
         Dim sTabla As String
         Dim ds As DataSet
 
-        Dim dTotal As Double = QueryAmount(sModo)
+        Dim dTotal As Double = QueryCreditNoteAmount(sModo)
         dPuntoObtenido = FindPercentage(dTotal, sModo)
         sTabla = ""
 
@@ -87,7 +87,7 @@ Partial Public Class frmCalculo
         ' highlighting.
         If sModo <> MUTUO_TRANSFERIDO Then
 
-            dTotal = CDbl(QueryAmountObject(sModo))
+            dTotal = CDbl(QueryInvoiceAmount(sModo))
 
             ' This is a running total across calls. An empty box counts as 0.
             AccumulatedTextBox.Text = CStr(CDbl(IIf(AccumulatedTextBox.Text.Length = 0, "0", AccumulatedTextBox.Text)) + dTotal)
