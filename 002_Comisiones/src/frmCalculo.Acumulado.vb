@@ -23,7 +23,7 @@ Partial Public Class frmCalculo
         acumulado = 0
         es_a = 0
 
-        dr = _connection.ConsultaBD_DataTableReader(RemoveAccents(_sql))
+        dr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(_sql))
 
         While (dr.Read)
             es_pr = es_pr + dr.Item("Importe")

@@ -35,7 +35,7 @@ Partial Public Class frmCalculo
         sSql(6) = " AND Primary_Cust ='" & Replace(_employee.codigo, "'", "''") & "'"
         Dim query As String = String.Concat(sSql)
         ' This runs on the whole assembled query, employee code included.
-        query = RemoveAccents(query)
+        query = ConvertDateSeparators(query)
         'Se ejecuta la consulta
         Dim urReader As DataTableReader = _connection.ConsultaBD_DataTableReader(query)
         If urReader.Read Then
@@ -72,7 +72,7 @@ Partial Public Class frmCalculo
         sSql(5) = "AND " & lcwhereAgents
         sSql(6) = " AND Primary_Cust ='" & Replace(_employee.codigo, "'", "''") & "'"
         Dim query As String = String.Concat(sSql)
-        query = RemoveAccents(query)
+        query = ConvertDateSeparators(query)
         'Se ejecuta la consulta
         Dim urReader As DataTableReader = _connection.ConsultaBD_DataTableReader(query)
         If urReader.Read Then

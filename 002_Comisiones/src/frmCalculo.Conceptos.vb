@@ -58,7 +58,7 @@ Partial Public Class frmCalculo
             StringTable.ReadInternedString(17785)
         If RateRadioButton.Checked Then sql_where &= StringTable.ReadInternedString(61296)
         sql &= sql_where
-        sql = RemoveAccents(sql)
+        sql = ConvertDateSeparators(sql)
 
         'Ejecucion de QUERYS
         da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
@@ -103,7 +103,7 @@ Partial Public Class frmCalculo
                 StringTable.ReadInternedString(61194) & codigo.Replace(StringTable.ReadInternedString(57111), StringTable.ReadInternedString(57247)) & _
                 StringTable.ReadInternedString(61209) & sql_temp & StringTable.ReadInternedString(17785)
             sql &= sql_where
-            sql = RemoveAccents(sql)
+            sql = ConvertDateSeparators(sql)
             da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
             da.Fill(ds, cTableDefault)
 
@@ -114,7 +114,7 @@ Partial Public Class frmCalculo
                 StringTable.ReadInternedString(61194) & codigo.Replace(StringTable.ReadInternedString(57111), StringTable.ReadInternedString(57247)) & _
                 StringTable.ReadInternedString(61209) & sql_temp & StringTable.ReadInternedString(17785)
             sql &= sql_where
-            sql = RemoveAccents(sql)
+            sql = ConvertDateSeparators(sql)
             da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
             da.Fill(ds, cTableDefault)
         End If
@@ -137,7 +137,7 @@ Partial Public Class frmCalculo
                         StringTable.ReadInternedString(39520) & StringTable.ReadInternedString(62969) & Replace(_employee.codigo, "'", "''") & _
                         StringTable.ReadInternedString(74123) & StringTable.ReadInternedString(75389) & lector(StringTable.ReadInternedString(25197))
                     sql &= sql_where
-                    sql = RemoveAccents(sql)
+                    sql = ConvertDateSeparators(sql)
                     da = New OleDb.OleDbDataAdapter(sql, AppState.MainConnection)
                     da.Fill(ds, cTableDefault)
                 End While

@@ -35,7 +35,7 @@ Partial Public Class frmCalculo
             Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subConsulta + "'"
 
         Dim dtr As Data.DataTableReader
-        dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
+        dtr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(consulta))
         If dtr.Read Then
             If Not IsDBNull(dtr.Item("Facturacion_total")) Then
                 resultado = dtr.Item("Facturacion_total")
@@ -54,7 +54,7 @@ Partial Public Class frmCalculo
             consulta = "EXEC uspBuscarFacturacion '" + Replace(_employee.codigo, "'", "''") + "', '" + _
                 Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
                 Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subConsulta + "'"
-            dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
+            dtr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(consulta))
             If dtr.Read Then
                 If Not IsDBNull(dtr.Item("Facturacion_total")) Then
                     resultado = resultado + dtr.Item("Facturacion_total")
@@ -87,7 +87,7 @@ Partial Public Class frmCalculo
         consulta = "EXEC uspBuscarLicensesFees '" + Replace(_employee.codigo, "'", "''") + "', '" + _
             Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
             Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subSql + "'"
-        dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
+        dtr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(consulta))
         If dtr.Read Then
             If Not IsDBNull(dtr.Item("Licencias_FEES_total")) Then
                 resultado = dtr.Item("Licencias_FEES_total")
@@ -109,7 +109,7 @@ Partial Public Class frmCalculo
             consulta = "EXEC uspBuscarLicensesFees '" + Replace(_employee.codigo, "'", "''") + "', '" + _
             Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
             Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + subSql + "'"
-            dtr = _connection.ConsultaBD_DataTableReader(RemoveAccents(consulta))
+            dtr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(consulta))
             If dtr.Read Then
                 If Not IsDBNull(dtr.Item("Licencias_FEES_total")) Then
                     resultado = resultado + dtr.Item("Licencias_FEES_total")
@@ -132,8 +132,9 @@ Partial Public Class frmCalculo
         consulta = "EXEC uspCalcularFacturacionSatisfaccion '" + Replace(_employee.codigo, "'", "''") + "', '" + _
             Format(Me.EndCalendar.SelectionEnd, _dateFormat) + "', '" + _
             Format(Me.StartCalendar.SelectionEnd, _dateFormat) + "','US'" + ", '" + Replace(uneg, "'", "''") + "'"
-        ' The whole command text is passed through RemoveAccents, not only the employee code.
-        consulta = RemoveAccents(consulta)
+        ' The whole command text is passed through ConvertDateSeparators, not only the employee
+        ' code.
+        consulta = ConvertDateSeparators(consulta)
         dtr = _connection.ConsultaBD_DataTableReader(consulta)
         If dtr.Read Then
             If Not IsDBNull(dtr.Item("FacturacionSatisfaccion")) Then

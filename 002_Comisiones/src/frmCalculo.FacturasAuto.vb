@@ -78,7 +78,7 @@ Partial Public Class frmCalculo
         LoadProgress.Value = prog
     End Sub
 
-    Private Function RemoveAccents(ByVal fecha As String) As String
+    Private Function ConvertDateSeparators(ByVal fecha As String) As String
         Dim reg_es As String = "\b(0[1-9]|1[012])[- /.](0[1-9]|[12][0-9]|3[01])[- /.](19|20)\d\d\b"
         Dim reg_en As String = "(0[1-9]|[12][0-9]|3[01])[/](0[1-9]|1[012])[/](19|20)\d\d"
         Dim meses As New Dictionary(Of String, String) From {{"/01/", "-01-"}, {"/02/", "-02-"}, {"/03/", "-03-"}, {"/04/", "-04-"}, {"/05/", "-05-"}, {"/06/", "-06-"}, {"/07/", "-07-"}, {"/08/", "-08-"}, {"/09/", "-09-"}, {"/10/", "-10-"}, {"/11/", "-11-"}, {"/12/", "-12-"}}

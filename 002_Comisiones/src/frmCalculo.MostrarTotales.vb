@@ -63,9 +63,9 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(29625) & Replace(_employee.codigo, "'", "''")
         End If
 
-        ' Accents are stripped here only when the pattern matches, while the later queries always
-        ' strip them.
-        If Regex.IsMatch(sql, App.StringTable.ReadInternedString(30689), CType(App.NumericConstants.GetInt32(12512), RegexOptions)) Then sql = RemoveAccents(sql)
+        ' Dates are converted here only when the pattern matches, while the later queries always
+        ' convert them.
+        If Regex.IsMatch(sql, App.StringTable.ReadInternedString(30689), CType(App.NumericConstants.GetInt32(12512), RegexOptions)) Then sql = ConvertDateSeparators(sql)
         da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
         ds = New DataSet()
         ' Fill adds rows to the same named table rather than replacing it, so each later Fill in
@@ -86,7 +86,7 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(31600) & Format(EndCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(32132) & Replace(_employee.codigo, "'", "''")
-            sql = RemoveAccents(sql)
+            sql = ConvertDateSeparators(sql)
             da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
             da.Fill(ds, App.StringTable.ReadInternedString(30871))
 
@@ -104,7 +104,7 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(34016) & _
                   CStr(porcentaje / App.NumericConstants.GetDouble(12676)).Replace(App.StringTable.ReadInternedString(29204), App.StringTable.ReadInternedString(16024)) & _
                   App.StringTable.ReadInternedString(34626)
-            sql = RemoveAccents(sql)
+            sql = ConvertDateSeparators(sql)
             da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
             da.Fill(ds, App.StringTable.ReadInternedString(30871))
 
@@ -129,7 +129,7 @@ Partial Public Class frmCalculo
                   App.StringTable.ReadInternedString(29589) & Format(StartCalendar.SelectionEnd, _dateFormat) & _
                   App.StringTable.ReadInternedString(29604) & campo2 & _
                   App.StringTable.ReadInternedString(35595) & Replace(_employee.codigo, "'", "''")
-            sql = RemoveAccents(sql)
+            sql = ConvertDateSeparators(sql)
             da = New OleDbDataAdapter(sql, App.AppState.MainConnection)
             da.Fill(ds, App.StringTable.ReadInternedString(30871))
         End If

@@ -76,7 +76,7 @@ Partial Public Class frmCalculo
         dblImporte = 0
         dblTotal = 0
 
-        dr = _connection.ConsultaBD_DataTableReader(RemoveAccents(strSQL))
+        dr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(strSQL))
         Do While dr.Read
             dblImporte += dr.Item(App.StringTable.ReadInternedString(25295))
             ' The percentage is looked up from the running sum of amounts, not from this row's

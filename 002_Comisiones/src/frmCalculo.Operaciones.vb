@@ -67,10 +67,10 @@ Partial Public Class frmCalculo
                      sPuntoSolicitado & " = ?"
         End If
 
-        sTexto = RemoveAccents(sTexto)
+        sTexto = ConvertDateSeparators(sTexto)
 
         dAD = New OleDbDataAdapter(sTexto, AppState.MainConnection)
-        dAD.SelectCommand.Parameters.AddWithValue("?", RemoveAccents(_employee.codigo))
+        dAD.SelectCommand.Parameters.AddWithValue("?", ConvertDateSeparators(_employee.codigo))
         ds = New DataSet
 
         ' Both fills use the table name "Operaciones", so the FER rows from the second query are
@@ -102,10 +102,10 @@ Partial Public Class frmCalculo
                      Format(StartCalendar.SelectionEnd, _dateFormat) & "# AND " & _
                      sPuntoEntregado & " = ?"
 
-            sTexto = RemoveAccents(sTexto)
+            sTexto = ConvertDateSeparators(sTexto)
 
             dAD = New OleDbDataAdapter(sTexto, AppState.MainConnection)
-            dAD.SelectCommand.Parameters.AddWithValue("?", RemoveAccents(_employee.codigo))
+            dAD.SelectCommand.Parameters.AddWithValue("?", ConvertDateSeparators(_employee.codigo))
 
             dAD.Fill(ds, "Operaciones")
 
