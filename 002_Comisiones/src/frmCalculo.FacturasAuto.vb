@@ -20,7 +20,7 @@ Partial Public Class frmCalculo
         Dim id_factura As String = "id_factura"
         Dim r As DataTableReader
         Dim total_comision As Double
-        Dim fecha_factura As Double
+        Dim porcentaje As Double
         Dim base_factura As Double
 
         If marcada Then
@@ -41,17 +41,17 @@ Partial Public Class frmCalculo
         Dtg1.SuspendLayout()
         base_factura = 0
         total_comision = 0
-        fecha_factura = 0
+        porcentaje = 0
 
         While r.Read
             TotalCommission += r(impcomision)
             ' base_factura holds the sum of impcomision from the rows already read, so each row
             ' gets its percentage before its own amount is added at the end of the loop. Moving
             ' that addition up would change every percentage.
-            fecha_factura = FindPercentage(base_factura, fecha)
+            porcentaje = FindPercentage(base_factura, fecha)
             ' The advance is the amount times the percentage over 100; an amount of 1000 at 5
             ' gives 50.
-            total_comision = (r(impcomision) * (fecha_factura / 100))
+            total_comision = (r(impcomision) * (porcentaje / 100))
             GrandTotal += total_comision
             dtg1.Rows.Add()
             ' Rows.Add appends at the end, so the new row is always at index Count - 1.

@@ -26,7 +26,7 @@ Partial Public Class frmCalculo
         dPuntoObtenido = FindPercentage(dTotal, sModo)
         sTabla = ""
 
-        Dim sSQL As String
+        Dim sColumna As String
         Dim dr As DataGridViewRow
 
         Select Case sModo
@@ -117,12 +117,12 @@ Partial Public Class frmCalculo
         dgv.DataSource = ds.Tables("Operaciones")
 
         If sModo <> MUTUO_TRANSFERIDO Then
-            sSQL = "Categoria"
+            sColumna = "Categoria"
             ' In MUTUO_ENTREGADO mode, FER rows are detected through the Cuenta column instead of
             ' Categoria.
-            If sModo = MUTUO_ENTREGADO Then sSQL = "Cuenta"
+            If sModo = MUTUO_ENTREGADO Then sColumna = "Cuenta"
             For Each dr In dgv.Rows
-                If dr.Cells(sSQL).Value = "FER" Then dr.DefaultCellStyle.BackColor = AppState.ColoringHelper.ObtenerColor_Foco
+                If dr.Cells(sColumna).Value = "FER" Then dr.DefaultCellStyle.BackColor = AppState.ColoringHelper.ObtenerColor_Foco
             Next
         End If
 

@@ -37,15 +37,15 @@ Partial Public Class frmCalculo
 
         If RowFound = True Then
             For Each Columna As DataGridViewColumn In GridCommissions.Columns
-                Dim week As Long = CLng(Columna.HeaderText.Split(CChar("-"))(0))
+                Dim lowerBound As Long = CLng(Columna.HeaderText.Split(CChar("-"))(0))
                 ' Column headers read "low-high". A "Meta" upper end becomes 12231, and the check
                 ' below also accepts 12231, so that column has no upper limit.
-                Dim work As Long = CLng(IIf(Columna.HeaderText.Split(CChar("-"))(1).Trim = "Meta", 12231, Columna.HeaderText.Split(CChar("-"))(1).Trim))
-                If week <= RowToSearch And (work >= RowToSearch Or work = 12231) Then
-                    Dim slash As String = GridCommissions.Rows(RowNumber).Cells(Columna.Index).Value.ToString
+                Dim upperBound As Long = CLng(IIf(Columna.HeaderText.Split(CChar("-"))(1).Trim = "Meta", 12231, Columna.HeaderText.Split(CChar("-"))(1).Trim))
+                If lowerBound <= RowToSearch And (upperBound >= RowToSearch Or upperBound = 12231) Then
+                    Dim cellText As String = GridCommissions.Rows(RowNumber).Cells(Columna.Index).Value.ToString
                     ' The percentage is the cell text before the first "-". The first matching
                     ' column wins, so overlapping ranges resolve left to right.
-                    Result = slash.Split(CChar("-"))(0)
+                    Result = cellText.Split(CChar("-"))(0)
                     Exit For
                 End If
             Next
@@ -67,12 +67,12 @@ Partial Public Class frmCalculo
         If Reader.Read Then
             ' When no sales fall in the range the sum is NULL, and both boxes keep their old text.
             If IsDBNull(Reader("Ganancia")) = False Then
-                Dim Dig = CDbl(Reader("Ganancia"))
-                SalesAmountBox.Text = FormatNumber(Dig, _decimalPlaces)
+                Dim profit = CDbl(Reader("Ganancia"))
+                SalesAmountBox.Text = FormatNumber(profit, _decimalPlaces)
                 ' Always looks up the quarter row, whatever dates were chosen. With 3000 in sales
                 ' and a cell of "5-...", the commission is 3000 * 5 / 100 = 150.
-                Dim Percentage = Me.FindPercentage(Dig, "Trimestres")
-                CommissionTextBox.Text = FormatNumber(Dig * (Percentage / 100), _decimalPlaces)
+                Dim Percentage = Me.FindPercentage(profit, "Trimestres")
+                CommissionTextBox.Text = FormatNumber(profit * (Percentage / 100), _decimalPlaces)
             End If
         End If
     End Sub
@@ -115,12 +115,12 @@ Partial Public Class frmCalculo
 
         If RowFound = True Then
             For Each Columna As DataGridViewColumn In GridCommissions.Columns
-                Dim week As Long = CLng(Columna.HeaderText.Split(CChar("-"))(0))
-                Dim work As Long = CLng(IIf(Columna.HeaderText.Split(CChar("-"))(1).Trim = "Meta", 12231, Columna.HeaderText.Split(CChar("-"))(1).Trim))
+                Dim lowerBound As Long = CLng(Columna.HeaderText.Split(CChar("-"))(0))
+                Dim upperBound As Long = CLng(IIf(Columna.HeaderText.Split(CChar("-"))(1).Trim = "Meta", 12231, Columna.HeaderText.Split(CChar("-"))(1).Trim))
                 Dim TextToSearch As Double = CDbl(IIf(txGanAcumulada.Text.Length = 0, "", txGanAcumulada.Text))
                 ' Unlike FindPercentage, every matching column gets the value and every other cell
                 ' in the row is cleared.
-                If week <= TextToSearch And (work >= TextToSearch Or work = 12231) Then
+                If lowerBound <= TextToSearch And (upperBound >= TextToSearch Or upperBound = 12231) Then
                     GridCommissions.Rows(RowNumber).Cells(Columna.Index).Value = txMetaSemana.Text
                 Else
                     GridCommissions.Rows(RowNumber).Cells(Columna.Index).Value = ""
