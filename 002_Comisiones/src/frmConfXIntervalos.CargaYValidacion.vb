@@ -73,8 +73,8 @@ Partial Public Class frmConfXIntervalos
 
         ' Reset both fields first so that a missing row leaves a defined state rather than the
         ' previous one.
-        _statusText = ""
-        _isReady = CBool(NumericConstants.GetInt32(20572))
+        _auditUser = ""
+        _isLoaded = CBool(NumericConstants.GetInt32(20572))
 
         rs = _dbConnection.ConsultaBD_DataTableReader(StringTable.ReadInternedString(26719))
 
@@ -84,26 +84,26 @@ Partial Public Class frmConfXIntervalos
             ' The DBNull test must come before the string comparisons below. Comparing DBNull to a
             ' string with late-bound "=" raises an exception.
             If IsDBNull(rs(StringTable.ReadInternedString(26812))) Then
-                _isReady = CBool(NumericConstants.GetInt32(20576))
-                _statusText = ""
+                _isLoaded = CBool(NumericConstants.GetInt32(20576))
+                _auditUser = ""
             Else
                 ' These are separate Ifs, not ElseIf. If more than one matched, the last one would
                 ' win.
                 If rs(StringTable.ReadInternedString(26812)) = "" Then
-                    _isReady = CBool(NumericConstants.GetInt32(20584))
-                    _statusText = ""
+                    _isLoaded = CBool(NumericConstants.GetInt32(20584))
+                    _auditUser = ""
                 End If
 
                 If rs(StringTable.ReadInternedString(26812)) = StringTable.ReadInternedString(26835) Then
-                    _isReady = CBool(NumericConstants.GetInt32(20592))
-                    ' The status text is taken from a second column, and only for the two
+                    _isLoaded = CBool(NumericConstants.GetInt32(20592))
+                    ' The audit user is taken from a second column, and only for the two
                     ' recognised values.
-                    _statusText = CStr(rs(StringTable.ReadInternedString(26838)))
+                    _auditUser = CStr(rs(StringTable.ReadInternedString(26838)))
                 End If
 
                 If rs(StringTable.ReadInternedString(26812)) = StringTable.ReadInternedString(26863) Then
-                    _isReady = CBool(NumericConstants.GetInt32(20600))
-                    _statusText = CStr(rs(StringTable.ReadInternedString(26838)))
+                    _isLoaded = CBool(NumericConstants.GetInt32(20600))
+                    _auditUser = CStr(rs(StringTable.ReadInternedString(26838)))
                 End If
 
             End If

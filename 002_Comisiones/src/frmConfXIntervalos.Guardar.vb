@@ -11,7 +11,7 @@ Partial Public Class frmConfXIntervalos
         Dim query As String
 
         'Borramos primero lo que hay
-        _dbConnection.Delete_BD_Local("HistComXLunas", _statusText, False, "Codigo='" & Replace(_employee.codigo, "'", "''") & "'")
+        _dbConnection.Delete_BD_Local("HistComXLunas", _auditUser, False, "Codigo='" & Replace(_employee.codigo, "'", "''") & "'")
 
         query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         ' An empty box is stored as 0. CDbl parses with the current culture and throws on text
@@ -26,7 +26,7 @@ Partial Public Class frmConfXIntervalos
         ' Interval1LimitBox holds interval 1's upper limit; each later interval's limit follows
         ' the one before it.
         query = query & ",MaxIntervalo='" & CDbl(IIf(Interval1LimitBox.Text.Length = 0, "0", Interval1LimitBox.Text)) & "'"
-        _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
+        _dbConnection.Insert_BD_Local("HistComXLunas", query, _auditUser, False, "")
 
         query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(BaseSalaryBox.Text.Length = 0, "0", BaseSalaryBox.Text)) & "'"
@@ -37,7 +37,7 @@ Partial Public Class frmConfXIntervalos
         query = query & ",ControlesCalidad='" & CDbl(IIf(Interval2Percent4Box.Text.Length = 0, "0", Interval2Percent4Box.Text)) & "'"
         query = query & ",Intervalo='2'"
         query = query & ",MaxIntervalo='" & CDbl(IIf(Interval2LimitBox.Text.Length = 0, "0", Interval2LimitBox.Text)) & "'"
-        _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
+        _dbConnection.Insert_BD_Local("HistComXLunas", query, _auditUser, False, "")
 
         query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(BaseSalaryBox.Text.Length = 0, "0", BaseSalaryBox.Text)) & "'"
@@ -50,7 +50,7 @@ Partial Public Class frmConfXIntervalos
         ' Interval 3's limit is read a second time below to derive interval 4's MaxIntervalo, so
         ' changing this box changes both rows.
         query = query & ",MaxIntervalo='" & CDbl(IIf(Interval3LimitBox.Text.Length = 0, "0", Interval3LimitBox.Text)) & "'"
-        _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
+        _dbConnection.Insert_BD_Local("HistComXLunas", query, _auditUser, False, "")
 
         query = "Codigo='" & Replace(_employee.codigo, "'", "''") & "'"
         query = query & ",LunasVidrio='" & CDbl(IIf(BaseSalaryBox.Text.Length = 0, "0", BaseSalaryBox.Text)) & "'"
@@ -65,7 +65,7 @@ Partial Public Class frmConfXIntervalos
         ' so a limit of 500 gives 501. An empty interval-3 box leaves 0.
         If Interval3LimitBox.Text.Length > 0 Then limiteIntervalo = CDbl(Interval3LimitBox.Text) + 1
         query = query & ",MaxIntervalo='" & limiteIntervalo & "'"
-        _dbConnection.Insert_BD_Local("HistComXLunas", query, _statusText, False, "")
+        _dbConnection.Insert_BD_Local("HistComXLunas", query, _auditUser, False, "")
 
     End Sub
 

@@ -12,9 +12,9 @@ Partial Public Class frmConfXIntervalos
     Private Shared _defaultInstance As frmConfXIntervalos
     Private _dbConnection As Utilidades.ConexionBD
     Private _decimalPlaces As Integer = cLtxt
-    Dim _statusText As String
+    Dim _auditUser As String
 
-    Dim _isReady As Boolean
+    Dim _isLoaded As Boolean
 
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
