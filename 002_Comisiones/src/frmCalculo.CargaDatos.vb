@@ -3,7 +3,7 @@ Imports Utilidades
 Partial Public Class frmCalculo
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GridColumnFirst As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CardCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailOverlayPanel As System.Windows.Forms.Panel
     Friend WithEvents FirstTargetBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelFirst As System.Windows.Forms.Label
@@ -18,8 +18,8 @@ Partial Public Class frmCalculo
     Friend WithEvents LabelFifth As System.Windows.Forms.Label
     Friend WithEvents SixthTargetBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelSixth As System.Windows.Forms.Label
-    Friend WithEvents GridColumnSecond As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents GridColumnThird As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AffinityCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BankCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnFourth As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnFifth As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnSixth As System.Windows.Forms.DataGridViewTextBoxColumn

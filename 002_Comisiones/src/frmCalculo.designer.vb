@@ -54,7 +54,7 @@ Partial Class frmCalculo
         Me.PanelSummary = New System.Windows.Forms.Panel()
         Me.LabelCardDiscount = New System.Windows.Forms.Label()
         Me.GridCardDiscount = New System.Windows.Forms.DataGridView()
-        Me.GridColumnFirst = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CardCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.LabelCardPercent = New System.Windows.Forms.Label()
         Me.CardPercentBox = New System.Windows.Forms.TextBox()
         Me.LabelCardCredited = New System.Windows.Forms.Label()
@@ -63,7 +63,7 @@ Partial Class frmCalculo
         Me.CardDebitedBox = New System.Windows.Forms.TextBox()
         Me.LabelAffinity = New System.Windows.Forms.Label()
         Me.GridAffinity = New System.Windows.Forms.DataGridView()
-        Me.GridColumnSecond = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AffinityCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.LabelAffinityPercent = New System.Windows.Forms.Label()
         Me.AffinityPercentBox = New System.Windows.Forms.TextBox()
         Me.LabelAffinityCredited = New System.Windows.Forms.Label()
@@ -72,7 +72,7 @@ Partial Class frmCalculo
         Me.AffinityDebitedBox = New System.Windows.Forms.TextBox()
         Me.LabelAutoDebit = New System.Windows.Forms.Label()
         Me.GridAutoDebit = New System.Windows.Forms.DataGridView()
-        Me.GridColumnThird = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BankCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.LabelAutoDebitPercent = New System.Windows.Forms.Label()
         Me.AutoDebitPercentBox = New System.Windows.Forms.TextBox()
         Me.LabelAutoDebitCredited = New System.Windows.Forms.Label()
@@ -654,7 +654,7 @@ Partial Class frmCalculo
         Me.GridCardDiscount.AllowUserToDeleteRows = False
         Me.GridCardDiscount.BackgroundColor = System.Drawing.Color.White
         Me.GridCardDiscount.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridCardDiscount.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnFirst})
+        Me.GridCardDiscount.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CardCodeColumn})
         Me.GridCardDiscount.Location = New System.Drawing.Point(0, 20)
         Me.GridCardDiscount.Name = "GridCardDiscount"
         Me.GridCardDiscount.ReadOnly = True
@@ -663,12 +663,12 @@ Partial Class frmCalculo
         Me.GridCardDiscount.TabIndex = 1
         Me.GridCardDiscount.Visible = False
         '
-        'GridColumnFirst
+        'CardCodeColumn
         '
-        Me.GridColumnFirst.DataPropertyName = "tjcod"
-        Me.GridColumnFirst.HeaderText = "Tarjeta"
-        Me.GridColumnFirst.Name = "tjcod"
-        Me.GridColumnFirst.ReadOnly = True
+        Me.CardCodeColumn.DataPropertyName = "tjcod"
+        Me.CardCodeColumn.HeaderText = "Tarjeta"
+        Me.CardCodeColumn.Name = "tjcod"
+        Me.CardCodeColumn.ReadOnly = True
         '
         'LabelCardPercent
         '
@@ -746,7 +746,7 @@ Partial Class frmCalculo
         Me.GridAffinity.AllowUserToDeleteRows = False
         Me.GridAffinity.BackgroundColor = System.Drawing.Color.White
         Me.GridAffinity.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridAffinity.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnSecond})
+        Me.GridAffinity.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AffinityCodeColumn})
         Me.GridAffinity.Location = New System.Drawing.Point(238, 20)
         Me.GridAffinity.Name = "GridAffinity"
         Me.GridAffinity.ReadOnly = True
@@ -755,12 +755,12 @@ Partial Class frmCalculo
         Me.GridAffinity.TabIndex = 9
         Me.GridAffinity.Visible = False
         '
-        'GridColumnSecond
+        'AffinityCodeColumn
         '
-        Me.GridColumnSecond.DataPropertyName = "afcod"
-        Me.GridColumnSecond.HeaderText = "Afinidad"
-        Me.GridColumnSecond.Name = "afcod"
-        Me.GridColumnSecond.ReadOnly = True
+        Me.AffinityCodeColumn.DataPropertyName = "afcod"
+        Me.AffinityCodeColumn.HeaderText = "Afinidad"
+        Me.AffinityCodeColumn.Name = "afcod"
+        Me.AffinityCodeColumn.ReadOnly = True
         '
         'LabelAffinityPercent
         '
@@ -838,7 +838,7 @@ Partial Class frmCalculo
         Me.GridAutoDebit.AllowUserToDeleteRows = False
         Me.GridAutoDebit.BackgroundColor = System.Drawing.Color.White
         Me.GridAutoDebit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridAutoDebit.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnThird})
+        Me.GridAutoDebit.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BankCodeColumn})
         Me.GridAutoDebit.Location = New System.Drawing.Point(476, 20)
         Me.GridAutoDebit.Name = "GridAutoDebit"
         Me.GridAutoDebit.ReadOnly = True
@@ -847,12 +847,12 @@ Partial Class frmCalculo
         Me.GridAutoDebit.TabIndex = 17
         Me.GridAutoDebit.Visible = False
         '
-        'GridColumnThird
+        'BankCodeColumn
         '
-        Me.GridColumnThird.DataPropertyName = "bancod"
-        Me.GridColumnThird.HeaderText = "Banco"
-        Me.GridColumnThird.Name = "bancod"
-        Me.GridColumnThird.ReadOnly = True
+        Me.BankCodeColumn.DataPropertyName = "bancod"
+        Me.BankCodeColumn.HeaderText = "Banco"
+        Me.BankCodeColumn.Name = "bancod"
+        Me.BankCodeColumn.ReadOnly = True
         '
         'LabelAutoDebitPercent
         '
