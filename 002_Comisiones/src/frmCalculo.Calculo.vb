@@ -60,7 +60,7 @@ Partial Public Class frmCalculo
 
     ''' <summary>
     ''' Adds one commission column per product row for the selected employee whose value exceeds the
-    ''' threshold, then writes criterion texts for the active filter.
+    ''' threshold, then writes criterion texts for the database name.
     ''' </summary>
     Private Sub LoadDetailColumns()
         Dim numProduc As Integer = App.NumericConstants.GetInt32(11976)

@@ -2,8 +2,9 @@ Partial Public Class frmCalculo
     Inherits System.Windows.Forms.Form
 
     Private Sub UpdateFieldVisibility()
-        ' This block uses substring matches, while the two blocks below need an exact filter
-        ' match. Every flag comes from NumericConstants, and any nonzero value shows the control.
+        ' This block uses substring matches, while the two blocks below need an exact database
+        ' name match. Every flag comes from NumericConstants, and any nonzero value shows the
+        ' control.
         If App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27082)) Or App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27099)) Or App.AppState.DatabaseName.Contains(App.StringTable.ReadInternedString(27106)) Then
             TitleLabel.Visible = App.NumericConstants.ReadInt32(11508) <> 0
             TextBoxCode.Visible = App.NumericConstants.ReadInt32(11512) <> 0
@@ -14,8 +15,8 @@ Partial Public Class frmCalculo
             LabelAutoDebitDebited.Visible = App.NumericConstants.ReadInt32(11532) <> 0
             AutoDebitDebitedBox.Visible = App.NumericConstants.ReadInt32(11536) <> 0
         End If
-        ' If a filter also matches the next block, that block sets these same four controls again
-        ' and its values win.
+        ' If a database name also matches the next block, that block sets these same four controls
+        ' again and its values win.
         If App.AppState.DatabaseName = App.StringTable.ReadInternedString(27123) Or
             App.AppState.DatabaseName = App.StringTable.ReadInternedString(20255) Or
             App.AppState.DatabaseName = App.StringTable.ReadInternedString(21155) Or

@@ -11,8 +11,8 @@ Partial Public Class frmConfXIntervalos
 #Region "Funciones y procedimientos"
 
     Private Sub UpdateControlVisibility()
-        ' The first check matches substrings of the active filter, while the second block below
-        ' needs exact equality. Any filter not matched keeps the visibility set in the designer.
+        ' The first check matches substrings of the database name, while the second block below
+        ' needs exact equality. Any name not matched keeps the visibility set in the designer.
         If AppState.DatabaseName.Contains(StringTable.ReadInternedString(27082)) Or AppState.DatabaseName.Contains(StringTable.ReadInternedString(27099)) Or AppState.DatabaseName.Contains(StringTable.ReadInternedString(27106)) Then
             ' CBool turns any nonzero constant into True and zero into False.
             Interval1Percent3Label.Visible = CBool(NumericConstants.GetInt32(20356))

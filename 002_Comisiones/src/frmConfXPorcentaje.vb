@@ -126,7 +126,7 @@ Partial Public Class frmConfXPorcentaje
 
     End Sub
     Private Sub TranslateFormIfNeeded()
-        ' Translation runs only when the footer text differs from the stored value. Otherwise the
+        ' Translation runs only when the language differs from the stored value. Otherwise the
         ' designer's texts stay as they are.
         If AppState.Language <> StringTable.ReadInternedString(16003) Then
             ' A fresh language object replaces the shared one on every translated form.
