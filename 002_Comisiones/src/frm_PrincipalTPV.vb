@@ -97,10 +97,10 @@ Public Class frm_PrincipalTPV
         asignarColores()
     End Sub
     Private Sub asignarColores()
-        AppState.AlternateRowColor = AppState.ColoringHelper.ObtenercolorZoom1
-        AppState.SelectedColor = AppState.ColoringHelper.ObtenercolorZoom2
-        AppState.BorderColor = AppState.ColoringHelper.ObtenercolorZoom3
-        AppState.TextColor = AppState.ColoringHelper.ObtenercolorZoom4
+        AppState.ZoomColor1 = AppState.ColoringHelper.ObtenercolorZoom1
+        AppState.ZoomColor2 = AppState.ColoringHelper.ObtenercolorZoom2
+        AppState.ZoomColor3 = AppState.ColoringHelper.ObtenercolorZoom3
+        AppState.ZoomColor4 = AppState.ColoringHelper.ObtenercolorZoom4
     End Sub
     Private Sub comprobarIdiomaActual()
         If AppState.Language <> "" Then

@@ -12,10 +12,10 @@ Module AppState
     Public LanguageSetting As Utilidades.Idiomas
     Public HeaderColor As Color
     Public RowColor As Color
-    Public AlternateRowColor As Color
-    Public SelectedColor As Color
-    Public BorderColor As Color
-    Public TextColor As Color
+    Public ZoomColor1 As Color
+    Public ZoomColor2 As Color
+    Public ZoomColor3 As Color
+    Public ZoomColor4 As Color
     Public ColoringHelper As Utilidades.Colorear
     ''' <summary>
     ''' Only this field is created up front. The other fields stay Nothing and the colours stay
