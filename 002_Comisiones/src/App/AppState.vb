@@ -32,16 +32,16 @@ Module AppState
         End If
     End Sub
 
-    Public Const SalesCode = "S" ' Se calcula sueldo
-    Public Const PercentCode = "P" ' Se calcula promociones
-    Public Const FixedCode = "F" ' Se calcula fijo inicio semana
-    Public Const SalesPercentCode = "SP" ' Se calcula sueldo y promociones
-    Public Const BonusCode = "B" ' Se calcula Base Imponible
-    Public Const BonusFixedCode = "BF" ' Se calcula Base Imponible inicio de semana
-    Public Const CommissionBonusCode = "CB" ' Se calcula Complemento Base imponible
-    Public Const CommissionBonusFixedCode = "CBF" ' Se calcula Complemento Base Imponible inicio de semana
-    Public Const SalesFixedCode = "SF" ' Se calcula Sueldo y fijo inicio semana
-    Public Const CommissionSalesFixedCode = "CSF" ' Se calcula Complemento Sueldo o fijo inicio semana
-    Public Const FullCalculationCode = "CPSPA" ' Se calcula Complemento Prom. Sueldo o Prom. Aportado
+    Public Const SalaryCode = "S" ' Se calcula sueldo
+    Public Const PromotionsCode = "P" ' Se calcula promociones
+    Public Const WeekStartFixedCode = "F" ' Se calcula fijo inicio semana
+    Public Const SalaryPromotionsCode = "SP" ' Se calcula sueldo y promociones
+    Public Const TaxableBaseCode = "B" ' Se calcula Base Imponible
+    Public Const TaxableBaseWeekStartCode = "BF" ' Se calcula Base Imponible inicio de semana
+    Public Const TaxableBaseSupplementCode = "CB" ' Se calcula Complemento Base imponible
+    Public Const TaxableBaseSupplementWeekStartCode = "CBF" ' Se calcula Complemento Base Imponible inicio de semana
+    Public Const SalaryWeekStartFixedCode = "SF" ' Se calcula Sueldo y fijo inicio semana
+    Public Const SalaryOrFixedSupplementCode = "CSF" ' Se calcula Complemento Sueldo o fijo inicio semana
+    Public Const PromotionsSupplementCode = "CPSPA" ' Se calcula Complemento Prom. Sueldo o Prom. Aportado
 End Module
 End Namespace
