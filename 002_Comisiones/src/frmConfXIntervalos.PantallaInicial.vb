@@ -48,7 +48,7 @@ Partial Public Class frmConfXIntervalos
         ' Process.Start returns Nothing when no new process is started, for example when an
         ' already running viewer opens the file, so the wait and close happen only for a process
         ' started here.
-        Dim oProc As Process = Process.Start(Application.StartupPath & gc_sFolderDocsCom & "\75_Calculo_de_Comisiones_y_Reportes.pdf")
+        Dim oProc As Process = Process.Start(Application.StartupPath & My.Resources.calArchManual)
 
         If oProc IsNot Nothing Then
             ' This blocks the form's thread until the viewer exits, so the screen does not respond
