@@ -100,9 +100,9 @@ Partial Public Class frmCalculo
         LabelStartDateValue.Text = StartCalendar.SelectionEnd.ToShortDateString
         CalculateButton.Visible = App.NumericConstants.ReadInt32(11808) <> 0
         ' The panel takes the button's place and size while the calculation runs.
-        ButtonPanel.Location = CalculateButton.Location
-        ButtonPanel.Size = CalculateButton.Size
-        ButtonPanel.Visible = App.NumericConstants.ReadInt32(11812) <> 0
+        CalculatingPanel.Location = CalculateButton.Location
+        CalculatingPanel.Size = CalculateButton.Size
+        CalculatingPanel.Visible = App.NumericConstants.ReadInt32(11812) <> 0
 
         ' A ProgressBar throws ArgumentOutOfRangeException when the value falls outside Minimum to
         ' Maximum.
@@ -115,7 +115,7 @@ Partial Public Class frmCalculo
         ' remain.
         CalculateCommissions()
 
-        ButtonPanel.Visible = App.NumericConstants.ReadInt32(11820) <> 0
+        CalculatingPanel.Visible = App.NumericConstants.ReadInt32(11820) <> 0
 
         OverlayPanel.Visible = App.NumericConstants.ReadInt32(11824) <> 0
         ' The print button appears where the calculate button was.

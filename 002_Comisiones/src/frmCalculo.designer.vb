@@ -45,7 +45,7 @@ Partial Class frmCalculo
         Me.PanelButtons = New System.Windows.Forms.Panel()
         Me.CalculateButton = New System.Windows.Forms.Button()
         Me.PrintButton = New System.Windows.Forms.Button()
-        Me.ButtonPanel = New System.Windows.Forms.Panel()
+        Me.CalculatingPanel = New System.Windows.Forms.Panel()
         Me.ProgressLabel = New System.Windows.Forms.Label()
         Me.LoadProgress = New System.Windows.Forms.ProgressBar()
         Me.ChartPanel = New System.Windows.Forms.Panel()
@@ -80,7 +80,7 @@ Partial Class frmCalculo
         Me.LabelAutoDebitDebited = New System.Windows.Forms.Label()
         Me.AutoDebitDebitedBox = New System.Windows.Forms.TextBox()
         Me.HintPanel = New System.Windows.Forms.Panel()
-        Me.InputPanel = New System.Windows.Forms.Panel()
+        Me.TotalsPanel = New System.Windows.Forms.Panel()
         Me.UnreconciledCreditLabel = New System.Windows.Forms.Label()
         Me.UnreconciledCreditBox = New System.Windows.Forms.TextBox()
         Me.UnreconciledDebitLabel = New System.Windows.Forms.Label()
@@ -105,7 +105,7 @@ Partial Class frmCalculo
         Me.DetailOverlayPanel.SuspendLayout()
         Me.OptionsPanel.SuspendLayout()
         Me.PanelButtons.SuspendLayout()
-        Me.ButtonPanel.SuspendLayout()
+        Me.CalculatingPanel.SuspendLayout()
         Me.ChartPanel.SuspendLayout()
         Me.PanelGrid.SuspendLayout()
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -114,7 +114,7 @@ Partial Class frmCalculo
         CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.HintPanel.SuspendLayout()
-        Me.InputPanel.SuspendLayout()
+        Me.TotalsPanel.SuspendLayout()
         Me.FooterPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -131,9 +131,9 @@ Partial Class frmCalculo
         Me.PanelTop.Controls.Add(Me.PanelButtons)
         Me.PanelTop.Controls.Add(Me.CalculateButton)
         Me.PanelTop.Controls.Add(Me.PrintButton)
-        Me.PanelTop.Controls.Add(Me.ButtonPanel)
+        Me.PanelTop.Controls.Add(Me.CalculatingPanel)
         Me.PanelTop.Controls.Add(Me.ChartPanel)
-        Me.PanelTop.Controls.Add(Me.InputPanel)
+        Me.PanelTop.Controls.Add(Me.TotalsPanel)
         Me.PanelTop.Controls.Add(Me.FooterPanel)
         Me.PanelTop.Location = New System.Drawing.Point(0, 0)
         Me.PanelTop.Name = "PanelTop"
@@ -547,16 +547,16 @@ Partial Class frmCalculo
         Me.PrintButton.UseVisualStyleBackColor = False
         Me.PrintButton.Visible = False
         '
-        'ButtonPanel
+        'CalculatingPanel
         '
-        Me.ButtonPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ButtonPanel.Controls.Add(Me.ProgressLabel)
-        Me.ButtonPanel.Controls.Add(Me.LoadProgress)
-        Me.ButtonPanel.Location = New System.Drawing.Point(10, 610)
-        Me.ButtonPanel.Name = "ButtonPanel"
-        Me.ButtonPanel.Size = New System.Drawing.Size(250, 50)
-        Me.ButtonPanel.TabIndex = 10
-        Me.ButtonPanel.Visible = False
+        Me.CalculatingPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.CalculatingPanel.Controls.Add(Me.ProgressLabel)
+        Me.CalculatingPanel.Controls.Add(Me.LoadProgress)
+        Me.CalculatingPanel.Location = New System.Drawing.Point(10, 610)
+        Me.CalculatingPanel.Name = "CalculatingPanel"
+        Me.CalculatingPanel.Size = New System.Drawing.Size(250, 50)
+        Me.CalculatingPanel.TabIndex = 10
+        Me.CalculatingPanel.Visible = False
         '
         'ProgressLabel
         '
@@ -922,24 +922,24 @@ Partial Class frmCalculo
         Me.HintPanel.TabIndex = 24
         Me.HintPanel.Visible = False
         '
-        'InputPanel
+        'TotalsPanel
         '
-        Me.InputPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.InputPanel.Controls.Add(Me.UnreconciledCreditLabel)
-        Me.InputPanel.Controls.Add(Me.UnreconciledCreditBox)
-        Me.InputPanel.Controls.Add(Me.UnreconciledDebitLabel)
-        Me.InputPanel.Controls.Add(Me.UnreconciledDebitBox)
-        Me.InputPanel.Controls.Add(Me.TotalCommissionsLabel)
-        Me.InputPanel.Controls.Add(Me.TotalCommissionsBox)
-        Me.InputPanel.Controls.Add(Me.SalaryLabel)
-        Me.InputPanel.Controls.Add(Me.SalaryBox)
-        Me.InputPanel.Controls.Add(Me.TotalPayLabel)
-        Me.InputPanel.Controls.Add(Me.TotalPayBox)
-        Me.InputPanel.Controls.Add(Me.CommissionsSumBox)
-        Me.InputPanel.Location = New System.Drawing.Point(270, 533)
-        Me.InputPanel.Name = "InputPanel"
-        Me.InputPanel.Size = New System.Drawing.Size(720, 69)
-        Me.InputPanel.TabIndex = 12
+        Me.TotalsPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledCreditLabel)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledCreditBox)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledDebitLabel)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledDebitBox)
+        Me.TotalsPanel.Controls.Add(Me.TotalCommissionsLabel)
+        Me.TotalsPanel.Controls.Add(Me.TotalCommissionsBox)
+        Me.TotalsPanel.Controls.Add(Me.SalaryLabel)
+        Me.TotalsPanel.Controls.Add(Me.SalaryBox)
+        Me.TotalsPanel.Controls.Add(Me.TotalPayLabel)
+        Me.TotalsPanel.Controls.Add(Me.TotalPayBox)
+        Me.TotalsPanel.Controls.Add(Me.CommissionsSumBox)
+        Me.TotalsPanel.Location = New System.Drawing.Point(270, 533)
+        Me.TotalsPanel.Name = "TotalsPanel"
+        Me.TotalsPanel.Size = New System.Drawing.Size(720, 69)
+        Me.TotalsPanel.TabIndex = 12
         '
         'UnreconciledCreditLabel
         '
@@ -1147,7 +1147,7 @@ Partial Class frmCalculo
         Me.DetailOverlayPanel.PerformLayout()
         Me.OptionsPanel.ResumeLayout(False)
         Me.PanelButtons.ResumeLayout(False)
-        Me.ButtonPanel.ResumeLayout(False)
+        Me.CalculatingPanel.ResumeLayout(False)
         Me.ChartPanel.ResumeLayout(False)
         Me.PanelGrid.ResumeLayout(False)
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1157,8 +1157,8 @@ Partial Class frmCalculo
         CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.HintPanel.ResumeLayout(False)
-        Me.InputPanel.ResumeLayout(False)
-        Me.InputPanel.PerformLayout()
+        Me.TotalsPanel.ResumeLayout(False)
+        Me.TotalsPanel.PerformLayout()
         Me.FooterPanel.ResumeLayout(False)
         Me.FooterPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -1174,7 +1174,7 @@ Partial Class frmCalculo
     Friend WithEvents TotalLabel As System.Windows.Forms.Label
     Friend WithEvents SalesBox As System.Windows.Forms.TextBox
     Friend WithEvents SalesLabel As System.Windows.Forms.Label
-    Friend WithEvents InputPanel As System.Windows.Forms.Panel
+    Friend WithEvents TotalsPanel As System.Windows.Forms.Panel
     Friend WithEvents BaseSalaryLabel As System.Windows.Forms.Label
     Friend WithEvents NotesLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
@@ -1183,7 +1183,7 @@ Partial Class frmCalculo
     Friend WithEvents SalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents CodeLabel As System.Windows.Forms.Label
     Friend WithEvents TotalPayLabel As System.Windows.Forms.Label
-    Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents CalculatingPanel As System.Windows.Forms.Panel
     Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
     Friend WithEvents ProgressLabel As System.Windows.Forms.Label
     Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
