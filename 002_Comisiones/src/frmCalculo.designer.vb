@@ -8,21 +8,21 @@ Partial Class frmCalculo
     Private Sub InitializeComponent()
         Me.PanelTop = New System.Windows.Forms.Panel()
         Me.TitleLabel = New System.Windows.Forms.Label()
-        Me.LabelUnit = New System.Windows.Forms.Label()
+        Me.LabelEmployee = New System.Windows.Forms.Label()
         Me.lbl_manual = New System.Windows.Forms.Label()
         Me.PanelLeft = New System.Windows.Forms.Panel()
         Me.OverlayPanel = New System.Windows.Forms.Panel()
         Me.LabelStartDate = New System.Windows.Forms.Label()
-        Me.LabelTax = New System.Windows.Forms.Label()
-        Me.LabelPeriod = New System.Windows.Forms.Label()
-        Me.LabelBase = New System.Windows.Forms.Label()
-        Me.LabelTotal = New System.Windows.Forms.Label()
+        Me.LabelStartDateValue = New System.Windows.Forms.Label()
+        Me.LabelEndDate = New System.Windows.Forms.Label()
+        Me.LabelEndDateValue = New System.Windows.Forms.Label()
+        Me.LabelStartCalendar = New System.Windows.Forms.Label()
         Me.StartCalendar = New System.Windows.Forms.MonthCalendar()
-        Me.LabelCommission = New System.Windows.Forms.Label()
+        Me.LabelEndCalendar = New System.Windows.Forms.Label()
         Me.EndCalendar = New System.Windows.Forms.MonthCalendar()
         Me.RateRadioButton = New System.Windows.Forms.RadioButton()
         Me.AmountRadioButton = New System.Windows.Forms.RadioButton()
-        Me.ActiveCheckBox = New System.Windows.Forms.CheckBox()
+        Me.CreditNotesCheckBox = New System.Windows.Forms.CheckBox()
         Me.DetailPanel = New System.Windows.Forms.Panel()
         Me.FirstTierBox = New System.Windows.Forms.TextBox()
         Me.BaseAmountBox2 = New System.Windows.Forms.TextBox()
@@ -43,61 +43,61 @@ Partial Class frmCalculo
         Me.SixthTargetBox = New System.Windows.Forms.TextBox()
         Me.OptionsPanel = New System.Windows.Forms.Panel()
         Me.PanelButtons = New System.Windows.Forms.Panel()
-        Me.CalculateButton2 = New System.Windows.Forms.Button()
+        Me.CalculateButton = New System.Windows.Forms.Button()
         Me.PrintButton = New System.Windows.Forms.Button()
-        Me.ButtonPanel = New System.Windows.Forms.Panel()
+        Me.CalculatingPanel = New System.Windows.Forms.Panel()
         Me.ProgressLabel = New System.Windows.Forms.Label()
         Me.LoadProgress = New System.Windows.Forms.ProgressBar()
         Me.ChartPanel = New System.Windows.Forms.Panel()
         Me.PanelGrid = New System.Windows.Forms.Panel()
         Me.GridCommissions = New System.Windows.Forms.DataGridView()
         Me.PanelSummary = New System.Windows.Forms.Panel()
-        Me.LabelSales = New System.Windows.Forms.Label()
-        Me.GridSales = New System.Windows.Forms.DataGridView()
-        Me.GridColumnFirst = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelStatus = New System.Windows.Forms.Label()
-        Me.MiddleInputBox = New System.Windows.Forms.TextBox()
-        Me.LabelE = New System.Windows.Forms.Label()
-        Me.BoxE = New System.Windows.Forms.TextBox()
-        Me.LabelF = New System.Windows.Forms.Label()
-        Me.BoxF = New System.Windows.Forms.TextBox()
-        Me.LabelFee = New System.Windows.Forms.Label()
-        Me.GridHistory = New System.Windows.Forms.DataGridView()
-        Me.GridColumnSecond = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelAmount = New System.Windows.Forms.Label()
-        Me.MiddleFooterBox = New System.Windows.Forms.TextBox()
-        Me.DiscountLabel = New System.Windows.Forms.Label()
-        Me.DiscountBox = New System.Windows.Forms.TextBox()
-        Me.AmountLabel = New System.Windows.Forms.Label()
-        Me.AmountBox = New System.Windows.Forms.TextBox()
-        Me.LabelPercent = New System.Windows.Forms.Label()
-        Me.GridTiers = New System.Windows.Forms.DataGridView()
-        Me.GridColumnThird = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.LabelTier = New System.Windows.Forms.Label()
-        Me.RightInputBox = New System.Windows.Forms.TextBox()
-        Me.PercentLabel = New System.Windows.Forms.Label()
-        Me.PercentBox = New System.Windows.Forms.TextBox()
-        Me.ValueLabelD = New System.Windows.Forms.Label()
-        Me.ValueBoxD = New System.Windows.Forms.TextBox()
+        Me.LabelCardDiscount = New System.Windows.Forms.Label()
+        Me.GridCardDiscount = New System.Windows.Forms.DataGridView()
+        Me.CardCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LabelCardPercent = New System.Windows.Forms.Label()
+        Me.CardPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelCardCredited = New System.Windows.Forms.Label()
+        Me.CardCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelCardDebited = New System.Windows.Forms.Label()
+        Me.CardDebitedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinity = New System.Windows.Forms.Label()
+        Me.GridAffinity = New System.Windows.Forms.DataGridView()
+        Me.AffinityCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LabelAffinityPercent = New System.Windows.Forms.Label()
+        Me.AffinityPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinityCredited = New System.Windows.Forms.Label()
+        Me.AffinityCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAffinityDebited = New System.Windows.Forms.Label()
+        Me.AffinityDebitedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebit = New System.Windows.Forms.Label()
+        Me.GridAutoDebit = New System.Windows.Forms.DataGridView()
+        Me.BankCodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.LabelAutoDebitPercent = New System.Windows.Forms.Label()
+        Me.AutoDebitPercentBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebitCredited = New System.Windows.Forms.Label()
+        Me.AutoDebitCreditedBox = New System.Windows.Forms.TextBox()
+        Me.LabelAutoDebitDebited = New System.Windows.Forms.Label()
+        Me.AutoDebitDebitedBox = New System.Windows.Forms.TextBox()
         Me.HintPanel = New System.Windows.Forms.Panel()
-        Me.InputPanel = New System.Windows.Forms.Panel()
-        Me.CustomerLabel = New System.Windows.Forms.Label()
-        Me.CustomerBox = New System.Windows.Forms.TextBox()
-        Me.DateLabel = New System.Windows.Forms.Label()
-        Me.DateBox = New System.Windows.Forms.TextBox()
-        Me.ResultLabel = New System.Windows.Forms.Label()
-        Me.AmountTextBox = New System.Windows.Forms.TextBox()
-        Me.BaseAmountLabel = New System.Windows.Forms.Label()
-        Me.BaseAmountBox = New System.Windows.Forms.TextBox()
-        Me.NameLabel = New System.Windows.Forms.Label()
-        Me.QuantityBox = New System.Windows.Forms.TextBox()
-        Me.NameBox = New System.Windows.Forms.TextBox()
+        Me.TotalsPanel = New System.Windows.Forms.Panel()
+        Me.UnreconciledCreditLabel = New System.Windows.Forms.Label()
+        Me.UnreconciledCreditBox = New System.Windows.Forms.TextBox()
+        Me.UnreconciledDebitLabel = New System.Windows.Forms.Label()
+        Me.UnreconciledDebitBox = New System.Windows.Forms.TextBox()
+        Me.TotalCommissionsLabel = New System.Windows.Forms.Label()
+        Me.TotalCommissionsBox = New System.Windows.Forms.TextBox()
+        Me.SalaryLabel = New System.Windows.Forms.Label()
+        Me.SalaryBox = New System.Windows.Forms.TextBox()
+        Me.TotalPayLabel = New System.Windows.Forms.Label()
+        Me.TotalPayBox = New System.Windows.Forms.TextBox()
+        Me.CommissionsSumBox = New System.Windows.Forms.TextBox()
         Me.FooterPanel = New System.Windows.Forms.Panel()
-        Me.CommissionLabel = New System.Windows.Forms.Label()
-        Me.CommissionBox = New System.Windows.Forms.TextBox()
-        Me.CalculateButton = New System.Windows.Forms.Button()
-        Me.CloseButton = New System.Windows.Forms.Button()
-        Me.ClearButton = New System.Windows.Forms.Button()
+        Me.BaseSalaryLabel = New System.Windows.Forms.Label()
+        Me.BaseSalaryBox = New System.Windows.Forms.TextBox()
+        Me.EditSalaryButton = New System.Windows.Forms.Button()
+        Me.AcceptSalaryButton = New System.Windows.Forms.Button()
+        Me.CancelSalaryButton = New System.Windows.Forms.Button()
         Me.PanelTop.SuspendLayout()
         Me.PanelLeft.SuspendLayout()
         Me.OverlayPanel.SuspendLayout()
@@ -105,16 +105,16 @@ Partial Class frmCalculo
         Me.DetailOverlayPanel.SuspendLayout()
         Me.OptionsPanel.SuspendLayout()
         Me.PanelButtons.SuspendLayout()
-        Me.ButtonPanel.SuspendLayout()
+        Me.CalculatingPanel.SuspendLayout()
         Me.ChartPanel.SuspendLayout()
         Me.PanelGrid.SuspendLayout()
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelSummary.SuspendLayout()
-        CType(Me.GridSales, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridHistory, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GridTiers, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridCardDiscount, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.HintPanel.SuspendLayout()
-        Me.InputPanel.SuspendLayout()
+        Me.TotalsPanel.SuspendLayout()
         Me.FooterPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -122,18 +122,18 @@ Partial Class frmCalculo
         '
         Me.PanelTop.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
         Me.PanelTop.Controls.Add(Me.TitleLabel)
-        Me.PanelTop.Controls.Add(Me.LabelUnit)
+        Me.PanelTop.Controls.Add(Me.LabelEmployee)
         Me.PanelTop.Controls.Add(Me.lbl_manual)
         Me.PanelTop.Controls.Add(Me.PanelLeft)
         Me.PanelTop.Controls.Add(Me.DetailPanel)
         Me.PanelTop.Controls.Add(Me.DetailOverlayPanel)
         Me.PanelTop.Controls.Add(Me.OptionsPanel)
         Me.PanelTop.Controls.Add(Me.PanelButtons)
-        Me.PanelTop.Controls.Add(Me.CalculateButton2)
+        Me.PanelTop.Controls.Add(Me.CalculateButton)
         Me.PanelTop.Controls.Add(Me.PrintButton)
-        Me.PanelTop.Controls.Add(Me.ButtonPanel)
+        Me.PanelTop.Controls.Add(Me.CalculatingPanel)
         Me.PanelTop.Controls.Add(Me.ChartPanel)
-        Me.PanelTop.Controls.Add(Me.InputPanel)
+        Me.PanelTop.Controls.Add(Me.TotalsPanel)
         Me.PanelTop.Controls.Add(Me.FooterPanel)
         Me.PanelTop.Location = New System.Drawing.Point(0, 0)
         Me.PanelTop.Name = "PanelTop"
@@ -151,15 +151,15 @@ Partial Class frmCalculo
         Me.TitleLabel.TabIndex = 0
         Me.TitleLabel.Text = "Cálculo de Comisiones"
         '
-        'LabelUnit
+        'LabelEmployee
         '
-        Me.LabelUnit.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelUnit.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.LabelUnit.Location = New System.Drawing.Point(72, 40)
-        Me.LabelUnit.Name = "LabelUnit"
-        Me.LabelUnit.Size = New System.Drawing.Size(500, 20)
-        Me.LabelUnit.TabIndex = 1
-        Me.LabelUnit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelEmployee.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEmployee.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.LabelEmployee.Location = New System.Drawing.Point(72, 40)
+        Me.LabelEmployee.Name = "LabelEmployee"
+        Me.LabelEmployee.Size = New System.Drawing.Size(500, 20)
+        Me.LabelEmployee.TabIndex = 1
+        Me.LabelEmployee.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'lbl_manual
         '
@@ -177,13 +177,13 @@ Partial Class frmCalculo
         '
         Me.PanelLeft.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.PanelLeft.Controls.Add(Me.OverlayPanel)
-        Me.PanelLeft.Controls.Add(Me.LabelTotal)
+        Me.PanelLeft.Controls.Add(Me.LabelStartCalendar)
         Me.PanelLeft.Controls.Add(Me.StartCalendar)
-        Me.PanelLeft.Controls.Add(Me.LabelCommission)
+        Me.PanelLeft.Controls.Add(Me.LabelEndCalendar)
         Me.PanelLeft.Controls.Add(Me.EndCalendar)
         Me.PanelLeft.Controls.Add(Me.RateRadioButton)
         Me.PanelLeft.Controls.Add(Me.AmountRadioButton)
-        Me.PanelLeft.Controls.Add(Me.ActiveCheckBox)
+        Me.PanelLeft.Controls.Add(Me.CreditNotesCheckBox)
         Me.PanelLeft.Location = New System.Drawing.Point(10, 70)
         Me.PanelLeft.Name = "PanelLeft"
         Me.PanelLeft.Size = New System.Drawing.Size(250, 470)
@@ -193,9 +193,9 @@ Partial Class frmCalculo
         '
         Me.OverlayPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
         Me.OverlayPanel.Controls.Add(Me.LabelStartDate)
-        Me.OverlayPanel.Controls.Add(Me.LabelTax)
-        Me.OverlayPanel.Controls.Add(Me.LabelPeriod)
-        Me.OverlayPanel.Controls.Add(Me.LabelBase)
+        Me.OverlayPanel.Controls.Add(Me.LabelStartDateValue)
+        Me.OverlayPanel.Controls.Add(Me.LabelEndDate)
+        Me.OverlayPanel.Controls.Add(Me.LabelEndDateValue)
         Me.OverlayPanel.Location = New System.Drawing.Point(0, 0)
         Me.OverlayPanel.Name = "OverlayPanel"
         Me.OverlayPanel.Size = New System.Drawing.Size(250, 470)
@@ -212,47 +212,47 @@ Partial Class frmCalculo
         Me.LabelStartDate.Text = "Fecha desde"
         Me.LabelStartDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelTax
+        'LabelStartDateValue
         '
-        Me.LabelTax.BackColor = System.Drawing.Color.White
-        Me.LabelTax.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelTax.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTax.Location = New System.Drawing.Point(12, 40)
-        Me.LabelTax.Name = "LabelTax"
-        Me.LabelTax.Size = New System.Drawing.Size(226, 30)
-        Me.LabelTax.TabIndex = 1
-        Me.LabelTax.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelStartDateValue.BackColor = System.Drawing.Color.White
+        Me.LabelStartDateValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabelStartDateValue.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelStartDateValue.Location = New System.Drawing.Point(12, 40)
+        Me.LabelStartDateValue.Name = "LabelStartDateValue"
+        Me.LabelStartDateValue.Size = New System.Drawing.Size(226, 30)
+        Me.LabelStartDateValue.TabIndex = 1
+        Me.LabelStartDateValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelPeriod
+        'LabelEndDate
         '
-        Me.LabelPeriod.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelPeriod.Location = New System.Drawing.Point(12, 200)
-        Me.LabelPeriod.Name = "LabelPeriod"
-        Me.LabelPeriod.Size = New System.Drawing.Size(226, 18)
-        Me.LabelPeriod.TabIndex = 2
-        Me.LabelPeriod.Text = "Fecha hasta"
-        Me.LabelPeriod.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndDate.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndDate.Location = New System.Drawing.Point(12, 200)
+        Me.LabelEndDate.Name = "LabelEndDate"
+        Me.LabelEndDate.Size = New System.Drawing.Size(226, 18)
+        Me.LabelEndDate.TabIndex = 2
+        Me.LabelEndDate.Text = "Fecha hasta"
+        Me.LabelEndDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelBase
+        'LabelEndDateValue
         '
-        Me.LabelBase.BackColor = System.Drawing.Color.White
-        Me.LabelBase.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.LabelBase.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelBase.Location = New System.Drawing.Point(12, 232)
-        Me.LabelBase.Name = "LabelBase"
-        Me.LabelBase.Size = New System.Drawing.Size(226, 30)
-        Me.LabelBase.TabIndex = 3
-        Me.LabelBase.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndDateValue.BackColor = System.Drawing.Color.White
+        Me.LabelEndDateValue.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LabelEndDateValue.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndDateValue.Location = New System.Drawing.Point(12, 232)
+        Me.LabelEndDateValue.Name = "LabelEndDateValue"
+        Me.LabelEndDateValue.Size = New System.Drawing.Size(226, 30)
+        Me.LabelEndDateValue.TabIndex = 3
+        Me.LabelEndDateValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'LabelTotal
+        'LabelStartCalendar
         '
-        Me.LabelTotal.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelTotal.Location = New System.Drawing.Point(12, 8)
-        Me.LabelTotal.Name = "LabelTotal"
-        Me.LabelTotal.Size = New System.Drawing.Size(226, 18)
-        Me.LabelTotal.TabIndex = 1
-        Me.LabelTotal.Text = "Fecha desde"
-        Me.LabelTotal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelStartCalendar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelStartCalendar.Location = New System.Drawing.Point(12, 8)
+        Me.LabelStartCalendar.Name = "LabelStartCalendar"
+        Me.LabelStartCalendar.Size = New System.Drawing.Size(226, 18)
+        Me.LabelStartCalendar.TabIndex = 1
+        Me.LabelStartCalendar.Text = "Fecha desde"
+        Me.LabelStartCalendar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'StartCalendar
         '
@@ -262,15 +262,15 @@ Partial Class frmCalculo
         Me.StartCalendar.Name = "StartCalendar"
         Me.StartCalendar.TabIndex = 2
         '
-        'LabelCommission
+        'LabelEndCalendar
         '
-        Me.LabelCommission.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelCommission.Location = New System.Drawing.Point(12, 200)
-        Me.LabelCommission.Name = "LabelCommission"
-        Me.LabelCommission.Size = New System.Drawing.Size(226, 18)
-        Me.LabelCommission.TabIndex = 3
-        Me.LabelCommission.Text = "Fecha hasta"
-        Me.LabelCommission.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.LabelEndCalendar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelEndCalendar.Location = New System.Drawing.Point(12, 200)
+        Me.LabelEndCalendar.Name = "LabelEndCalendar"
+        Me.LabelEndCalendar.Size = New System.Drawing.Size(226, 18)
+        Me.LabelEndCalendar.TabIndex = 3
+        Me.LabelEndCalendar.Text = "Fecha hasta"
+        Me.LabelEndCalendar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'EndCalendar
         '
@@ -300,14 +300,14 @@ Partial Class frmCalculo
         Me.AmountRadioButton.TabStop = True
         Me.AmountRadioButton.Text = "Por importe"
         '
-        'ActiveCheckBox
+        'CreditNotesCheckBox
         '
-        Me.ActiveCheckBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ActiveCheckBox.Location = New System.Drawing.Point(12, 438)
-        Me.ActiveCheckBox.Name = "ActiveCheckBox"
-        Me.ActiveCheckBox.Size = New System.Drawing.Size(226, 20)
-        Me.ActiveCheckBox.TabIndex = 7
-        Me.ActiveCheckBox.Text = "Incluir abonos"
+        Me.CreditNotesCheckBox.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CreditNotesCheckBox.Location = New System.Drawing.Point(12, 438)
+        Me.CreditNotesCheckBox.Name = "CreditNotesCheckBox"
+        Me.CreditNotesCheckBox.Size = New System.Drawing.Size(226, 20)
+        Me.CreditNotesCheckBox.TabIndex = 7
+        Me.CreditNotesCheckBox.Text = "Incluir abonos"
         '
         'DetailPanel
         '
@@ -522,17 +522,17 @@ Partial Class frmCalculo
         Me.PanelButtons.Size = New System.Drawing.Size(250, 54)
         Me.PanelButtons.TabIndex = 7
         '
-        'CalculateButton2
+        'CalculateButton
         '
-        Me.CalculateButton2.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.CalculateButton2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CalculateButton2.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalculateButton2.Location = New System.Drawing.Point(10, 610)
-        Me.CalculateButton2.Name = "CalculateButton2"
-        Me.CalculateButton2.Size = New System.Drawing.Size(250, 50)
-        Me.CalculateButton2.TabIndex = 8
-        Me.CalculateButton2.Text = "Calcular"
-        Me.CalculateButton2.UseVisualStyleBackColor = False
+        Me.CalculateButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.CalculateButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CalculateButton.Font = New System.Drawing.Font("Arial", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CalculateButton.Location = New System.Drawing.Point(10, 610)
+        Me.CalculateButton.Name = "CalculateButton"
+        Me.CalculateButton.Size = New System.Drawing.Size(250, 50)
+        Me.CalculateButton.TabIndex = 8
+        Me.CalculateButton.Text = "Calcular"
+        Me.CalculateButton.UseVisualStyleBackColor = False
         '
         'PrintButton
         '
@@ -547,16 +547,16 @@ Partial Class frmCalculo
         Me.PrintButton.UseVisualStyleBackColor = False
         Me.PrintButton.Visible = False
         '
-        'ButtonPanel
+        'CalculatingPanel
         '
-        Me.ButtonPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.ButtonPanel.Controls.Add(Me.ProgressLabel)
-        Me.ButtonPanel.Controls.Add(Me.LoadProgress)
-        Me.ButtonPanel.Location = New System.Drawing.Point(10, 610)
-        Me.ButtonPanel.Name = "ButtonPanel"
-        Me.ButtonPanel.Size = New System.Drawing.Size(250, 50)
-        Me.ButtonPanel.TabIndex = 10
-        Me.ButtonPanel.Visible = False
+        Me.CalculatingPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.CalculatingPanel.Controls.Add(Me.ProgressLabel)
+        Me.CalculatingPanel.Controls.Add(Me.LoadProgress)
+        Me.CalculatingPanel.Location = New System.Drawing.Point(10, 610)
+        Me.CalculatingPanel.Name = "CalculatingPanel"
+        Me.CalculatingPanel.Size = New System.Drawing.Size(250, 50)
+        Me.CalculatingPanel.TabIndex = 10
+        Me.CalculatingPanel.Visible = False
         '
         'ProgressLabel
         '
@@ -608,311 +608,311 @@ Partial Class frmCalculo
         '
         'PanelSummary
         '
-        Me.PanelSummary.Controls.Add(Me.LabelSales)
-        Me.PanelSummary.Controls.Add(Me.GridSales)
-        Me.PanelSummary.Controls.Add(Me.LabelStatus)
-        Me.PanelSummary.Controls.Add(Me.MiddleInputBox)
-        Me.PanelSummary.Controls.Add(Me.LabelE)
-        Me.PanelSummary.Controls.Add(Me.BoxE)
-        Me.PanelSummary.Controls.Add(Me.LabelF)
-        Me.PanelSummary.Controls.Add(Me.BoxF)
-        Me.PanelSummary.Controls.Add(Me.LabelFee)
-        Me.PanelSummary.Controls.Add(Me.GridHistory)
-        Me.PanelSummary.Controls.Add(Me.LabelAmount)
-        Me.PanelSummary.Controls.Add(Me.MiddleFooterBox)
-        Me.PanelSummary.Controls.Add(Me.DiscountLabel)
-        Me.PanelSummary.Controls.Add(Me.DiscountBox)
-        Me.PanelSummary.Controls.Add(Me.AmountLabel)
-        Me.PanelSummary.Controls.Add(Me.AmountBox)
-        Me.PanelSummary.Controls.Add(Me.LabelPercent)
-        Me.PanelSummary.Controls.Add(Me.GridTiers)
-        Me.PanelSummary.Controls.Add(Me.LabelTier)
-        Me.PanelSummary.Controls.Add(Me.RightInputBox)
-        Me.PanelSummary.Controls.Add(Me.PercentLabel)
-        Me.PanelSummary.Controls.Add(Me.PercentBox)
-        Me.PanelSummary.Controls.Add(Me.ValueLabelD)
-        Me.PanelSummary.Controls.Add(Me.ValueBoxD)
+        Me.PanelSummary.Controls.Add(Me.LabelCardDiscount)
+        Me.PanelSummary.Controls.Add(Me.GridCardDiscount)
+        Me.PanelSummary.Controls.Add(Me.LabelCardPercent)
+        Me.PanelSummary.Controls.Add(Me.CardPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelCardCredited)
+        Me.PanelSummary.Controls.Add(Me.CardCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelCardDebited)
+        Me.PanelSummary.Controls.Add(Me.CardDebitedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinity)
+        Me.PanelSummary.Controls.Add(Me.GridAffinity)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityPercent)
+        Me.PanelSummary.Controls.Add(Me.AffinityPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityCredited)
+        Me.PanelSummary.Controls.Add(Me.AffinityCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAffinityDebited)
+        Me.PanelSummary.Controls.Add(Me.AffinityDebitedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebit)
+        Me.PanelSummary.Controls.Add(Me.GridAutoDebit)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitPercent)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitPercentBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitCredited)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitCreditedBox)
+        Me.PanelSummary.Controls.Add(Me.LabelAutoDebitDebited)
+        Me.PanelSummary.Controls.Add(Me.AutoDebitDebitedBox)
         Me.PanelSummary.Controls.Add(Me.HintPanel)
         Me.PanelSummary.Location = New System.Drawing.Point(5, 140)
         Me.PanelSummary.Name = "PanelSummary"
         Me.PanelSummary.Size = New System.Drawing.Size(710, 310)
         Me.PanelSummary.TabIndex = 1
         '
-        'LabelSales
+        'LabelCardDiscount
         '
-        Me.LabelSales.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelSales.Location = New System.Drawing.Point(0, 0)
-        Me.LabelSales.Name = "LabelSales"
-        Me.LabelSales.Size = New System.Drawing.Size(232, 18)
-        Me.LabelSales.TabIndex = 0
-        Me.LabelSales.Text = "Descuento con tarjeta"
-        Me.LabelSales.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelCardDiscount.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelCardDiscount.Location = New System.Drawing.Point(0, 0)
+        Me.LabelCardDiscount.Name = "LabelCardDiscount"
+        Me.LabelCardDiscount.Size = New System.Drawing.Size(232, 18)
+        Me.LabelCardDiscount.TabIndex = 0
+        Me.LabelCardDiscount.Text = "Descuento con tarjeta"
+        Me.LabelCardDiscount.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridSales
+        'GridCardDiscount
         '
-        Me.GridSales.AllowUserToAddRows = False
-        Me.GridSales.AllowUserToDeleteRows = False
-        Me.GridSales.BackgroundColor = System.Drawing.Color.White
-        Me.GridSales.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridSales.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnFirst})
-        Me.GridSales.Location = New System.Drawing.Point(0, 20)
-        Me.GridSales.Name = "GridSales"
-        Me.GridSales.ReadOnly = True
-        Me.GridSales.RowHeadersVisible = False
-        Me.GridSales.Size = New System.Drawing.Size(232, 190)
-        Me.GridSales.TabIndex = 1
-        Me.GridSales.Visible = False
+        Me.GridCardDiscount.AllowUserToAddRows = False
+        Me.GridCardDiscount.AllowUserToDeleteRows = False
+        Me.GridCardDiscount.BackgroundColor = System.Drawing.Color.White
+        Me.GridCardDiscount.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridCardDiscount.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CardCodeColumn})
+        Me.GridCardDiscount.Location = New System.Drawing.Point(0, 20)
+        Me.GridCardDiscount.Name = "GridCardDiscount"
+        Me.GridCardDiscount.ReadOnly = True
+        Me.GridCardDiscount.RowHeadersVisible = False
+        Me.GridCardDiscount.Size = New System.Drawing.Size(232, 190)
+        Me.GridCardDiscount.TabIndex = 1
+        Me.GridCardDiscount.Visible = False
         '
-        'GridColumnFirst
+        'CardCodeColumn
         '
-        Me.GridColumnFirst.DataPropertyName = "tjcod"
-        Me.GridColumnFirst.HeaderText = "Tarjeta"
-        Me.GridColumnFirst.Name = "tjcod"
-        Me.GridColumnFirst.ReadOnly = True
+        Me.CardCodeColumn.DataPropertyName = "tjcod"
+        Me.CardCodeColumn.HeaderText = "Tarjeta"
+        Me.CardCodeColumn.Name = "tjcod"
+        Me.CardCodeColumn.ReadOnly = True
         '
-        'LabelStatus
+        'LabelCardPercent
         '
-        Me.LabelStatus.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelStatus.Location = New System.Drawing.Point(0, 218)
-        Me.LabelStatus.Name = "LabelStatus"
-        Me.LabelStatus.Size = New System.Drawing.Size(125, 16)
-        Me.LabelStatus.TabIndex = 2
-        Me.LabelStatus.Text = "Porcentaje"
+        Me.LabelCardPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardPercent.Location = New System.Drawing.Point(0, 218)
+        Me.LabelCardPercent.Name = "LabelCardPercent"
+        Me.LabelCardPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardPercent.TabIndex = 2
+        Me.LabelCardPercent.Text = "Porcentaje"
         '
-        'MiddleInputBox
+        'CardPercentBox
         '
-        Me.MiddleInputBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MiddleInputBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.MiddleInputBox.Location = New System.Drawing.Point(132, 216)
-        Me.MiddleInputBox.Name = "MiddleInputBox"
-        Me.MiddleInputBox.ReadOnly = True
-        Me.MiddleInputBox.Size = New System.Drawing.Size(100, 20)
-        Me.MiddleInputBox.TabIndex = 3
-        Me.MiddleInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardPercentBox.Location = New System.Drawing.Point(132, 216)
+        Me.CardPercentBox.Name = "CardPercentBox"
+        Me.CardPercentBox.ReadOnly = True
+        Me.CardPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardPercentBox.TabIndex = 3
+        Me.CardPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelE
+        'LabelCardCredited
         '
-        Me.LabelE.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelE.Location = New System.Drawing.Point(0, 244)
-        Me.LabelE.Name = "LabelE"
-        Me.LabelE.Size = New System.Drawing.Size(125, 16)
-        Me.LabelE.TabIndex = 4
-        Me.LabelE.Text = "Acreditado"
+        Me.LabelCardCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardCredited.Location = New System.Drawing.Point(0, 244)
+        Me.LabelCardCredited.Name = "LabelCardCredited"
+        Me.LabelCardCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardCredited.TabIndex = 4
+        Me.LabelCardCredited.Text = "Acreditado"
         '
-        'BoxE
+        'CardCreditedBox
         '
-        Me.BoxE.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BoxE.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BoxE.Location = New System.Drawing.Point(132, 242)
-        Me.BoxE.Name = "BoxE"
-        Me.BoxE.ReadOnly = True
-        Me.BoxE.Size = New System.Drawing.Size(100, 20)
-        Me.BoxE.TabIndex = 5
-        Me.BoxE.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardCreditedBox.Location = New System.Drawing.Point(132, 242)
+        Me.CardCreditedBox.Name = "CardCreditedBox"
+        Me.CardCreditedBox.ReadOnly = True
+        Me.CardCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardCreditedBox.TabIndex = 5
+        Me.CardCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelF
+        'LabelCardDebited
         '
-        Me.LabelF.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelF.Location = New System.Drawing.Point(0, 270)
-        Me.LabelF.Name = "LabelF"
-        Me.LabelF.Size = New System.Drawing.Size(125, 16)
-        Me.LabelF.TabIndex = 6
-        Me.LabelF.Text = "Debitado"
+        Me.LabelCardDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelCardDebited.Location = New System.Drawing.Point(0, 270)
+        Me.LabelCardDebited.Name = "LabelCardDebited"
+        Me.LabelCardDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelCardDebited.TabIndex = 6
+        Me.LabelCardDebited.Text = "Debitado"
         '
-        'BoxF
+        'CardDebitedBox
         '
-        Me.BoxF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BoxF.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BoxF.Location = New System.Drawing.Point(132, 268)
-        Me.BoxF.Name = "BoxF"
-        Me.BoxF.ReadOnly = True
-        Me.BoxF.Size = New System.Drawing.Size(100, 20)
-        Me.BoxF.TabIndex = 7
-        Me.BoxF.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CardDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CardDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CardDebitedBox.Location = New System.Drawing.Point(132, 268)
+        Me.CardDebitedBox.Name = "CardDebitedBox"
+        Me.CardDebitedBox.ReadOnly = True
+        Me.CardDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.CardDebitedBox.TabIndex = 7
+        Me.CardDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelFee
+        'LabelAffinity
         '
-        Me.LabelFee.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelFee.Location = New System.Drawing.Point(238, 0)
-        Me.LabelFee.Name = "LabelFee"
-        Me.LabelFee.Size = New System.Drawing.Size(232, 18)
-        Me.LabelFee.TabIndex = 8
-        Me.LabelFee.Text = "Afinidad"
-        Me.LabelFee.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelAffinity.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAffinity.Location = New System.Drawing.Point(238, 0)
+        Me.LabelAffinity.Name = "LabelAffinity"
+        Me.LabelAffinity.Size = New System.Drawing.Size(232, 18)
+        Me.LabelAffinity.TabIndex = 8
+        Me.LabelAffinity.Text = "Afinidad"
+        Me.LabelAffinity.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridHistory
+        'GridAffinity
         '
-        Me.GridHistory.AllowUserToAddRows = False
-        Me.GridHistory.AllowUserToDeleteRows = False
-        Me.GridHistory.BackgroundColor = System.Drawing.Color.White
-        Me.GridHistory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnSecond})
-        Me.GridHistory.Location = New System.Drawing.Point(238, 20)
-        Me.GridHistory.Name = "GridHistory"
-        Me.GridHistory.ReadOnly = True
-        Me.GridHistory.RowHeadersVisible = False
-        Me.GridHistory.Size = New System.Drawing.Size(232, 190)
-        Me.GridHistory.TabIndex = 9
-        Me.GridHistory.Visible = False
+        Me.GridAffinity.AllowUserToAddRows = False
+        Me.GridAffinity.AllowUserToDeleteRows = False
+        Me.GridAffinity.BackgroundColor = System.Drawing.Color.White
+        Me.GridAffinity.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridAffinity.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AffinityCodeColumn})
+        Me.GridAffinity.Location = New System.Drawing.Point(238, 20)
+        Me.GridAffinity.Name = "GridAffinity"
+        Me.GridAffinity.ReadOnly = True
+        Me.GridAffinity.RowHeadersVisible = False
+        Me.GridAffinity.Size = New System.Drawing.Size(232, 190)
+        Me.GridAffinity.TabIndex = 9
+        Me.GridAffinity.Visible = False
         '
-        'GridColumnSecond
+        'AffinityCodeColumn
         '
-        Me.GridColumnSecond.DataPropertyName = "afcod"
-        Me.GridColumnSecond.HeaderText = "Afinidad"
-        Me.GridColumnSecond.Name = "afcod"
-        Me.GridColumnSecond.ReadOnly = True
+        Me.AffinityCodeColumn.DataPropertyName = "afcod"
+        Me.AffinityCodeColumn.HeaderText = "Afinidad"
+        Me.AffinityCodeColumn.Name = "afcod"
+        Me.AffinityCodeColumn.ReadOnly = True
         '
-        'LabelAmount
+        'LabelAffinityPercent
         '
-        Me.LabelAmount.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelAmount.Location = New System.Drawing.Point(238, 218)
-        Me.LabelAmount.Name = "LabelAmount"
-        Me.LabelAmount.Size = New System.Drawing.Size(125, 16)
-        Me.LabelAmount.TabIndex = 10
-        Me.LabelAmount.Text = "Porcentaje"
+        Me.LabelAffinityPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityPercent.Location = New System.Drawing.Point(238, 218)
+        Me.LabelAffinityPercent.Name = "LabelAffinityPercent"
+        Me.LabelAffinityPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityPercent.TabIndex = 10
+        Me.LabelAffinityPercent.Text = "Porcentaje"
         '
-        'MiddleFooterBox
+        'AffinityPercentBox
         '
-        Me.MiddleFooterBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MiddleFooterBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.MiddleFooterBox.Location = New System.Drawing.Point(370, 216)
-        Me.MiddleFooterBox.Name = "MiddleFooterBox"
-        Me.MiddleFooterBox.ReadOnly = True
-        Me.MiddleFooterBox.Size = New System.Drawing.Size(100, 20)
-        Me.MiddleFooterBox.TabIndex = 11
-        Me.MiddleFooterBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityPercentBox.Location = New System.Drawing.Point(370, 216)
+        Me.AffinityPercentBox.Name = "AffinityPercentBox"
+        Me.AffinityPercentBox.ReadOnly = True
+        Me.AffinityPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityPercentBox.TabIndex = 11
+        Me.AffinityPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DiscountLabel
+        'LabelAffinityCredited
         '
-        Me.DiscountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DiscountLabel.Location = New System.Drawing.Point(238, 244)
-        Me.DiscountLabel.Name = "DiscountLabel"
-        Me.DiscountLabel.Size = New System.Drawing.Size(125, 16)
-        Me.DiscountLabel.TabIndex = 12
-        Me.DiscountLabel.Text = "Acreditado"
+        Me.LabelAffinityCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityCredited.Location = New System.Drawing.Point(238, 244)
+        Me.LabelAffinityCredited.Name = "LabelAffinityCredited"
+        Me.LabelAffinityCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityCredited.TabIndex = 12
+        Me.LabelAffinityCredited.Text = "Acreditado"
         '
-        'DiscountBox
+        'AffinityCreditedBox
         '
-        Me.DiscountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DiscountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DiscountBox.Location = New System.Drawing.Point(370, 242)
-        Me.DiscountBox.Name = "DiscountBox"
-        Me.DiscountBox.ReadOnly = True
-        Me.DiscountBox.Size = New System.Drawing.Size(100, 20)
-        Me.DiscountBox.TabIndex = 13
-        Me.DiscountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityCreditedBox.Location = New System.Drawing.Point(370, 242)
+        Me.AffinityCreditedBox.Name = "AffinityCreditedBox"
+        Me.AffinityCreditedBox.ReadOnly = True
+        Me.AffinityCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityCreditedBox.TabIndex = 13
+        Me.AffinityCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'AmountLabel
+        'LabelAffinityDebited
         '
-        Me.AmountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountLabel.Location = New System.Drawing.Point(238, 270)
-        Me.AmountLabel.Name = "AmountLabel"
-        Me.AmountLabel.Size = New System.Drawing.Size(125, 16)
-        Me.AmountLabel.TabIndex = 14
-        Me.AmountLabel.Text = "Debitado"
+        Me.LabelAffinityDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAffinityDebited.Location = New System.Drawing.Point(238, 270)
+        Me.LabelAffinityDebited.Name = "LabelAffinityDebited"
+        Me.LabelAffinityDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAffinityDebited.TabIndex = 14
+        Me.LabelAffinityDebited.Text = "Debitado"
         '
-        'AmountBox
+        'AffinityDebitedBox
         '
-        Me.AmountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountBox.Location = New System.Drawing.Point(370, 268)
-        Me.AmountBox.Name = "AmountBox"
-        Me.AmountBox.ReadOnly = True
-        Me.AmountBox.Size = New System.Drawing.Size(100, 20)
-        Me.AmountBox.TabIndex = 15
-        Me.AmountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AffinityDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AffinityDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AffinityDebitedBox.Location = New System.Drawing.Point(370, 268)
+        Me.AffinityDebitedBox.Name = "AffinityDebitedBox"
+        Me.AffinityDebitedBox.ReadOnly = True
+        Me.AffinityDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AffinityDebitedBox.TabIndex = 15
+        Me.AffinityDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'LabelPercent
+        'LabelAutoDebit
         '
-        Me.LabelPercent.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LabelPercent.Location = New System.Drawing.Point(476, 0)
-        Me.LabelPercent.Name = "LabelPercent"
-        Me.LabelPercent.Size = New System.Drawing.Size(232, 18)
-        Me.LabelPercent.TabIndex = 16
-        Me.LabelPercent.Text = "Débito automático"
-        Me.LabelPercent.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.LabelAutoDebit.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelAutoDebit.Location = New System.Drawing.Point(476, 0)
+        Me.LabelAutoDebit.Name = "LabelAutoDebit"
+        Me.LabelAutoDebit.Size = New System.Drawing.Size(232, 18)
+        Me.LabelAutoDebit.TabIndex = 16
+        Me.LabelAutoDebit.Text = "Débito automático"
+        Me.LabelAutoDebit.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'GridTiers
+        'GridAutoDebit
         '
-        Me.GridTiers.AllowUserToAddRows = False
-        Me.GridTiers.AllowUserToDeleteRows = False
-        Me.GridTiers.BackgroundColor = System.Drawing.Color.White
-        Me.GridTiers.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GridTiers.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.GridColumnThird})
-        Me.GridTiers.Location = New System.Drawing.Point(476, 20)
-        Me.GridTiers.Name = "GridTiers"
-        Me.GridTiers.ReadOnly = True
-        Me.GridTiers.RowHeadersVisible = False
-        Me.GridTiers.Size = New System.Drawing.Size(232, 190)
-        Me.GridTiers.TabIndex = 17
-        Me.GridTiers.Visible = False
+        Me.GridAutoDebit.AllowUserToAddRows = False
+        Me.GridAutoDebit.AllowUserToDeleteRows = False
+        Me.GridAutoDebit.BackgroundColor = System.Drawing.Color.White
+        Me.GridAutoDebit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.GridAutoDebit.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.BankCodeColumn})
+        Me.GridAutoDebit.Location = New System.Drawing.Point(476, 20)
+        Me.GridAutoDebit.Name = "GridAutoDebit"
+        Me.GridAutoDebit.ReadOnly = True
+        Me.GridAutoDebit.RowHeadersVisible = False
+        Me.GridAutoDebit.Size = New System.Drawing.Size(232, 190)
+        Me.GridAutoDebit.TabIndex = 17
+        Me.GridAutoDebit.Visible = False
         '
-        'GridColumnThird
+        'BankCodeColumn
         '
-        Me.GridColumnThird.DataPropertyName = "bancod"
-        Me.GridColumnThird.HeaderText = "Banco"
-        Me.GridColumnThird.Name = "bancod"
-        Me.GridColumnThird.ReadOnly = True
+        Me.BankCodeColumn.DataPropertyName = "bancod"
+        Me.BankCodeColumn.HeaderText = "Banco"
+        Me.BankCodeColumn.Name = "bancod"
+        Me.BankCodeColumn.ReadOnly = True
         '
-        'LabelTier
+        'LabelAutoDebitPercent
         '
-        Me.LabelTier.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.LabelTier.Location = New System.Drawing.Point(476, 218)
-        Me.LabelTier.Name = "LabelTier"
-        Me.LabelTier.Size = New System.Drawing.Size(125, 16)
-        Me.LabelTier.TabIndex = 18
-        Me.LabelTier.Text = "Porcentaje"
+        Me.LabelAutoDebitPercent.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitPercent.Location = New System.Drawing.Point(476, 218)
+        Me.LabelAutoDebitPercent.Name = "LabelAutoDebitPercent"
+        Me.LabelAutoDebitPercent.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitPercent.TabIndex = 18
+        Me.LabelAutoDebitPercent.Text = "Porcentaje"
         '
-        'RightInputBox
+        'AutoDebitPercentBox
         '
-        Me.RightInputBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.RightInputBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.RightInputBox.Location = New System.Drawing.Point(608, 216)
-        Me.RightInputBox.Name = "RightInputBox"
-        Me.RightInputBox.ReadOnly = True
-        Me.RightInputBox.Size = New System.Drawing.Size(100, 20)
-        Me.RightInputBox.TabIndex = 19
-        Me.RightInputBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitPercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitPercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitPercentBox.Location = New System.Drawing.Point(608, 216)
+        Me.AutoDebitPercentBox.Name = "AutoDebitPercentBox"
+        Me.AutoDebitPercentBox.ReadOnly = True
+        Me.AutoDebitPercentBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitPercentBox.TabIndex = 19
+        Me.AutoDebitPercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'PercentLabel
+        'LabelAutoDebitCredited
         '
-        Me.PercentLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.PercentLabel.Location = New System.Drawing.Point(476, 244)
-        Me.PercentLabel.Name = "PercentLabel"
-        Me.PercentLabel.Size = New System.Drawing.Size(125, 16)
-        Me.PercentLabel.TabIndex = 20
-        Me.PercentLabel.Text = "Acreditado"
+        Me.LabelAutoDebitCredited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitCredited.Location = New System.Drawing.Point(476, 244)
+        Me.LabelAutoDebitCredited.Name = "LabelAutoDebitCredited"
+        Me.LabelAutoDebitCredited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitCredited.TabIndex = 20
+        Me.LabelAutoDebitCredited.Text = "Acreditado"
         '
-        'PercentBox
+        'AutoDebitCreditedBox
         '
-        Me.PercentBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PercentBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.PercentBox.Location = New System.Drawing.Point(608, 242)
-        Me.PercentBox.Name = "PercentBox"
-        Me.PercentBox.ReadOnly = True
-        Me.PercentBox.Size = New System.Drawing.Size(100, 20)
-        Me.PercentBox.TabIndex = 21
-        Me.PercentBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitCreditedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitCreditedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitCreditedBox.Location = New System.Drawing.Point(608, 242)
+        Me.AutoDebitCreditedBox.Name = "AutoDebitCreditedBox"
+        Me.AutoDebitCreditedBox.ReadOnly = True
+        Me.AutoDebitCreditedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitCreditedBox.TabIndex = 21
+        Me.AutoDebitCreditedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ValueLabelD
+        'LabelAutoDebitDebited
         '
-        Me.ValueLabelD.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ValueLabelD.Location = New System.Drawing.Point(476, 270)
-        Me.ValueLabelD.Name = "ValueLabelD"
-        Me.ValueLabelD.Size = New System.Drawing.Size(125, 16)
-        Me.ValueLabelD.TabIndex = 22
-        Me.ValueLabelD.Text = "Debitado"
+        Me.LabelAutoDebitDebited.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.LabelAutoDebitDebited.Location = New System.Drawing.Point(476, 270)
+        Me.LabelAutoDebitDebited.Name = "LabelAutoDebitDebited"
+        Me.LabelAutoDebitDebited.Size = New System.Drawing.Size(125, 16)
+        Me.LabelAutoDebitDebited.TabIndex = 22
+        Me.LabelAutoDebitDebited.Text = "Debitado"
         '
-        'ValueBoxD
+        'AutoDebitDebitedBox
         '
-        Me.ValueBoxD.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ValueBoxD.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ValueBoxD.Location = New System.Drawing.Point(608, 268)
-        Me.ValueBoxD.Name = "ValueBoxD"
-        Me.ValueBoxD.ReadOnly = True
-        Me.ValueBoxD.Size = New System.Drawing.Size(100, 20)
-        Me.ValueBoxD.TabIndex = 23
-        Me.ValueBoxD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.AutoDebitDebitedBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.AutoDebitDebitedBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.AutoDebitDebitedBox.Location = New System.Drawing.Point(608, 268)
+        Me.AutoDebitDebitedBox.Name = "AutoDebitDebitedBox"
+        Me.AutoDebitDebitedBox.ReadOnly = True
+        Me.AutoDebitDebitedBox.Size = New System.Drawing.Size(100, 20)
+        Me.AutoDebitDebitedBox.TabIndex = 23
+        Me.AutoDebitDebitedBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'HintPanel
         '
@@ -922,210 +922,210 @@ Partial Class frmCalculo
         Me.HintPanel.TabIndex = 24
         Me.HintPanel.Visible = False
         '
-        'InputPanel
+        'TotalsPanel
         '
-        Me.InputPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.InputPanel.Controls.Add(Me.CustomerLabel)
-        Me.InputPanel.Controls.Add(Me.CustomerBox)
-        Me.InputPanel.Controls.Add(Me.DateLabel)
-        Me.InputPanel.Controls.Add(Me.DateBox)
-        Me.InputPanel.Controls.Add(Me.ResultLabel)
-        Me.InputPanel.Controls.Add(Me.AmountTextBox)
-        Me.InputPanel.Controls.Add(Me.BaseAmountLabel)
-        Me.InputPanel.Controls.Add(Me.BaseAmountBox)
-        Me.InputPanel.Controls.Add(Me.NameLabel)
-        Me.InputPanel.Controls.Add(Me.QuantityBox)
-        Me.InputPanel.Controls.Add(Me.NameBox)
-        Me.InputPanel.Location = New System.Drawing.Point(270, 533)
-        Me.InputPanel.Name = "InputPanel"
-        Me.InputPanel.Size = New System.Drawing.Size(720, 69)
-        Me.InputPanel.TabIndex = 12
+        Me.TotalsPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledCreditLabel)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledCreditBox)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledDebitLabel)
+        Me.TotalsPanel.Controls.Add(Me.UnreconciledDebitBox)
+        Me.TotalsPanel.Controls.Add(Me.TotalCommissionsLabel)
+        Me.TotalsPanel.Controls.Add(Me.TotalCommissionsBox)
+        Me.TotalsPanel.Controls.Add(Me.SalaryLabel)
+        Me.TotalsPanel.Controls.Add(Me.SalaryBox)
+        Me.TotalsPanel.Controls.Add(Me.TotalPayLabel)
+        Me.TotalsPanel.Controls.Add(Me.TotalPayBox)
+        Me.TotalsPanel.Controls.Add(Me.CommissionsSumBox)
+        Me.TotalsPanel.Location = New System.Drawing.Point(270, 533)
+        Me.TotalsPanel.Name = "TotalsPanel"
+        Me.TotalsPanel.Size = New System.Drawing.Size(720, 69)
+        Me.TotalsPanel.TabIndex = 12
         '
-        'CustomerLabel
+        'UnreconciledCreditLabel
         '
-        Me.CustomerLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CustomerLabel.Location = New System.Drawing.Point(10, 10)
-        Me.CustomerLabel.Name = "CustomerLabel"
-        Me.CustomerLabel.Size = New System.Drawing.Size(135, 16)
-        Me.CustomerLabel.TabIndex = 0
-        Me.CustomerLabel.Text = "Acreditado sin conciliar"
+        Me.UnreconciledCreditLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledCreditLabel.Location = New System.Drawing.Point(10, 10)
+        Me.UnreconciledCreditLabel.Name = "UnreconciledCreditLabel"
+        Me.UnreconciledCreditLabel.Size = New System.Drawing.Size(135, 16)
+        Me.UnreconciledCreditLabel.TabIndex = 0
+        Me.UnreconciledCreditLabel.Text = "Acreditado sin conciliar"
         '
-        'CustomerBox
+        'UnreconciledCreditBox
         '
-        Me.CustomerBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CustomerBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CustomerBox.Location = New System.Drawing.Point(145, 8)
-        Me.CustomerBox.Name = "CustomerBox"
-        Me.CustomerBox.ReadOnly = True
-        Me.CustomerBox.Size = New System.Drawing.Size(90, 20)
-        Me.CustomerBox.TabIndex = 1
-        Me.CustomerBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.UnreconciledCreditBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UnreconciledCreditBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledCreditBox.Location = New System.Drawing.Point(145, 8)
+        Me.UnreconciledCreditBox.Name = "UnreconciledCreditBox"
+        Me.UnreconciledCreditBox.ReadOnly = True
+        Me.UnreconciledCreditBox.Size = New System.Drawing.Size(90, 20)
+        Me.UnreconciledCreditBox.TabIndex = 1
+        Me.UnreconciledCreditBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'DateLabel
+        'UnreconciledDebitLabel
         '
-        Me.DateLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DateLabel.Location = New System.Drawing.Point(250, 10)
-        Me.DateLabel.Name = "DateLabel"
-        Me.DateLabel.Size = New System.Drawing.Size(135, 16)
-        Me.DateLabel.TabIndex = 2
-        Me.DateLabel.Text = "Debitado sin conciliar"
+        Me.UnreconciledDebitLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledDebitLabel.Location = New System.Drawing.Point(250, 10)
+        Me.UnreconciledDebitLabel.Name = "UnreconciledDebitLabel"
+        Me.UnreconciledDebitLabel.Size = New System.Drawing.Size(135, 16)
+        Me.UnreconciledDebitLabel.TabIndex = 2
+        Me.UnreconciledDebitLabel.Text = "Debitado sin conciliar"
         '
-        'DateBox
+        'UnreconciledDebitBox
         '
-        Me.DateBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.DateBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.DateBox.Location = New System.Drawing.Point(385, 8)
-        Me.DateBox.Name = "DateBox"
-        Me.DateBox.ReadOnly = True
-        Me.DateBox.Size = New System.Drawing.Size(90, 20)
-        Me.DateBox.TabIndex = 3
-        Me.DateBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.UnreconciledDebitBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.UnreconciledDebitBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.UnreconciledDebitBox.Location = New System.Drawing.Point(385, 8)
+        Me.UnreconciledDebitBox.Name = "UnreconciledDebitBox"
+        Me.UnreconciledDebitBox.ReadOnly = True
+        Me.UnreconciledDebitBox.Size = New System.Drawing.Size(90, 20)
+        Me.UnreconciledDebitBox.TabIndex = 3
+        Me.UnreconciledDebitBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'ResultLabel
+        'TotalCommissionsLabel
         '
-        Me.ResultLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.ResultLabel.Location = New System.Drawing.Point(10, 40)
-        Me.ResultLabel.Name = "ResultLabel"
-        Me.ResultLabel.Size = New System.Drawing.Size(135, 16)
-        Me.ResultLabel.TabIndex = 4
-        Me.ResultLabel.Text = "Total comisiones"
+        Me.TotalCommissionsLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalCommissionsLabel.Location = New System.Drawing.Point(10, 40)
+        Me.TotalCommissionsLabel.Name = "TotalCommissionsLabel"
+        Me.TotalCommissionsLabel.Size = New System.Drawing.Size(135, 16)
+        Me.TotalCommissionsLabel.TabIndex = 4
+        Me.TotalCommissionsLabel.Text = "Total comisiones"
         '
-        'AmountTextBox
+        'TotalCommissionsBox
         '
-        Me.AmountTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmountTextBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.AmountTextBox.Location = New System.Drawing.Point(145, 38)
-        Me.AmountTextBox.Name = "AmountTextBox"
-        Me.AmountTextBox.ReadOnly = True
-        Me.AmountTextBox.Size = New System.Drawing.Size(90, 20)
-        Me.AmountTextBox.TabIndex = 5
-        Me.AmountTextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TotalCommissionsBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TotalCommissionsBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalCommissionsBox.Location = New System.Drawing.Point(145, 38)
+        Me.TotalCommissionsBox.Name = "TotalCommissionsBox"
+        Me.TotalCommissionsBox.ReadOnly = True
+        Me.TotalCommissionsBox.Size = New System.Drawing.Size(90, 20)
+        Me.TotalCommissionsBox.TabIndex = 5
+        Me.TotalCommissionsBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'BaseAmountLabel
+        'SalaryLabel
         '
-        Me.BaseAmountLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BaseAmountLabel.Location = New System.Drawing.Point(250, 40)
-        Me.BaseAmountLabel.Name = "BaseAmountLabel"
-        Me.BaseAmountLabel.Size = New System.Drawing.Size(135, 16)
-        Me.BaseAmountLabel.TabIndex = 6
-        Me.BaseAmountLabel.Text = "Sueldo"
+        Me.SalaryLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.SalaryLabel.Location = New System.Drawing.Point(250, 40)
+        Me.SalaryLabel.Name = "SalaryLabel"
+        Me.SalaryLabel.Size = New System.Drawing.Size(135, 16)
+        Me.SalaryLabel.TabIndex = 6
+        Me.SalaryLabel.Text = "Sueldo"
         '
-        'BaseAmountBox
+        'SalaryBox
         '
-        Me.BaseAmountBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.BaseAmountBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.BaseAmountBox.Location = New System.Drawing.Point(385, 38)
-        Me.BaseAmountBox.Name = "BaseAmountBox"
-        Me.BaseAmountBox.ReadOnly = True
-        Me.BaseAmountBox.Size = New System.Drawing.Size(90, 20)
-        Me.BaseAmountBox.TabIndex = 7
-        Me.BaseAmountBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.SalaryBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.SalaryBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.SalaryBox.Location = New System.Drawing.Point(385, 38)
+        Me.SalaryBox.Name = "SalaryBox"
+        Me.SalaryBox.ReadOnly = True
+        Me.SalaryBox.Size = New System.Drawing.Size(90, 20)
+        Me.SalaryBox.TabIndex = 7
+        Me.SalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'NameLabel
+        'TotalPayLabel
         '
-        Me.NameLabel.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.NameLabel.Location = New System.Drawing.Point(490, 40)
-        Me.NameLabel.Name = "NameLabel"
-        Me.NameLabel.Size = New System.Drawing.Size(135, 16)
-        Me.NameLabel.TabIndex = 8
-        Me.NameLabel.Text = "Total a cobrar"
+        Me.TotalPayLabel.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalPayLabel.Location = New System.Drawing.Point(490, 40)
+        Me.TotalPayLabel.Name = "TotalPayLabel"
+        Me.TotalPayLabel.Size = New System.Drawing.Size(135, 16)
+        Me.TotalPayLabel.TabIndex = 8
+        Me.TotalPayLabel.Text = "Total a cobrar"
         '
-        'QuantityBox
+        'TotalPayBox
         '
-        Me.QuantityBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.QuantityBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.QuantityBox.Location = New System.Drawing.Point(625, 38)
-        Me.QuantityBox.Name = "QuantityBox"
-        Me.QuantityBox.ReadOnly = True
-        Me.QuantityBox.Size = New System.Drawing.Size(90, 20)
-        Me.QuantityBox.TabIndex = 9
-        Me.QuantityBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.TotalPayBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TotalPayBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.TotalPayBox.Location = New System.Drawing.Point(625, 38)
+        Me.TotalPayBox.Name = "TotalPayBox"
+        Me.TotalPayBox.ReadOnly = True
+        Me.TotalPayBox.Size = New System.Drawing.Size(90, 20)
+        Me.TotalPayBox.TabIndex = 9
+        Me.TotalPayBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'NameBox
+        'CommissionsSumBox
         '
-        Me.NameBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.NameBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.NameBox.Location = New System.Drawing.Point(625, 8)
-        Me.NameBox.Name = "NameBox"
-        Me.NameBox.ReadOnly = True
-        Me.NameBox.Size = New System.Drawing.Size(90, 20)
-        Me.NameBox.TabIndex = 10
-        Me.NameBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.NameBox.Visible = False
+        Me.CommissionsSumBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CommissionsSumBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.CommissionsSumBox.Location = New System.Drawing.Point(625, 8)
+        Me.CommissionsSumBox.Name = "CommissionsSumBox"
+        Me.CommissionsSumBox.ReadOnly = True
+        Me.CommissionsSumBox.Size = New System.Drawing.Size(90, 20)
+        Me.CommissionsSumBox.TabIndex = 10
+        Me.CommissionsSumBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.CommissionsSumBox.Visible = False
         '
         'FooterPanel
         '
         Me.FooterPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(242, Byte), Integer))
-        Me.FooterPanel.Controls.Add(Me.CommissionLabel)
-        Me.FooterPanel.Controls.Add(Me.CommissionBox)
-        Me.FooterPanel.Controls.Add(Me.CalculateButton)
-        Me.FooterPanel.Controls.Add(Me.CloseButton)
-        Me.FooterPanel.Controls.Add(Me.ClearButton)
+        Me.FooterPanel.Controls.Add(Me.BaseSalaryLabel)
+        Me.FooterPanel.Controls.Add(Me.BaseSalaryBox)
+        Me.FooterPanel.Controls.Add(Me.EditSalaryButton)
+        Me.FooterPanel.Controls.Add(Me.AcceptSalaryButton)
+        Me.FooterPanel.Controls.Add(Me.CancelSalaryButton)
         Me.FooterPanel.Location = New System.Drawing.Point(270, 610)
         Me.FooterPanel.Name = "FooterPanel"
         Me.FooterPanel.Size = New System.Drawing.Size(720, 50)
         Me.FooterPanel.TabIndex = 13
         '
-        'CommissionLabel
+        'BaseSalaryLabel
         '
-        Me.CommissionLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CommissionLabel.Location = New System.Drawing.Point(10, 17)
-        Me.CommissionLabel.Name = "CommissionLabel"
-        Me.CommissionLabel.Size = New System.Drawing.Size(130, 16)
-        Me.CommissionLabel.TabIndex = 0
-        Me.CommissionLabel.Text = "Sueldo base"
+        Me.BaseSalaryLabel.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BaseSalaryLabel.Location = New System.Drawing.Point(10, 17)
+        Me.BaseSalaryLabel.Name = "BaseSalaryLabel"
+        Me.BaseSalaryLabel.Size = New System.Drawing.Size(130, 16)
+        Me.BaseSalaryLabel.TabIndex = 0
+        Me.BaseSalaryLabel.Text = "Sueldo base"
         '
-        'CommissionBox
+        'BaseSalaryBox
         '
-        Me.CommissionBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.CommissionBox.Font = New System.Drawing.Font("Arial", 9.0!)
-        Me.CommissionBox.Location = New System.Drawing.Point(145, 14)
-        Me.CommissionBox.Name = "CommissionBox"
-        Me.CommissionBox.ReadOnly = True
-        Me.CommissionBox.Size = New System.Drawing.Size(100, 20)
-        Me.CommissionBox.TabIndex = 1
-        Me.CommissionBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.BaseSalaryBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.BaseSalaryBox.Font = New System.Drawing.Font("Arial", 9.0!)
+        Me.BaseSalaryBox.Location = New System.Drawing.Point(145, 14)
+        Me.BaseSalaryBox.Name = "BaseSalaryBox"
+        Me.BaseSalaryBox.ReadOnly = True
+        Me.BaseSalaryBox.Size = New System.Drawing.Size(100, 20)
+        Me.BaseSalaryBox.TabIndex = 1
+        Me.BaseSalaryBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'CalculateButton
+        'EditSalaryButton
         '
-        Me.CalculateButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.CalculateButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CalculateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CalculateButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.CalculateButton.Location = New System.Drawing.Point(260, 8)
-        Me.CalculateButton.Name = "CalculateButton"
-        Me.CalculateButton.Size = New System.Drawing.Size(120, 34)
-        Me.CalculateButton.TabIndex = 2
-        Me.CalculateButton.Text = "Cambiar"
-        Me.CalculateButton.UseVisualStyleBackColor = False
+        Me.EditSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.EditSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.EditSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.EditSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.EditSalaryButton.Location = New System.Drawing.Point(260, 8)
+        Me.EditSalaryButton.Name = "EditSalaryButton"
+        Me.EditSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.EditSalaryButton.TabIndex = 2
+        Me.EditSalaryButton.Text = "Cambiar"
+        Me.EditSalaryButton.UseVisualStyleBackColor = False
         '
-        'CloseButton
+        'AcceptSalaryButton
         '
-        Me.CloseButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CloseButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.CloseButton.Location = New System.Drawing.Point(390, 8)
-        Me.CloseButton.Name = "CloseButton"
-        Me.CloseButton.Size = New System.Drawing.Size(120, 34)
-        Me.CloseButton.TabIndex = 3
-        Me.CloseButton.Text = "Aceptar"
-        Me.CloseButton.UseVisualStyleBackColor = False
-        Me.CloseButton.Visible = False
+        Me.AcceptSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.AcceptSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.AcceptSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AcceptSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.AcceptSalaryButton.Location = New System.Drawing.Point(390, 8)
+        Me.AcceptSalaryButton.Name = "AcceptSalaryButton"
+        Me.AcceptSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.AcceptSalaryButton.TabIndex = 3
+        Me.AcceptSalaryButton.Text = "Aceptar"
+        Me.AcceptSalaryButton.UseVisualStyleBackColor = False
+        Me.AcceptSalaryButton.Visible = False
         '
-        'ClearButton
+        'CancelSalaryButton
         '
-        Me.ClearButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ClearButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearButton.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.ClearButton.Location = New System.Drawing.Point(520, 8)
-        Me.ClearButton.Name = "ClearButton"
-        Me.ClearButton.Size = New System.Drawing.Size(120, 34)
-        Me.ClearButton.TabIndex = 4
-        Me.ClearButton.Text = "Cancelar"
-        Me.ClearButton.UseVisualStyleBackColor = False
-        Me.ClearButton.Visible = False
+        Me.CancelSalaryButton.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.CancelSalaryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CancelSalaryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CancelSalaryButton.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelSalaryButton.Location = New System.Drawing.Point(520, 8)
+        Me.CancelSalaryButton.Name = "CancelSalaryButton"
+        Me.CancelSalaryButton.Size = New System.Drawing.Size(120, 34)
+        Me.CancelSalaryButton.TabIndex = 4
+        Me.CancelSalaryButton.Text = "Cancelar"
+        Me.CancelSalaryButton.UseVisualStyleBackColor = False
+        Me.CancelSalaryButton.Visible = False
         '
         'frmCalculo
         '
@@ -1147,18 +1147,18 @@ Partial Class frmCalculo
         Me.DetailOverlayPanel.PerformLayout()
         Me.OptionsPanel.ResumeLayout(False)
         Me.PanelButtons.ResumeLayout(False)
-        Me.ButtonPanel.ResumeLayout(False)
+        Me.CalculatingPanel.ResumeLayout(False)
         Me.ChartPanel.ResumeLayout(False)
         Me.PanelGrid.ResumeLayout(False)
         CType(Me.GridCommissions, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PanelSummary.ResumeLayout(False)
         Me.PanelSummary.PerformLayout()
-        CType(Me.GridSales, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GridTiers, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridCardDiscount, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridAffinity, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridAutoDebit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.HintPanel.ResumeLayout(False)
-        Me.InputPanel.ResumeLayout(False)
-        Me.InputPanel.PerformLayout()
+        Me.TotalsPanel.ResumeLayout(False)
+        Me.TotalsPanel.PerformLayout()
         Me.FooterPanel.ResumeLayout(False)
         Me.FooterPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -1167,50 +1167,50 @@ Partial Class frmCalculo
 
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents BaseAmountBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents BaseAmountLabel As System.Windows.Forms.Label
+    Friend WithEvents SalaryLabel As System.Windows.Forms.Label
     Friend WithEvents FourthSourceBox As System.Windows.Forms.TextBox
     Friend WithEvents RateLabel As System.Windows.Forms.Label
     Friend WithEvents FirstTierBox As System.Windows.Forms.TextBox
     Friend WithEvents TotalLabel As System.Windows.Forms.Label
     Friend WithEvents SalesBox As System.Windows.Forms.TextBox
     Friend WithEvents SalesLabel As System.Windows.Forms.Label
-    Friend WithEvents InputPanel As System.Windows.Forms.Panel
-    Friend WithEvents CommissionLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalsPanel As System.Windows.Forms.Panel
+    Friend WithEvents BaseSalaryLabel As System.Windows.Forms.Label
     Friend WithEvents NotesLabel As System.Windows.Forms.Label
     Friend WithEvents StatusLabel As System.Windows.Forms.Label
-    Friend WithEvents QuantityBox As System.Windows.Forms.TextBox
-    Friend WithEvents NameBox As System.Windows.Forms.TextBox
-    Friend WithEvents BaseAmountBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalPayBox As System.Windows.Forms.TextBox
+    Friend WithEvents CommissionsSumBox As System.Windows.Forms.TextBox
+    Friend WithEvents SalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents CodeLabel As System.Windows.Forms.Label
-    Friend WithEvents NameLabel As System.Windows.Forms.Label
-    Friend WithEvents ButtonPanel As System.Windows.Forms.Panel
+    Friend WithEvents TotalPayLabel As System.Windows.Forms.Label
+    Friend WithEvents CalculatingPanel As System.Windows.Forms.Panel
     Friend WithEvents LoadProgress As System.Windows.Forms.ProgressBar
     Friend WithEvents ProgressLabel As System.Windows.Forms.Label
     Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
-    Friend WithEvents AmountTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents ResultLabel As System.Windows.Forms.Label
-    Friend WithEvents DateBox As System.Windows.Forms.TextBox
-    Friend WithEvents DateLabel As System.Windows.Forms.Label
-    Friend WithEvents CustomerBox As System.Windows.Forms.TextBox
-    Friend WithEvents CustomerLabel As System.Windows.Forms.Label
-    Friend WithEvents ValueBoxD As System.Windows.Forms.TextBox
-    Friend WithEvents ValueLabelD As System.Windows.Forms.Label
-    Friend WithEvents PercentBox As System.Windows.Forms.TextBox
-    Friend WithEvents PercentLabel As System.Windows.Forms.Label
-    Friend WithEvents AmountBox As System.Windows.Forms.TextBox
-    Friend WithEvents AmountLabel As System.Windows.Forms.Label
-    Friend WithEvents DiscountBox As System.Windows.Forms.TextBox
-    Friend WithEvents DiscountLabel As System.Windows.Forms.Label
-    Friend WithEvents BoxF As System.Windows.Forms.TextBox
-    Friend WithEvents LabelF As System.Windows.Forms.Label
-    Friend WithEvents BoxE As System.Windows.Forms.TextBox
-    Friend WithEvents LabelE As System.Windows.Forms.Label
+    Friend WithEvents TotalCommissionsBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalCommissionsLabel As System.Windows.Forms.Label
+    Friend WithEvents UnreconciledDebitBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnreconciledDebitLabel As System.Windows.Forms.Label
+    Friend WithEvents UnreconciledCreditBox As System.Windows.Forms.TextBox
+    Friend WithEvents UnreconciledCreditLabel As System.Windows.Forms.Label
+    Friend WithEvents AutoDebitDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAutoDebitDebited As System.Windows.Forms.Label
+    Friend WithEvents AutoDebitCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAutoDebitCredited As System.Windows.Forms.Label
+    Friend WithEvents AffinityDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAffinityDebited As System.Windows.Forms.Label
+    Friend WithEvents AffinityCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelAffinityCredited As System.Windows.Forms.Label
+    Friend WithEvents CardDebitedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCardDebited As System.Windows.Forms.Label
+    Friend WithEvents CardCreditedBox As System.Windows.Forms.TextBox
+    Friend WithEvents LabelCardCredited As System.Windows.Forms.Label
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
-    Friend WithEvents CalculateButton As System.Windows.Forms.Button
-    Friend WithEvents CommissionBox As System.Windows.Forms.TextBox
+    Friend WithEvents EditSalaryButton As System.Windows.Forms.Button
+    Friend WithEvents BaseSalaryBox As System.Windows.Forms.TextBox
     Friend WithEvents HintLabel As System.Windows.Forms.Label
-    Friend WithEvents ClearButton As System.Windows.Forms.Button
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents CancelSalaryButton As System.Windows.Forms.Button
+    Friend WithEvents AcceptSalaryButton As System.Windows.Forms.Button
     Friend WithEvents PrintButton As System.Windows.Forms.Button
     Friend WithEvents ItemColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents QuantityColumn As System.Windows.Forms.DataGridViewTextBoxColumn

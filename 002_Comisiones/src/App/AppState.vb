@@ -4,18 +4,18 @@ Module AppState
     Public MainConnection As OleDb.OleDbConnection
     Public SecondaryConnection As OleDb.OleDbConnection
     Public Resizer As Utilidades.Redimensionar
-    Public ReportPath As String
-    Public ReportTitle As String
-    Public ReportFooter As String
-    Public ReportHeader As String
-    Public ActiveFilter As String
+    Public Disk As String
+    Public Processor As String
+    Public Language As String
+    Public DiskAndProcessor As String
+    Public DatabaseName As String
     Public LanguageSetting As Utilidades.Idiomas
     Public HeaderColor As Color
     Public RowColor As Color
-    Public AlternateRowColor As Color
-    Public SelectedColor As Color
-    Public BorderColor As Color
-    Public TextColor As Color
+    Public ZoomColor1 As Color
+    Public ZoomColor2 As Color
+    Public ZoomColor3 As Color
+    Public ZoomColor4 As Color
     Public ColoringHelper As Utilidades.Colorear
     ''' <summary>
     ''' Only this field is created up front. The other fields stay Nothing and the colours stay
@@ -24,24 +24,24 @@ Module AppState
     Public InitialVariables As New Utilidades.VariablesIniciales
 
     Public Sub ApplyPanelVisibility(ByVal panel As Panel)
-        ' ActiveFilter must be set first, because Contains throws a NullReferenceException when it
+        ' DatabaseName must be set first, because Contains throws a NullReferenceException when it
         ' is Nothing. The match is ordinal and case-sensitive. When nothing matches, the panel
         ' keeps its current visibility.
-        If ActiveFilter.Contains(StringTable.ReadInternedString(20211)) Then
+        If DatabaseName.Contains(StringTable.ReadInternedString(20211)) Then
             panel.Visible = NumericConstants.GetInt32(25132)
         End If
     End Sub
 
-    Public Const SalesCode = "S" ' Se calcula sueldo
-    Public Const PercentCode = "P" ' Se calcula promociones
-    Public Const FixedCode = "F" ' Se calcula fijo inicio semana
-    Public Const SalesPercentCode = "SP" ' Se calcula sueldo y promociones
-    Public Const BonusCode = "B" ' Se calcula Base Imponible
-    Public Const BonusFixedCode = "BF" ' Se calcula Base Imponible inicio de semana
-    Public Const CommissionBonusCode = "CB" ' Se calcula Complemento Base imponible
-    Public Const CommissionBonusFixedCode = "CBF" ' Se calcula Complemento Base Imponible inicio de semana
-    Public Const SalesFixedCode = "SF" ' Se calcula Sueldo y fijo inicio semana
-    Public Const CommissionSalesFixedCode = "CSF" ' Se calcula Complemento Sueldo o fijo inicio semana
-    Public Const FullCalculationCode = "CPSPA" ' Se calcula Complemento Prom. Sueldo o Prom. Aportado
+    Public Const SalaryCode = "S" ' Se calcula sueldo
+    Public Const PromotionsCode = "P" ' Se calcula promociones
+    Public Const WeekStartFixedCode = "F" ' Se calcula fijo inicio semana
+    Public Const SalaryPromotionsCode = "SP" ' Se calcula sueldo y promociones
+    Public Const TaxableBaseCode = "B" ' Se calcula Base Imponible
+    Public Const TaxableBaseWeekStartCode = "BF" ' Se calcula Base Imponible inicio de semana
+    Public Const TaxableBaseSupplementCode = "CB" ' Se calcula Complemento Base imponible
+    Public Const TaxableBaseSupplementWeekStartCode = "CBF" ' Se calcula Complemento Base Imponible inicio de semana
+    Public Const SalaryWeekStartFixedCode = "SF" ' Se calcula Sueldo y fijo inicio semana
+    Public Const SalaryOrFixedSupplementCode = "CSF" ' Se calcula Complemento Sueldo o fijo inicio semana
+    Public Const PromotionsSupplementCode = "CPSPA" ' Se calcula Complemento Prom. Sueldo o Prom. Aportado
 End Module
 End Namespace

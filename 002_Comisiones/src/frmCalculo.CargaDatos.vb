@@ -3,7 +3,7 @@ Imports Utilidades
 Partial Public Class frmCalculo
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents GridColumnFirst As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CardCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailOverlayPanel As System.Windows.Forms.Panel
     Friend WithEvents FirstTargetBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelFirst As System.Windows.Forms.Label
@@ -18,8 +18,8 @@ Partial Public Class frmCalculo
     Friend WithEvents LabelFifth As System.Windows.Forms.Label
     Friend WithEvents SixthTargetBox As System.Windows.Forms.TextBox
     Friend WithEvents LabelSixth As System.Windows.Forms.Label
-    Friend WithEvents GridColumnSecond As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents GridColumnThird As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AffinityCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BankCodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnFourth As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnFifth As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GridColumnSixth As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -43,10 +43,10 @@ Partial Public Class frmCalculo
         ' The overlay takes PanelLeft's size so it covers that panel exactly.
         Me.OverlayPanel.Size = Me.PanelLeft.Size
         Me.OverlayPanel.Visible = App.NumericConstants.ReadInt32(11412) <> 0
-        Me.LabelCommission.Left = Me.EndCalendar.Left
-        Me.LabelCommission.Width = Me.EndCalendar.Width
-        Me.LabelTotal.Left = Me.StartCalendar.Left
-        Me.LabelTotal.Width = Me.StartCalendar.Width
+        Me.LabelEndCalendar.Left = Me.EndCalendar.Left
+        Me.LabelEndCalendar.Width = Me.EndCalendar.Width
+        Me.LabelStartCalendar.Left = Me.StartCalendar.Left
+        Me.LabelStartCalendar.Width = Me.StartCalendar.Width
     End Sub
     ''' <summary>
     ''' Both fields are reset first so a previous call's user never carries over; if the query
@@ -100,13 +100,13 @@ Partial Public Class frmCalculo
             ' FormatNumber's three TriState arguments are leading digit, parentheses for negatives
             ' and digit grouping; for example 1234.5 with 2 places and grouping on gives
             ' "1,234.50" under a culture with comma grouping.
-            BaseAmountBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
+            SalaryBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
                                               _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11452), TriState),
                                               CType(App.NumericConstants.ReadInt32(11456), TriState),
                                               CType(App.NumericConstants.ReadInt32(11460), TriState))
 
-            CommissionBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
+            BaseSalaryBox.Text = FormatNumber(rdr(App.StringTable.ReadInternedString(27061)),
                                               _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11464), TriState),
                                               CType(App.NumericConstants.ReadInt32(11468), TriState),
@@ -114,11 +114,11 @@ Partial Public Class frmCalculo
         Else
             ' With no record for this seller, both boxes show fixed defaults rounded to the same
             ' decimal places.
-            BaseAmountBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11476), _decimalPlaces,
+            SalaryBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11476), _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11480), TriState),
                                               CType(App.NumericConstants.ReadInt32(11484), TriState),
                                               CType(App.NumericConstants.ReadInt32(11488), TriState))
-            CommissionBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11492), _decimalPlaces,
+            BaseSalaryBox.Text = FormatNumber(App.NumericConstants.ReadInt32(11492), _decimalPlaces,
                                               CType(App.NumericConstants.ReadInt32(11496), TriState),
                                               CType(App.NumericConstants.ReadInt32(11500), TriState),
                                               CType(App.NumericConstants.ReadInt32(11504), TriState))

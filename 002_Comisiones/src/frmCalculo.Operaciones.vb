@@ -22,11 +22,11 @@ Partial Public Class frmCalculo
         Dim sTabla As String
         Dim ds As DataSet
 
-        Dim dTotal As Double = QueryAmount(sModo)
+        Dim dTotal As Double = QueryCreditNoteAmount(sModo)
         dPuntoObtenido = FindPercentage(dTotal, sModo)
         sTabla = ""
 
-        Dim sSQL As String
+        Dim sColumna As String
         Dim dr As DataGridViewRow
 
         Select Case sModo
@@ -67,10 +67,10 @@ Partial Public Class frmCalculo
                      sPuntoSolicitado & " = ?"
         End If
 
-        sTexto = RemoveAccents(sTexto)
+        sTexto = ConvertDateSeparators(sTexto)
 
         dAD = New OleDbDataAdapter(sTexto, AppState.MainConnection)
-        dAD.SelectCommand.Parameters.AddWithValue("?", RemoveAccents(_employee.codigo))
+        dAD.SelectCommand.Parameters.AddWithValue("?", ConvertDateSeparators(_employee.codigo))
         ds = New DataSet
 
         ' Both fills use the table name "Operaciones", so the FER rows from the second query are
@@ -87,7 +87,7 @@ Partial Public Class frmCalculo
         ' highlighting.
         If sModo <> MUTUO_TRANSFERIDO Then
 
-            dTotal = CDbl(QueryAmountObject(sModo))
+            dTotal = CDbl(QueryInvoiceAmount(sModo))
 
             ' This is a running total across calls. An empty box counts as 0.
             AccumulatedTextBox.Text = CStr(CDbl(IIf(AccumulatedTextBox.Text.Length = 0, "0", AccumulatedTextBox.Text)) + dTotal)
@@ -102,12 +102,12 @@ Partial Public Class frmCalculo
                      Format(StartCalendar.SelectionEnd, _dateFormat) & "# AND " & _
                      sPuntoEntregado & " = ?"
 
-            sTexto = RemoveAccents(sTexto)
+            sTexto = ConvertDateSeparators(sTexto)
 
             dAD = New OleDbDataAdapter(sTexto, AppState.MainConnection)
-            dAD.SelectCommand.Parameters.AddWithValue("?", RemoveAccents(_employee.codigo))
+            dAD.SelectCommand.Parameters.AddWithValue("?", ConvertDateSeparators(_employee.codigo))
 
-            Dim X As Integer = dAD.Fill(ds, "Operaciones")
+            dAD.Fill(ds, "Operaciones")
 
         End If
 
@@ -117,12 +117,12 @@ Partial Public Class frmCalculo
         dgv.DataSource = ds.Tables("Operaciones")
 
         If sModo <> MUTUO_TRANSFERIDO Then
-            sSQL = "Categoria"
+            sColumna = "Categoria"
             ' In MUTUO_ENTREGADO mode, FER rows are detected through the Cuenta column instead of
             ' Categoria.
-            If sModo = MUTUO_ENTREGADO Then sSQL = "Cuenta"
+            If sModo = MUTUO_ENTREGADO Then sColumna = "Cuenta"
             For Each dr In dgv.Rows
-                If dr.Cells(sSQL).Value = "FER" Then dr.DefaultCellStyle.BackColor = AppState.ColoringHelper.ObtenerColor_Foco
+                If dr.Cells(sColumna).Value = "FER" Then dr.DefaultCellStyle.BackColor = AppState.ColoringHelper.ObtenerColor_Foco
             Next
         End If
 

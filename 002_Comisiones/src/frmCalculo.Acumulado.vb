@@ -3,7 +3,7 @@ Partial Public Class frmCalculo
     Inherits System.Windows.Forms.Form
 
 #Region "Calculo Acumulado"
-    Private Sub CalculateTotals2()
+    Private Sub CalculateAccumulatedCommission()
         'Suma las ventas del periodo y calcula la comision de cada importe segun el porcentaje alcanzado
 
         Dim acumulado As Double
@@ -23,7 +23,7 @@ Partial Public Class frmCalculo
         acumulado = 0
         es_a = 0
 
-        dr = _connection.ConsultaBD_DataTableReader(RemoveAccents(_sql))
+        dr = _connection.ConsultaBD_DataTableReader(ConvertDateSeparators(_sql))
 
         While (dr.Read)
             es_pr = es_pr + dr.Item("Importe")

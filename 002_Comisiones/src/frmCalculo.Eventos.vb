@@ -15,7 +15,7 @@ Partial Public Class frmCalculo
         Dim posReporte As Point = New Point(Me.Left + ChartPanel.Left + My.Resources.Cons_Sep_Pixel, _
                                             Me.Top + PanelTop.Top + ChartPanel.Top + My.Resources.Cons_Sep_Pixel)
         Dim frmGrf As frmGrafico
-        Dim frmEsp As New frmEspera(AppState.MainConnection, posReporte, ChartPanel.Size, AppState.ColoringHelper, AppState.Resizer, AppState.ReportFooter)
+        Dim frmEsp As New frmEspera(AppState.MainConnection, posReporte, ChartPanel.Size, AppState.ColoringHelper, AppState.Resizer, AppState.Language)
         ' ShowDialog blocks here, so the chart form is only created after the wait dialog closes.
         frmEsp.ShowDialog()
         frmEsp.Dispose()
@@ -43,31 +43,31 @@ Partial Public Class frmCalculo
     ''' Runs on every text change, including changes made in code, and copies the text as is,
     ''' without parsing.
     ''' </summary>
-    Private Sub CopyFourthSource(sender As Object, e As EventArgs) Handles FourthSourceBox.TextChanged
+    Private Sub FourthSourceBox_TextChanged(sender As Object, e As EventArgs) Handles FourthSourceBox.TextChanged
         FourthTargetBox.Text = FourthSourceBox.Text
     End Sub
 
-    Private Sub CopyThirdSource(sender As Object, e As EventArgs) Handles BaseAmountBox2.TextChanged
+    Private Sub BaseAmountBox2_TextChanged(sender As Object, e As EventArgs) Handles BaseAmountBox2.TextChanged
         TextBoxThird.Text = BaseAmountBox2.Text
     End Sub
 
-    Private Sub CopySecondSource(sender As Object, e As EventArgs) Handles SalesAmountBox.TextChanged
+    Private Sub SalesAmountBox_TextChanged(sender As Object, e As EventArgs) Handles SalesAmountBox.TextChanged
         SecondTargetBox.Text = SalesAmountBox.Text
     End Sub
 
-    Private Sub CopyFirstSource(sender As Object, e As EventArgs) Handles CommissionTextBox.TextChanged
+    Private Sub CommissionTextBox_TextChanged(sender As Object, e As EventArgs) Handles CommissionTextBox.TextChanged
         FirstTargetBox.Text = CommissionTextBox.Text
     End Sub
 
     Private Sub HandleUnusedEvent(sender As Object, e As EventArgs) Handles UnusedTextBox.TextChanged
     End Sub
 
-    Private Sub CopySixthSource(sender As Object, e As EventArgs) Handles DiscountBox.TextChanged
-        SixthTargetBox.Text = DiscountBox.Text
+    Private Sub AffinityCreditedBox_TextChanged(sender As Object, e As EventArgs) Handles AffinityCreditedBox.TextChanged
+        SixthTargetBox.Text = AffinityCreditedBox.Text
     End Sub
 
-    Private Sub CopyFifthSource(sender As Object, e As EventArgs) Handles AmountBox.TextChanged
-        FifthTargetBox.Text = AmountBox.Text
+    Private Sub AffinityDebitedBox_TextChanged(sender As Object, e As EventArgs) Handles AffinityDebitedBox.TextChanged
+        FifthTargetBox.Text = AffinityDebitedBox.Text
     End Sub
 
     Private Sub SaveInstanceOnClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
