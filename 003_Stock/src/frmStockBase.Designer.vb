@@ -34,24 +34,24 @@ Partial Class frmStockBase
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.grid_Stock = New System.Windows.Forms.DataGridView()
         Me.codprod = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.CodigoCliente = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.msgArticulo = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Nombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.talla = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.color = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Stock = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.stockConsumoInterno = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.stockTC = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.codHijo = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.codigoExtra = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.stActual = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.stReal = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Stock_Real = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.coste = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.precio = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.codprov = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.nomprov = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.codsec = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.nomsec = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.costeTC = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.precioTC = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.codProdCliTC = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.coste_dev = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.pre_v_dev = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.id_linea_albaran = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.frDatos = New System.Windows.Forms.Panel()
@@ -305,7 +305,7 @@ Partial Class frmStockBase
         Me.grid_Stock.AllowUserToResizeRows = False
         Me.grid_Stock.BackgroundColor = System.Drawing.Color.White
         Me.grid_Stock.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.grid_Stock.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.codprod, Me.CodigoCliente, Me.Nombre, Me.talla, Me.color, Me.Stock, Me.stockConsumoInterno, Me.stockTC, Me.codHijo, Me.codigoExtra, Me.coste, Me.precio, Me.codprov, Me.nomprov, Me.codsec, Me.nomsec, Me.costeTC, Me.precioTC, Me.codProdCliTC})
+        Me.grid_Stock.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.codprod, Me.msgArticulo, Me.Nombre, Me.talla, Me.color, Me.Stock, Me.stockConsumoInterno, Me.stActual, Me.stReal, Me.Stock_Real, Me.coste, Me.precio, Me.codprov, Me.nomprov, Me.codsec, Me.nomsec, Me.coste_dev, Me.pre_v_dev, Me.id_linea_albaran})
         Me.grid_Stock.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grid_Stock.Location = New System.Drawing.Point(0, 24)
         Me.grid_Stock.MultiSelect = False
@@ -324,12 +324,12 @@ Partial Class frmStockBase
         Me.codprod.Visible = False
         Me.codprod.Width = 60
         '
-        'CodigoCliente
+        'msgArticulo
         '
-        Me.CodigoCliente.DataPropertyName = "msgArticulo"
-        Me.CodigoCliente.HeaderText = "Código"
-        Me.CodigoCliente.Name = "msgArticulo"
-        Me.CodigoCliente.Width = 100
+        Me.msgArticulo.DataPropertyName = "msgArticulo"
+        Me.msgArticulo.HeaderText = "Código"
+        Me.msgArticulo.Name = "msgArticulo"
+        Me.msgArticulo.Width = 100
         '
         'Nombre
         '
@@ -366,29 +366,29 @@ Partial Class frmStockBase
         Me.stockConsumoInterno.Name = "$st_Ci"
         Me.stockConsumoInterno.Width = 70
         '
-        'stockTC
+        'stActual
         '
-        Me.stockTC.DataPropertyName = "stActual"
-        Me.stockTC.HeaderText = "Stock actual"
-        Me.stockTC.Name = "stActual"
-        Me.stockTC.Visible = False
-        Me.stockTC.Width = 70
+        Me.stActual.DataPropertyName = "stActual"
+        Me.stActual.HeaderText = "Stock actual"
+        Me.stActual.Name = "stActual"
+        Me.stActual.Visible = False
+        Me.stActual.Width = 70
         '
-        'codHijo
+        'stReal
         '
-        Me.codHijo.DataPropertyName = "stReal"
-        Me.codHijo.HeaderText = "Stock real"
-        Me.codHijo.Name = "stReal"
-        Me.codHijo.Visible = False
-        Me.codHijo.Width = 70
+        Me.stReal.DataPropertyName = "stReal"
+        Me.stReal.HeaderText = "Stock real"
+        Me.stReal.Name = "stReal"
+        Me.stReal.Visible = False
+        Me.stReal.Width = 70
         '
-        'codigoExtra
+        'Stock_Real
         '
-        Me.codigoExtra.DataPropertyName = "Stock_Real"
-        Me.codigoExtra.HeaderText = "Stock real"
-        Me.codigoExtra.Name = "Stock_Real"
-        Me.codigoExtra.Visible = False
-        Me.codigoExtra.Width = 70
+        Me.Stock_Real.DataPropertyName = "Stock_Real"
+        Me.Stock_Real.HeaderText = "Stock real"
+        Me.Stock_Real.Name = "Stock_Real"
+        Me.Stock_Real.Visible = False
+        Me.Stock_Real.Width = 70
         '
         'coste
         '
@@ -434,29 +434,29 @@ Partial Class frmStockBase
         Me.nomsec.Name = "seccion"
         Me.nomsec.Width = 100
         '
-        'costeTC
+        'coste_dev
         '
-        Me.costeTC.DataPropertyName = "coste_dev"
-        Me.costeTC.HeaderText = "Coste dev."
-        Me.costeTC.Name = "coste_dev"
-        Me.costeTC.Visible = False
-        Me.costeTC.Width = 70
+        Me.coste_dev.DataPropertyName = "coste_dev"
+        Me.coste_dev.HeaderText = "Coste dev."
+        Me.coste_dev.Name = "coste_dev"
+        Me.coste_dev.Visible = False
+        Me.coste_dev.Width = 70
         '
-        'precioTC
+        'pre_v_dev
         '
-        Me.precioTC.DataPropertyName = "pre_v_dev"
-        Me.precioTC.HeaderText = "Precio dev."
-        Me.precioTC.Name = "pre_v_dev"
-        Me.precioTC.Visible = False
-        Me.precioTC.Width = 70
+        Me.pre_v_dev.DataPropertyName = "pre_v_dev"
+        Me.pre_v_dev.HeaderText = "Precio dev."
+        Me.pre_v_dev.Name = "pre_v_dev"
+        Me.pre_v_dev.Visible = False
+        Me.pre_v_dev.Width = 70
         '
-        'codProdCliTC
+        'id_linea_albaran
         '
-        Me.codProdCliTC.DataPropertyName = "id_linea_albaran"
-        Me.codProdCliTC.HeaderText = "Línea albarán"
-        Me.codProdCliTC.Name = "id_linea_albaran"
-        Me.codProdCliTC.Visible = False
-        Me.codProdCliTC.Width = 60
+        Me.id_linea_albaran.DataPropertyName = "id_linea_albaran"
+        Me.id_linea_albaran.HeaderText = "Línea albarán"
+        Me.id_linea_albaran.Name = "id_linea_albaran"
+        Me.id_linea_albaran.Visible = False
+        Me.id_linea_albaran.Width = 60
         '
         'Label24
         '

@@ -37,8 +37,8 @@ Partial Class frmStockBase
     ''' columns.
     ''' </summary>
     Friend WithEvents Nombre As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents costeTC As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents codProdCliTC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents coste_dev As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents id_linea_albaran As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents talla As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents color As System.Windows.Forms.DataGridViewTextBoxColumn
     ''' <summary>
@@ -47,19 +47,19 @@ Partial Class frmStockBase
     ''' instead.
     ''' </summary>
     Friend WithEvents Stock As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CodigoCliente As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents msgArticulo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents codprod As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents codprov As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents nomprov As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents codsec As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents nomsec As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents coste As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents precioTC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pre_v_dev As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents precio As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents stockConsumoInterno As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents codigoExtra As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents codHijo As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents stockTC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Stock_Real As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents stReal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents stActual As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BotonAyuda1 As BotonAyuda.BotonAyuda
     Friend WithEvents LocucionVoz1 As LocucionVoz.LocucionVoz
     Friend WithEvents txtCodBarras As System.Windows.Forms.TextBox
