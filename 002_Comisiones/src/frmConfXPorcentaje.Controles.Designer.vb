@@ -26,10 +26,10 @@ Partial Class frmConfXPorcentaje
     Friend WithEvents ButtonConfirm As System.Windows.Forms.Button
     Friend WithEvents PanelGrid As System.Windows.Forms.Panel
     Friend WithEvents GridRates As System.Windows.Forms.DataGridView
-    Friend WithEvents ButtonNext As System.Windows.Forms.Button
-    Friend WithEvents ButtonPrevious As System.Windows.Forms.Button
-    Friend WithEvents ButtonReset As System.Windows.Forms.Button
-    Friend WithEvents ButtonApply As System.Windows.Forms.Button
+    Friend WithEvents btnImportaReglas As System.Windows.Forms.Button
+    Friend WithEvents btnEliminar As System.Windows.Forms.Button
+    Friend WithEvents btBajar As System.Windows.Forms.Button
+    Friend WithEvents btSubir As System.Windows.Forms.Button
     Friend WithEvents PanelButtons As System.Windows.Forms.Panel
     Friend WithEvents TextPercentage As System.Windows.Forms.TextBox
     Friend WithEvents LabelRange As System.Windows.Forms.Label
@@ -41,10 +41,10 @@ Partial Class frmConfXPorcentaje
     Friend WithEvents PanelInput As System.Windows.Forms.Panel
     Friend WithEvents LabelStatus As System.Windows.Forms.Label
     Friend WithEvents LabelTotal As System.Windows.Forms.Label
-    Friend WithEvents ButtonRefresh As System.Windows.Forms.Button
+    Friend WithEvents btnXCampos As System.Windows.Forms.Button
     Friend WithEvents PanelLegend As System.Windows.Forms.Panel
-    Friend WithEvents TextCommission As System.Windows.Forms.TextBox
-    Friend WithEvents ButtonExport As System.Windows.Forms.Button
+    Friend WithEvents txtFiltroWhere As System.Windows.Forms.TextBox
+    Friend WithEvents btnAyudaFiltroWhere As System.Windows.Forms.Button
     Friend WithEvents lblTotalFilas As System.Windows.Forms.Label
     Friend WithEvents btnGuardarFiltro As System.Windows.Forms.Button
     Friend WithEvents btnFiltros As System.Windows.Forms.Button

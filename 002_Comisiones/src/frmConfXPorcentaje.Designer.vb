@@ -29,13 +29,13 @@ Partial Class frmConfXPorcentaje
         Me.PanelInput = New System.Windows.Forms.Panel()
         Me.PanelBody = New System.Windows.Forms.Panel()
         Me.LabelTotal = New System.Windows.Forms.Label()
-        Me.ButtonRefresh = New System.Windows.Forms.Button()
+        Me.btnXCampos = New System.Windows.Forms.Button()
         Me.TouchPanel = New PanelTactil.PanelTactil()
         Me.LabelAmount = New System.Windows.Forms.Label()
         Me.PanelLegend = New System.Windows.Forms.Panel()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.TextCommission = New System.Windows.Forms.TextBox()
-        Me.ButtonExport = New System.Windows.Forms.Button()
+        Me.txtFiltroWhere = New System.Windows.Forms.TextBox()
+        Me.btnAyudaFiltroWhere = New System.Windows.Forms.Button()
         Me.btnGuardarFiltro = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnFiltros = New System.Windows.Forms.Button()
@@ -59,10 +59,10 @@ Partial Class frmConfXPorcentaje
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.ButtonNext = New System.Windows.Forms.Button()
-        Me.ButtonPrevious = New System.Windows.Forms.Button()
-        Me.ButtonReset = New System.Windows.Forms.Button()
-        Me.ButtonApply = New System.Windows.Forms.Button()
+        Me.btnImportaReglas = New System.Windows.Forms.Button()
+        Me.btnEliminar = New System.Windows.Forms.Button()
+        Me.btBajar = New System.Windows.Forms.Button()
+        Me.btSubir = New System.Windows.Forms.Button()
         Me.PanelPercentage = New System.Windows.Forms.Panel()
         Me.LabelPercentage = New System.Windows.Forms.Label()
         Me.LabelCategory = New System.Windows.Forms.Label()
@@ -275,10 +275,10 @@ Partial Class frmConfXPorcentaje
         Me.PanelHeader.Controls.Add(Me.PanelInput)
         Me.PanelHeader.Controls.Add(Me.PanelButtons)
         Me.PanelHeader.Controls.Add(Me.PanelGrid)
-        Me.PanelHeader.Controls.Add(Me.ButtonNext)
-        Me.PanelHeader.Controls.Add(Me.ButtonPrevious)
-        Me.PanelHeader.Controls.Add(Me.ButtonReset)
-        Me.PanelHeader.Controls.Add(Me.ButtonApply)
+        Me.PanelHeader.Controls.Add(Me.btnImportaReglas)
+        Me.PanelHeader.Controls.Add(Me.btnEliminar)
+        Me.PanelHeader.Controls.Add(Me.btBajar)
+        Me.PanelHeader.Controls.Add(Me.btSubir)
         Me.PanelHeader.Controls.Add(Me.PanelPercentage)
         Me.PanelHeader.Location = New System.Drawing.Point(89, 69)
         Me.PanelHeader.Name = "Panel9"
@@ -299,7 +299,7 @@ Partial Class frmConfXPorcentaje
         'PanelBody
         '
         Me.PanelBody.Controls.Add(Me.LabelTotal)
-        Me.PanelBody.Controls.Add(Me.ButtonRefresh)
+        Me.PanelBody.Controls.Add(Me.btnXCampos)
         Me.PanelBody.Controls.Add(Me.TouchPanel)
         Me.PanelBody.Controls.Add(Me.LabelAmount)
         Me.PanelBody.Location = New System.Drawing.Point(0, 0)
@@ -316,20 +316,20 @@ Partial Class frmConfXPorcentaje
         Me.LabelTotal.TabIndex = 50
         Me.LabelTotal.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'ButtonRefresh
+        'btnXCampos
         '
-        Me.ButtonRefresh.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonRefresh.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonRefresh.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonRefresh.Image = CType(resources.GetObject("btnXCampos.Image"), System.Drawing.Image)
-        Me.ButtonRefresh.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonRefresh.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonRefresh.Location = New System.Drawing.Point(245, 14)
-        Me.ButtonRefresh.Name = "btnXCampos"
-        Me.ButtonRefresh.Size = New System.Drawing.Size(126, 28)
-        Me.ButtonRefresh.TabIndex = 47
-        Me.ButtonRefresh.Text = "Porcentaje"
-        Me.ButtonRefresh.UseVisualStyleBackColor = True
+        Me.btnXCampos.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btnXCampos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnXCampos.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnXCampos.Image = CType(resources.GetObject("btnXCampos.Image"), System.Drawing.Image)
+        Me.btnXCampos.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnXCampos.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btnXCampos.Location = New System.Drawing.Point(245, 14)
+        Me.btnXCampos.Name = "btnXCampos"
+        Me.btnXCampos.Size = New System.Drawing.Size(126, 28)
+        Me.btnXCampos.TabIndex = 47
+        Me.btnXCampos.Text = "Porcentaje"
+        Me.btnXCampos.UseVisualStyleBackColor = True
         '
         'TouchPanel
         '
@@ -363,8 +363,8 @@ Partial Class frmConfXPorcentaje
         'PanelLegend
         '
         Me.PanelLegend.Controls.Add(Me.PictureBox1)
-        Me.PanelLegend.Controls.Add(Me.TextCommission)
-        Me.PanelLegend.Controls.Add(Me.ButtonExport)
+        Me.PanelLegend.Controls.Add(Me.txtFiltroWhere)
+        Me.PanelLegend.Controls.Add(Me.btnAyudaFiltroWhere)
         Me.PanelLegend.Controls.Add(Me.btnGuardarFiltro)
         Me.PanelLegend.Controls.Add(Me.Label1)
         Me.PanelLegend.Controls.Add(Me.btnFiltros)
@@ -387,32 +387,32 @@ Partial Class frmConfXPorcentaje
         Me.PictureBox1.TabIndex = 43
         Me.PictureBox1.TabStop = False
         '
-        'TextCommission
+        'txtFiltroWhere
         '
-        Me.TextCommission.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextCommission.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextCommission.Location = New System.Drawing.Point(11, 55)
-        Me.TextCommission.Name = "txtFiltroWhere"
-        Me.TextCommission.Size = New System.Drawing.Size(408, 20)
-        Me.TextCommission.TabIndex = 11
-        Me.TextCommission.Text = "efum like '%FEDER%' and ciclo like '%2016%' and iconos=0 order by efum"
-        Me.TextCommission.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtFiltroWhere.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtFiltroWhere.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtFiltroWhere.Location = New System.Drawing.Point(11, 55)
+        Me.txtFiltroWhere.Name = "txtFiltroWhere"
+        Me.txtFiltroWhere.Size = New System.Drawing.Size(408, 20)
+        Me.txtFiltroWhere.TabIndex = 11
+        Me.txtFiltroWhere.Text = "efum like '%FEDER%' and ciclo like '%2016%' and iconos=0 order by efum"
+        Me.txtFiltroWhere.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
-        'ButtonExport
+        'btnAyudaFiltroWhere
         '
-        Me.ButtonExport.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonExport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonExport.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonExport.Image = CType(resources.GetObject("btnAyudaFiltroWhere.Image"), System.Drawing.Image)
-        Me.ButtonExport.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonExport.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonExport.Location = New System.Drawing.Point(71, 10)
-        Me.ButtonExport.Name = "btnAyudaFiltroWhere"
-        Me.ButtonExport.Size = New System.Drawing.Size(5, 5)
-        Me.ButtonExport.TabIndex = 10
-        Me.ButtonExport.Text = "Ayuda"
-        Me.ButtonExport.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonExport.UseVisualStyleBackColor = False
+        Me.btnAyudaFiltroWhere.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btnAyudaFiltroWhere.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnAyudaFiltroWhere.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAyudaFiltroWhere.Image = CType(resources.GetObject("btnAyudaFiltroWhere.Image"), System.Drawing.Image)
+        Me.btnAyudaFiltroWhere.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAyudaFiltroWhere.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btnAyudaFiltroWhere.Location = New System.Drawing.Point(71, 10)
+        Me.btnAyudaFiltroWhere.Name = "btnAyudaFiltroWhere"
+        Me.btnAyudaFiltroWhere.Size = New System.Drawing.Size(5, 5)
+        Me.btnAyudaFiltroWhere.TabIndex = 10
+        Me.btnAyudaFiltroWhere.Text = "Ayuda"
+        Me.btnAyudaFiltroWhere.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnAyudaFiltroWhere.UseVisualStyleBackColor = False
         '
         'btnGuardarFiltro
         '
@@ -689,73 +689,73 @@ Partial Class frmConfXPorcentaje
         Me.DataGridViewTextBoxColumn7.Name = "Tamanio"
         Me.DataGridViewTextBoxColumn7.ReadOnly = True
         '
-        'ButtonNext
+        'btnImportaReglas
         '
-        Me.ButtonNext.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonNext.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonNext.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNext.Image = CType(resources.GetObject("btnImportaReglas.Image"), System.Drawing.Image)
-        Me.ButtonNext.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonNext.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonNext.Location = New System.Drawing.Point(815, 27)
-        Me.ButtonNext.Name = "btnImportaReglas"
-        Me.ButtonNext.Size = New System.Drawing.Size(114, 28)
-        Me.ButtonNext.TabIndex = 48
-        Me.ButtonNext.Text = "Importar Reglas"
-        Me.ButtonNext.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNext.UseVisualStyleBackColor = True
-        Me.ButtonNext.Visible = False
+        Me.btnImportaReglas.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btnImportaReglas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnImportaReglas.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnImportaReglas.Image = CType(resources.GetObject("btnImportaReglas.Image"), System.Drawing.Image)
+        Me.btnImportaReglas.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnImportaReglas.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btnImportaReglas.Location = New System.Drawing.Point(815, 27)
+        Me.btnImportaReglas.Name = "btnImportaReglas"
+        Me.btnImportaReglas.Size = New System.Drawing.Size(114, 28)
+        Me.btnImportaReglas.TabIndex = 48
+        Me.btnImportaReglas.Text = "Importar Reglas"
+        Me.btnImportaReglas.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnImportaReglas.UseVisualStyleBackColor = True
+        Me.btnImportaReglas.Visible = False
         '
-        'ButtonPrevious
+        'btnEliminar
         '
-        Me.ButtonPrevious.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonPrevious.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonPrevious.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonPrevious.Image = CType(resources.GetObject("btnEliminar.Image"), System.Drawing.Image)
-        Me.ButtonPrevious.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonPrevious.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonPrevious.Location = New System.Drawing.Point(975, 116)
-        Me.ButtonPrevious.Name = "btnEliminar"
-        Me.ButtonPrevious.Size = New System.Drawing.Size(126, 28)
-        Me.ButtonPrevious.TabIndex = 10
-        Me.ButtonPrevious.Text = "Desconfigurar"
-        Me.ButtonPrevious.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonPrevious.UseVisualStyleBackColor = True
-        Me.ButtonPrevious.Visible = False
+        Me.btnEliminar.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btnEliminar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnEliminar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEliminar.Image = CType(resources.GetObject("btnEliminar.Image"), System.Drawing.Image)
+        Me.btnEliminar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnEliminar.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btnEliminar.Location = New System.Drawing.Point(975, 116)
+        Me.btnEliminar.Name = "btnEliminar"
+        Me.btnEliminar.Size = New System.Drawing.Size(126, 28)
+        Me.btnEliminar.TabIndex = 10
+        Me.btnEliminar.Text = "Desconfigurar"
+        Me.btnEliminar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btnEliminar.UseVisualStyleBackColor = True
+        Me.btnEliminar.Visible = False
         '
-        'ButtonReset
+        'btBajar
         '
-        Me.ButtonReset.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonReset.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonReset.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonReset.Image = CType(resources.GetObject("btBajar.Image"), System.Drawing.Image)
-        Me.ButtonReset.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonReset.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonReset.Location = New System.Drawing.Point(104, 62)
-        Me.ButtonReset.Name = "btBajar"
-        Me.ButtonReset.Size = New System.Drawing.Size(25, 25)
-        Me.ButtonReset.TabIndex = 116
-        Me.ButtonReset.Text = "Bajar"
-        Me.ButtonReset.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonReset.UseVisualStyleBackColor = True
-        Me.ButtonReset.Visible = False
+        Me.btBajar.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btBajar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btBajar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btBajar.Image = CType(resources.GetObject("btBajar.Image"), System.Drawing.Image)
+        Me.btBajar.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btBajar.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btBajar.Location = New System.Drawing.Point(104, 62)
+        Me.btBajar.Name = "btBajar"
+        Me.btBajar.Size = New System.Drawing.Size(25, 25)
+        Me.btBajar.TabIndex = 116
+        Me.btBajar.Text = "Bajar"
+        Me.btBajar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btBajar.UseVisualStyleBackColor = True
+        Me.btBajar.Visible = False
         '
-        'ButtonApply
+        'btSubir
         '
-        Me.ButtonApply.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
-        Me.ButtonApply.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonApply.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonApply.Image = CType(resources.GetObject("btSubir.Image"), System.Drawing.Image)
-        Me.ButtonApply.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ButtonApply.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.ButtonApply.Location = New System.Drawing.Point(75, 62)
-        Me.ButtonApply.Name = "btSubir"
-        Me.ButtonApply.Size = New System.Drawing.Size(25, 25)
-        Me.ButtonApply.TabIndex = 115
-        Me.ButtonApply.Text = "Subir"
-        Me.ButtonApply.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonApply.UseVisualStyleBackColor = True
-        Me.ButtonApply.Visible = False
+        Me.btSubir.BackColor = System.Drawing.Color.FromArgb(CType(CType(31, Byte), Integer), CType(CType(73, Byte), Integer), CType(CType(125, Byte), Integer))
+        Me.btSubir.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btSubir.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btSubir.Image = CType(resources.GetObject("btSubir.Image"), System.Drawing.Image)
+        Me.btSubir.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btSubir.ImeMode = System.Windows.Forms.ImeMode.NoControl
+        Me.btSubir.Location = New System.Drawing.Point(75, 62)
+        Me.btSubir.Name = "btSubir"
+        Me.btSubir.Size = New System.Drawing.Size(25, 25)
+        Me.btSubir.TabIndex = 115
+        Me.btSubir.Text = "Subir"
+        Me.btSubir.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.btSubir.UseVisualStyleBackColor = True
+        Me.btSubir.Visible = False
         '
         'PanelPercentage
         '

@@ -12,11 +12,11 @@ Public Class PorcentajeTests
         CrearMenu()
         Dim frm = frmConfXPorcentaje.Instance
         frm.Show()
-        Dim ancho As Integer = frm.Width, boton As Integer = frm.ButtonNext.Width
+        Dim ancho As Integer = frm.Width, boton As Integer = frm.btnImportaReglas.Width
         Arrastre(frm, "OnResizeBegin")
         frm.Width = ancho * 2
         Arrastre(frm, "OnResizeEnd")
         Assert.AreEqual(ancho * 2, frm.Width)
-        Assert.AreEqual(boton * 2, frm.ButtonNext.Width, 1)
+        Assert.AreEqual(boton * 2, frm.btnImportaReglas.Width, 1)
     End Sub
 End Class
